@@ -1,0 +1,60 @@
+Partial Friend Class Form4
+    Inherits System.Windows.Forms.Form
+#Region "Windows フォーム デザイナで生成されたコード "
+
+    Public WithEvents _lblNetuyoryo_1 As System.Windows.Forms.Label
+    Public WithEvents _lblNetudendo_1 As System.Windows.Forms.Label
+    Public WithEvents _lblSouName_2 As System.Windows.Forms.Label
+    Public WithEvents _lblAtusa_2 As System.Windows.Forms.Label
+    Public WithEvents _lblNetuyoryo_2 As System.Windows.Forms.Label
+    Public WithEvents _lblNetudendo_2 As System.Windows.Forms.Label
+    Public WithEvents _lblSouName_3 As System.Windows.Forms.Label
+    Public WithEvents _lblAtusa_3 As System.Windows.Forms.Label
+    Public WithEvents _lblNetuyoryo_3 As System.Windows.Forms.Label
+    Public WithEvents _lblNetudendo_3 As System.Windows.Forms.Label
+    Public WithEvents _lblSouName_4 As System.Windows.Forms.Label
+    Public WithEvents _lblAtusa_4 As System.Windows.Forms.Label
+    Public WithEvents _lblNetuyoryo_4 As System.Windows.Forms.Label
+    Public WithEvents _lblNetudendo_4 As System.Windows.Forms.Label
+    Public WithEvents _lblSouName_5 As System.Windows.Forms.Label
+    Public WithEvents _lblAtusa_5 As System.Windows.Forms.Label
+    Public WithEvents _lblNetuyoryo_5 As System.Windows.Forms.Label
+    Public WithEvents _lblNetudendo_5 As System.Windows.Forms.Label
+    Public WithEvents _lblSouName_6 As System.Windows.Forms.Label
+    Public WithEvents _lblAtusa_6 As System.Windows.Forms.Label
+    Public WithEvents _lblNetuyoryo_6 As System.Windows.Forms.Label
+    Public WithEvents _lblNetudendo_6 As System.Windows.Forms.Label
+    Public WithEvents _lblSouName_7 As System.Windows.Forms.Label
+    Public WithEvents _lblAtusa_7 As System.Windows.Forms.Label
+    Public WithEvents _lblNetuyoryo_7 As System.Windows.Forms.Label
+    Public WithEvents _lblNetudendo_7 As System.Windows.Forms.Label
+    Public WithEvents Frame1 As System.Windows.Forms.GroupBox
+    Public WithEvents cmdSansyo As System.Windows.Forms.Button
+    Public WithEvents txtNetudentatu As System.Windows.Forms.TextBox
+    Public WithEvents cmdSetumei As System.Windows.Forms.Button
+    Public WithEvents cboType As System.Windows.Forms.ComboBox
+    Public WithEvents cmdModoru As System.Windows.Forms.Button
+    Public WithEvents txtSosu As System.Windows.Forms.TextBox
+    Public WithEvents cmdFF As System.Windows.Forms.Button
+    Public WithEvents cmdRew As System.Windows.Forms.Button
+    Public WithEvents cmdAdd As System.Windows.Forms.Button
+    Public WithEvents txtHekitai As System.Windows.Forms.TextBox
+    Public WithEvents Label5 As System.Windows.Forms.Label
+    Public WithEvents Label9 As System.Windows.Forms.Label
+    Public WithEvents Label4 As System.Windows.Forms.Label
+    Public WithEvents lblRec As System.Windows.Forms.Label
+    Public WithEvents Label3 As System.Windows.Forms.Label
+    Public WithEvents Label2 As System.Windows.Forms.Label
+    Public WithEvents cmdSakujyo As Microsoft.VisualBasic.Compatibility.VB6.ButtonArray
+    Public WithEvents cmdSentaku As Microsoft.VisualBasic.Compatibility.VB6.ButtonArray
+    Public WithEvents lblAtusa As Microsoft.VisualBasic.Compatibility.VB6.LabelArray
+    Public WithEvents lblNetudendo As Microsoft.VisualBasic.Compatibility.VB6.LabelArray
+    Public WithEvents lblNetuyoryo As Microsoft.VisualBasic.Compatibility.VB6.LabelArray
+    Public WithEvents lblSouName As Microsoft.VisualBasic.Compatibility.VB6.LabelArray
+    Public WithEvents txtAtusa As Microsoft.VisualBasic.Compatibility.VB6.TextBoxArray
+    Public WithEvents txtNetudendo As Microsoft.VisualBasic.Compatibility.VB6.TextBoxArray
+    Public WithEvents txtNetuyoryo As Microsoft.VisualBasic.Compatibility.VB6.TextBoxArray
+    Public WithEvents txtSoNameEisu As Microsoft.VisualBasic.Compatibility.VB6.TextBoxArray
+    Public WithEvents txtSouname As Microsoft.VisualBasic.Compatibility.VB6.TextBoxArray
+#End Region
+End Class

@@ -1,0 +1,73 @@
+Partial Friend Class frmGaiheki
+    Inherits System.Windows.Forms.Form
+#Region "Windows フォーム デザイナで生成されたコード "
+
+    Public WithEvents _txt7_6 As System.Windows.Forms.TextBox
+    Public WithEvents _txt5_6 As System.Windows.Forms.TextBox
+    Public WithEvents _txt2_6 As System.Windows.Forms.TextBox
+    Public WithEvents _txt1_6 As System.Windows.Forms.TextBox
+    Public WithEvents _txt8_5 As System.Windows.Forms.TextBox
+    Public WithEvents _txt7_5 As System.Windows.Forms.TextBox
+    Public WithEvents _txt5_5 As System.Windows.Forms.TextBox
+    Public WithEvents _txt2_5 As System.Windows.Forms.TextBox
+    Public WithEvents _txt1_5 As System.Windows.Forms.TextBox
+    Public WithEvents _txt8_4 As System.Windows.Forms.TextBox
+    Public WithEvents _txt7_4 As System.Windows.Forms.TextBox
+    Public WithEvents _txt5_4 As System.Windows.Forms.TextBox
+    Public WithEvents _txt2_4 As System.Windows.Forms.TextBox
+    Public WithEvents _txt1_4 As System.Windows.Forms.TextBox
+    Public WithEvents _txt8_3 As System.Windows.Forms.TextBox
+    Public WithEvents _txt7_3 As System.Windows.Forms.TextBox
+    Public WithEvents _txt5_3 As System.Windows.Forms.TextBox
+    Public WithEvents _txt2_3 As System.Windows.Forms.TextBox
+    Public WithEvents _txt1_3 As System.Windows.Forms.TextBox
+    Public WithEvents _txt8_2 As System.Windows.Forms.TextBox
+    Public WithEvents _txt7_2 As System.Windows.Forms.TextBox
+    Public WithEvents _txt5_2 As System.Windows.Forms.TextBox
+    Public WithEvents _txt2_2 As System.Windows.Forms.TextBox
+    Public WithEvents _txt1_2 As System.Windows.Forms.TextBox
+    Public WithEvents _txt8_1 As System.Windows.Forms.TextBox
+    Public WithEvents _txt7_1 As System.Windows.Forms.TextBox
+    Public WithEvents _txt5_1 As System.Windows.Forms.TextBox
+    Public WithEvents _txt2_1 As System.Windows.Forms.TextBox
+    Public WithEvents _txt1_1 As System.Windows.Forms.TextBox
+    Public WithEvents _txt8_0 As System.Windows.Forms.TextBox
+    Public WithEvents _txt7_0 As System.Windows.Forms.TextBox
+    Public WithEvents _txt5_0 As System.Windows.Forms.TextBox
+    Public WithEvents _txt2_0 As System.Windows.Forms.TextBox
+    Public WithEvents _txt1_0 As System.Windows.Forms.TextBox
+    Public WithEvents _cboHekitai_0 As System.Windows.Forms.ComboBox
+    Public WithEvents _cboKage_0 As System.Windows.Forms.ComboBox
+    Public WithEvents Command2 As System.Windows.Forms.Button
+    Public WithEvents Label10 As System.Windows.Forms.Label
+    Public WithEvents Frame1 As System.Windows.Forms.GroupBox
+    Public WithEvents lblSpaceName As System.Windows.Forms.Label
+    Public WithEvents _lblNumber_11 As System.Windows.Forms.Label
+    Public WithEvents _lblNumber_10 As System.Windows.Forms.Label
+    Public WithEvents Label20 As System.Windows.Forms.Label
+    Public WithEvents Label5 As System.Windows.Forms.Label
+    Public WithEvents _lblNumber_9 As System.Windows.Forms.Label
+    Public WithEvents _lblNumber_8 As System.Windows.Forms.Label
+    Public WithEvents _lblNumber_7 As System.Windows.Forms.Label
+    Public WithEvents _lblNumber_6 As System.Windows.Forms.Label
+    Public WithEvents _lblNumber_5 As System.Windows.Forms.Label
+    Public WithEvents _lblNumber_4 As System.Windows.Forms.Label
+    Public WithEvents _lblNumber_3 As System.Windows.Forms.Label
+    Public WithEvents _lblNumber_2 As System.Windows.Forms.Label
+    Public WithEvents _lblNumber_1 As System.Windows.Forms.Label
+    Public WithEvents _lblNumber_0 As System.Windows.Forms.Label
+    Public WithEvents Label9 As System.Windows.Forms.Label
+    Public WithEvents Label8 As System.Windows.Forms.Label
+    Public WithEvents Label7 As System.Windows.Forms.Label
+    Public WithEvents Label6 As System.Windows.Forms.Label
+    Public WithEvents Label4 As System.Windows.Forms.Label
+    Public WithEvents Label2 As System.Windows.Forms.Label
+    Public WithEvents cboHekitai As Microsoft.VisualBasic.Compatibility.VB6.ComboBoxArray
+    Public WithEvents cboKage As Microsoft.VisualBasic.Compatibility.VB6.ComboBoxArray
+    Public WithEvents lblNumber As Microsoft.VisualBasic.Compatibility.VB6.LabelArray
+    Public WithEvents txt1 As Microsoft.VisualBasic.Compatibility.VB6.TextBoxArray
+    Public WithEvents txt2 As Microsoft.VisualBasic.Compatibility.VB6.TextBoxArray
+    Public WithEvents txt5 As Microsoft.VisualBasic.Compatibility.VB6.TextBoxArray
+    Public WithEvents txt6 As Microsoft.VisualBasic.Compatibility.VB6.TextBoxArray
+#End Region
+End Class

@@ -1,0 +1,69 @@
+Option Strict Off
+Option Explicit On
+
+Imports VB = Microsoft.VisualBasic
+Imports Microsoft.VisualBasic.Compatibility
+Partial Friend Class frmTenjyo2
+	Inherits System.Windows.Forms.Form
+
+	Sub Tyui1()
+		
+		' Only row 0 may hold data. All four fields must be filled, and rows 1 to 11 must be
+		' blank. Any breach goes to the warning branch. Plain Or evaluates all 48 conditions, so
+		' each array needs indices 0 to 11.
+		If txt1(0).Text = "" Or cboHekitai(0).Text = "" Or txt4(0).Text = "" Or txt5(0).Text = "" Or txt1(1).Text <> "" Or cboHekitai(1).Text <> "" Or txt4(1).Text <> "" Or txt5(1).Text <> "" Or txt1(2).Text <> "" Or cboHekitai(2).Text <> "" Or txt4(2).Text <> "" Or txt5(2).Text <> "" Or txt1(3).Text <> "" Or cboHekitai(3).Text <> "" Or txt4(3).Text <> "" Or txt5(3).Text <> "" Or txt1(4).Text <> "" Or cboHekitai(4).Text <> "" Or txt4(4).Text <> "" Or txt5(4).Text <> "" Or txt1(5).Text <> "" Or cboHekitai(5).Text <> "" Or txt4(5).Text <> "" Or txt5(5).Text <> "" Or txt1(6).Text <> "" Or cboHekitai(6).Text <> "" Or txt4(6).Text <> "" Or txt5(6).Text <> "" Or txt1(7).Text <> "" Or cboHekitai(7).Text <> "" Or txt4(7).Text <> "" Or txt5(7).Text <> "" Or txt1(8).Text <> "" Or cboHekitai(8).Text <> "" Or txt4(8).Text <> "" Or txt5(8).Text <> "" Or txt1(9).Text <> "" Or cboHekitai(9).Text <> "" Or txt4(9).Text <> "" Or txt5(9).Text <> "" Or txt1(10).Text <> "" Or cboHekitai(10).Text <> "" Or txt4(10).Text <> "" Or txt5(10).Text <> "" Or txt1(11).Text <> "" Or cboHekitai(11).Text <> "" Or txt4(11).Text <> "" Or txt5(11).Text <> "" Then
+
+            Dim ret As Object
+
+            ' Row 0 fields are checked in screen order, so only the first empty one is reported
+            ' and focused.
+            If txt1(0).Text = "" Then
+                ' Style 48 + 0 shows the exclamation icon with an OK button only.
+                MsgBox("①の天井名称が入力されていません。", 48 + 0, "LESCOM")
+                ret = Val("")
+                Text1.Text = ""
+                txt1(0).Focus()
+
+            ElseIf cboHekitai(0).Text = "" Then
+                MsgBox("①の壁体部位が選択されていません。", 48 + 0, "LESCOM")
+                ret = Val("")
+                Text1.Text = ""
+                cboHekitai(0).Focus()
+
+            ElseIf txt4(0).Text = "" Then
+                MsgBox("①の隣接するスペースＮＯ．が入力されていません。", 48 + 0, "LESCOM")
+                ret = Val("")
+                Text1.Text = ""
+                txt4(0).Focus()
+
+            ElseIf txt5(0).Text = "" Then
+                MsgBox("①の面積が入力されていません。", 48 + 0, "LESCOM")
+                ret = Val("")
+                Text1.Text = ""
+                txt5(0).Focus()
+
+            Else
+                ' This is reached when row 0 is complete but a later row has data; no field is
+                ' focused.
+                MsgBox("数が間違っているか" & vbCrLf & "入力した数より大きな箇所にデータが入力されています。", 48 + 0, "LESCOM")
+                ret = Val("")
+                Text1.Text = ""
+            End If
+
+        Else
+
+            'データの編集
+            SetTenjyo2Data()
+
+            '作図種類選択へ
+            Me.Close()
+            frmKakuData.Show()
+			'# 2020/10/02 赤枠追加
+			frmKakuData.lblOK(3).Visible = True
+
+        End If
+
+
+		
+	End Sub
+End Class

@@ -1,0 +1,4 @@
+Partial Class frmTiiki2
+    Inherits System.Windows.Forms.Form
+
+End Class

@@ -1,0 +1,333 @@
+Option Strict Off
+Option Explicit On
+
+Imports VB = Microsoft.VisualBasic
+Partial Friend Class frmTosoTiiki
+	Inherits System.Windows.Forms.Form
+#Region "Windows フォーム デザイナで必要です。"
+#End Region
+	
+	''' <summary>
+	''' Runs when Sapporo's check changes. Once Sapporo is checked, all 67 buttons are recolored:
+	''' Sapporo red and the other 66 dark blue. Every button is set explicitly rather than only the
+	''' one that was red before, so the result never depends on the previous selection. A button
+	''' added to the form needs a line in each of these handlers, or it keeps whatever color it last
+	''' had.
+	''' </summary>
+	Private Sub OptSapporo_CheckedChanged(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles OptSapporo.CheckedChanged
+        ' CheckedChanged fires both when a button gains its check and when it loses it. This guard
+        ' lets only the newly checked button repaint. Without it, the handler of the button being
+        ' cleared would also run and could paint itself red, leaving two red buttons. Checked is
+        ' late-bound through Object under Option Strict Off. It resolves at run time and would
+        ' throw MissingMemberException if this handler were attached to a control that has no
+        ' Checked property.
+        If eventSender.Checked Then
+            ' FromOle reads the integer as 0x00BBGGRR, not RGB. For &HC00000 that gives blue 0xC0
+            ' (192), green 0 and red 0, so RGB(0, 0, 192), a dark blue. This is the value for
+            ' every button that is not the current choice.
+            optNemuro.ForeColor = System.Drawing.ColorTranslator.FromOle(&HC00000)
+            OptAsahikawa.ForeColor = System.Drawing.ColorTranslator.FromOle(&HC00000)
+            ' In OLE order &HFF is red 255, green 0, blue 0, so pure red marks Sapporo as the
+            ' current choice. Read as an RGB hex literal, the same number would be blue, so keep
+            ' FromOle if this value is changed.
+            OptSapporo.ForeColor = System.Drawing.ColorTranslator.FromOle(&HFF)
+            OptMuroran.ForeColor = System.Drawing.ColorTranslator.FromOle(&HC00000)
+            OptAomori.ForeColor = System.Drawing.ColorTranslator.FromOle(&HC00000)
+            OptHachinohe.ForeColor = System.Drawing.ColorTranslator.FromOle(&HC00000)
+            OptMorioka.ForeColor = System.Drawing.ColorTranslator.FromOle(&HC00000)
+            OptAkita.ForeColor = System.Drawing.ColorTranslator.FromOle(&HC00000)
+            OptYamagata.ForeColor = System.Drawing.ColorTranslator.FromOle(&HC00000)
+            OptSendai.ForeColor = System.Drawing.ColorTranslator.FromOle(&HC00000)
+            OptFukushima.ForeColor = System.Drawing.ColorTranslator.FromOle(&HC00000)
+            OptNiigata.ForeColor = System.Drawing.ColorTranslator.FromOle(&HC00000)
+            OptUtunomiya.ForeColor = System.Drawing.ColorTranslator.FromOle(&HC00000)
+            OptMaebashi.ForeColor = System.Drawing.ColorTranslator.FromOle(&HC00000)
+            OptToyama.ForeColor = System.Drawing.ColorTranslator.FromOle(&HC00000)
+            OptTokyo.ForeColor = System.Drawing.ColorTranslator.FromOle(&HC00000)
+            OptMatumoto.ForeColor = System.Drawing.ColorTranslator.FromOle(&HC00000)
+            OptShizuoka.ForeColor = System.Drawing.ColorTranslator.FromOle(&HC00000)
+            OptNagoya.ForeColor = System.Drawing.ColorTranslator.FromOle(&HC00000)
+            OptOsaka.ForeColor = System.Drawing.ColorTranslator.FromOle(&HC00000)
+            OptYonago.ForeColor = System.Drawing.ColorTranslator.FromOle(&HC00000)
+            OptHiroshima.ForeColor = System.Drawing.ColorTranslator.FromOle(&HC00000)
+            OptTakamatu.ForeColor = System.Drawing.ColorTranslator.FromOle(&HC00000)
+            OptKochi.ForeColor = System.Drawing.ColorTranslator.FromOle(&HC00000)
+            OptFukuoka.ForeColor = System.Drawing.ColorTranslator.FromOle(&HC00000)
+            OptKumamoto.ForeColor = System.Drawing.ColorTranslator.FromOle(&HC00000)
+            OptKagoshima.ForeColor = System.Drawing.ColorTranslator.FromOle(&HC00000)
+            OptNaha.ForeColor = System.Drawing.ColorTranslator.FromOle(&HC00000)
+            OptWakkanai.ForeColor = System.Drawing.ColorTranslator.FromOle(&HC00000)
+            OptRumoi.ForeColor = System.Drawing.ColorTranslator.FromOle(&HC00000)
+            OptSuttu.ForeColor = System.Drawing.ColorTranslator.FromOle(&HC00000)
+            OptHakodate.ForeColor = System.Drawing.ColorTranslator.FromOle(&HC00000)
+            OptUrakawa.ForeColor = System.Drawing.ColorTranslator.FromOle(&HC00000)
+            OptObihiro.ForeColor = System.Drawing.ColorTranslator.FromOle(&HC00000)
+            OptAbashiri.ForeColor = System.Drawing.ColorTranslator.FromOle(&HC00000)
+            OptKitami.ForeColor = System.Drawing.ColorTranslator.FromOle(&HC00000)
+            OptMiyako.ForeColor = System.Drawing.ColorTranslator.FromOle(&HC00000)
+            OptSakata.ForeColor = System.Drawing.ColorTranslator.FromOle(&HC00000)
+            OptOnahama.ForeColor = System.Drawing.ColorTranslator.FromOle(&HC00000)
+            OptTakada.ForeColor = System.Drawing.ColorTranslator.FromOle(&HC00000)
+            OptWajima.ForeColor = System.Drawing.ColorTranslator.FromOle(&HC00000)
+            OptTate.ForeColor = System.Drawing.ColorTranslator.FromOle(&HC00000)
+            OptTyoshi.ForeColor = System.Drawing.ColorTranslator.FromOle(&HC00000)
+            OptOshima.ForeColor = System.Drawing.ColorTranslator.FromOle(&HC00000)
+            OptHatijyo.ForeColor = System.Drawing.ColorTranslator.FromOle(&HC00000)
+            OptOmaezaki.ForeColor = System.Drawing.ColorTranslator.FromOle(&HC00000)
+            OptKofu.ForeColor = System.Drawing.ColorTranslator.FromOle(&HC00000)
+            OptFukui.ForeColor = System.Drawing.ColorTranslator.FromOle(&HC00000)
+            OptMaizuru.ForeColor = System.Drawing.ColorTranslator.FromOle(&HC00000)
+            OptHikone.ForeColor = System.Drawing.ColorTranslator.FromOle(&HC00000)
+            OptNara.ForeColor = System.Drawing.ColorTranslator.FromOle(&HC00000)
+            OptShionomisaki.ForeColor = System.Drawing.ColorTranslator.FromOle(&HC00000)
+            OptHamada.ForeColor = System.Drawing.ColorTranslator.FromOle(&HC00000)
+            OptMatuyama.ForeColor = System.Drawing.ColorTranslator.FromOle(&HC00000)
+            OptAshizuri.ForeColor = System.Drawing.ColorTranslator.FromOle(&HC00000)
+            OptIzuhara.ForeColor = System.Drawing.ColorTranslator.FromOle(&HC00000)
+            OptShimonoseki.ForeColor = System.Drawing.ColorTranslator.FromOle(&HC00000)
+            OptOita.ForeColor = System.Drawing.ColorTranslator.FromOle(&HC00000)
+            OptSaga.ForeColor = System.Drawing.ColorTranslator.FromOle(&HC00000)
+            OptNagasaki.ForeColor = System.Drawing.ColorTranslator.FromOle(&HC00000)
+            OptMiyazaki.ForeColor = System.Drawing.ColorTranslator.FromOle(&HC00000)
+            OptMinamiDaito.ForeColor = System.Drawing.ColorTranslator.FromOle(&HC00000)
+            OptTiti.ForeColor = System.Drawing.ColorTranslator.FromOle(&HC00000)
+            OptMinamiTori.ForeColor = System.Drawing.ColorTranslator.FromOle(&HC00000)
+            OptNaze.ForeColor = System.Drawing.ColorTranslator.FromOle(&HC00000)
+            OptIshigaki.ForeColor = System.Drawing.ColorTranslator.FromOle(&HC00000)
+            OptMiyakojima.ForeColor = System.Drawing.ColorTranslator.FromOle(&HC00000)
+        End If
+    End Sub
+	''' <summary>
+	''' Same pattern as the Sapporo handler: once Sendai is checked, Sendai turns red and the other
+	''' 66 buttons turn dark blue. When a button loses its check, this handler does nothing. Its red
+	''' is cleared by the handler of the button that gains the check.
+	''' </summary>
+	Private Sub OptSendai_CheckedChanged(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles OptSendai.CheckedChanged
+        If eventSender.Checked Then
+            optNemuro.ForeColor = System.Drawing.ColorTranslator.FromOle(&HC00000)
+            OptAsahikawa.ForeColor = System.Drawing.ColorTranslator.FromOle(&HC00000)
+            OptSapporo.ForeColor = System.Drawing.ColorTranslator.FromOle(&HC00000)
+            OptMuroran.ForeColor = System.Drawing.ColorTranslator.FromOle(&HC00000)
+            OptAomori.ForeColor = System.Drawing.ColorTranslator.FromOle(&HC00000)
+            OptHachinohe.ForeColor = System.Drawing.ColorTranslator.FromOle(&HC00000)
+            OptMorioka.ForeColor = System.Drawing.ColorTranslator.FromOle(&HC00000)
+            OptAkita.ForeColor = System.Drawing.ColorTranslator.FromOle(&HC00000)
+            OptYamagata.ForeColor = System.Drawing.ColorTranslator.FromOle(&HC00000)
+            ' This is the only &HFF in this handler. Each button is assigned exactly once, so
+            ' assignment order does not matter. A second &HFF line, or a blue line for Sendai,
+            ' would break the single-red rule.
+            OptSendai.ForeColor = System.Drawing.ColorTranslator.FromOle(&HFF)
+            OptFukushima.ForeColor = System.Drawing.ColorTranslator.FromOle(&HC00000)
+            OptNiigata.ForeColor = System.Drawing.ColorTranslator.FromOle(&HC00000)
+            OptUtunomiya.ForeColor = System.Drawing.ColorTranslator.FromOle(&HC00000)
+            OptMaebashi.ForeColor = System.Drawing.ColorTranslator.FromOle(&HC00000)
+            OptToyama.ForeColor = System.Drawing.ColorTranslator.FromOle(&HC00000)
+            OptTokyo.ForeColor = System.Drawing.ColorTranslator.FromOle(&HC00000)
+            OptMatumoto.ForeColor = System.Drawing.ColorTranslator.FromOle(&HC00000)
+            OptShizuoka.ForeColor = System.Drawing.ColorTranslator.FromOle(&HC00000)
+            OptNagoya.ForeColor = System.Drawing.ColorTranslator.FromOle(&HC00000)
+            OptOsaka.ForeColor = System.Drawing.ColorTranslator.FromOle(&HC00000)
+            OptYonago.ForeColor = System.Drawing.ColorTranslator.FromOle(&HC00000)
+            OptHiroshima.ForeColor = System.Drawing.ColorTranslator.FromOle(&HC00000)
+            OptTakamatu.ForeColor = System.Drawing.ColorTranslator.FromOle(&HC00000)
+            OptKochi.ForeColor = System.Drawing.ColorTranslator.FromOle(&HC00000)
+            OptFukuoka.ForeColor = System.Drawing.ColorTranslator.FromOle(&HC00000)
+            OptKumamoto.ForeColor = System.Drawing.ColorTranslator.FromOle(&HC00000)
+            OptKagoshima.ForeColor = System.Drawing.ColorTranslator.FromOle(&HC00000)
+            OptNaha.ForeColor = System.Drawing.ColorTranslator.FromOle(&HC00000)
+            OptWakkanai.ForeColor = System.Drawing.ColorTranslator.FromOle(&HC00000)
+            OptRumoi.ForeColor = System.Drawing.ColorTranslator.FromOle(&HC00000)
+            OptSuttu.ForeColor = System.Drawing.ColorTranslator.FromOle(&HC00000)
+            OptHakodate.ForeColor = System.Drawing.ColorTranslator.FromOle(&HC00000)
+            OptUrakawa.ForeColor = System.Drawing.ColorTranslator.FromOle(&HC00000)
+            OptObihiro.ForeColor = System.Drawing.ColorTranslator.FromOle(&HC00000)
+            OptAbashiri.ForeColor = System.Drawing.ColorTranslator.FromOle(&HC00000)
+            OptKitami.ForeColor = System.Drawing.ColorTranslator.FromOle(&HC00000)
+            OptMiyako.ForeColor = System.Drawing.ColorTranslator.FromOle(&HC00000)
+            OptSakata.ForeColor = System.Drawing.ColorTranslator.FromOle(&HC00000)
+            OptOnahama.ForeColor = System.Drawing.ColorTranslator.FromOle(&HC00000)
+            OptTakada.ForeColor = System.Drawing.ColorTranslator.FromOle(&HC00000)
+            OptWajima.ForeColor = System.Drawing.ColorTranslator.FromOle(&HC00000)
+            OptTate.ForeColor = System.Drawing.ColorTranslator.FromOle(&HC00000)
+            OptTyoshi.ForeColor = System.Drawing.ColorTranslator.FromOle(&HC00000)
+            OptOshima.ForeColor = System.Drawing.ColorTranslator.FromOle(&HC00000)
+            OptHatijyo.ForeColor = System.Drawing.ColorTranslator.FromOle(&HC00000)
+            OptOmaezaki.ForeColor = System.Drawing.ColorTranslator.FromOle(&HC00000)
+            OptKofu.ForeColor = System.Drawing.ColorTranslator.FromOle(&HC00000)
+            OptFukui.ForeColor = System.Drawing.ColorTranslator.FromOle(&HC00000)
+            OptMaizuru.ForeColor = System.Drawing.ColorTranslator.FromOle(&HC00000)
+            OptHikone.ForeColor = System.Drawing.ColorTranslator.FromOle(&HC00000)
+            OptNara.ForeColor = System.Drawing.ColorTranslator.FromOle(&HC00000)
+            OptShionomisaki.ForeColor = System.Drawing.ColorTranslator.FromOle(&HC00000)
+            OptHamada.ForeColor = System.Drawing.ColorTranslator.FromOle(&HC00000)
+            OptMatuyama.ForeColor = System.Drawing.ColorTranslator.FromOle(&HC00000)
+            OptAshizuri.ForeColor = System.Drawing.ColorTranslator.FromOle(&HC00000)
+            OptIzuhara.ForeColor = System.Drawing.ColorTranslator.FromOle(&HC00000)
+            OptShimonoseki.ForeColor = System.Drawing.ColorTranslator.FromOle(&HC00000)
+            OptOita.ForeColor = System.Drawing.ColorTranslator.FromOle(&HC00000)
+            OptSaga.ForeColor = System.Drawing.ColorTranslator.FromOle(&HC00000)
+            OptNagasaki.ForeColor = System.Drawing.ColorTranslator.FromOle(&HC00000)
+            OptMiyazaki.ForeColor = System.Drawing.ColorTranslator.FromOle(&HC00000)
+            OptMinamiDaito.ForeColor = System.Drawing.ColorTranslator.FromOle(&HC00000)
+            OptTiti.ForeColor = System.Drawing.ColorTranslator.FromOle(&HC00000)
+            OptMinamiTori.ForeColor = System.Drawing.ColorTranslator.FromOle(&HC00000)
+            OptNaze.ForeColor = System.Drawing.ColorTranslator.FromOle(&HC00000)
+            OptIshigaki.ForeColor = System.Drawing.ColorTranslator.FromOle(&HC00000)
+            OptMiyakojima.ForeColor = System.Drawing.ColorTranslator.FromOle(&HC00000)
+        End If
+    End Sub
+	''' <summary>
+	''' Same pattern as the Sapporo handler, with Shimonoseki as the one red button and the other 66
+	''' set to dark blue.
+	''' </summary>
+	Private Sub OptShimonoseki_CheckedChanged(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles OptShimonoseki.CheckedChanged
+        If eventSender.Checked Then
+            optNemuro.ForeColor = System.Drawing.ColorTranslator.FromOle(&HC00000)
+            OptAsahikawa.ForeColor = System.Drawing.ColorTranslator.FromOle(&HC00000)
+            OptSapporo.ForeColor = System.Drawing.ColorTranslator.FromOle(&HC00000)
+            OptMuroran.ForeColor = System.Drawing.ColorTranslator.FromOle(&HC00000)
+            OptAomori.ForeColor = System.Drawing.ColorTranslator.FromOle(&HC00000)
+            OptHachinohe.ForeColor = System.Drawing.ColorTranslator.FromOle(&HC00000)
+            OptMorioka.ForeColor = System.Drawing.ColorTranslator.FromOle(&HC00000)
+            OptAkita.ForeColor = System.Drawing.ColorTranslator.FromOle(&HC00000)
+            OptYamagata.ForeColor = System.Drawing.ColorTranslator.FromOle(&HC00000)
+            OptSendai.ForeColor = System.Drawing.ColorTranslator.FromOle(&HC00000)
+            OptFukushima.ForeColor = System.Drawing.ColorTranslator.FromOle(&HC00000)
+            OptNiigata.ForeColor = System.Drawing.ColorTranslator.FromOle(&HC00000)
+            OptUtunomiya.ForeColor = System.Drawing.ColorTranslator.FromOle(&HC00000)
+            OptMaebashi.ForeColor = System.Drawing.ColorTranslator.FromOle(&HC00000)
+            OptToyama.ForeColor = System.Drawing.ColorTranslator.FromOle(&HC00000)
+            OptTokyo.ForeColor = System.Drawing.ColorTranslator.FromOle(&HC00000)
+            OptMatumoto.ForeColor = System.Drawing.ColorTranslator.FromOle(&HC00000)
+            OptShizuoka.ForeColor = System.Drawing.ColorTranslator.FromOle(&HC00000)
+            OptNagoya.ForeColor = System.Drawing.ColorTranslator.FromOle(&HC00000)
+            OptOsaka.ForeColor = System.Drawing.ColorTranslator.FromOle(&HC00000)
+            OptYonago.ForeColor = System.Drawing.ColorTranslator.FromOle(&HC00000)
+            OptHiroshima.ForeColor = System.Drawing.ColorTranslator.FromOle(&HC00000)
+            OptTakamatu.ForeColor = System.Drawing.ColorTranslator.FromOle(&HC00000)
+            OptKochi.ForeColor = System.Drawing.ColorTranslator.FromOle(&HC00000)
+            OptFukuoka.ForeColor = System.Drawing.ColorTranslator.FromOle(&HC00000)
+            OptKumamoto.ForeColor = System.Drawing.ColorTranslator.FromOle(&HC00000)
+            OptKagoshima.ForeColor = System.Drawing.ColorTranslator.FromOle(&HC00000)
+            OptNaha.ForeColor = System.Drawing.ColorTranslator.FromOle(&HC00000)
+            OptWakkanai.ForeColor = System.Drawing.ColorTranslator.FromOle(&HC00000)
+            OptRumoi.ForeColor = System.Drawing.ColorTranslator.FromOle(&HC00000)
+            OptSuttu.ForeColor = System.Drawing.ColorTranslator.FromOle(&HC00000)
+            OptHakodate.ForeColor = System.Drawing.ColorTranslator.FromOle(&HC00000)
+            OptUrakawa.ForeColor = System.Drawing.ColorTranslator.FromOle(&HC00000)
+            OptObihiro.ForeColor = System.Drawing.ColorTranslator.FromOle(&HC00000)
+            OptAbashiri.ForeColor = System.Drawing.ColorTranslator.FromOle(&HC00000)
+            OptKitami.ForeColor = System.Drawing.ColorTranslator.FromOle(&HC00000)
+            OptMiyako.ForeColor = System.Drawing.ColorTranslator.FromOle(&HC00000)
+            OptSakata.ForeColor = System.Drawing.ColorTranslator.FromOle(&HC00000)
+            OptOnahama.ForeColor = System.Drawing.ColorTranslator.FromOle(&HC00000)
+            OptTakada.ForeColor = System.Drawing.ColorTranslator.FromOle(&HC00000)
+            OptWajima.ForeColor = System.Drawing.ColorTranslator.FromOle(&HC00000)
+            OptTate.ForeColor = System.Drawing.ColorTranslator.FromOle(&HC00000)
+            OptTyoshi.ForeColor = System.Drawing.ColorTranslator.FromOle(&HC00000)
+            OptOshima.ForeColor = System.Drawing.ColorTranslator.FromOle(&HC00000)
+            OptHatijyo.ForeColor = System.Drawing.ColorTranslator.FromOle(&HC00000)
+            OptOmaezaki.ForeColor = System.Drawing.ColorTranslator.FromOle(&HC00000)
+            OptKofu.ForeColor = System.Drawing.ColorTranslator.FromOle(&HC00000)
+            OptFukui.ForeColor = System.Drawing.ColorTranslator.FromOle(&HC00000)
+            OptMaizuru.ForeColor = System.Drawing.ColorTranslator.FromOle(&HC00000)
+            OptHikone.ForeColor = System.Drawing.ColorTranslator.FromOle(&HC00000)
+            OptNara.ForeColor = System.Drawing.ColorTranslator.FromOle(&HC00000)
+            OptShionomisaki.ForeColor = System.Drawing.ColorTranslator.FromOle(&HC00000)
+            OptHamada.ForeColor = System.Drawing.ColorTranslator.FromOle(&HC00000)
+            OptMatuyama.ForeColor = System.Drawing.ColorTranslator.FromOle(&HC00000)
+            OptAshizuri.ForeColor = System.Drawing.ColorTranslator.FromOle(&HC00000)
+            OptIzuhara.ForeColor = System.Drawing.ColorTranslator.FromOle(&HC00000)
+            ' This is the only &HFF in this handler. Shimonoseki must not also appear with
+            ' &HC00000, or it would end up blue even though it is checked.
+            OptShimonoseki.ForeColor = System.Drawing.ColorTranslator.FromOle(&HFF)
+            OptOita.ForeColor = System.Drawing.ColorTranslator.FromOle(&HC00000)
+            OptSaga.ForeColor = System.Drawing.ColorTranslator.FromOle(&HC00000)
+            OptNagasaki.ForeColor = System.Drawing.ColorTranslator.FromOle(&HC00000)
+            OptMiyazaki.ForeColor = System.Drawing.ColorTranslator.FromOle(&HC00000)
+            OptMinamiDaito.ForeColor = System.Drawing.ColorTranslator.FromOle(&HC00000)
+            OptTiti.ForeColor = System.Drawing.ColorTranslator.FromOle(&HC00000)
+            OptMinamiTori.ForeColor = System.Drawing.ColorTranslator.FromOle(&HC00000)
+            OptNaze.ForeColor = System.Drawing.ColorTranslator.FromOle(&HC00000)
+            OptIshigaki.ForeColor = System.Drawing.ColorTranslator.FromOle(&HC00000)
+            OptMiyakojima.ForeColor = System.Drawing.ColorTranslator.FromOle(&HC00000)
+        End If
+    End Sub
+	''' <summary>
+	''' Same pattern as the Sapporo handler, with Shionomisaki as the one red button and the other
+	''' 66 set to dark blue.
+	''' </summary>
+	Private Sub OptShionomisaki_CheckedChanged(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles OptShionomisaki.CheckedChanged
+        If eventSender.Checked Then
+            optNemuro.ForeColor = System.Drawing.ColorTranslator.FromOle(&HC00000)
+            OptAsahikawa.ForeColor = System.Drawing.ColorTranslator.FromOle(&HC00000)
+            OptSapporo.ForeColor = System.Drawing.ColorTranslator.FromOle(&HC00000)
+            OptMuroran.ForeColor = System.Drawing.ColorTranslator.FromOle(&HC00000)
+            OptAomori.ForeColor = System.Drawing.ColorTranslator.FromOle(&HC00000)
+            OptHachinohe.ForeColor = System.Drawing.ColorTranslator.FromOle(&HC00000)
+            OptMorioka.ForeColor = System.Drawing.ColorTranslator.FromOle(&HC00000)
+            OptAkita.ForeColor = System.Drawing.ColorTranslator.FromOle(&HC00000)
+            OptYamagata.ForeColor = System.Drawing.ColorTranslator.FromOle(&HC00000)
+            OptSendai.ForeColor = System.Drawing.ColorTranslator.FromOle(&HC00000)
+            OptFukushima.ForeColor = System.Drawing.ColorTranslator.FromOle(&HC00000)
+            OptNiigata.ForeColor = System.Drawing.ColorTranslator.FromOle(&HC00000)
+            OptUtunomiya.ForeColor = System.Drawing.ColorTranslator.FromOle(&HC00000)
+            OptMaebashi.ForeColor = System.Drawing.ColorTranslator.FromOle(&HC00000)
+            OptToyama.ForeColor = System.Drawing.ColorTranslator.FromOle(&HC00000)
+            OptTokyo.ForeColor = System.Drawing.ColorTranslator.FromOle(&HC00000)
+            OptMatumoto.ForeColor = System.Drawing.ColorTranslator.FromOle(&HC00000)
+            OptShizuoka.ForeColor = System.Drawing.ColorTranslator.FromOle(&HC00000)
+            OptNagoya.ForeColor = System.Drawing.ColorTranslator.FromOle(&HC00000)
+            OptOsaka.ForeColor = System.Drawing.ColorTranslator.FromOle(&HC00000)
+            OptYonago.ForeColor = System.Drawing.ColorTranslator.FromOle(&HC00000)
+            OptHiroshima.ForeColor = System.Drawing.ColorTranslator.FromOle(&HC00000)
+            OptTakamatu.ForeColor = System.Drawing.ColorTranslator.FromOle(&HC00000)
+            OptKochi.ForeColor = System.Drawing.ColorTranslator.FromOle(&HC00000)
+            OptFukuoka.ForeColor = System.Drawing.ColorTranslator.FromOle(&HC00000)
+            OptKumamoto.ForeColor = System.Drawing.ColorTranslator.FromOle(&HC00000)
+            OptKagoshima.ForeColor = System.Drawing.ColorTranslator.FromOle(&HC00000)
+            OptNaha.ForeColor = System.Drawing.ColorTranslator.FromOle(&HC00000)
+            OptWakkanai.ForeColor = System.Drawing.ColorTranslator.FromOle(&HC00000)
+            OptRumoi.ForeColor = System.Drawing.ColorTranslator.FromOle(&HC00000)
+            OptSuttu.ForeColor = System.Drawing.ColorTranslator.FromOle(&HC00000)
+            OptHakodate.ForeColor = System.Drawing.ColorTranslator.FromOle(&HC00000)
+            OptUrakawa.ForeColor = System.Drawing.ColorTranslator.FromOle(&HC00000)
+            OptObihiro.ForeColor = System.Drawing.ColorTranslator.FromOle(&HC00000)
+            OptAbashiri.ForeColor = System.Drawing.ColorTranslator.FromOle(&HC00000)
+            OptKitami.ForeColor = System.Drawing.ColorTranslator.FromOle(&HC00000)
+            OptMiyako.ForeColor = System.Drawing.ColorTranslator.FromOle(&HC00000)
+            OptSakata.ForeColor = System.Drawing.ColorTranslator.FromOle(&HC00000)
+            OptOnahama.ForeColor = System.Drawing.ColorTranslator.FromOle(&HC00000)
+            OptTakada.ForeColor = System.Drawing.ColorTranslator.FromOle(&HC00000)
+            OptWajima.ForeColor = System.Drawing.ColorTranslator.FromOle(&HC00000)
+            OptTate.ForeColor = System.Drawing.ColorTranslator.FromOle(&HC00000)
+            OptTyoshi.ForeColor = System.Drawing.ColorTranslator.FromOle(&HC00000)
+            OptOshima.ForeColor = System.Drawing.ColorTranslator.FromOle(&HC00000)
+            OptHatijyo.ForeColor = System.Drawing.ColorTranslator.FromOle(&HC00000)
+            OptOmaezaki.ForeColor = System.Drawing.ColorTranslator.FromOle(&HC00000)
+            OptKofu.ForeColor = System.Drawing.ColorTranslator.FromOle(&HC00000)
+            OptFukui.ForeColor = System.Drawing.ColorTranslator.FromOle(&HC00000)
+            OptMaizuru.ForeColor = System.Drawing.ColorTranslator.FromOle(&HC00000)
+            OptHikone.ForeColor = System.Drawing.ColorTranslator.FromOle(&HC00000)
+            OptNara.ForeColor = System.Drawing.ColorTranslator.FromOle(&HC00000)
+            ' This is the only &HFF in this handler. Shionomisaki must not also appear with
+            ' &HC00000, or it would end up blue even though it is checked.
+            OptShionomisaki.ForeColor = System.Drawing.ColorTranslator.FromOle(&HFF)
+            OptHamada.ForeColor = System.Drawing.ColorTranslator.FromOle(&HC00000)
+            OptMatuyama.ForeColor = System.Drawing.ColorTranslator.FromOle(&HC00000)
+            OptAshizuri.ForeColor = System.Drawing.ColorTranslator.FromOle(&HC00000)
+            OptIzuhara.ForeColor = System.Drawing.ColorTranslator.FromOle(&HC00000)
+            OptShimonoseki.ForeColor = System.Drawing.ColorTranslator.FromOle(&HC00000)
+            OptOita.ForeColor = System.Drawing.ColorTranslator.FromOle(&HC00000)
+            OptSaga.ForeColor = System.Drawing.ColorTranslator.FromOle(&HC00000)
+            OptNagasaki.ForeColor = System.Drawing.ColorTranslator.FromOle(&HC00000)
+            OptMiyazaki.ForeColor = System.Drawing.ColorTranslator.FromOle(&HC00000)
+            OptMinamiDaito.ForeColor = System.Drawing.ColorTranslator.FromOle(&HC00000)
+            OptTiti.ForeColor = System.Drawing.ColorTranslator.FromOle(&HC00000)
+            OptMinamiTori.ForeColor = System.Drawing.ColorTranslator.FromOle(&HC00000)
+            OptNaze.ForeColor = System.Drawing.ColorTranslator.FromOle(&HC00000)
+            OptIshigaki.ForeColor = System.Drawing.ColorTranslator.FromOle(&HC00000)
+            OptMiyakojima.ForeColor = System.Drawing.ColorTranslator.FromOle(&HC00000)
+        End If
+    End Sub
+End Class

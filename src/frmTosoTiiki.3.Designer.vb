@@ -1,0 +1,50 @@
+Partial Class frmTosoTiiki
+    Inherits System.Windows.Forms.Form
+
+    Public WithEvents Picture1 As System.Windows.Forms.Panel
+    Public WithEvents OptMinamiTori As System.Windows.Forms.RadioButton
+    Public WithEvents OptTiti As System.Windows.Forms.RadioButton
+    Public WithEvents OptMinamiDaito As System.Windows.Forms.RadioButton
+    Public WithEvents OptMiyakojima As System.Windows.Forms.RadioButton
+    Public WithEvents OptIshigaki As System.Windows.Forms.RadioButton
+    Public WithEvents OptNaze As System.Windows.Forms.RadioButton
+    Public WithEvents OptMiyako As System.Windows.Forms.RadioButton
+    Public WithEvents OptOnahama As System.Windows.Forms.RadioButton
+    Public WithEvents OptTate As System.Windows.Forms.RadioButton
+    Public WithEvents OptTyoshi As System.Windows.Forms.RadioButton
+    Public WithEvents OptHatijyo As System.Windows.Forms.RadioButton
+    Public WithEvents OptOshima As System.Windows.Forms.RadioButton
+    Public WithEvents OptKofu As System.Windows.Forms.RadioButton
+    Public WithEvents OptOmaezaki As System.Windows.Forms.RadioButton
+    Public WithEvents OptHikone As System.Windows.Forms.RadioButton
+    Public WithEvents OptShionomisaki As System.Windows.Forms.RadioButton
+    Public WithEvents OptAshizuri As System.Windows.Forms.RadioButton
+    Public WithEvents OptMatuyama As System.Windows.Forms.RadioButton
+    Public WithEvents OptMiyazaki As System.Windows.Forms.RadioButton
+    Public WithEvents OptNagasaki As System.Windows.Forms.RadioButton
+    Public WithEvents OptSaga As System.Windows.Forms.RadioButton
+    Public WithEvents OptIzuhara As System.Windows.Forms.RadioButton
+    Public WithEvents OptOita As System.Windows.Forms.RadioButton
+    Public WithEvents OptShimonoseki As System.Windows.Forms.RadioButton
+    Public WithEvents OptHamada As System.Windows.Forms.RadioButton
+    Public WithEvents OptNara As System.Windows.Forms.RadioButton
+    Public WithEvents OptMaizuru As System.Windows.Forms.RadioButton
+    Public WithEvents OptFukui As System.Windows.Forms.RadioButton
+    Public WithEvents OptTakada As System.Windows.Forms.RadioButton
+    Public WithEvents OptWajima As System.Windows.Forms.RadioButton
+    Public WithEvents OptSakata As System.Windows.Forms.RadioButton
+    Public WithEvents OptRumoi As System.Windows.Forms.RadioButton
+    Public WithEvents OptSuttu As System.Windows.Forms.RadioButton
+    Public WithEvents OptHakodate As System.Windows.Forms.RadioButton
+    Public WithEvents OptUrakawa As System.Windows.Forms.RadioButton
+    Public WithEvents OptObihiro As System.Windows.Forms.RadioButton
+    Public WithEvents OptAbashiri As System.Windows.Forms.RadioButton
+    Public WithEvents OptKitami As System.Windows.Forms.RadioButton
+    Public WithEvents OptWakkanai As System.Windows.Forms.RadioButton
+    Public WithEvents OptNaha As System.Windows.Forms.RadioButton
+    Public WithEvents OptKochi As System.Windows.Forms.RadioButton
+    Public WithEvents OptTakamatu As System.Windows.Forms.RadioButton
+    Public WithEvents OptKagoshima As System.Windows.Forms.RadioButton
+    Public WithEvents OptKumamoto As System.Windows.Forms.RadioButton
+    Public WithEvents OptFukuoka As System.Windows.Forms.RadioButton
+End Class

@@ -1,0 +1,63 @@
+Partial Friend Class frmYane
+    Inherits System.Windows.Forms.Form
+#Region "Windows フォーム デザイナによって生成されたコード "
+    Public WithEvents _txt8_6 As System.Windows.Forms.TextBox
+    Public WithEvents _txt1_7 As System.Windows.Forms.TextBox
+    Public WithEvents _txt2_7 As System.Windows.Forms.TextBox
+    Public WithEvents _txt5_7 As System.Windows.Forms.TextBox
+    Public WithEvents _txt7_7 As System.Windows.Forms.TextBox
+    Public WithEvents _txt8_7 As System.Windows.Forms.TextBox
+    Public WithEvents _txt1_8 As System.Windows.Forms.TextBox
+    Public WithEvents _txt2_8 As System.Windows.Forms.TextBox
+    Public WithEvents _txt5_8 As System.Windows.Forms.TextBox
+    Public WithEvents _txt7_8 As System.Windows.Forms.TextBox
+    Public WithEvents _txt8_8 As System.Windows.Forms.TextBox
+    Public WithEvents _txt1_9 As System.Windows.Forms.TextBox
+    Public WithEvents _txt2_9 As System.Windows.Forms.TextBox
+    Public WithEvents _txt5_9 As System.Windows.Forms.TextBox
+    Public WithEvents _txt7_9 As System.Windows.Forms.TextBox
+    Public WithEvents _txt8_9 As System.Windows.Forms.TextBox
+    Public WithEvents _txt1_10 As System.Windows.Forms.TextBox
+    Public WithEvents _txt2_10 As System.Windows.Forms.TextBox
+    Public WithEvents _txt5_10 As System.Windows.Forms.TextBox
+    Public WithEvents _txt7_10 As System.Windows.Forms.TextBox
+    Public WithEvents _txt8_10 As System.Windows.Forms.TextBox
+    Public WithEvents _txt1_11 As System.Windows.Forms.TextBox
+    Public WithEvents _txt2_11 As System.Windows.Forms.TextBox
+    Public WithEvents _txt5_11 As System.Windows.Forms.TextBox
+    Public WithEvents _txt7_11 As System.Windows.Forms.TextBox
+    Public WithEvents _txt8_11 As System.Windows.Forms.TextBox
+    Public WithEvents Command1 As System.Windows.Forms.Button
+    Public WithEvents Text1 As System.Windows.Forms.TextBox
+    Public WithEvents lblSpacename As System.Windows.Forms.Label
+    Public WithEvents Label2 As System.Windows.Forms.Label
+    Public WithEvents Label4 As System.Windows.Forms.Label
+    Public WithEvents Label6 As System.Windows.Forms.Label
+    Public WithEvents Label7 As System.Windows.Forms.Label
+    Public WithEvents Label8 As System.Windows.Forms.Label
+    Public WithEvents Label9 As System.Windows.Forms.Label
+    Public WithEvents _lblNumber_0 As System.Windows.Forms.Label
+    Public WithEvents _lblNumber_1 As System.Windows.Forms.Label
+    Public WithEvents _lblNumber_2 As System.Windows.Forms.Label
+    Public WithEvents _lblNumber_3 As System.Windows.Forms.Label
+    Public WithEvents _lblNumber_4 As System.Windows.Forms.Label
+    Public WithEvents _lblNumber_5 As System.Windows.Forms.Label
+    Public WithEvents _lblNumber_6 As System.Windows.Forms.Label
+    Public WithEvents _lblNumber_7 As System.Windows.Forms.Label
+    Public WithEvents _lblNumber_8 As System.Windows.Forms.Label
+    Public WithEvents _lblNumber_9 As System.Windows.Forms.Label
+    Public WithEvents _lblNumber_10 As System.Windows.Forms.Label
+    Public WithEvents _lblNumber_11 As System.Windows.Forms.Label
+    Public WithEvents Label5 As System.Windows.Forms.Label
+    Public WithEvents Label20 As System.Windows.Forms.Label
+    Public WithEvents cboHekitai As Microsoft.VisualBasic.Compatibility.VB6.ComboBoxArray
+    Public WithEvents cboKage As Microsoft.VisualBasic.Compatibility.VB6.ComboBoxArray
+    Public WithEvents lblNumber As Microsoft.VisualBasic.Compatibility.VB6.LabelArray
+    Public WithEvents txt1 As Microsoft.VisualBasic.Compatibility.VB6.TextBoxArray
+    Public WithEvents txt2 As Microsoft.VisualBasic.Compatibility.VB6.TextBoxArray
+    Public WithEvents txt5 As Microsoft.VisualBasic.Compatibility.VB6.TextBoxArray
+    Public WithEvents txt6 As Microsoft.VisualBasic.Compatibility.VB6.TextBoxArray
+    Public WithEvents txt7 As Microsoft.VisualBasic.Compatibility.VB6.TextBoxArray
+    Public WithEvents txt8 As Microsoft.VisualBasic.Compatibility.VB6.TextBoxArray
+#End Region
+End Class

@@ -1,0 +1,22 @@
+Partial Class frmYuka2
+    Inherits System.Windows.Forms.Form
+#Region "Windows フォーム デザイナーで生成されたコード "
+    Public WithEvents _lblNumber_6 As System.Windows.Forms.Label
+    Public WithEvents _lblNumber_5 As System.Windows.Forms.Label
+    Public WithEvents _lblNumber_4 As System.Windows.Forms.Label
+    Public WithEvents _lblNumber_3 As System.Windows.Forms.Label
+    Public WithEvents _lblNumber_2 As System.Windows.Forms.Label
+    Public WithEvents _lblNumber_1 As System.Windows.Forms.Label
+    Public WithEvents _lblNumber_0 As System.Windows.Forms.Label
+    Public WithEvents Label6 As System.Windows.Forms.Label
+    Public WithEvents Label2 As System.Windows.Forms.Label
+    Public WithEvents Label20 As System.Windows.Forms.Label
+    Public WithEvents Label4 As System.Windows.Forms.Label
+    Public WithEvents cboHekitai As Microsoft.VisualBasic.Compatibility.VB6.ComboBoxArray
+    Public WithEvents lblNumber As Microsoft.VisualBasic.Compatibility.VB6.LabelArray
+    Public WithEvents txt1 As Microsoft.VisualBasic.Compatibility.VB6.TextBoxArray
+    Public WithEvents txt2 As Microsoft.VisualBasic.Compatibility.VB6.TextBoxArray
+    Public WithEvents txt4 As Microsoft.VisualBasic.Compatibility.VB6.TextBoxArray
+    Public WithEvents txt5 As Microsoft.VisualBasic.Compatibility.VB6.TextBoxArray
+#End Region
+End Class
