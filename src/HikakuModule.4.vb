@@ -2,25 +2,6 @@ Option Strict Off
 Option Explicit On
 Partial Module HikakuModule
 
-    Public TimeiH As String
-    Public TatemonoH As String
-    Public TukiH As Object
-    Public NitiH As Object
-    Public NamaeH As String
-    Public IdoH As Object
-    Public KeidoH As Object
-    Public Tuki2H As Object
-    Public Niti2H As Object
-    Public Tuki3H As Object
-    Public Niti3H As Object
-    Public Tuki4H As Object
-    Public Niti4H As Object
-    Public Tuki5H As Object
-    Public Niti5H As Object
-    Public NisuH As Object
-    Public YobiNisuH As Object
-    Public SyuruiH As Object
-    Public HyojiH As Object
 
     '======================================================================
     Public Sub Hikaku()

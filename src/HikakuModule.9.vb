@@ -1,27 +1,5 @@
-Module HikakuModule
+Partial Module HikakuModule
 
-    Public MaxRec1H
-    Public SpaceM As Short
-    Public SpaceK As Short
-    Public SpaceNumber
-    Public SpaceYane As Short
-    Public SpaceGaiheki As Short
-    Public SpaceUGaiheki As Short
-    Public SpaceGlass As Short
-    Public SpaceTenjyo As Short
-    Public SpaceYuka As Short
-    Public SpaceDomayuka As Short
-    Public SpaceMajikiri As Short
-    Public SpaceUMajikiri As Short
-    Public SpaceSukima1 As Short
-    Public SpaceSukima2 As Short
-    Public SpaceShomei As Short
-    Public SpaceJintai As Short
-    Public SpaceKigu As Short
-    ''' <summary>
-    ''' Saved settings, compared item by item with DataTable and indexed (item, room).
-    ''' </summary>
-    Public DataTableH(,) As Object
 
     Public Sub SpaceHikaku()
         Dim save_file As String

@@ -2,7 +2,7 @@
 ''' A module has one shared copy of each field for the whole program, so loading another comparison
 ''' case overwrites these values.
 ''' </summary>
-Module HikakuModule
+Partial Module HikakuModule
     Public HikakuNumber As Short
     ''' <summary>
     ''' The bounds are upper indexes, so this holds 1302 by 16 cells. With no As clause, every cell

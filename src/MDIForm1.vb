@@ -30,6 +30,36 @@ Partial Friend Class MDIForm1
   Public WithEvents mnuEditItem As Microsoft.VisualBasic.Compatibility.VB6.ToolStripMenuItemArray
   Public WithEvents mnuFileArray As Microsoft.VisualBasic.Compatibility.VB6.ToolStripMenuItemArray
   Public WithEvents mnuFileItem As Microsoft.VisualBasic.Compatibility.VB6.ToolStripMenuItemArray
+  Public WithEvents mnuFile As System.Windows.Forms.ToolStripMenuItem
+  Public WithEvents mnuEdit As System.Windows.Forms.ToolStripMenuItem
+  Public WithEvents mnuData As System.Windows.Forms.ToolStripMenuItem
+  Public WithEvents mnuBuzai As System.Windows.Forms.ToolStripMenuItem
+  Public WithEvents mnuKage As System.Windows.Forms.ToolStripMenuItem
+  Public WithEvents mnuSpace As System.Windows.Forms.ToolStripMenuItem
+  Public WithEvents _mnuFileItem_0 As System.Windows.Forms.ToolStripMenuItem
+  Public WithEvents _mnuFileItem_1 As System.Windows.Forms.ToolStripMenuItem
+  Public WithEvents _mnuFileItem_2 As System.Windows.Forms.ToolStripMenuItem
+  Public WithEvents _mnuFileItem_3 As System.Windows.Forms.ToolStripMenuItem
+  Public WithEvents _mnuFileItem_4 As System.Windows.Forms.ToolStripMenuItem
+  Public WithEvents _mnuFileItem_5 As System.Windows.Forms.ToolStripMenuItem
+  Public WithEvents _mnuFileArray_0 As System.Windows.Forms.ToolStripMenuItem
+  Public WithEvents _mnuEditItem_0 As System.Windows.Forms.ToolStripMenuItem
+  Public WithEvents _mnuEditItem_1 As System.Windows.Forms.ToolStripMenuItem
+  Public WithEvents _mnuEditItem_2 As System.Windows.Forms.ToolStripMenuItem
+  Public WithEvents _mnuDataItem_0 As System.Windows.Forms.ToolStripMenuItem
+  Public WithEvents mnuBuzaiItem As System.Windows.Forms.ToolStripMenuItem
+  Public WithEvents mnuBuzai2Item As System.Windows.Forms.ToolStripMenuItem
+  Public WithEvents mnuBuzai3Item As System.Windows.Forms.ToolStripMenuItem
+  Public WithEvents mnuBuzai4Item As System.Windows.Forms.ToolStripMenuItem
+  Public WithEvents mnuKageItem As System.Windows.Forms.ToolStripMenuItem
+  Public WithEvents mnuKage2Item As System.Windows.Forms.ToolStripMenuItem
+  Public WithEvents mnuKage3Item As System.Windows.Forms.ToolStripMenuItem
+  Public WithEvents mnuKage4Item As System.Windows.Forms.ToolStripMenuItem
+  Public WithEvents mnuSpaceItem As System.Windows.Forms.ToolStripMenuItem
+  Public WithEvents mnuSpace2Item As System.Windows.Forms.ToolStripMenuItem
+  Public WithEvents mnuSpace3Item As System.Windows.Forms.ToolStripMenuItem
+  Public WithEvents mnuSpace4Item As System.Windows.Forms.ToolStripMenuItem
+  Public WithEvents mnuOldLescomItem As System.Windows.Forms.ToolStripMenuItem
 
 	<System.Diagnostics.DebuggerStepThrough()> Private Sub InitializeComponent()
 		Me.components = New System.ComponentModel.Container()
@@ -43,6 +73,36 @@ Partial Friend Class MDIForm1
 		Me.mnuEditItem = New Microsoft.VisualBasic.Compatibility.VB6.ToolStripMenuItemArray(Me.components)
 		Me.mnuFileArray = New Microsoft.VisualBasic.Compatibility.VB6.ToolStripMenuItemArray(Me.components)
 		Me.mnuFileItem = New Microsoft.VisualBasic.Compatibility.VB6.ToolStripMenuItemArray(Me.components)
+		Me.mnuFile = New System.Windows.Forms.ToolStripMenuItem()
+		Me.mnuEdit = New System.Windows.Forms.ToolStripMenuItem()
+		Me.mnuData = New System.Windows.Forms.ToolStripMenuItem()
+		Me.mnuBuzai = New System.Windows.Forms.ToolStripMenuItem()
+		Me.mnuKage = New System.Windows.Forms.ToolStripMenuItem()
+		Me.mnuSpace = New System.Windows.Forms.ToolStripMenuItem()
+		Me._mnuFileItem_0 = New System.Windows.Forms.ToolStripMenuItem()
+		Me._mnuFileItem_1 = New System.Windows.Forms.ToolStripMenuItem()
+		Me._mnuFileItem_2 = New System.Windows.Forms.ToolStripMenuItem()
+		Me._mnuFileItem_3 = New System.Windows.Forms.ToolStripMenuItem()
+		Me._mnuFileItem_4 = New System.Windows.Forms.ToolStripMenuItem()
+		Me._mnuFileItem_5 = New System.Windows.Forms.ToolStripMenuItem()
+		Me._mnuFileArray_0 = New System.Windows.Forms.ToolStripMenuItem()
+		Me._mnuEditItem_0 = New System.Windows.Forms.ToolStripMenuItem()
+		Me._mnuEditItem_1 = New System.Windows.Forms.ToolStripMenuItem()
+		Me._mnuEditItem_2 = New System.Windows.Forms.ToolStripMenuItem()
+		Me._mnuDataItem_0 = New System.Windows.Forms.ToolStripMenuItem()
+		Me.mnuBuzaiItem = New System.Windows.Forms.ToolStripMenuItem()
+		Me.mnuBuzai2Item = New System.Windows.Forms.ToolStripMenuItem()
+		Me.mnuBuzai3Item = New System.Windows.Forms.ToolStripMenuItem()
+		Me.mnuBuzai4Item = New System.Windows.Forms.ToolStripMenuItem()
+		Me.mnuKageItem = New System.Windows.Forms.ToolStripMenuItem()
+		Me.mnuKage2Item = New System.Windows.Forms.ToolStripMenuItem()
+		Me.mnuKage3Item = New System.Windows.Forms.ToolStripMenuItem()
+		Me.mnuKage4Item = New System.Windows.Forms.ToolStripMenuItem()
+		Me.mnuSpaceItem = New System.Windows.Forms.ToolStripMenuItem()
+		Me.mnuSpace2Item = New System.Windows.Forms.ToolStripMenuItem()
+		Me.mnuSpace3Item = New System.Windows.Forms.ToolStripMenuItem()
+		Me.mnuSpace4Item = New System.Windows.Forms.ToolStripMenuItem()
+		Me.mnuOldLescomItem = New System.Windows.Forms.ToolStripMenuItem()
 		CType(Me.mnuDataItem, System.ComponentModel.ISupportInitialize).BeginInit()
 		CType(Me.mnuEditItem, System.ComponentModel.ISupportInitialize).BeginInit()
 		CType(Me.mnuFileArray, System.ComponentModel.ISupportInitialize).BeginInit()
@@ -51,16 +111,202 @@ Partial Friend Class MDIForm1
 		'
 		'MainMenu1
 		'
+		Me.MainMenu1.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.mnuFile, Me.mnuEdit, Me.mnuData, Me.mnuBuzai, Me.mnuKage, Me.mnuSpace})
 		Me.MainMenu1.Location = New System.Drawing.Point(0, 0)
 		Me.MainMenu1.Name = "MainMenu1"
 		Me.MainMenu1.Size = New System.Drawing.Size(1154, 24)
 		Me.MainMenu1.TabIndex = 1
+		'
+		'mnuFile
+		'
+		Me.mnuFile.Name = "mnuFile"
+		Me.mnuFile.Text = "ファイル(&F)"
+		Me.mnuFile.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me._mnuFileItem_0, Me._mnuFileItem_1, Me._mnuFileItem_2, Me._mnuFileItem_3, Me._mnuFileItem_4, Me._mnuFileItem_5, Me.mnuOldLescomItem, Me._mnuFileArray_0})
+		'
+		'_mnuFileItem_0
+		'
+		Me._mnuFileItem_0.Name = "_mnuFileItem_0"
+		Me._mnuFileItem_0.Text = "新規作成(&N)"
+		Me.mnuFileItem.SetIndex(Me._mnuFileItem_0, CType(0, Short))
+		'
+		'_mnuFileItem_1
+		'
+		Me._mnuFileItem_1.Name = "_mnuFileItem_1"
+		Me._mnuFileItem_1.Text = "開く(&O)..."
+		Me.mnuFileItem.SetIndex(Me._mnuFileItem_1, CType(1, Short))
+		'
+		'_mnuFileItem_2
+		'
+		Me._mnuFileItem_2.Name = "_mnuFileItem_2"
+		Me._mnuFileItem_2.Text = "上書き保存(&S)"
+		Me.mnuFileItem.SetIndex(Me._mnuFileItem_2, CType(2, Short))
+		'
+		'_mnuFileItem_3
+		'
+		Me._mnuFileItem_3.Name = "_mnuFileItem_3"
+		Me._mnuFileItem_3.Text = "名前を付けて保存(&A)..."
+		Me.mnuFileItem.SetIndex(Me._mnuFileItem_3, CType(3, Short))
+		'
+		'_mnuFileItem_4
+		'
+		Me._mnuFileItem_4.Name = "_mnuFileItem_4"
+		Me._mnuFileItem_4.Text = "印刷(&P)"
+		Me.mnuFileItem.SetIndex(Me._mnuFileItem_4, CType(4, Short))
+		'
+		'_mnuFileItem_5
+		'
+		Me._mnuFileItem_5.Name = "_mnuFileItem_5"
+		Me._mnuFileItem_5.Text = "終了(&X)"
+		Me.mnuFileItem.SetIndex(Me._mnuFileItem_5, CType(5, Short))
+		'
+		'mnuOldLescomItem
+		'
+		Me.mnuOldLescomItem.Name = "mnuOldLescomItem"
+		Me.mnuOldLescomItem.Text = "旧LESCOMファイルを開く..."
+		'
+		'_mnuFileArray_0
+		'
+		Me._mnuFileArray_0.Name = "_mnuFileArray_0"
+		Me._mnuFileArray_0.Text = "-"
+		Me._mnuFileArray_0.Visible = False
+		Me.mnuFileArray.SetIndex(Me._mnuFileArray_0, CType(0, Short))
+		'
+		'mnuEdit
+		'
+		Me.mnuEdit.Name = "mnuEdit"
+		Me.mnuEdit.Text = "編集(&E)"
+		Me.mnuEdit.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me._mnuEditItem_0, Me._mnuEditItem_1, Me._mnuEditItem_2})
+		'
+		'_mnuEditItem_0
+		'
+		Me._mnuEditItem_0.Name = "_mnuEditItem_0"
+		Me._mnuEditItem_0.Text = "切り取り(&T)"
+		Me.mnuEditItem.SetIndex(Me._mnuEditItem_0, CType(0, Short))
+		'
+		'_mnuEditItem_1
+		'
+		Me._mnuEditItem_1.Name = "_mnuEditItem_1"
+		Me._mnuEditItem_1.Text = "コピー(&C)"
+		Me.mnuEditItem.SetIndex(Me._mnuEditItem_1, CType(1, Short))
+		'
+		'_mnuEditItem_2
+		'
+		Me._mnuEditItem_2.Name = "_mnuEditItem_2"
+		Me._mnuEditItem_2.Text = "貼り付け(&P)"
+		Me.mnuEditItem.SetIndex(Me._mnuEditItem_2, CType(2, Short))
+		'
+		'mnuData
+		'
+		Me.mnuData.Name = "mnuData"
+		Me.mnuData.Text = "データ(&D)"
+		Me.mnuData.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me._mnuDataItem_0})
+		'
+		'_mnuDataItem_0
+		'
+		Me._mnuDataItem_0.Name = "_mnuDataItem_0"
+		Me._mnuDataItem_0.Text = "データ"
+		Me.mnuDataItem.SetIndex(Me._mnuDataItem_0, CType(0, Short))
+		'
+		'mnuBuzai
+		'
+		Me.mnuBuzai.Name = "mnuBuzai"
+		Me.mnuBuzai.Text = "部材"
+		Me.mnuBuzai.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.mnuBuzaiItem, Me.mnuBuzai2Item, Me.mnuBuzai3Item, Me.mnuBuzai4Item})
+		'
+		'mnuBuzaiItem
+		'
+		Me.mnuBuzaiItem.Name = "mnuBuzaiItem"
+		Me.mnuBuzaiItem.Text = "最初のデータ"
+		'
+		'mnuBuzai2Item
+		'
+		Me.mnuBuzai2Item.Name = "mnuBuzai2Item"
+		Me.mnuBuzai2Item.Text = "最後のデータ"
+		'
+		'mnuBuzai3Item
+		'
+		Me.mnuBuzai3Item.Name = "mnuBuzai3Item"
+		Me.mnuBuzai3Item.Text = "名前で選択..."
+		'
+		'mnuBuzai4Item
+		'
+		Me.mnuBuzai4Item.Name = "mnuBuzai4Item"
+		Me.mnuBuzai4Item.Text = "新規作成"
+		'
+		'mnuKage
+		'
+		Me.mnuKage.Name = "mnuKage"
+		Me.mnuKage.Text = "影"
+		Me.mnuKage.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.mnuKageItem, Me.mnuKage2Item, Me.mnuKage3Item, Me.mnuKage4Item})
+		'
+		'mnuKageItem
+		'
+		Me.mnuKageItem.Name = "mnuKageItem"
+		Me.mnuKageItem.Text = "最初のデータ"
+		'
+		'mnuKage2Item
+		'
+		Me.mnuKage2Item.Name = "mnuKage2Item"
+		Me.mnuKage2Item.Text = "最後のデータ"
+		'
+		'mnuKage3Item
+		'
+		Me.mnuKage3Item.Name = "mnuKage3Item"
+		Me.mnuKage3Item.Text = "名前で選択..."
+		'
+		'mnuKage4Item
+		'
+		Me.mnuKage4Item.Name = "mnuKage4Item"
+		Me.mnuKage4Item.Text = "新規作成"
+		'
+		'mnuSpace
+		'
+		Me.mnuSpace.Name = "mnuSpace"
+		Me.mnuSpace.Text = "スペース"
+		Me.mnuSpace.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.mnuSpaceItem, Me.mnuSpace2Item, Me.mnuSpace3Item, Me.mnuSpace4Item})
+		'
+		'mnuSpaceItem
+		'
+		Me.mnuSpaceItem.Name = "mnuSpaceItem"
+		Me.mnuSpaceItem.Text = "最初のデータ"
+		'
+		'mnuSpace2Item
+		'
+		Me.mnuSpace2Item.Name = "mnuSpace2Item"
+		Me.mnuSpace2Item.Text = "最後のデータ"
+		'
+		'mnuSpace3Item
+		'
+		Me.mnuSpace3Item.Name = "mnuSpace3Item"
+		Me.mnuSpace3Item.Text = "名前で選択..."
+		'
+		'mnuSpace4Item
+		'
+		Me.mnuSpace4Item.Name = "mnuSpace4Item"
+		Me.mnuSpace4Item.Text = "新規作成"
+		AddHandler Me.mnuFile.Click, AddressOf Me.mnuFile_Click
+		AddHandler Me.mnuEdit.Click, AddressOf Me.mnuEdit_Click
+		AddHandler Me.mnuData.Click, AddressOf Me.mnuData_Click
+		AddHandler Me.mnuBuzaiItem.Click, AddressOf Me.mnuBuzaiItem_Click
+		AddHandler Me.mnuBuzai2Item.Click, AddressOf Me.mnuBuzai2Item_Click
+		AddHandler Me.mnuBuzai3Item.Click, AddressOf Me.mnuBuzai3Item_Click
+		AddHandler Me.mnuBuzai4Item.Click, AddressOf Me.mnuBuzai4Item_Click
+		AddHandler Me.mnuKageItem.Click, AddressOf Me.mnuKageItem_Click
+		AddHandler Me.mnuKage2Item.Click, AddressOf Me.mnuKage2Item_Click
+		AddHandler Me.mnuKage3Item.Click, AddressOf Me.mnuKage3Item_Click
+		AddHandler Me.mnuKage4Item.Click, AddressOf Me.mnuKage4Item_Click
+		AddHandler Me.mnuSpaceItem.Click, AddressOf Me.mnuSpaceItem_Click
+		AddHandler Me.mnuSpace2Item.Click, AddressOf Me.mnuSpace2Item_Click
+		AddHandler Me.mnuSpace3Item.Click, AddressOf Me.mnuSpace3Item_Click
+		AddHandler Me.mnuSpace4Item.Click, AddressOf Me.mnuSpace4Item_Click
+		AddHandler Me.mnuOldLescomItem.Click, AddressOf Me.mnuOldLescomItem_Click
 		'
 		'MDIForm1
 		'
 		Me.BackColor = System.Drawing.SystemColors.AppWorkspace
 		Me.ClientSize = New System.Drawing.Size(1154, 761)
 		Me.Controls.Add(Me.MainMenu1)
+		Me.MainMenuStrip = Me.MainMenu1
 		Me.Cursor = System.Windows.Forms.Cursors.Default
 		Me.Icon = CType(resources.GetObject("$this.Icon"), System.Drawing.Icon)
 		Me.IsMdiContainer = True

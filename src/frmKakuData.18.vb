@@ -1,4 +1,4 @@
-Partial Public Class frmKakuData
+Partial Friend Class frmKakuData
 	Inherits System.Windows.Forms.Form
 	
 	''' <summary>

@@ -1,4 +1,4 @@
-Partial Public Class frmTiiki2
+Partial Friend Class frmTiiki2
     Inherits System.Windows.Forms.Form
 
     ''' <summary>

@@ -23,16 +23,16 @@ Partial Module weather
             ' it starts YobiNisu days early, e.g. 1 July with 3 spare days starts on 28 June.
             If Tuki2A = 1 And (Niti2A = 0 Or Niti2A = 1 Or Niti2A = 2 Or Niti2A = 3 Or Niti2A = 4 Or Niti2A = 5 Or Niti2A = 6 Or Niti2A = 7 Or Niti2A = 8 Or Niti2A = 9) Then
                 I = Month(SummerDate1)
-                J = Day(SummerDate1)
+                J = DateAndTime.Day(SummerDate1)
             Else
                 ' This can cross into 1997, e.g. 2 January minus 5 days is 28 December. The walk
                 ' below then wraps to January.
                 SummerDate1B = DateAdd(DateInterval.Day, -YobiNisu, SummerDate1)
                 I = Month(SummerDate1B)
-                J = Day(SummerDate1B)
+                J = DateAndTime.Day(SummerDate1B)
             End If
             K = Month(SummerDate2)
-            L = Day(SummerDate2)
+            L = DateAndTime.Day(SummerDate2)
             ' The walk stops before writing the end day, and the For after the loop writes it. If
             ' start equals end, only that day is written. An end before the start wraps through
             ' the year end, e.g. 30 December to 2 January writes 4 days, 28 lines.
@@ -64,14 +64,14 @@ Partial Module weather
             Dim WinterDate2 As Date = CDate("1998," & Tuki5 & "," & Niti5)
             If Tuki4A = 1 And (Niti4A = 0 Or Niti4A = 1 Or Niti4A = 2 Or Niti4A = 3 Or Niti4A = 4 Or Niti4A = 5 Or Niti4A = 6 Or Niti4A = 7 Or Niti4A = 8 Or Niti4A = 9) Then
                 I = Month(WinterDate1)
-                J = Day(WinterDate1)
+                J = DateAndTime.Day(WinterDate1)
             Else
                 WinterDate1B = DateAdd(DateInterval.Day, -YobiNisu, WinterDate1)
                 I = Month(WinterDate1B)
-                J = Day(WinterDate1B)
+                J = DateAndTime.Day(WinterDate1B)
             End If
             K = Month(WinterDate2)
-            L = Day(WinterDate2)
+            L = DateAndTime.Day(WinterDate2)
             Do Until I = K And J = L
                 For M = 1 To 7
                     PrintLine(1, WeatherData(I, J, M))
@@ -100,14 +100,14 @@ Partial Module weather
             ' summer start on its own date.
             If Tuki2A = 1 And (Niti2A = 0 Or Niti2A = 1 Or Niti2A = 2 Or Niti2A = 3 Or Niti2A = 4 Or Niti2A = 5 Or Niti2A = 6 Or Niti2A = 7 Or Niti2A = 8 Or Niti2A = 9) Or Tuki4A = 1 And (Niti4A = 0 Or Niti4A = 1 Or Niti4A = 2 Or Niti4A = 3 Or Niti4A = 4 Or Niti4A = 5 Or Niti4A = 6 Or Niti4A = 7 Or Niti4A = 8 Or Niti4A = 9) Then
                 I = Month(SummerDate1)
-                J = Day(SummerDate1)
+                J = DateAndTime.Day(SummerDate1)
             Else
                 SummerDate1B = DateAdd(DateInterval.Day, -YobiNisu, SummerDate1)
                 I = Month(SummerDate1B)
-                J = Day(SummerDate1B)
+                J = DateAndTime.Day(SummerDate1B)
             End If
             K = Month(SummerDate2)
-            L = Day(SummerDate2)
+            L = DateAndTime.Day(SummerDate2)
             Do Until I = K And J = L
                 For M = 1 To 7
                     PrintLine(1, WeatherData(I, J, M))
@@ -133,9 +133,9 @@ Partial Module weather
             Dim WinterDate1 As Date = CDate("1998," & Tuki4 & "," & Niti4)
             Dim WinterDate2 As Date = CDate("1998," & Tuki5 & "," & Niti5)
             I = Month(WinterDate1)
-            J = Day(WinterDate1)
+            J = DateAndTime.Day(WinterDate1)
             K = Month(WinterDate2)
-            L = Day(WinterDate2)
+            L = DateAndTime.Day(WinterDate2)
             Do Until I = K And J = L
                 For M = 1 To 7
                     PrintLine(1, WeatherData(I, J, M))
