@@ -52,7 +52,10 @@ Public Class Ui
         For Each f As Form In Application.OpenForms.Cast(Of Form)().ToList()
             If known.Contains(f) OrElse Not f.Modal OrElse Not f.Visible Then Continue For
             known.Add(f)
-            Seen.Add(f.Text & ": " & String.Join(" | ", All(f).Where(Function(c) c.Text <> "").Select(Function(c) c.Text)))
+            ' Mono draws a MsgBox's message itself and keeps it in a private field of the box's form.
+            Dim message = f.GetType().GetFields(Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).
+                Where(Function(x) x.FieldType Is GetType(String) AndAlso x.DeclaringType Is f.GetType()).Select(Function(x) CStr(x.GetValue(f)))
+            Seen.Add(f.Text & ": " & String.Join(" | ", message.Concat(All(f).Select(Function(c) c.Text)).Where(Function(s) s <> "")))
             Dim act = If(answers.Count > 0, answers.Dequeue(), Function(x As Form) ClickButton(x, {"OK", "はい", "Yes"}))
             If Not act(f) Then f.Close()
         Next
