@@ -9,7 +9,7 @@ Partial Friend Class frmTiiki2
         ' The count must rise before the branch, because the new value chooses the slot. It has to
         ' be 0 for this space before its first record so that record lands in slot 1.
         Sukima1Kazu(SpaceDataKazu) = Sukima1Kazu(SpaceDataKazu) + 1
-        DataTable(1098, SpaceDataKazu) = UMajiKazu(SpaceDataKazu)
+        DataTable(1098, SpaceDataKazu) = Sukima1Kazu(SpaceDataKazu)
         ' Set on every call, so it is still set when the record falls past the fifth slot and its
         ' fields are dropped.
         DataTable(1078, SpaceDataKazu) = "1"
