@@ -1218,6 +1218,7 @@ Partial Friend Class frmTosoTiiki
 		' name and coordinates of one site together. Form1 here and in the field writes above is
 		' the Visual Basic default instance, and those writes go to that instance. A Form1 created
 		' with New elsewhere would not get these values.
+		Form1.txtTimei.Text = Timei
 		Form1.Show
 		
 		' frmMenu is also the default instance, so only that instance is closed. This happens

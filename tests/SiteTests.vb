@@ -1,0 +1,76 @@
+Public Class SiteTests
+    Private Shared Sub PickSite(ByVal pick As Func(Of frmTosoTiiki, RadioButton))
+        Dim map = My.MyProject.Forms.frmTosoTiiki
+        map.Show()
+        pick(map).Checked = True
+        map.Command1.PerformClick()
+        Application.DoEvents()
+    End Sub
+
+    <Fact>
+    Public Sub MapSitesFillForm1AndOkCommitsThem()
+        My.MyProject.Forms.MDIForm1.Show()
+        PickSite(Function(m) m.OptSapporo)
+        Dim f = My.MyProject.Forms.Form1
+        Assert.Equal("札幌", f.txtTimeiKanji.Text)
+        Assert.Equal(43.05, Val(f.txtIdo.Text))
+        Assert.Equal(141.333, Val(f.txtKeido.Text))
+        PickSite(Function(m) m.OptNaha)
+        Assert.Equal("那覇", f.txtTimeiKanji.Text)
+        Assert.Equal("naha", f.txtTimei.Text)
+        Assert.Equal(26.2, Val(f.txtIdo.Text))
+        f.txtTatemono.Text = "事務所"
+        f.cboSyurui.SelectedIndex = 1
+        f.cmdOK.PerformClick()
+        Application.DoEvents()
+        Assert.Equal("naha", Timei)
+        Assert.Equal(26.2, CDbl(Ido))
+        Assert.Equal(127.683, CDbl(Keido))
+        Assert.Equal("事務所", Tatemono)
+        Assert.Equal(1, CInt(Syurui))
+        Assert.True(My.MyProject.Forms.frmMenu.Visible)
+    End Sub
+
+    <Fact>
+    Public Sub MapOkWithoutSiteAsksForOne()
+        My.MyProject.Forms.MDIForm1.Show()
+        Dim map = My.MyProject.Forms.frmTosoTiiki
+        map.Show()
+        For Each o In Ui.All(map).OfType(Of RadioButton)()
+            o.Checked = False
+        Next
+        Using ui As New Ui()
+            map.Command1.PerformClick()
+            Assert.Contains("地域を選択してください", ui.Text)
+        End Using
+        Assert.True(map.Visible)
+        map.Close()
+    End Sub
+
+    <Fact>
+    Public Sub UnitsReachGlobals()
+        Dim t = My.MyProject.Forms.frmTani2
+        t.Show()
+        t.optSI.Checked = True
+        t.optMJ.Checked = True
+        t.Command1.PerformClick()
+        Assert.Equal(1S, InputTani)
+        Assert.Equal(4S, OutputTani)
+        Assert.True(My.MyProject.Forms.frmMenu.Visible)
+    End Sub
+
+    <Fact>
+    Public Sub CalculationItemsReachGlobals()
+        Dim f = My.MyProject.Forms.Form2
+        f.Show()
+        For Each c In Ui.All(f).OfType(Of CheckBox)()
+            c.Checked = False
+        Next
+        f.CheckBox3.Checked = True
+        f.Command1.PerformClick()
+        Assert.Equal(1, CInt(Chk4A))
+        Assert.Equal(0, CInt(Chk2A))
+        Assert.Equal(1, CInt(Pic2A))
+        Assert.True(My.MyProject.Forms.frmMenu.Visible)
+    End Sub
+End Class
