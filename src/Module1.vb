@@ -21,6 +21,7 @@ Module Module1
 	Public KISYONEN As String
 	Public Kisyocount As Integer
 	Public Hanehaba1 As Integer
+	Public Hanehaba1CHG As String
 	Public Sou1 As Boolean
 	Public Sou2 As Boolean
 	Public Sou3 As Boolean
@@ -73,6 +74,8 @@ Module Module1
 	
 	Public RHansya1 As Single
 	Public RTouka1 As Single
+	Public RHansya1CHG As String
+	Public RTouka1CHG As String
 	''' <summary>
 	''' Each per-layer array runs from index 0 to 50, which is 51 entries. Index 51 throws
 	''' IndexOutOfRangeException.

@@ -18,12 +18,3 @@ Partial Friend Class frmZairyo
     Friend WithEvents Option11 As RadioButton
     Friend WithEvents Option12 As RadioButton
 End Class
-Partial Friend Class frmCheckYN
-    Inherits Form
-    Friend WithEvents TextBox1 As TextBox
-    Friend WithEvents Command1 As Button
-    Friend WithEvents Command2 As Button
-    Friend WithEvents Command3 As Button
-    Friend WithEvents ProgressBar2 As ProgressBar
-    Friend WithEvents ListBox1 As ListBox
-End Class
