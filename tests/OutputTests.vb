@@ -63,7 +63,7 @@ Public Class OutputTests
         Dim lines = File.ReadAllLines(System.IO.Path.Combine(Dir, "weather.txt"))
         Assert.StartsWith("SYNTHETIC", lines(0))
         Assert.Equal(1 + 365 * 7, lines.Length)
-        Assert.EndsWith("10123171", lines(lines.Length - 1))
+        Assert.Equal("101231", Mid(lines(lines.Length - 1), 73, 6))
     End Sub
 
     <Fact>
