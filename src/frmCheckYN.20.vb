@@ -27,7 +27,7 @@ Partial Friend Class frmCheckYN
         ' The current drive and folder are set to the application folder because Kill below uses
         ' bare names. Without this, those deletions would act on whatever folder was current at
         ' the time.
-        If Mid(My.Application.Info.DirectoryPath, 2, 1) = ":" Then ChDrive(My.Application.Info.DirectoryPath)
+        ChDrive(My.Application.Info.DirectoryPath)
         ChDir(My.Application.Info.DirectoryPath)
 
         Dim filename As String
