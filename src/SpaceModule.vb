@@ -197,10 +197,18 @@ Module SpaceModule
         frmSpace.txtYonetu(2).Text = DataTable(49, TargetRec1)
 
 
-        ' Both names are Object. OndoFocusIndex gets no value in this method, so it holds Nothing.
-        ' Late binding turns Nothing into 0, both as the txtOndo index and in the "= 0" tests
-        ' below, so the paths here act on entry 0.
-        Dim OndoFocusIndex, OndoFocus As Object              'TextBoxのFocus用
+        ' After a load, the summer temperature (entry 0) is checked as if its box had been left.
+        SpaceOndoCheck(0)
+    End Sub
+
+    ''' <summary>
+    ''' Runs when temperature box txtOndo(OndoFocusIndex) loses focus, and after each load for entry
+    ''' 0. Text that is not a number gives the 入力エラー message and is cleared; a number is copied
+    ''' into its paired limit unless Check1 / Check2 keep that limit apart, and the group 2 boxes
+    ''' get the average of groups 0 and 1.
+    ''' </summary>
+    Public Sub SpaceOndoCheck(ByVal OndoFocusIndex As Object)
+        Dim OndoFocus As Object              'TextBoxのFocus用
 
         ' Val reads the leading number and always uses "." as the decimal point: "21.5" gives
         ' 21.5, "12abc" gives 12, and "" or "abc" gives 0. It runs before the empty and numeric
