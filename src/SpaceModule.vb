@@ -203,9 +203,9 @@ Module SpaceModule
 
     ''' <summary>
     ''' Runs when temperature box txtOndo(OndoFocusIndex) loses focus, and after each load for entry
-    ''' 0. Text that is not a number gives the 入力エラー message and is cleared; a number is copied
-    ''' into its paired limit unless Check1 / Check2 keep that limit apart, and the group 2 boxes
-    ''' get the average of groups 0 and 1.
+    ''' 0. Text that is not a number gives the 入力エラー message and is cleared (not when Check1
+    ''' and Check2 are both ticked); a number is copied into its paired limit unless Check1 / Check2
+    ''' keep that limit apart, and the group 2 boxes get the average of groups 0 and 1.
     ''' </summary>
     Public Sub SpaceOndoCheck(ByVal OndoFocusIndex As Object)
         Dim OndoFocus As Object              'TextBoxのFocus用

@@ -419,7 +419,7 @@
         Me.Check2.Text = "冬期の下限温度を設定温度と別に入力する"
         Me.Label15.Location = New System.Drawing.Point(12, 316)
         Me.Label15.Name = "Label15"
-        Me.Label15.Size = New System.Drawing.Size(160, 20)
+        Me.Label15.Size = New System.Drawing.Size(135, 20)
         Me.Label15.Text = "空調運転時間（時）"
         Me.Label16.Location = New System.Drawing.Point(150, 316)
         Me.Label16.Name = "Label16"
