@@ -126,6 +126,7 @@ Partial Friend Class MDIForm1
 		Dim Index As Short = mnuFileArray.GetIndex(eventSender)
 		' Entry 0 is skipped; each higher entry opens the file named by its caption.
 		If Index > 0 Then
+			Filename = mnuFileArray(Index).Text
 			Call OpenFile((mnuFileArray(Index).Text))
 		End If
 	End Sub
