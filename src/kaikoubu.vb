@@ -52,4 +52,28 @@ Module kaikoubu
 	''' </summary>
 	Public Kaikokage1CHG(15), Kaikokage2CHG(15), Kaikokage3CHG(15), Kaikokage4CHG(15) As Object
 	Public Kaikokage5CHG(15), Kaikokage6CHG(15) As Object
+
+	''' <summary>
+	''' Writes a layer picked in frmGlassList or frmBlindList into layer KaikoIndex of frmKaikoubu, as
+	''' frmZairyo writes a material into Form4: v holds name, R value, transmittance, reflectance and
+	''' second reflectance at normal incidence; t, r and ra the six incidence-angle coefficients of
+	''' transmittance, reflectance and second reflectance. A Nothing value leaves its box as it is.
+	''' </summary>
+	Sub SetKaikoSou(ByVal v() As Object, ByVal t() As Object, ByVal r() As Object, ByVal ra() As Object)
+		Dim L As Short = KaikoIndex
+		Dim n As Short
+		Dim vals As New List(Of Object)(v)
+		vals.AddRange(t)
+		vals.AddRange(r)
+		If Not ra Is Nothing Then vals.AddRange(ra)
+		With frmKaikoubu
+			Dim boxes() As TextBox = {.txtSouname(L), .txtNetuteikouti(L), .txt90TokaRitu(L), .txt90HansyaRitu(L), .txt90HansyaRituA(L), _
+				.txtToukakeisu1(L), .txtToukakeisu2(L), .txtToukakeisu3(L), .txtToukakeisu4(L), .txtToukakeisu5(L), .txtToukakeisu6(L), _
+				.txtHansyakeisu1(L), .txtHansyakeisu2(L), .txtHansyakeisu3(L), .txtHansyakeisu4(L), .txtHansyakeisu5(L), .txtHansyakeisu6(L), _
+				.txtHansyakeisu1A(L), .txtHansyakeisu2A(L), .txtHansyakeisu3A(L), .txtHansyakeisu4A(L), .txtHansyakeisu5A(L), .txtHansyakeisu6A(L)}
+			For n = 0 To vals.Count - 1
+				If Not IsNothing(vals(n)) Then boxes(n).Text = CStr(vals(n))
+			Next n
+		End With
+	End Sub
 End Module
