@@ -77,11 +77,11 @@ Friend Class frmGlassTuika
             Do While EOF(1) = False
                 ' The four Input calls must follow the same field order as the WriteLine above, or
                 ' the fields shift between arrays.
-                Input(1, GlassYoso1A(r))
-                Input(1, GlassYoso2A(r))
-                Input(1, GlassYoso15A(r))
-                Input(1, GlassYoso16A(r))
-                frmGlassList.List1.Items.Add(GlassYoso1A(r))
+                Input(1, GlassYoso1A(i))
+                Input(1, GlassYoso2A(i))
+                Input(1, GlassYoso15A(i))
+                Input(1, GlassYoso16A(i))
+                frmGlassList.List1.Items.Add(GlassYoso1A(i))
                 i = i + 1
             Loop
             FileClose(1)
@@ -107,11 +107,11 @@ Friend Class frmGlassTuika
             FileOpen(1, f, OpenMode.Input)
 
             Do While EOF(1) = False
-                Input(1, GlassYoso1B(r))
-                Input(1, GlassYoso2B(r))
-                Input(1, GlassYoso15B(r))
-                Input(1, GlassYoso16B(r))
-                frmGlassList.List1.Items.Add(GlassYoso1B(r))
+                Input(1, GlassYoso1B(i))
+                Input(1, GlassYoso2B(i))
+                Input(1, GlassYoso15B(i))
+                Input(1, GlassYoso16B(i))
+                frmGlassList.List1.Items.Add(GlassYoso1B(i))
                 i = i + 1
             Loop
             FileClose(1)
@@ -136,11 +136,11 @@ Friend Class frmGlassTuika
 
             FileOpen(1, f, OpenMode.Input)
             Do While EOF(1) = False
-                Input(1, GlassYoso1F(r))
-                Input(1, GlassYoso2F(r))
-                Input(1, GlassYoso15F(r))
-                Input(1, GlassYoso16F(r))
-                frmGlassList.List1.Items.Add(GlassYoso1F(r))
+                Input(1, GlassYoso1F(i))
+                Input(1, GlassYoso2F(i))
+                Input(1, GlassYoso15F(i))
+                Input(1, GlassYoso16F(i))
+                frmGlassList.List1.Items.Add(GlassYoso1F(i))
                 i = i + 1
             Loop
             FileClose(1)

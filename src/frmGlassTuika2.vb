@@ -105,12 +105,12 @@ Friend Class frmGlassTuika2
             ' value, transmittance, glass or OUT reflectance, film or IN reflectance.
             FileOpen(1, Dname, OpenMode.Input)
             Do While EOF(1) <> True
-                Input(1, glassList.GlassYoso1S(K))
-                Input(1, glassList.GlassYoso2S(K))
-                Input(1, glassList.GlassYoso15S(K))
-                Input(1, glassList.GlassYoso16S(K))
-                Input(1, glassList.GlassYoso17S(K))
-                frmGlassList.List1.Items.Add(glassList.GlassYoso1S(K))
+                Input(1, glassList.GlassYoso1S(yy))
+                Input(1, glassList.GlassYoso2S(yy))
+                Input(1, glassList.GlassYoso15S(yy))
+                Input(1, glassList.GlassYoso16S(yy))
+                Input(1, glassList.GlassYoso17S(yy))
+                frmGlassList.List1.Items.Add(glassList.GlassYoso1S(yy))
                 yy = yy + 1
             Loop
 
@@ -141,12 +141,12 @@ Friend Class frmGlassTuika2
             frmGlassList.List1.Items.Clear()
             FileOpen(1, Dname, OpenMode.Input)
             Do While EOF(1) <> True
-                Input(1, glassList.GlassYoso1T(K))
-                Input(1, glassList.GlassYoso2T(K))
-                Input(1, glassList.GlassYoso15T(K))
-                Input(1, glassList.GlassYoso16T(K))
-                Input(1, glassList.GlassYoso17T(K))
-                frmGlassList.List1.Items.Add(glassList.GlassYoso1T(K))
+                Input(1, glassList.GlassYoso1T(yy))
+                Input(1, glassList.GlassYoso2T(yy))
+                Input(1, glassList.GlassYoso15T(yy))
+                Input(1, glassList.GlassYoso16T(yy))
+                Input(1, glassList.GlassYoso17T(yy))
+                frmGlassList.List1.Items.Add(glassList.GlassYoso1T(yy))
                 yy = yy + 1
             Loop
 
@@ -177,12 +177,12 @@ Friend Class frmGlassTuika2
             frmGlassList.List1.Items.Clear()
             FileOpen(1, Dname, OpenMode.Input)
             Do While EOF(1) <> True
-                Input(1, glassList.GlassYoso1FL(K))
-                Input(1, glassList.GlassYoso2FL(K))
-                Input(1, glassList.GlassYoso15FL(K))
-                Input(1, glassList.GlassYoso16FL(K))
-                Input(1, glassList.GlassYoso17FL(K))
-                frmGlassList.List1.Items.Add(glassList.GlassYoso1FL(K))
+                Input(1, glassList.GlassYoso1FL(yy))
+                Input(1, glassList.GlassYoso2FL(yy))
+                Input(1, glassList.GlassYoso15FL(yy))
+                Input(1, glassList.GlassYoso16FL(yy))
+                Input(1, glassList.GlassYoso17FL(yy))
+                frmGlassList.List1.Items.Add(glassList.GlassYoso1FL(yy))
                 yy = yy + 1
             Loop
 
