@@ -84,6 +84,11 @@ Partial Friend Class frmGlassList
 		End If
 	End Sub
 
+	''' <summary>frm1Tiiki (Low-E film kinds) has no close box; it goes with this list.</summary>
+	Private Sub frmGlassList_FormClosed(ByVal eventSender As System.Object, ByVal eventArgs As System.Windows.Forms.FormClosedEventArgs) Handles Me.FormClosed
+		If GOP8 Then frm1Tiiki.Close()
+	End Sub
+
 	Private Sub Command3_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles Command3.Click
 		Me.Close()
 	End Sub
