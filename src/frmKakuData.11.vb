@@ -98,9 +98,7 @@ Partial Friend Class frmKakuData
         If DataTable(1066, TargetRec1) = "1" Then lblOK(0).Visible = True Else lblOK(0).Visible = False
         If DataTable(1067, TargetRec1) = "1" Then lblOK(1).Visible = True Else lblOK(1).Visible = False
         If DataTable(1068, TargetRec1) = "1" Then lblOK(2).Visible = True Else lblOK(2).Visible = False
-        ' Mark 3 reads field 1091 and does not follow the 1066 + index pattern used by marks 0 to
-        ' 2 and 5 to 19.
-        If DataTable(1091, TargetRec1) = "1" Then lblOK(3).Visible = True Else lblOK(3).Visible = False
+        If DataTable(1069, TargetRec1) = "1" Then lblOK(3).Visible = True Else lblOK(3).Visible = False
 
         ' Marks 6, 9 and 17 are not set here, so this method leaves their visibility unchanged.
         If DataTable(1071, TargetRec1) = "1" Then lblOK(5).Visible = True Else lblOK(5).Visible = False

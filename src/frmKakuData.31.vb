@@ -5,7 +5,7 @@ Option Explicit On
 Partial Friend Class frmKakuData
 	Inherits System.Windows.Forms.Form
 	
-	Private Sub cmdMajikiri2_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles cmdMajikiri2.Click
+	Private Sub cmdMajikiri2_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles cmdMajikiri2.Click, PBoxMajikiri.Click, PBoxMajikiriSumi.Click
 		' Yes leads to data entry. No means the item has no data, so the step is reported done and
 		' the highlight moves on without leaving this screen.
 		If MsgBox("間仕切りデータはありますか？", MsgBoxStyle.YesNo + MsgBoxStyle.Information, "LESCOM") = MsgBoxResult.Yes Then
@@ -75,7 +75,7 @@ Partial Friend Class frmKakuData
 		End If
 	End Sub
 	
-	Private Sub cmdSukima1_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles cmdSukima1.Click
+	Private Sub cmdSukima1_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles cmdSukima1.Click, PBoxSukima1.Click, PBoxSukima1Sumi.Click
 		If MsgBox("隙間風（サッシ定数）データはありますか？", MsgBoxStyle.YesNo + MsgBoxStyle.Information, "LESCOM") = MsgBoxResult.Yes Then
 			
 			If lblOK(12).visible = True Then 
@@ -135,7 +135,7 @@ Partial Friend Class frmKakuData
 		End If
 	End Sub
 	
-	Private Sub cmdSukima2_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles cmdSukima2.Click
+	Private Sub cmdSukima2_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles cmdSukima2.Click, PBoxSukima2.Click, PBoxSukima2Sumi.Click
 		If MsgBox("隙間風（外気との換気回数）データはありますか？", MsgBoxStyle.YesNo + MsgBoxStyle.Information, "LESCOM") = MsgBoxResult.Yes Then
 			
 			If lblOK(13).visible = True Then 
@@ -201,7 +201,7 @@ Partial Friend Class frmKakuData
 		End If
 	End Sub
 	
-	Private Sub cmdSyomei_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles cmdSyomei.Click
+	Private Sub cmdSyomei_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles cmdSyomei.Click, PBoxShomei.Click, PBoxShomeiSumi.Click
 		If MsgBox("照明器具データはありますか？", MsgBoxStyle.YesNo + MsgBoxStyle.Information, "LESCOM") = MsgBoxResult.Yes Then
 			
 			If lblOK(15).visible = True Then 
@@ -258,7 +258,7 @@ Partial Friend Class frmKakuData
 		End If
 	End Sub
 	
-	Private Sub cmdTenjyo2_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles cmdTenjyo2.Click
+	Private Sub cmdTenjyo2_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles cmdTenjyo2.Click, PBoxTenjyo.Click, PBoxTenjyoSumi.Click
 		If MsgBox("天井データはありますか？", MsgBoxStyle.YesNo + MsgBoxStyle.Information, "LESCOM") = MsgBoxResult.Yes Then
 			
 			If lblOK(3).visible = True Then 
@@ -315,7 +315,7 @@ Partial Friend Class frmKakuData
 		End If
 	End Sub
 	
-	Private Sub cmdUsui_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles cmdUsui.Click
+	Private Sub cmdUsui_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles cmdUsui.Click, PBoxUsuigaiheki.Click, PBoxUsuigaihekiSumi.Click
 		If MsgBox("薄い外壁データはありますか？", MsgBoxStyle.YesNo + MsgBoxStyle.Information, "LESCOM") = MsgBoxResult.Yes Then
 			
 			If lblOK(2).visible = True Then 
@@ -373,7 +373,7 @@ Partial Friend Class frmKakuData
 		End If
 	End Sub
 	
-	Private Sub cmdUsuiMajikiri_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles cmdUsuiMajikiri.Click
+	Private Sub cmdUsuiMajikiri_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles cmdUsuiMajikiri.Click, PBoxUsuimajikiri.Click, PBoxUsuimajikiriSumi.Click
 		If MsgBox("薄い間仕切りデータはありますか？", MsgBoxStyle.YesNo + MsgBoxStyle.Information, "LESCOM") = MsgBoxResult.Yes Then
 			
 			If lblOK(11).Visible = True Then 
@@ -431,7 +431,7 @@ Partial Friend Class frmKakuData
 		End If
 	End Sub
 	
-	Private Sub cmdYane_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles cmdYane.Click
+	Private Sub cmdYane_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles cmdYane.Click, PBoxYane.Click, PBoxYaneSumi.Click
 		If MsgBox("屋根データはありますか？", MsgBoxStyle.YesNo + MsgBoxStyle.Information, "LESCOM") = MsgBoxResult.Yes Then
 			
 			If lblOK(0).visible = True Then 
@@ -492,7 +492,7 @@ Partial Friend Class frmKakuData
 		End If
 	End Sub
 	
-	Private Sub cmdYuka2_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles cmdYuka2.Click
+	Private Sub cmdYuka2_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles cmdYuka2.Click, PBoxYuka.Click, PBoxYukaSumi.Click
 		If MsgBox("床データはありますか？", MsgBoxStyle.YesNo + MsgBoxStyle.Information, "LESCOM") = MsgBoxResult.Yes Then
 			
 			If lblOK(7).visible = True Then 

@@ -335,9 +335,9 @@ Partial Friend Class frmTenjyo2
             SetTenjyo2Data()
             Me.Close()
             frmKakuData.Show()
-            ' lblOK(5) is set after Show on the same frmKakuData instance, so the summary form
+            ' lblOK(3) is set after Show on the same frmKakuData instance, so the summary form
             ' that appears is the one marked.
-            frmKakuData.lblOK(5).Visible = True
+            frmKakuData.lblOK(3).Visible = True
             Exit Sub
         End If
     End Sub

@@ -270,9 +270,9 @@ Partial Friend Class frmTenjyo2
 		' entered values are still on the form.
 		SetTenjyo2Data()
 		Me.Close()
-		' lblOK(5) is made visible only on this success path, after the data has been saved.
+		' lblOK(3) is made visible only on this success path, after the data has been saved.
 		frmKakuData.Show()
-		frmKakuData.lblOK(5).Visible = True
+		frmKakuData.lblOK(3).Visible = True
 		
 	End Sub
 End Class

@@ -278,9 +278,9 @@ Partial Friend Class frmTenjyo2
 			Me.Close()
 			frmKakuData.Show()
 			
-			' Index 5 of lblOK marks this step as done on frmKakuData. The label is set only after
+			' Index 3 of lblOK marks this step as done on frmKakuData. The label is set only after
 			' a save, so a failed validation never marks the step done.
-			frmKakuData.lblOK(5).Visible = True
+			frmKakuData.lblOK(3).Visible = True
 			
 		End If 
 	End Sub
