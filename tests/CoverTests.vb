@@ -4,7 +4,7 @@ Public Class CoverTests
         Dim csv = Path.Combine(Path.GetTempPath(), "cover_export.csv")
         If IO.File.Exists(csv) Then IO.File.Delete(csv)
         Tatemono = "事務所"
-        Dim cover = My.MyProject.Forms.frmEdawakare
+        Dim cover = App.Forms.frmEdawakare
         cover.Show()
         cover.cmdExel.Visible = True
         Using ui As New Ui()

@@ -1,6 +1,6 @@
 ''' <summary>
 ''' The part editors that frmKakuData's buttons open: a row entered and ended with 入力終了 lands in
-''' the space's DataTable rows, marks the part done, and shows again when the editor is reopened
+''' the space's Module1.DataTable rows, marks the part done, and shows again when the editor is reopened
 ''' and loaded with its GetXxxData.
 ''' </summary>
 Public Class EditorTests
@@ -17,7 +17,7 @@ Public Class EditorTests
     <InlineData("frmGaiki", "GetGaikiData", "txt1", 1059, "cboGDayStartTime", 19)>
     <InlineData("frmFilmGlass", "GetFilmGlassData", "txt1", 3441, "cboHeijituOpen", 32)>
     Public Sub EnteredRowIsSavedAndShownAgain(editor As String, getter As String, field As String, row As Integer, hours As String, ok As Integer)
-        My.MyProject.Forms.MDIForm1.Show()
+        App.Forms.MDIForm1.Show()
         TargetRec1 = 1
         Dim f As Object = Open(editor)
         Box(f, field).Text = "試験" & row
@@ -25,8 +25,8 @@ Public Class EditorTests
         f.Command1.PerformClick()
         Application.DoEvents()
 
-        Assert.Equal("試験" & row, CStr(DataTable(row, 1)))
-        Dim kaku = My.MyProject.Forms.frmKakuData
+        Assert.Equal("試験" & row, CStr(Module1.DataTable(row, 1)))
+        Dim kaku = App.Forms.frmKakuData
         Assert.True(If(ok = 14, kaku._lblOK_14, kaku.lblOK(ok)).Visible)
 
         f = Open(editor)
@@ -39,7 +39,7 @@ Public Class EditorTests
 
     Private Shared Function Open(name As String) As Form
         Dim f As Form
-        With My.MyProject.Forms
+        With App.Forms
             Select Case name
                 Case "frmUsuiGaiheki" : f = .frmUsuiGaiheki
                 Case "frmKaiko" : f = .frmKaiko

@@ -5,31 +5,31 @@ Public Class FileTests
 
     <Fact>
     Public Sub SaveNewAndReopenFromRecentListGiveTheSameValuesBack()
-        Dim main = My.MyProject.Forms.MDIForm1
+        Dim main = App.Forms.MDIForm1
         main.Show()
-        My.MyProject.Forms.frmMenu.Show()
+        App.Forms.frmMenu.Show()
         Application.DoEvents()
         ' Header, two spaces (as SpaceSetFirstData stores them) and one component record.
         Timei = "東京" : Tatemono = "事務所" : Ido = 35.68 : Keido = 139.77
         MaxRec1 = 2
-        DataTable(1, 1) = 1 : DataTable(3, 1) = "事務室" : DataTable(5, 1) = "26"
-        DataTable(1, 2) = 2 : DataTable(3, 2) = "会議室" : DataTable(5, 2) = "27" : ON1(2) = 8
+        Module1.DataTable(1, 1) = 1 : Module1.DataTable(3, 1) = "事務室" : Module1.DataTable(5, 1) = "26"
+        Module1.DataTable(1, 2) = 2 : Module1.DataTable(3, 2) = "会議室" : Module1.DataTable(5, 2) = "27" : ON1(2) = 8
         maxrec = 1 : PSD(1, 1) = "3" : Names1(1) = "コンクリート" : HTypeIndex(1) = 2
         Dim path = NewPath()
         Using ui As New Ui()
             CloseFile(path)                                            ' 名前を付けて保存
             main.mnuFileItem_Click(main.mnuFileItem(0), EventArgs.Empty) ' 新規作成
             Application.DoEvents()
-            Assert.Null(DataTable(3, 2))
+            Assert.Null(Module1.DataTable(3, 2))
             Filename = path
             OpenFile(Filename)                                         ' as frmTani opens a listed file
             Application.DoEvents()
-            Assert.Equal("会議室", DataTable(3, 2))
-            DataTable(5, 2) = "28"                                     ' change a room's value
+            Assert.Equal("会議室", Module1.DataTable(3, 2))
+            Module1.DataTable(5, 2) = "28"                                     ' change a room's value
             main.mnuFileItem_Click(main.mnuFileItem(2), EventArgs.Empty) ' 上書き保存
             main.mnuFileItem_Click(main.mnuFileItem(0), EventArgs.Empty)
             Application.DoEvents()
-            Assert.Null(DataTable(5, 2))
+            Assert.Null(Module1.DataTable(5, 2))
             Dim recent = main.mnuFile.DropDownItems.OfType(Of ToolStripMenuItem)().Where(Function(m) m.Text = path).ToList()
             Assert.Single(recent)
             main.mnuFileArray_Click(recent(0), EventArgs.Empty)
@@ -38,9 +38,9 @@ Public Class FileTests
         End Using
         Assert.Equal("東京", Timei) : Assert.Equal("事務所", Tatemono) : Assert.Equal(35.68, CDbl(Ido))
         Assert.Equal(2, CInt(MaxRec1))
-        Assert.Equal("事務室", DataTable(3, 1)) : Assert.Equal("26", DataTable(5, 1))
-        Assert.Equal("28", DataTable(5, 2)) : Assert.Equal(8, CInt(ON1(2)))
-        Assert.Null(DataTable(6, 2))
+        Assert.Equal("事務室", Module1.DataTable(3, 1)) : Assert.Equal("26", Module1.DataTable(5, 1))
+        Assert.Equal("28", Module1.DataTable(5, 2)) : Assert.Equal(8, CInt(ON1(2)))
+        Assert.Null(Module1.DataTable(6, 2))
         Assert.Equal(1, CInt(maxrec)) : Assert.Equal("3", PSD(1, 1))
         Assert.Equal("コンクリート", Names1(1)) : Assert.Equal(2S, HTypeIndex(1))
         Assert.Equal(path, Filename)

@@ -10,7 +10,7 @@ Public Class ImportTests
     ''' <summary>Opens 地域の選択 on the file and ticks the cities (Option n) in turn.</summary>
     Private Shared Function Tiiki2(ByVal name As String, ByVal ParamArray cities() As Integer) As Project1.frmTiiki2
         oldfilechange.Filename2 = name
-        Dim f = Project1.My.MyProject.Forms.frmTiiki2
+        Dim f = App.Forms.frmTiiki2
         f.Show()
         For Each n In cities
             CType(f.Controls.Find("Option" & n, True)(0), RadioButton).Checked = True
@@ -47,7 +47,7 @@ Public Class ImportTests
             Assert.Equal("WALL" & r, Trim(Module1.DataTable(146, r)))
             Assert.Equal({1, 1}, {CInt(Module1.DataTable(1086, r)), CInt(Module1.DataTable(1087, r))})
         Next
-        Assert.True(Project1.My.MyProject.Forms.frmMenu.Visible)
+        Assert.True(App.Forms.frmMenu.Visible)
     End Sub
 
     <Fact>

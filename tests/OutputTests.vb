@@ -8,26 +8,26 @@ Public Class OutputTests
     <Fact>
     Public Sub RoofWallGlassReadBackByImporter()
         Dim cols() As Integer = {50, 146, 316}
-        Array.Clear(DataTable, 0, DataTable.Length)
+        Array.Clear(Module1.DataTable, 0, Module1.DataTable.Length)
         Syurui = 1 : MaxRec1 = 1 : BCHG = 1
-        DataTable(1, 1) = "1" : DataTable(3, 1) = "ROOM1"
-        DataTable(1066, 1) = "1" : DataTable(1086, 1) = 1
-        DataTable(1067, 1) = "1" : DataTable(1087, 1) = 1
-        DataTable(1069, 1) = "1" : DataTable(1089, 1) = 1
-        For Each b In cols
-            DataTable(b, 1) = "PART" & b : DataTable(b + 2, 1) = 3 : DataTable(b + 3, 1) = 1
-            For k = 4 To 7 : DataTable(b + k, 1) = CStr(b + k) & ".5" : Next
+        Module1.DataTable(1, 1) = "1" : Module1.DataTable(3, 1) = "ROOM1"
+        Module1.DataTable(1066, 1) = "1" : Module1.DataTable(1086, 1) = 1
+        Module1.DataTable(1067, 1) = "1" : Module1.DataTable(1087, 1) = 1
+        Module1.DataTable(1069, 1) = "1" : Module1.DataTable(1089, 1) = 1
+        For Each b As Integer In cols
+            Module1.DataTable(b, 1) = "PART" & b : Module1.DataTable(b + 2, 1) = 3 : Module1.DataTable(b + 3, 1) = 1
+            For k As Integer = 4 To 7 : Module1.DataTable(b + k, 1) = CStr(b + k) & ".5" : Next
         Next
         Dim path = System.IO.Path.Combine(Dir, "h10test.txt")
         FileOpen(1, path, OpenMode.Output)
-        Dim f = My.MyProject.Forms.frmCheckYN
+        Dim f = App.Forms.frmCheckYN
         f.Hozon() : f.Hozon2() : f.Hozon2A() : f.Hozon3() : f.Hozon5()
         PrintLine(1) : FileClose(1)
 
         Dim lines = File.ReadAllLines(path)
         Assert.Equal("ROOM1", Mid(lines(5), 5, 22).Trim())
         SpaceDataKazu = 2 : YaneKazu(2) = 0 : GKazu(2) = 0 : GlassKazu(2) = 0
-        Dim t = My.MyProject.Forms.frmTiiki2
+        Dim t = App.Forms.frmTiiki2
         For Each line In lines.Skip(9).Where(Function(s) s.Trim() <> "")
             Bui = line : BuiNumber = CShort(Val(Mid(line, 11, 2)))
             Select Case BuiNumber
@@ -39,9 +39,9 @@ Public Class OutputTests
         Assert.Equal(1, YaneKazu(2))
         Assert.Equal(1, GKazu(2))
         Assert.Equal(1, GlassKazu(2))
-        For Each b In cols
-            For k = 0 To 7
-                If k <> 1 Then Assert.Equal(CStr(DataTable(b + k, 1)), CStr(DataTable(b + k, 2)).Trim())
+        For Each b As Integer In cols
+            For k As Integer = 0 To 7
+                If k <> 1 Then Assert.Equal(CStr(Module1.DataTable(b + k, 1)), CStr(Module1.DataTable(b + k, 2)).Trim())
             Next
         Next
     End Sub
@@ -68,19 +68,19 @@ Public Class OutputTests
 
     <Fact>
     Public Sub EmptyNameShowsNamePrompt()
-        Dim f = My.MyProject.Forms.frmCheckYN
+        Dim f = App.Forms.frmCheckYN
         f.Show()
         f.TextBox1.Text = ""
         f.Command1.PerformClick()
         Application.DoEvents()
-        Assert.True(My.MyProject.Forms.frmGraphMenu1.Visible)
+        Assert.True(App.Forms.frmGraphMenu1.Visible)
     End Sub
 
     <Fact>
     Public Sub ExistingNameIsRefused()
         Directory.CreateDirectory(System.IO.Path.Combine(Dir, "type(建物データ）"))
         File.WriteAllText(System.IO.Path.Combine(Dir, "type(建物データ）", "H10type.txt"), "")
-        Dim f = My.MyProject.Forms.frmCheckYN
+        Dim f = App.Forms.frmCheckYN
         f.Show()
         f.TextBox1.Text = "H10"
         Using ui As New Ui()

@@ -1,17 +1,17 @@
 ''' <summary>
 ''' Parts of a room on frmKakuData (スペースデータ（続き）): each part's editor stores an entered row in the
-''' room's DataTable rows, marks the part done, and loads the row back when it is opened again.
+''' room's Module1.DataTable rows, marks the part done, and loads the row back when it is opened again.
 ''' </summary>
 Public Class PartTests
     Private Shared ReadOnly Property K As frmKakuData
         Get
-            Return My.MyProject.Forms.frmKakuData
+            Return App.Forms.frmKakuData
         End Get
     End Property
 
     ''' <summary>Room 1 named 事務室 with one wall type, no shading and no part data.</summary>
     Private Shared Sub Room()
-        For Each f As Form In My.MyProject.Forms.MDIForm1.MdiChildren
+        For Each f As Form In App.Forms.MDIForm1.MdiChildren
             f.Close()
         Next
         For i = 0 To 4371
@@ -27,7 +27,7 @@ Public Class PartTests
         Application.DoEvents()
         CType(CallByName(K, cmd, CallType.Get), Button).PerformClick()
         Application.DoEvents()
-        Return CallByName(My.MyProject.Forms, editor, CallType.Get)
+        Return CallByName(App.Forms, editor, CallType.Get)
     End Function
 
     ''' <summary>Enters one complete row (name 部位A, first wall type, area 12, the part's other fields 1) and ends input.</summary>

@@ -1,6 +1,6 @@
 Public Class SiteTests
     Private Shared Sub PickSite(ByVal pick As Func(Of frmTosoTiiki, RadioButton))
-        Dim map = My.MyProject.Forms.frmTosoTiiki
+        Dim map = App.Forms.frmTosoTiiki
         map.Show()
         pick(map).Checked = True
         map.Command1.PerformClick()
@@ -9,9 +9,9 @@ Public Class SiteTests
 
     <Fact>
     Public Sub MapSitesFillForm1AndOkCommitsThem()
-        My.MyProject.Forms.MDIForm1.Show()
+        App.Forms.MDIForm1.Show()
         PickSite(Function(m) m.OptSapporo)
-        Dim f = My.MyProject.Forms.Form1
+        Dim f = App.Forms.Form1
         Assert.Equal("札幌", f.txtTimeiKanji.Text)
         Assert.Equal(43.05, Val(f.txtIdo.Text))
         Assert.Equal(141.333, Val(f.txtKeido.Text))
@@ -28,13 +28,13 @@ Public Class SiteTests
         Assert.Equal(127.683, CDbl(Keido))
         Assert.Equal("事務所", Tatemono)
         Assert.Equal(1, CInt(Syurui))
-        Assert.True(My.MyProject.Forms.frmMenu.Visible)
+        Assert.True(App.Forms.frmMenu.Visible)
     End Sub
 
     <Fact>
     Public Sub MapOkWithoutSiteAsksForOne()
-        My.MyProject.Forms.MDIForm1.Show()
-        Dim map = My.MyProject.Forms.frmTosoTiiki
+        App.Forms.MDIForm1.Show()
+        Dim map = App.Forms.frmTosoTiiki
         map.Show()
         For Each o In Ui.All(map).OfType(Of RadioButton)()
             o.Checked = False
@@ -49,19 +49,19 @@ Public Class SiteTests
 
     <Fact>
     Public Sub UnitsReachGlobals()
-        Dim t = My.MyProject.Forms.frmTani2
+        Dim t = App.Forms.frmTani2
         t.Show()
         t.optSI.Checked = True
         t.optMJ.Checked = True
         t.Command1.PerformClick()
         Assert.Equal(1S, InputTani)
         Assert.Equal(4S, OutputTani)
-        Assert.True(My.MyProject.Forms.frmMenu.Visible)
+        Assert.True(App.Forms.frmMenu.Visible)
     End Sub
 
     <Fact>
     Public Sub CalculationItemsReachGlobals()
-        Dim f = My.MyProject.Forms.Form2
+        Dim f = App.Forms.Form2
         f.Show()
         For Each c In Ui.All(f).OfType(Of CheckBox)()
             c.Checked = False
@@ -71,6 +71,6 @@ Public Class SiteTests
         Assert.Equal(1, CInt(Chk4A))
         Assert.Equal(0, CInt(Chk2A))
         Assert.Equal(1, CInt(Pic2A))
-        Assert.True(My.MyProject.Forms.frmMenu.Visible)
+        Assert.True(App.Forms.frmMenu.Visible)
     End Sub
 End Class

@@ -4,10 +4,10 @@
 ''' </summary>
 Public Class SpaceTests
     Private Shared Function NewSpaceForm() As frmSpace
-        Global.Project1.My.MyProject.Forms.frmSpace = Nothing
+        App.Forms.frmSpace = Nothing
         MaxRec1 = Nothing
         TargetRec1 = Nothing
-        Dim f = Global.Project1.My.MyProject.Forms.frmSpace
+        Dim f = App.Forms.frmSpace
         f.Show()
         Application.DoEvents()
         Return f
@@ -27,7 +27,7 @@ Public Class SpaceTests
     <Fact>
     Public Sub RegistersTwoRoomsAndPagesBackToTheFirst()
         Dim f = NewSpaceForm()
-        Dim main = Global.Project1.My.MyProject.Forms.MDIForm1
+        Dim main = App.Forms.MDIForm1
         Assert.Equal("1/新規", f.lblRec.Text)
         TypeRoom(f, "事務室", "26", "22", 8)
         Assert.Equal("24", f.txtOndo(2).Text)
@@ -63,7 +63,7 @@ Public Class SpaceTests
         f.cmdTouroku.PerformClick()
         f.txtName.Text = "倉庫"
         Using ui As New Ui()
-            Global.Project1.My.MyProject.Forms.MDIForm1.mnuSpace4Item_Click(Nothing, Nothing)
+            App.Forms.MDIForm1.mnuSpace4Item_Click(Nothing, Nothing)
             Assert.StartsWith("LESCOM:", ui.Text)
         End Using
         Assert.Equal("1/1", f.lblRec.Text)
