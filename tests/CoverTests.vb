@@ -1,4 +1,5 @@
 Public Class CoverTests
+    Inherits ProgramTest
     <Fact>
     Public Sub ExcelExportWritesTitleInMergedCells()
         Dim csv = Path.Combine(Path.GetTempPath(), "cover_export.csv")

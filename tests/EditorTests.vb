@@ -4,6 +4,7 @@
 ''' and loaded with its GetXxxData.
 ''' </summary>
 Public Class EditorTests
+    Inherits ProgramTest
     <Theory>
     <InlineData("frmUsuiGaiheki", "GetUsuiGaihekiData", "txt1", 226, "", 2)>
     <InlineData("frmKaiko", "GetKaikoData", "txt2", 3647, "cboDayOpenTime", 4)>

@@ -1,4 +1,5 @@
 Public Class FileTests
+    Inherits ProgramTest
     Private Shared Function NewPath() As String
         Return IO.Path.Combine(IO.Path.GetTempPath(), "lestest" & Guid.NewGuid().ToString("N") & ".les07")
     End Function

@@ -3,6 +3,7 @@
 ''' one material, one shadow and two rooms with a roof and a wall line each.
 ''' </summary>
 Public Class ImportTests
+    Inherits ProgramTest
     Private Shared Function OldFile(<System.Runtime.CompilerServices.CallerFilePath> Optional here As String = "") As String
         Return Path.Combine(Path.GetDirectoryName(here), "data", "old.dat")
     End Function

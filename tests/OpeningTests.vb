@@ -1,4 +1,5 @@
 Public Class OpeningTests
+    Inherits ProgramTest
     Private Shared Sub PickGlass(ByVal k As frmKaikoubu, ByVal row As Integer)
         k.cmdSentaku(0).PerformClick()
         App.Forms.frmKaikouSyurui.Option1.Checked = True

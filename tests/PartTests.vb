@@ -3,6 +3,7 @@
 ''' room's Module1.DataTable rows, marks the part done, and loads the row back when it is opened again.
 ''' </summary>
 Public Class PartTests
+    Inherits ProgramTest
     Private Shared ReadOnly Property K As frmKakuData
         Get
             Return App.Forms.frmKakuData

@@ -1,4 +1,5 @@
 Public Class SiteTests
+    Inherits ProgramTest
     Private Shared Sub PickSite(ByVal pick As Func(Of frmTosoTiiki, RadioButton))
         Dim map = App.Forms.frmTosoTiiki
         map.Show()

@@ -3,6 +3,7 @@
 ''' text, so a box is known by its title (SpaceModule's 入力エラー box is titled RENVETRO).
 ''' </summary>
 Public Class SpaceTests
+    Inherits ProgramTest
     Private Shared Function NewSpaceForm() As frmSpace
         App.Forms.frmSpace = Nothing
         MaxRec1 = Nothing

@@ -1,4 +1,5 @@
 Public Class StartTests
+    Inherits ProgramTest
     <Fact>
     Public Sub CoverStartLeadsToNewBuildingMenu()
         Dim main = App.Forms.MDIForm1

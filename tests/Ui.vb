@@ -77,3 +77,17 @@ Public Class Ui
         timer.Dispose()
     End Sub
 End Class
+
+''' <summary>
+''' Each test starts as the program does after a fresh start: no window open, no data file left open by
+''' an earlier test.
+''' </summary>
+Public MustInherit Class ProgramTest
+    Protected Sub New()
+        FileSystem.Reset()
+        For Each f As Form In Application.OpenForms.Cast(Of Form)().Where(Function(x) Not x.IsMdiChild).ToList()
+            f.Dispose()
+        Next
+        Application.DoEvents()
+    End Sub
+End Class
