@@ -1,12 +1,8 @@
-Imports System.IO
 
 Public Class OutputTests
     Inherits ProgramTest
     Private Shared ReadOnly Dir As String = My.Application.Info.DirectoryPath
 
-    ' One room with a roof, a wall and a glass written by the type.txt writers, then each part
-    ' line fed to the old-file importer's readers (frmTiiki2) as room 2: the values come back.
-    ' The Tokyo standard year read by Weather1-12 and written out: the name line, then 7 lines a day.
     <Fact>
     Public Sub EmptyNameShowsNamePrompt()
         App.Forms.MDIForm1.Show()
