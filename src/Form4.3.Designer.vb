@@ -659,7 +659,6 @@ Partial Friend Class Form4
         Me.cmdAdd.TabIndex = 4
 		Me.cmdAdd.Text = "登録"
 		Me.cmdAdd.UseVisualStyleBackColor = False
-        Me.cmdAdd.Visible = False
         '
         '_txtNetuyoryo_3
         '

@@ -19,13 +19,14 @@ Partial Friend Class MDIForm1
         ' The heading comes from HG(R), not from Kage. Kage row 12 is not shown in this form.
         frmKage1.txtHougaku.Text = CStr(HG(R))
         ' An empty row 13 makes the factor default to 1, the same value NewKageData sets.
-        If Kage(13, Target) = "" Then
+        If CStr(Kage(13, Target)) = "" Then
             K(R) = 1
         Else
             K(R) = Kage(13, Target)
         End If
     End Sub
     Public Sub Grafic()
+        frmKage1.Grafic()
     End Sub
 
     Public Sub NewData()
@@ -121,7 +122,7 @@ Partial Friend Class MDIForm1
         ' The text is converted late-bound. Empty or non-numeric text, or a count below zero,
         ' raises an error and shows the message. A count of 8 or more leaves the rows unchanged,
         ' because the loop covers only indices up to 7.
-        Ktmp1 = Form4.txtSosu.Text
+        Ktmp1 = CShort(Form4.txtSosu.Text)
         If Ktmp1 = 8 Then Exit Sub
 
         ' Rows are 0-based, so a count of 3 shows rows 3 through 7.
@@ -156,7 +157,7 @@ ErrGoTo:
         Dim Ktmp1 As Object
         On Error GoTo ErrGoTo
 
-        Ktmp1 = Form4.txtSosu.Text
+        Ktmp1 = CShort(Form4.txtSosu.Text)
         If Ktmp1 = 8 Then Exit Sub
 
         ' This hides the same rows that Remake shows. For a count of 3, rows 3 through 7 are

@@ -88,7 +88,7 @@ Friend Class frmHekitaiName
 			Case Else
 				' Rows from the layer count up to 7 are hidden, so a count of 3 leaves rows 0 to 2
 				' visible; a count above 8 runs the loop zero times.
-				For i = Form4.txtSosu.Text To  7
+				For i = CShort(Form4.txtSosu.Text) To  7
 					Form4.lblSouName(i).Visible = False
 					Form4.txtSouname(i).Visible = False
 					Form4.lblAtusa(i).Visible = False

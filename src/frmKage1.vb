@@ -33,8 +33,48 @@ Partial Friend Class frmKage1
         txtHougaku.Text = HG(R)
 
     End Sub
+    ''' <summary>
+    ''' 作図: draws the shape being entered into Picture1 at K(R) times 30 pixels a metre. Above, the
+    ''' wall face L-6 wide and L-3 high with the window (L-1 from the A side, L-2 wide; L-4 below the
+    ''' top, L-5 high) and the eaves at its top; below, the plan: the eaves depth L-7 (dashed), the A
+    ''' side wing wall L-9 and the B side wing wall L-8; top right, the direction the wall faces (方角,
+    ''' north up, clockwise).
+    ''' </summary>
     Public Sub Grafic()
-
+        If Picture1 Is Nothing Then Exit Sub
+        Dim L(9) As Single
+        Dim t() As System.Windows.Forms.TextBox = {Nothing, txtL1, txtL2, txtL3, txtL4, txtL5, txtL6, txtL7, txtL8, txtL9}
+        Dim i As Short
+        For i = 1 To 9
+            If Not t(i) Is Nothing Then L(i) = Val(t(i).Text)
+        Next i
+        Dim s As Single = 30
+        If Val(K(R)) > 0 Then s = 30 * Val(K(R))
+        Dim bmp As New Bitmap(Math.Max(Picture1.ClientSize.Width, 1), Math.Max(Picture1.ClientSize.Height, 1))
+        Dim g As Graphics = Graphics.FromImage(bmp)
+        Dim x0 As Single = 90, y0 As Single = 150, yp As Single = 430, w As Single = L(6) * s
+        g.Clear(Picture1.BackColor)
+        g.DrawString("立面", Font, Brushes.Black, x0, y0 - 24)
+        g.DrawRectangle(Pens.Black, x0, y0, w, L(3) * s)
+        If L(2) > 0 And L(5) > 0 Then
+            g.FillRectangle(Brushes.LightSkyBlue, x0 + L(1) * s, y0 + L(4) * s, L(2) * s, L(5) * s)
+            g.DrawRectangle(Pens.Blue, x0 + L(1) * s, y0 + L(4) * s, L(2) * s, L(5) * s)
+        End If
+        If L(7) > 0 Then g.FillRectangle(Brushes.DimGray, x0 - 2, y0 - 5, w + 4, 5)
+        g.DrawString("平面", Font, Brushes.Black, x0, yp - 24)
+        g.DrawLine(New Pen(Color.Black, 3), x0, yp, x0 + w, yp)
+        If L(7) > 0 Then g.DrawRectangle(New Pen(Color.DimGray) With {.DashStyle = Drawing2D.DashStyle.Dash}, x0, yp, w, L(7) * s)
+        If L(9) > 0 Then g.DrawLine(New Pen(Color.Red, 3), x0, yp, x0, yp + L(9) * s)
+        If L(8) > 0 Then g.DrawLine(New Pen(Color.Red, 3), x0 + w, yp, x0 + w, yp + L(8) * s)
+        g.DrawString("A", Font, Brushes.Black, x0 - 16, yp - 8)
+        g.DrawString("B", Font, Brushes.Black, x0 + w + 4, yp - 8)
+        Dim a As Double = Val(txtHougaku.Text) * Math.PI / 180, cx As Single = bmp.Width - 40
+        g.DrawEllipse(Pens.Black, cx - 25, 35, 50, 50)
+        g.DrawString("北", Font, Brushes.Black, cx - 8, 16)
+        If txtHougaku.Text <> "" Then g.DrawLine(New Pen(Color.Red, 2) With {.EndCap = Drawing2D.LineCap.ArrowAnchor}, cx, 60, CSng(cx + 25 * Math.Sin(a)), CSng(60 - 25 * Math.Cos(a)))
+        g.Dispose()
+        If Not Picture1.Image Is Nothing Then Picture1.Image.Dispose()
+        Picture1.Image = bmp
     End Sub
 
     ''' <summary>
@@ -418,7 +458,7 @@ Partial Friend Class frmKage1
         If Filename = "" Then
             ' In VB string comparison a Nothing slot equals "", so a never-filled first record
             ' also takes this branch.
-            If Kage(1, 1) = "" And Kage(2, 1) = "" And Kage(3, 1) = "" And Kage(4, 1) = "" And Kage(5, 1) = "" And Kage(6, 1) = "" And Kage(7, 1) = "" And Kage(8, 1) = "" And Kage(9, 1) = "" And Kage(10, 1) = "" And Kage(11, 1) = "" And HG(1) = "" And Kage(13, 1) = "" Then
+            If Kage(1, 1) = "" And CStr(Kage(2, 1)) = "" And Kage(3, 1) = "" And Kage(4, 1) = "" And Kage(5, 1) = "" And Kage(6, 1) = "" And Kage(7, 1) = "" And Kage(8, 1) = "" And Kage(9, 1) = "" And Kage(10, 1) = "" And Kage(11, 1) = "" And HG(1) = "" And CStr(Kage(13, 1)) = "" Then
                 txtKageNumber.Text = 1
                 Target = 1
                 R = 1 '新規データの倍率をデフォルトに戻す
@@ -442,7 +482,7 @@ Partial Friend Class frmKage1
                 txtL9.Text = Kage(11, Target)
                 txtHougaku.Text = HG(R)
                 ' An empty slot 13 starts K(R) at 1.
-                If Kage(13, Target) = "" Then
+                If CStr(Kage(13, Target)) = "" Then
                     K(R) = 1
                 Else
                     K(R) = Kage(13, Target)

@@ -24,7 +24,7 @@ Friend Class frmKageName
         ' Direction comes from HG(R), not from a record slot. Slot 12 is not read here.
         frmKage1.txtHougaku.Text = HG(R)
         ' An empty slot 13 defaults K(R) to 1.
-        If Kage(13, Target) = "" Then
+        If CStr(Kage(13, Target)) = "" Then
             K(R) = 1
         Else
             K(R) = Kage(13, Target)
@@ -35,8 +35,7 @@ Friend Class frmKageName
 	End Sub
 	
 	Sub  Grafic()  
-
-		
+		frmKage1.Grafic()
 	End Sub
 	
     Private Sub Command1_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles Command1.Click
