@@ -1,9 +1,9 @@
-Imports System.Reflection
 
 Public Class LibraryTests
+    Inherits ProgramTest
     Private Shared Sub PickLayer(ByVal f4 As Form4, ByVal layer As Integer, ByVal kind As String, ByVal row As Integer, ByVal mm As String)
         f4.cmdSentaku(layer).PerformClick()
-        Dim z = Global.Project1.My.MyProject.Forms.frmZairyo
+        Dim z = App.Forms.frmZairyo
         DirectCast(z.Controls.Find(kind, True)(0), RadioButton).Checked = True
         z.List1.SelectedIndex = row
         z.Text2.Text = mm
@@ -15,7 +15,7 @@ Public Class LibraryTests
     End Sub
 
     Private Shared Function Shadow(ByVal name As String, ByVal l() As String, ByVal hougaku As String) As frmKage1
-        Dim f = Global.Project1.My.MyProject.Forms.frmKage1
+        Dim f = App.Forms.frmKage1
         f.txtKageName.Text = name
         Dim boxes() As TextBox = {f.txtL1, f.txtL2, f.txtL3, f.txtL4, f.txtL5, f.txtL6, f.txtL7, f.txtL8, f.txtL9}
         For i = 0 To 8
@@ -35,20 +35,20 @@ Public Class LibraryTests
     End Function
 
     Private Shared Sub FreshShadows()
-        Global.Project1.My.MyProject.Forms.frmKage1 = Nothing
+        App.Forms.frmKage1 = Nothing
         Filename = ""
         Array.Clear(Kage, 0, Kage.Length)
         Array.Clear(HG, 0, HG.Length)
         Array.Clear(K, 0, K.Length)
-        Global.Project1.My.MyProject.Forms.frmKage1.Show()
+        App.Forms.frmKage1.Show()
     End Sub
 
     <Fact>
     Public Sub WallOfTwoLayersFromMaterialFilesIsSavedAndReadBack()
-        Global.Project1.My.MyProject.Forms.Form4 = Nothing
+        App.Forms.Form4 = Nothing
         InputTani = 1 : Filename = "" : maxrec = 0
         Array.Clear(PSD, 0, PSD.Length)
-        Dim f4 = Global.Project1.My.MyProject.Forms.Form4
+        Dim f4 = App.Forms.Form4
         Dim ui As New Ui()
         f4.Show()
         f4.txtHekitai.Text = "外壁1"
@@ -61,10 +61,10 @@ Public Class LibraryTests
         Assert.Equal("STEEL", CStr(PSD(3, 1)))
         Assert.Equal("100", CStr(PSD(8, 1)))
 
-        Global.Project1.My.MyProject.Forms.MDIForm1.mnuBuzai4Item_Click(Nothing, Nothing)
+        App.Forms.MDIForm1.mnuBuzai4Item_Click(Nothing, Nothing)
         Assert.Equal("2/新規", f4.lblRec.Text)
         Assert.Equal("", f4.txtSouname(0).Text)
-        Global.Project1.My.MyProject.Forms.MDIForm1.mnuBuzaiItem_Click(Nothing, Nothing)
+        App.Forms.MDIForm1.mnuBuzaiItem_Click(Nothing, Nothing)
         Assert.Equal("1/1", f4.lblRec.Text)
         Assert.Equal("STEEL", f4.txtSouname(0).Text)
         Assert.Equal("鋼材", f4.txtSoNameEisu(0).Text)
@@ -79,8 +79,8 @@ Public Class LibraryTests
     <Fact>
     Public Sub NewMaterialIsAppendedToTheListAndCanBeDeleted()
         InputTani = 1
-        Global.Project1.My.MyProject.Forms.frmZairyo.Show()
-        Dim z = Global.Project1.My.MyProject.Forms.frmZairyo
+        App.Forms.frmZairyo.Show()
+        Dim z = App.Forms.frmZairyo
         z.Option11.Checked = True
         Dim n = z.List1.Items.Count
         Using ui As New Ui()
@@ -117,7 +117,7 @@ Public Class LibraryTests
         Assert.Equal("1/2", f.lblRec.Text)
         Assert.Equal("窓1", f.txtKageName.Text)
         Assert.Equal("3.6", f.txtL6.Text)
-        Global.Project1.My.MyProject.Forms.MDIForm1.mnuKage2Item_Click(Nothing, Nothing)
+        App.Forms.MDIForm1.mnuKage2Item_Click(Nothing, Nothing)
         Assert.Equal("2/2", f.lblRec.Text)
         Assert.Equal("90", f.txtHougaku.Text)
         ui.Dispose()
@@ -138,10 +138,10 @@ Public Class LibraryTests
 
     <Fact>
     Public Sub CommaInANumericFieldShowsTheCommaMessage()
-        Global.Project1.My.MyProject.Forms.Form4.Show()
+        App.Forms.Form4.Show()
         Dim e As New KeyPressEventArgs(","c)
         Using ui As New Ui()
-            TypeKey(Global.Project1.My.MyProject.Forms.Form4.txtAtusa(0), e)
+            TypeKey(App.Forms.Form4.txtAtusa(0), e)
             Assert.Contains("カンマ", ui.Text)
         End Using
         Assert.True(e.Handled)
