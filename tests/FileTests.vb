@@ -4,11 +4,12 @@ Public Class FileTests
         Return IO.Path.Combine(IO.Path.GetTempPath(), "lestest" & Guid.NewGuid().ToString("N") & ".les07")
     End Function
 
-    <Fact(Skip:="Open: a value is not cleared by New under the test host")>
+    <Fact>
     Public Sub SaveNewAndReopenFromRecentListGiveTheSameValuesBack()
         Dim main = App.Forms.MDIForm1
         main.Show()
         App.Forms.frmMenu.Show()
+        main.mnuFileItem_Click(main.mnuFileItem(0), EventArgs.Empty) ' 新規作成: no data of an earlier test is left
         Application.DoEvents()
         ' Header, two spaces (as SpaceSetFirstData stores them) and one component record.
         Timei = "東京" : Tatemono = "事務所" : Ido = 35.68 : Keido = 139.77
