@@ -218,7 +218,7 @@ Partial Module Module4
         HozonYKKIso3()
     End Sub
 
-    ' Adds the file just opened (Filename) to the File menu's recent list; mnuFileArray_Click
+    ' Adds the file just opened or saved (Filename) to the File menu's recent list; mnuFileArray_Click
     ' reopens an item by its caption. A file already listed is not added again.
     Public Sub UpdateMenu()
         Dim n As Short

@@ -42,6 +42,7 @@ Partial Module Module4
 		HozonIso13()
 		
 		FileClose(1)
+		UpdateMenu()
 		
 		MDIForm1.Text = "LESCOM SIMULATER" & Filename
 		

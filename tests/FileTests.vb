@@ -4,6 +4,10 @@ Public Class FileTests
         Return IO.Path.Combine(IO.Path.GetTempPath(), "lestest" & Guid.NewGuid().ToString("N") & ".les07")
     End Function
 
+    Private Shared Function Recent(ByVal main As MDIForm1, ByVal path As String) As ToolStripMenuItem
+        Return Assert.Single(main.mnuFile.DropDownItems.OfType(Of ToolStripMenuItem)().Where(Function(m) m.Text = path))
+    End Function
+
     <Fact>
     Public Sub SaveNewAndReopenFromRecentListGiveTheSameValuesBack()
         Dim main = App.Forms.MDIForm1
@@ -19,12 +23,11 @@ Public Class FileTests
         maxrec = 1 : PSD(1, 1) = "3" : Names1(1) = "コンクリート" : HTypeIndex(1) = 2
         Dim path = NewPath()
         Using ui As New Ui()
-            CloseFile(path)                                            ' 名前を付けて保存
+            Filename = path : CloseFile(path)                          ' 名前を付けて保存 sets Filename, then CloseFile
             main.mnuFileItem_Click(main.mnuFileItem(0), EventArgs.Empty) ' 新規作成
             Application.DoEvents()
             Assert.Null(Module1.DataTable(3, 2))
-            Filename = path
-            OpenFile(Filename)                                         ' as frmTani opens a listed file
+            main.mnuFileArray_Click(Recent(main, path), EventArgs.Empty) ' Save As put it on the recent list
             Application.DoEvents()
             Assert.Equal("会議室", Module1.DataTable(3, 2))
             Module1.DataTable(5, 2) = "28"                                     ' change a room's value
@@ -32,9 +35,7 @@ Public Class FileTests
             main.mnuFileItem_Click(main.mnuFileItem(0), EventArgs.Empty)
             Application.DoEvents()
             Assert.Null(Module1.DataTable(5, 2))
-            Dim recent = main.mnuFile.DropDownItems.OfType(Of ToolStripMenuItem)().Where(Function(m) m.Text = path).ToList()
-            Assert.Single(recent)
-            main.mnuFileArray_Click(recent(0), EventArgs.Empty)
+            main.mnuFileArray_Click(Recent(main, path), EventArgs.Empty)
             Application.DoEvents()
             Assert.DoesNotContain("エラー", ui.Text)
         End Using
@@ -46,7 +47,7 @@ Public Class FileTests
         Assert.Equal(1, CInt(maxrec)) : Assert.Equal("3", PSD(1, 1))
         Assert.Equal("コンクリート", Names1(1)) : Assert.Equal(2S, HTypeIndex(1))
         Assert.Equal(path, Filename)
-        Assert.Single(main.mnuFile.DropDownItems.OfType(Of ToolStripMenuItem)().Where(Function(m) m.Text = path))
+        Recent(main, path)
     End Sub
 
     <Fact>
