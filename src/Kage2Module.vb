@@ -45,8 +45,8 @@ Module Kage2Module
 		Kage(10, Target) = frmKage1.txtL8.Text
 		Kage(11, Target) = frmKage1.txtL9.Text
 		HG(R) = frmKage1.txtHougaku.Text
-		' An empty K(R) is saved as 1, matching the load default.
-		If K(R) = "" Then
+		' An empty or zero K(R) is saved as 1, as frmKage1.SetData does.
+		If K(R) = 0 Then
 			Kage(13, Target) = 1
 		Else 
 			Kage(13, Target) = K(R)

@@ -416,9 +416,9 @@ Partial Friend Class frmKage1
     ''' </summary>
     Private Sub frmKage1_Load(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles MyBase.Load
         If Filename = "" Then
-            ' In VB string comparison a Nothing slot equals "", so a never-filled first record
-            ' also takes this branch.
-            If Kage(1, 1) = "" And Kage(2, 1) = "" And Kage(3, 1) = "" And Kage(4, 1) = "" And Kage(5, 1) = "" And Kage(6, 1) = "" And Kage(7, 1) = "" And Kage(8, 1) = "" And Kage(9, 1) = "" And Kage(10, 1) = "" And Kage(11, 1) = "" And HG(1) = "" And Kage(13, 1) = "" Then
+            ' Compared as text (the old-file import stores numbers), a Nothing slot gives "", so a
+            ' never-filled first record also takes this branch.
+            If Kage(1, 1) & "" = "" And Kage(2, 1) & "" = "" And Kage(3, 1) & "" = "" And Kage(4, 1) & "" = "" And Kage(5, 1) & "" = "" And Kage(6, 1) & "" = "" And Kage(7, 1) & "" = "" And Kage(8, 1) & "" = "" And Kage(9, 1) & "" = "" And Kage(10, 1) & "" = "" And Kage(11, 1) & "" = "" And HG(1) & "" = "" And Kage(13, 1) & "" = "" Then
                 txtKageNumber.Text = 1
                 Target = 1
                 R = 1 '新規データの倍率をデフォルトに戻す

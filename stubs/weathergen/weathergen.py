@@ -2,7 +2,7 @@
 # Synthetic weather-file generator for LESASSIST (NOT measured data).
 # Writes the files frmCheckYN picks for a standard year (weatherdata\<site>\<NAME>standard*.txt)
 # in the layout weather.Weather1-12 read: one name line, then 7 lines a day from 1 January to
-# 31 December, 29 February included (366 days, 2563 lines).
+# 31 December, 365 days (2556 lines): Weather2 reads 29 February only for a leap year of Syurui 2.
 # Each day line: 24 hourly values, 3 columns each (cols 1-72), then year(2) month(2) day(2)
 # weekday(1) item(1) in cols 73-80. Items: 1 temperature (0.1 C + 500), 2 humidity
 # (0.1 g/kg), 3 direct normal and 4 diffuse solar (kcal/m2h), 5 cloud cover (0-10),
@@ -15,7 +15,7 @@ SITES = [  # folder, file, label, mean temp, annual swing, daily swing, latitude
     ("大阪", "OSAKAstandard2005.txt", "OSAKA", 16.5, 11.5, 7.5, 34.7),
     ("札幌", "SAPPOROstandard2005.txt", "SAPPORO", 9.0, 13.0, 8.0, 43.1),
 ]
-DAYS = [31, 29, 31, 30, 31, 30, 31, 31, 30, 31, 30, 31]
+DAYS = [31, 28, 31, 30, 31, 30, 31, 31, 30, 31, 30, 31]
 
 
 def day_lines(year, m, d, doy, t0, ta, td, lat):
