@@ -82,6 +82,7 @@ Public Class OutputTests
         t.Option17.Checked = True
         Using ui As New Ui()
             t.Command1.PerformClick()
+            Assert.Equal("", ui.Text)
         End Using
         Assert.Equal({"TESTBLDG", "RCWALL", "ROOM A", "ROOF1", "WALL1", "GLASS1"}, {Tatemono, PSD(2, 1), Module1.DataTable(3, 1), Module1.DataTable(50, 1), Module1.DataTable(146, 1), Module1.DataTable(316, 1)}.Select(Function(x) Trim(x & "")))
         Assert.Equal({1.0, 150, 1.92, 1.4, 50}, {PSD(1, 1), PSD(4, 1), PSD(5, 1), PSD(6, 1), Module1.DataTable(4, 1)}.Select(Function(x) Val(x & "")))
