@@ -1847,10 +1847,11 @@ Partial Friend Class MDIForm1
 
                 ''<<B2825>>
                 ''<< 2012/12/5 LESCOM BUG>>
-                CommonDialog1Open.Filter = "すべてのファイル(*.*)|*.*|LESCOM ファイル(*.les;*.les07)|*.les;*.les07"
+                CommonDialog1Open.Filter = "すべてのファイル(*.*)|*.*|LESCOM ファイル(*.les;*.les07)|*.les;*.Les;*.les07"
                 ' Both dialogs get the same Filter. It is made of description|pattern pairs, and
                 ' one pattern may list several extensions joined by ";". Here there are two pairs:
-                ' all files first, then files ending in .les or .les07.
+                ' all files first, then files ending in .les or .les07 (Open also names *.Les, as
+                ' frmCheckYN spells it, since Mono's dialog matches the case).
                 CommonDialog1Save.Filter = "すべてのファイル(*.*)|*.*|LESCOM ファイル(*.les;*.les07)|*.les;*.les07"
                 ' FilterIndex counts from 1, so 2 makes the second pair, the .les and .les07
                 ' files, the filter shown first.

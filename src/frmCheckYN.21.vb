@@ -10,12 +10,12 @@ Partial Friend Class frmCheckYN
     '------------------------------------------------------------------ header and elements
     Public Sub Hozon()
         Dim i As Integer
-        ' 概要 1: building 11-34, year 39-40, month 42-43, day 45-46, name 51-66.
+        ' 概要 1: building 11-34, year 39-40 (Nen's last two digits), month 42-43, day 45-46, name 51-66.
         TatemonoCHG = RSet(Tatemono & "", 24)
         TukiCHG = TxtFld(Tuki, 2)
         NitiCHG = TxtFld(Niti, 2)
         NamaeCHG = RSet(Namae & "", 16)
-        TxtRow(11, TatemonoCHG, 39, TxtFld(NenC, 2), 42, TukiCHG, 45, NitiCHG, 51, NamaeCHG)
+        TxtRow(11, TatemonoCHG, 39, TxtFld(Strings.Right(Nen & "", 2), 2), 42, TukiCHG, 45, NitiCHG, 51, NamaeCHG)
         ' 概要 2: rooms 1-2, periods at 32/35, 38/41, 52/55 and 58/61; a winter period that
         ' crosses the year end is written 12/31 - 1/1 at 58-69 with its end at 71/74.
         SpaceKazuCHG = TxtFld(MaxRec1, 2)

@@ -33,7 +33,7 @@ Public Class OutputTests
     ''' <summary>One room with a roof, a wall and glass, as frmSpace and the part editors store it, in Tokyo's standard year.</summary>
     Private Shared Sub OneRoom()
         Timei = "Tokyo" : Syurui = 1 : SyuruiA = 0 : Nen2 = 1997
-        Tatemono = "TESTBLDG" : Namae = "YAMADA" : NenC = "99" : Tuki = 7 : Niti = 15 : Nisu = 30 : YobiNisu = 10
+        Tatemono = "TESTBLDG" : Namae = "YAMADA" : Nen = 1999 : NenC = Nothing : Tuki = 7 : Niti = 15 : Nisu = 30 : YobiNisu = 10
         maxrec = 1 : PSD(1, 1) = "1" : PSD(2, 1) = "RCWALL" : PSD(3, 1) = "CONCRETE" : PSD(4, 1) = "150" : PSD(5, 1) = "1.92" : PSD(6, 1) = "1.4" : HType(1) = "A"
         Max = 0 : MaxRec1 = 1
         Dim v As Object() = {1, "1", "ROOM A", "50", "26", "28", "32", "50", "50", "50", "0"}
@@ -65,6 +65,7 @@ Public Class OutputTests
         End Using
         Dim lines = File.ReadAllLines(type)
         Assert.Equal("TESTBLDG", Mid(lines(0), 11, 24).Trim())
+        Assert.Equal("99  7 15", Mid(lines(0), 39, 8))
         Dim Part = Function(name As String) lines.Single(Function(l) l.StartsWith(name.PadLeft(10)))
         Assert.Equal("     ROOF1 1 1 1        50        0        0      0.7", Part("ROOF1"))
         Assert.Equal("     WALL1 2 1 0        12       90        0      0.8", Part("WALL1"))
@@ -84,7 +85,7 @@ Public Class OutputTests
             t.Command1.PerformClick()
             Assert.Equal("", ui.Text)
         End Using
-        Assert.Equal({"TESTBLDG", "RCWALL", "ROOM A", "ROOF1", "WALL1", "GLASS1"}, {Tatemono, PSD(2, 1), Module1.DataTable(3, 1), Module1.DataTable(50, 1), Module1.DataTable(146, 1), Module1.DataTable(316, 1)}.Select(Function(x) Trim(x & "")))
+        Assert.Equal({"TESTBLDG1999", "RCWALL", "ROOM A", "ROOF1", "WALL1", "GLASS1"}, {Tatemono & Nen, PSD(2, 1), Module1.DataTable(3, 1), Module1.DataTable(50, 1), Module1.DataTable(146, 1), Module1.DataTable(316, 1)}.Select(Function(x) Trim(x & "")))
         Assert.Equal({1.0, 150, 1.92, 1.4, 50}, {PSD(1, 1), PSD(4, 1), PSD(5, 1), PSD(6, 1), Module1.DataTable(4, 1)}.Select(Function(x) Val(x & "")))
         Dim back = Function(r0 As Integer, n As Integer) Enumerable.Range(r0, n).Select(Function(r) Val(Module1.DataTable(r, 1) & "")).ToArray()
         Assert.Equal({1.0, 0, 1, 50, 0, 0, 0.7}, back(51, 7))
