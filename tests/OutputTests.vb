@@ -54,6 +54,7 @@ Public Class OutputTests
         Dim type = System.IO.Path.Combine(Dir, "type(建物データ）", "H10Ttype.txt")
         File.Delete(type)
         App.Forms.MDIForm1.Show()
+        App.Forms.MDIForm1.mnuFileItem_Click(App.Forms.MDIForm1.mnuFileItem(0), EventArgs.Empty) ' 新規作成: no data of an earlier test is left
         OneRoom()
         Dim f = App.Forms.frmCheckYN
         f.Show()
