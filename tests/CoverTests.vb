@@ -1,12 +1,14 @@
 Public Class CoverTests
     Inherits ProgramTest
-    <Fact(Skip:="Open: the InputBox is not answered under the test host yet")>
+    <Fact>
     Public Sub ExcelExportWritesTitleInMergedCells()
         Dim csv = Path.Combine(Path.GetTempPath(), "cover_export.csv")
         If IO.File.Exists(csv) Then IO.File.Delete(csv)
         Tatemono = "事務所"
+        ' The program starts with the main window, whose Load shows the cover. Making the cover first lets
+        ' its constructor show the main window, whose Load then reaches the cover while it is being made.
+        App.Forms.MDIForm1.Show()
         Dim cover = App.Forms.frmEdawakare
-        cover.Show()
         cover.cmdExel.Visible = True
         Using ui As New Ui()
             ui.Type(csv)
