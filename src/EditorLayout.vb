@@ -18,15 +18,22 @@ Friend Module EditorLayout
 		Return c
 	End Function
 
-	' Each box is a ComboBox or a ComboBoxArray, whose every member gets the items.
+	' Each box is a ComboBox or a ComboBoxArray, whose every member gets the items. An array may skip
+	' indexes (frmKigu has no weekend hours in slots 3, 6 and 8): indexes are tried until Count members are found.
 	Private Sub AddItems(ByVal boxes() As Object, ByVal items As List(Of String))
-		Dim i As Short
+		Dim i, n As Short
 		For Each b As Object In boxes
 			If TypeOf b Is ComboBox Then
 				CType(b, ComboBox).Items.AddRange(items.ToArray())
 			Else
-				For i = 0 To b.Count - 1
-					b(i).Items.AddRange(items.ToArray())
+				n = 0
+				For i = 0 To Short.MaxValue - 1
+					If n = b.Count Then Exit For
+					Try
+						b(i).Items.AddRange(items.ToArray())
+						n = n + 1
+					Catch ex As KeyNotFoundException
+					End Try
 				Next
 			End If
 		Next

@@ -14,7 +14,7 @@ Public Class EditorTests
     <InlineData("frmKagu", "GetKaguData", "_txt1_0", 4170, "_cboSKDayStartTime_0", 14)>
     <InlineData("frmShomei", "GetShomeiData", "txt1", 731, "cboSHDayOnTime", 15)>
     <InlineData("frmJintai1", "GetJintai1Data", "txt1", 795, "cboJDayInTime", 16)>
-    <InlineData("frmKigu", "GetKiguData", "txt1", 963, "cboKDayStartTime", 18, Skip:="Open: the reopened frmKigu does not show its saved row yet")>
+    <InlineData("frmKigu", "GetKiguData", "txt1", 963, "cboKDayStartTime", 18)>
     <InlineData("frmGaiki", "GetGaikiData", "txt1", 1059, "cboGDayStartTime", 19)>
     <InlineData("frmFilmGlass", "GetFilmGlassData", "txt1", 3441, "cboHeijituOpen", 32)>
     Public Sub EnteredRowIsSavedAndShownAgain(editor As String, getter As String, field As String, row As Integer, hours As String, ok As Integer)
