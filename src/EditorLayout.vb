@@ -12,7 +12,7 @@ Friend Module EditorLayout
 	Friend Function Place(ByVal parent As Control, ByVal c As Control, ByVal name As String, ByVal x As Integer, ByVal y As Integer, ByVal w As Integer, Optional ByVal text As String = "") As Control
 		c.Name = name
 		c.Location = New Point(x, y)
-		c.Size = New Size(w, 20)
+		c.Size = New Size(w, If(TypeOf c Is Button, 28, 20))
 		c.Text = text
 		parent.Controls.Add(c)
 		Return c

@@ -38,6 +38,21 @@ Public Class EditorTests
         Application.DoEvents()
     End Sub
 
+    <Fact>
+    Public Sub OpeningMarkSurvivesTheHubClosing()
+        App.Forms.MDIForm1.Show()
+        TargetRec1 = 1
+        Module1.DataTable(3700, 1) = ""
+        Dim f = App.Forms.frmKaiko
+        f.Show()
+        f.Command1.PerformClick()
+        Application.DoEvents()
+        App.Forms.frmKakuData.Close()
+        Application.DoEvents()
+        App.Forms.frmKakuData.Show()
+        Assert.True(App.Forms.frmKakuData.lblOK(4).Visible)
+    End Sub
+
     Private Shared Function Open(name As String) As Form
         Dim f As Form
         With App.Forms
