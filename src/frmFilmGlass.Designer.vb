@@ -111,8 +111,8 @@
 			Me.cboSyumatuOpen.SetIndex(Place(Me, New System.Windows.Forms.ComboBox, "_cboSyumatuOpen_" & i, 1040, 66 + 24 * i, 52), i)
 			Me.cboSyumatuClose.SetIndex(Place(Me, New System.Windows.Forms.ComboBox, "_cboSyumatuClose_" & i, 1094, 66 + 24 * i, 52), i)
 		Next
-		Me.Command1 = Place(Me, New System.Windows.Forms.Button, "Command1", 12, 366, 160, "フィルム貼付ガラスデータ入力終了")
-		Me.Button1 = Place(Me, New System.Windows.Forms.Button, "Button1", 184, 366, 160, "フィルム貼付ガラスデータ入力無し")
+		Me.Command1 = Place(Me, New System.Windows.Forms.Button, "Command1", 12, 366, 210, "フィルム貼付ガラスデータ入力終了")
+		Me.Button1 = Place(Me, New System.Windows.Forms.Button, "Button1", 234, 366, 210, "フィルム貼付ガラスデータ入力無し")
 		Me.ClientSize = New System.Drawing.Size(1160, 402)
 		Me.Name = "frmFilmGlass"
 		Me.Text = "フィルム貼付ガラス"
