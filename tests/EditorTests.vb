@@ -14,7 +14,7 @@ Public Class EditorTests
     <InlineData("frmKagu", "GetKaguData", "_txt1_0", 4170, "_cboSKDayStartTime_0", 14)>
     <InlineData("frmShomei", "GetShomeiData", "txt1", 731, "cboSHDayOnTime", 15)>
     <InlineData("frmJintai1", "GetJintai1Data", "txt1", 795, "cboJDayInTime", 16)>
-    <InlineData("frmKigu", "GetKiguData", "txt1", 963, "cboKDayStartTime", 18, Skip:="Open: the reopened frmKigu does not show its saved row yet")>
+    <InlineData("frmKigu", "GetKiguData", "txt1", 963, "cboKDayStartTime", 18)>
     <InlineData("frmGaiki", "GetGaikiData", "txt1", 1059, "cboGDayStartTime", 19)>
     <InlineData("frmFilmGlass", "GetFilmGlassData", "txt1", 3441, "cboHeijituOpen", 32)>
     Public Sub EnteredRowIsSavedAndShownAgain(editor As String, getter As String, field As String, row As Integer, hours As String, ok As Integer)
@@ -36,6 +36,21 @@ Public Class EditorTests
         If hours <> "" Then Assert.Equal(9, Box(f, hours).SelectedIndex)
         f.Button1.PerformClick()
         Application.DoEvents()
+    End Sub
+
+    <Fact>
+    Public Sub OpeningMarkSurvivesTheHubClosing()
+        App.Forms.MDIForm1.Show()
+        TargetRec1 = 1
+        Module1.DataTable(3700, 1) = ""
+        Dim f = App.Forms.frmKaiko
+        f.Show()
+        f.Command1.PerformClick()
+        Application.DoEvents()
+        App.Forms.frmKakuData.Close()
+        Application.DoEvents()
+        App.Forms.frmKakuData.Show()
+        Assert.True(App.Forms.frmKakuData.lblOK(4).Visible)
     End Sub
 
     Private Shared Function Open(name As String) As Form
