@@ -80,14 +80,28 @@ End Class
 
 ''' <summary>
 ''' Each test starts as the program does after a fresh start: no window open, no data file left open by
-''' an earlier test.
+''' an earlier test. An exception in one of the program's event handlers fails the test with its own message.
 ''' </summary>
 Public MustInherit Class ProgramTest
+    Implements IDisposable
+
+    Private ReadOnly faults As New List(Of Exception)
+
     Protected Sub New()
         FileSystem.Reset()
         For Each f As Form In Application.OpenForms.Cast(Of Form)().Where(Function(x) Not x.IsMdiChild).ToList()
             f.Dispose()
         Next
         Application.DoEvents()
+        AddHandler Application.ThreadException, AddressOf Fault
+    End Sub
+
+    Private Sub Fault(sender As Object, e As Threading.ThreadExceptionEventArgs)
+        faults.Add(e.Exception)
+    End Sub
+
+    Public Sub Dispose() Implements IDisposable.Dispose
+        RemoveHandler Application.ThreadException, AddressOf Fault
+        If faults.Count > 0 Then Throw New AggregateException("The program failed in an event handler", faults)
     End Sub
 End Class
