@@ -20,7 +20,7 @@ Module Kage2Module
 		frmKage1.txtL8.Text = CStr(Kage(10, Target))
 		frmKage1.txtL9.Text = CStr(Kage(11, Target))
 		frmKage1.txtHougaku.Text = CStr(HG(R))
-		If Kage(13, Target) = "" Then
+		If CStr(Kage(13, Target)) = "" Then
 			K(R) = 1
 		Else 
 			K(R) = Kage(13, Target)
@@ -46,7 +46,7 @@ Module Kage2Module
 		Kage(11, Target) = frmKage1.txtL9.Text
 		HG(R) = frmKage1.txtHougaku.Text
 		' An empty K(R) is saved as 1, matching the load default.
-		If K(R) = "" Then
+		If CStr(K(R)) = "" Then
 			Kage(13, Target) = 1
 		Else 
 			Kage(13, Target) = K(R)

@@ -418,7 +418,7 @@ Partial Friend Class frmKage1
         If Filename = "" Then
             ' In VB string comparison a Nothing slot equals "", so a never-filled first record
             ' also takes this branch.
-            If Kage(1, 1) = "" And Kage(2, 1) = "" And Kage(3, 1) = "" And Kage(4, 1) = "" And Kage(5, 1) = "" And Kage(6, 1) = "" And Kage(7, 1) = "" And Kage(8, 1) = "" And Kage(9, 1) = "" And Kage(10, 1) = "" And Kage(11, 1) = "" And HG(1) = "" And Kage(13, 1) = "" Then
+            If Kage(1, 1) = "" And CStr(Kage(2, 1)) = "" And Kage(3, 1) = "" And Kage(4, 1) = "" And Kage(5, 1) = "" And Kage(6, 1) = "" And Kage(7, 1) = "" And Kage(8, 1) = "" And Kage(9, 1) = "" And Kage(10, 1) = "" And Kage(11, 1) = "" And HG(1) = "" And CStr(Kage(13, 1)) = "" Then
                 txtKageNumber.Text = 1
                 Target = 1
                 R = 1 '新規データの倍率をデフォルトに戻す
@@ -442,7 +442,7 @@ Partial Friend Class frmKage1
                 txtL9.Text = Kage(11, Target)
                 txtHougaku.Text = HG(R)
                 ' An empty slot 13 starts K(R) at 1.
-                If Kage(13, Target) = "" Then
+                If CStr(Kage(13, Target)) = "" Then
                     K(R) = 1
                 Else
                     K(R) = Kage(13, Target)

@@ -20,7 +20,7 @@ Public Class ImportTests
         Return f
     End Function
 
-    <Fact(Skip:="Open: Form4 is disposed when the import shows it under the test host")>
+    <Fact>
     Public Sub OldFileFillsHeaderMaterialShadowAndRooms()
         Using ui As New Ui()
             Tiiki2(OldFile(), 8).Command1.PerformClick()
@@ -65,7 +65,7 @@ Public Class ImportTests
         End Using
     End Sub
 
-    <Fact(Skip:="Open: Form4 is disposed when the import shows it under the test host")>
+    <Fact>
     Public Sub CityInAnotherFrameClearsTheFirst()
         Dim f = Tiiki2(OldFile(), 1, 17)
         Assert.False(f.Option1.Checked)
