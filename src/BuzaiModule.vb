@@ -99,7 +99,7 @@ Module BuzaiModule
 				' The rows from index (layer count) to 7 are the unused ones, so a count of 3
 				' affects rows 3 to 7. A count above 8 skips the loop. A negative count fails on
 				' the row index and reaches ErrHandler.
-				For j = Form4.txtSosu.Text To 7
+				For j = CDbl(Form4.txtSosu.Text) To 7
 					Form4.lblSouName(j).Visible = True
 					Form4.txtSouname(j).Visible = True
 					Form4.lblAtusa(j).Visible = True
@@ -132,7 +132,7 @@ ErrHandler:
 		Select Case Form4.txtSosu.Text
 			Case 8
 			Case Else
-				For j = Form4.txtSosu.Text To 7
+				For j = CDbl(Form4.txtSosu.Text) To 7
 					Form4.lblSouName(j).Visible = False
 					Form4.txtSouname(j).Visible = False
 					Form4.lblAtusa(j).Visible = False

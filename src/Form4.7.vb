@@ -190,18 +190,18 @@ Partial Friend Class Form4
         End If
 
         If Filename = "" Then
-            ' Record 1 counts as empty only when all 34 fields, as text, equal "" (a number such as
-            ' the old-file import's layer count is a filled field); Nothing gives "", so unfilled slots count as empty. Any one filled field loads
+            ' Record 1 counts as empty only when all 34 fields equal ""; in VB a string that is
+            ' Nothing also equals "", so unfilled slots count as empty. Any one filled field loads
             ' record 1 instead of starting a new wall.
-            If CStr(PSD(1, 1)) = "" And CStr(PSD(2, 1)) = "" And CStr(PSD(3, 1)) = "" And CStr(PSD(4, 1)) = "" And _
-               CStr(PSD(5, 1)) = "" And CStr(PSD(6, 1)) = "" And CStr(PSD(7, 1)) = "" And CStr(PSD(8, 1)) = "" And _
-               CStr(PSD(9, 1)) = "" And CStr(PSD(10, 1)) = "" And CStr(PSD(11, 1)) = "" And CStr(PSD(12, 1)) = "" And _
-               CStr(PSD(13, 1)) = "" And CStr(PSD(14, 1)) = "" And CStr(PSD(15, 1)) = "" And CStr(PSD(16, 1)) = "" And _
-               CStr(PSD(17, 1)) = "" And CStr(PSD(18, 1)) = "" And CStr(PSD(19, 1)) = "" And CStr(PSD(20, 1)) = "" And _
-               CStr(PSD(21, 1)) = "" And CStr(PSD(22, 1)) = "" And CStr(PSD(23, 1)) = "" And CStr(PSD(24, 1)) = "" And _
-               CStr(PSD(25, 1)) = "" And CStr(PSD(26, 1)) = "" And CStr(PSD(27, 1)) = "" And CStr(PSD(28, 1)) = "" And _
-               CStr(PSD(29, 1)) = "" And CStr(PSD(30, 1)) = "" And CStr(PSD(31, 1)) = "" And CStr(PSD(32, 1)) = "" And _
-               CStr(PSD(33, 1)) = "" And CStr(PSD(34, 1)) = "" Then
+            If PSD(1, 1) & "" = "" And PSD(2, 1) & "" = "" And PSD(3, 1) & "" = "" And PSD(4, 1) & "" = "" And _
+               PSD(5, 1) & "" = "" And PSD(6, 1) & "" = "" And PSD(7, 1) & "" = "" And PSD(8, 1) & "" = "" And _
+               PSD(9, 1) & "" = "" And PSD(10, 1) & "" = "" And PSD(11, 1) & "" = "" And PSD(12, 1) & "" = "" And _
+               PSD(13, 1) & "" = "" And PSD(14, 1) & "" = "" And PSD(15, 1) & "" = "" And PSD(16, 1) & "" = "" And _
+               PSD(17, 1) & "" = "" And PSD(18, 1) & "" = "" And PSD(19, 1) & "" = "" And PSD(20, 1) & "" = "" And _
+               PSD(21, 1) & "" = "" And PSD(22, 1) & "" = "" And PSD(23, 1) & "" = "" And PSD(24, 1) & "" = "" And _
+               PSD(25, 1) & "" = "" And PSD(26, 1) & "" = "" And PSD(27, 1) & "" = "" And PSD(28, 1) & "" = "" And _
+               PSD(29, 1) & "" = "" And PSD(30, 1) & "" = "" And PSD(31, 1) & "" = "" And PSD(32, 1) & "" = "" And _
+               PSD(33, 1) & "" = "" And PSD(34, 1) & "" = "" Then
                 If InputTani = 0 Then
                     ' Text takes the number through implicit conversion, giving "8"; the default
                     ' depends on the unit system, 9 for InputTani 1.

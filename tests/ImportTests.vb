@@ -24,6 +24,7 @@ Public Class ImportTests
     Public Sub OldFileFillsHeaderMaterialShadowAndRooms()
         Using ui As New Ui()
             Tiiki2(OldFile(), 8).Command1.PerformClick()
+            Assert.Empty(ui.Seen)
         End Using
 
         Assert.Equal("hachinohe", Module2.Timei)
