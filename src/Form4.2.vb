@@ -9,7 +9,7 @@ Partial Friend Class Form4
         Do
             B = B + 1
         Loop Until B > 7
-
+        MDIForm1.Complete()
     End Sub
 
     ''' <summary>
@@ -28,6 +28,7 @@ Partial Friend Class Form4
     End Sub
 	
 	Sub NewData()
+        Complete()
         txtSosu.Text = ""
         txtHekitai.Text = ""
         txtSouname(0).Text = ""

@@ -30,6 +30,7 @@ Partial Friend Class MDIForm1
     End Sub
 
     Public Sub NewData()
+        Complete()
         Form4.txtSosu.Text = ""
         Form4.txtHekitai.Text = ""
 

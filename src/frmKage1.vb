@@ -34,11 +34,12 @@ Partial Friend Class frmKage1
 
     End Sub
     ''' <summary>
-    ''' 作図: draws the shape being entered into Picture1 at K(R) times 30 pixels a metre. Above, the
-    ''' wall face L-6 wide and L-3 high with the window (L-1 from the A side, L-2 wide; L-4 below the
-    ''' top, L-5 high) and the eaves at its top; below, the plan: the eaves depth L-7 (dashed), the A
-    ''' side wing wall L-9 and the B side wing wall L-8; top right, the direction the wall faces (方角,
-    ''' north up, clockwise).
+    ''' 作図: draws the shape being entered into Picture1, fitted to the free part of the picture (the
+    ''' L-n boxes lie over it) and zoomed by K(R). Above, the wall face (立面) L-6 wide and L-3 high with
+    ''' the window (L-1 from the A side, L-2 wide; L-4 below the top, L-5 high) and the eaves at its
+    ''' top; below, the plan (平面): the eaves depth L-7 (dashed), the A side wing wall L-9 and the B
+    ''' side wing wall L-8. Each length is drawn as a dimension marked with its L-n name; top right,
+    ''' the direction the wall faces (方角, north up, clockwise).
     ''' </summary>
     Public Sub Grafic()
         If Picture1 Is Nothing Then Exit Sub
@@ -48,30 +49,56 @@ Partial Friend Class frmKage1
         For i = 1 To 9
             If Not t(i) Is Nothing Then L(i) = Val(t(i).Text)
         Next i
-        Dim s As Single = 30
-        If Val(K(R)) > 0 Then s = 30 * Val(K(R))
         Dim bmp As New Bitmap(Math.Max(Picture1.ClientSize.Width, 1), Math.Max(Picture1.ClientSize.Height, 1))
         Dim g As Graphics = Graphics.FromImage(bmp)
-        Dim x0 As Single = 90, y0 As Single = 150, yp As Single = 430, w As Single = L(6) * s
+        Dim x0 As Single = txtL3.Right - Picture1.Left + 40, y0 As Single = txtL7.Bottom - Picture1.Top + 45
+        Dim yp As Single = txtL8.Bottom - Picture1.Top + 28
+        Dim s As Single = Math.Min(Math.Min((bmp.Width - x0 - 45) / Math.Max(L(6), 0.1), (txtL8.Top - Picture1.Top - 35 - y0) / Math.Max(L(3), 0.1)), (bmp.Height - yp - 8) / Math.Max(Math.Max(L(7), L(8)), Math.Max(L(9), 0.1)))
+        If Val(K(R)) > 0 Then s = s * Val(K(R))
+        Dim w As Single = L(6) * s, h As Single = L(3) * s
+        Dim Mark = Sub(n As String, x As Single, y As Single)
+                      Dim z As SizeF = g.MeasureString(n, Font)
+                      g.FillRectangle(New SolidBrush(Label1.BackColor), x - z.Width / 2, y - z.Height / 2, z.Width, z.Height)
+                      g.DrawString(n, Font, Brushes.Black, x - z.Width / 2, y - z.Height / 2)
+                  End Sub
+        Dim Dimension = Sub(n As String, xa As Single, ya As Single, xb As Single, yb As Single)
+                            If xa = xb And ya = yb Then Exit Sub
+                            Dim dx As Single = If(ya = yb, 0, 4), dy As Single = If(ya = yb, 4, 0)
+                            g.DrawLine(Pens.Gray, xa, ya, xb, yb)
+                            g.DrawLine(Pens.Gray, xa - dx, ya - dy, xa + dx, ya + dy)
+                            g.DrawLine(Pens.Gray, xb - dx, yb - dy, xb + dx, yb + dy)
+                            Mark(n, (xa + xb) / 2, (ya + yb) / 2)
+                        End Sub
         g.Clear(Picture1.BackColor)
-        g.DrawString("立面", Font, Brushes.Black, x0, y0 - 24)
-        g.DrawRectangle(Pens.Black, x0, y0, w, L(3) * s)
+        g.DrawString("立面", Font, Brushes.Black, x0 - 40, y0 - 45)
+        If L(7) > 0 Then g.FillRectangle(Brushes.DimGray, x0 - 2, y0 - 5, w + 4, 5)
+        g.DrawRectangle(Pens.Black, x0, y0, w, h)
         If L(2) > 0 And L(5) > 0 Then
             g.FillRectangle(Brushes.LightSkyBlue, x0 + L(1) * s, y0 + L(4) * s, L(2) * s, L(5) * s)
             g.DrawRectangle(Pens.Blue, x0 + L(1) * s, y0 + L(4) * s, L(2) * s, L(5) * s)
         End If
-        If L(7) > 0 Then g.FillRectangle(Brushes.DimGray, x0 - 2, y0 - 5, w + 4, 5)
-        g.DrawString("平面", Font, Brushes.Black, x0, yp - 24)
-        g.DrawLine(New Pen(Color.Black, 3), x0, yp, x0 + w, yp)
+        Dimension("L-1", x0, y0 - 18, x0 + L(1) * s, y0 - 18)
+        Dimension("L-2", x0 + L(1) * s, y0 - 18, x0 + (L(1) + L(2)) * s, y0 - 18)
+        Dimension("L-3", x0 - 16, y0, x0 - 16, y0 + h)
+        Dimension("L-4", x0 + w + 16, y0, x0 + w + 16, y0 + L(4) * s)
+        Dimension("L-5", x0 + w + 16, y0 + L(4) * s, x0 + w + 16, y0 + (L(4) + L(5)) * s)
+        Dimension("L-6", x0, y0 + h + 16, x0 + w, y0 + h + 16)
+        g.DrawString("平面", Font, Brushes.Black, x0 - 40, yp - 30)
         If L(7) > 0 Then g.DrawRectangle(New Pen(Color.DimGray) With {.DashStyle = Drawing2D.DashStyle.Dash}, x0, yp, w, L(7) * s)
+        g.DrawLine(New Pen(Color.Black, 3), x0, yp, x0 + w, yp)
         If L(9) > 0 Then g.DrawLine(New Pen(Color.Red, 3), x0, yp, x0, yp + L(9) * s)
         If L(8) > 0 Then g.DrawLine(New Pen(Color.Red, 3), x0 + w, yp, x0 + w, yp + L(8) * s)
-        g.DrawString("A", Font, Brushes.Black, x0 - 16, yp - 8)
-        g.DrawString("B", Font, Brushes.Black, x0 + w + 4, yp - 8)
+        If w > 0 Then g.DrawString("A", Font, Brushes.Black, x0 - 5, yp - 20) : g.DrawString("B", Font, Brushes.Black, x0 + w - 5, yp - 20)
+        Dimension("L-7", x0 + w / 2, yp, x0 + w / 2, yp + L(7) * s)
+        Dimension("L-8", x0 + w + 16, yp, x0 + w + 16, yp + L(8) * s)
+        Dimension("L-9", x0 - 16, yp, x0 - 16, yp + L(9) * s)
         Dim a As Double = Val(txtHougaku.Text) * Math.PI / 180, cx As Single = bmp.Width - 40
         g.DrawEllipse(Pens.Black, cx - 25, 35, 50, 50)
         g.DrawString("北", Font, Brushes.Black, cx - 8, 16)
-        If txtHougaku.Text <> "" Then g.DrawLine(New Pen(Color.Red, 2) With {.EndCap = Drawing2D.LineCap.ArrowAnchor}, cx, 60, CSng(cx + 25 * Math.Sin(a)), CSng(60 - 25 * Math.Cos(a)))
+        If txtHougaku.Text <> "" Then
+            g.DrawLine(New Pen(Color.Red, 2), cx, 60, CSng(cx + 25 * Math.Sin(a)), CSng(60 - 25 * Math.Cos(a)))
+            g.FillEllipse(Brushes.Red, CSng(cx + 25 * Math.Sin(a)) - 4, CSng(60 - 25 * Math.Cos(a)) - 4, 8, 8)
+        End If
         g.Dispose()
         If Not Picture1.Image Is Nothing Then Picture1.Image.Dispose()
         Picture1.Image = bmp
@@ -396,7 +423,7 @@ Partial Friend Class frmKage1
                 ' Answering No leaves this form open with the input kept.
                 If Ans = MsgBoxResult.Yes Then
                     Me.Close()
-                    frmMenu.Show()
+                    frmMenu.Show() : frmMenu.Activate()
                     Exit Sub
                 End If
                 Exit Sub

@@ -77,6 +77,25 @@ Public Class LibraryTests
     End Sub
 
     <Fact>
+    Public Sub NewWallAfterPagingShowsAllLayerRows()
+        App.Forms.Form4 = Nothing
+        InputTani = 1 : Filename = "" : maxrec = 0
+        Array.Clear(PSD, 0, PSD.Length)
+        Dim f4 = App.Forms.Form4
+        f4.Show()
+        f4.txtHekitai.Text = "外壁1"
+        PickLayer(f4, 0, "Option1", 0, "2")
+        f4.txtSosu.Text = "1"
+        f4.cboType.SelectedIndex = 0
+        f4.cmdAdd.PerformClick()
+        App.Forms.MDIForm1.mnuBuzaiItem_Click(Nothing, Nothing)
+        Assert.False(f4.txtSouname(1).Visible)
+        App.Forms.MDIForm1.mnuBuzai4Item_Click(Nothing, Nothing)
+        Assert.Equal("2/新規", f4.lblRec.Text)
+        Assert.True(f4.txtSouname(7).Visible And f4.cmdSentaku(1).Visible)
+    End Sub
+
+    <Fact>
     Public Sub NewMaterialIsAppendedToTheListAndCanBeDeleted()
         InputTani = 1
         App.Forms.frmZairyo.Show()
