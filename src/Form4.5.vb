@@ -43,7 +43,7 @@ Partial Friend Class Form4
 						CNetuyoryo(Record) = Nothing
 						CNetuden(Record) = Nothing
 						Me.Close()
-						frmMenu.Show() : frmMenu.Activate()
+						frmMenu.Show()
 						Exit Sub
 					Else
 						Exit Sub
@@ -53,7 +53,7 @@ Partial Friend Class Form4
             Loop 
             ' Nothing was typed, so the form closes without asking.
             Me.Close()
-            frmMenu.Show() : frmMenu.Activate()
+            frmMenu.Show()
 
         Else
             ' Editing an existing record: if any box differs from the stored values, the form
@@ -78,7 +78,7 @@ Partial Friend Class Form4
                     Pic6A = 0
                     Pic3 = 1
                 End If
-                frmMenu.Show() : frmMenu.Activate()
+                frmMenu.Show()
 
             End If
         End If

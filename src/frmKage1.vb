@@ -423,7 +423,7 @@ Partial Friend Class frmKage1
                 ' Answering No leaves this form open with the input kept.
                 If Ans = MsgBoxResult.Yes Then
                     Me.Close()
-                    frmMenu.Show() : frmMenu.Activate()
+                    frmMenu.Show()
                     Exit Sub
                 End If
                 Exit Sub

@@ -1,6 +1,19 @@
 Partial Friend Class frmMenu
     ' Each button opens one screen that only this menu reaches.
 
+    ' The screens come back here with frmMenu.Show(); the menu must then come to the front even when
+    ' it is already open behind them (Mono brings up another child when one closes).
+    Public Shadows Sub Show()
+        MyBase.Show()
+        Activate()
+    End Sub
+
+    ' The step markers follow the step flags, so they survive the menu being closed and opened again.
+    Private Sub frmMenu_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+        PictureBox2.Visible = (Pic2 = 1)
+        PictureBox3.Visible = (Pic3 = 1)
+    End Sub
+
     Private Sub cmdForm1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdForm1.Click
         Form1.Show()
     End Sub
