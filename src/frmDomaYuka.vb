@@ -661,7 +661,7 @@ JUMP1:
 
         ' メッセージでのユーザー応答結果による条件分岐
         If intReturnValue = MsgBoxResult.Yes Then
-            _txt1_1 = ActiveControl
+            _txt1_1.Focus()
         Else
         End If
     End Sub
@@ -687,7 +687,7 @@ JUMP1:
 
         ' メッセージでのユーザー応答結果による条件分岐
         If intReturnValue = MsgBoxResult.Yes Then
-            _txt1_2 = ActiveControl
+            _txt1_2.Focus()
         Else
         End If
     End Sub
@@ -713,7 +713,7 @@ JUMP1:
 
         ' メッセージでのユーザー応答結果による条件分岐
         If intReturnValue = MsgBoxResult.Yes Then
-            _txt1_3 = ActiveControl
+            _txt1_3.Focus()
         Else
         End If
     End Sub
@@ -739,7 +739,7 @@ JUMP1:
 
         ' メッセージでのユーザー応答結果による条件分岐
         If intReturnValue = MsgBoxResult.Yes Then
-            TextBox3 = ActiveControl
+            TextBox3.Focus()
         Else
         End If
     End Sub

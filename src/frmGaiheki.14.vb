@@ -26,9 +26,8 @@ Partial Class frmGaiheki
         ' Any answer other than Yes leaves the form unchanged.
         Select Case MsgBox("外壁データを追加しますか？", 324, "RENVETRO")
             Case MsgBoxResult.Yes
-                ' On Yes the field is rebound to whatever control has focus. Because the field is
-                ' WithEvents, its Handles clauses then follow that control.
-                _txt1_1 = Me.ActiveControl           'ActiveControl
+                ' On Yes the clicked field keeps the focus, so the user can type in it.
+                _txt1_1.Focus()
             Case Else
         End Select
     End Sub
@@ -43,7 +42,7 @@ Partial Class frmGaiheki
     Private Sub _txt1_2_MouseDown(ByVal sender As System.Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles _txt1_2.MouseDown
         Select Case MsgBox("外壁データを追加しますか？", 324, "RENVETRO")
             Case MsgBoxResult.Yes
-                _txt1_2 = Me.ActiveControl           'ActiveControl
+                _txt1_2.Focus()
             Case Else
         End Select
     End Sub
@@ -55,7 +54,7 @@ Partial Class frmGaiheki
     Private Sub _txt1_3_MouseDown(ByVal sender As System.Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles _txt1_3.MouseDown
         Select Case MsgBox("外壁データを追加しますか？", 324, "RENVETRO")
             Case MsgBoxResult.Yes
-                _txt1_3 = Me.ActiveControl           'ActiveControl
+                _txt1_3.Focus()
             Case Else
         End Select
     End Sub
@@ -67,7 +66,7 @@ Partial Class frmGaiheki
     Private Sub _txt1_4_MouseDown(ByVal sender As System.Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles _txt1_4.MouseDown
         Select Case MsgBox("外壁データを追加しますか？", 324, "RENVETRO")
             Case MsgBoxResult.Yes
-                _txt1_4 = Me.ActiveControl           'ActiveControl
+                _txt1_4.Focus()
             Case Else
         End Select
     End Sub
@@ -79,7 +78,7 @@ Partial Class frmGaiheki
     Private Sub _txt1_5_MouseDown(ByVal sender As System.Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles _txt1_5.MouseDown
         Select Case MsgBox("外壁データを追加しますか？", 324, "RENVETRO")
             Case MsgBoxResult.Yes
-                _txt1_5 = Me.ActiveControl           'ActiveControl
+                _txt1_5.Focus()
             Case Else
         End Select
     End Sub
@@ -91,7 +90,7 @@ Partial Class frmGaiheki
     Private Sub _txt1_6_MouseDown(ByVal sender As System.Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles _txt1_6.MouseDown
         Select Case MsgBox("外壁データを追加しますか？", 324, "RENVETRO")
             Case MsgBoxResult.Yes
-                _txt1_6 = Me.ActiveControl           'ActiveControl
+                _txt1_6.Focus()
             Case Else
         End Select
     End Sub
@@ -103,7 +102,7 @@ Partial Class frmGaiheki
     Private Sub _txt1_7_MouseDown(ByVal sender As System.Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles _txt1_7.MouseDown
         Select Case MsgBox("外壁データを追加しますか？", 324, "RENVETRO")
             Case MsgBoxResult.Yes
-                _txt1_7 = Me.ActiveControl           'ActiveControl
+                _txt1_7.Focus()
             Case Else
         End Select
     End Sub
@@ -115,7 +114,7 @@ Partial Class frmGaiheki
     Private Sub _txt1_8_MouseDown(ByVal sender As System.Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles _txt1_8.MouseDown
         Select Case MsgBox("外壁データを追加しますか？", 324, "RENVETRO")
             Case MsgBoxResult.Yes
-                _txt1_8 = Me.ActiveControl           'ActiveControl
+                _txt1_8.Focus()
             Case Else
         End Select
     End Sub
@@ -127,7 +126,7 @@ Partial Class frmGaiheki
     Private Sub _txt1_9_MouseDown(ByVal sender As System.Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles _txt1_9.MouseDown
         Select Case MsgBox("外壁データを追加しますか？", 324, "RENVETRO")
             Case MsgBoxResult.Yes
-                _txt1_9 = Me.ActiveControl           'ActiveControl
+                _txt1_9.Focus()
             Case Else
         End Select
     End Sub
@@ -139,7 +138,7 @@ Partial Class frmGaiheki
     Private Sub _txt1_10_MouseDown(ByVal sender As System.Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles _txt1_10.MouseDown
         Select Case MsgBox("外壁データを追加しますか？", 324, "RENVETRO")
             Case MsgBoxResult.Yes
-                _txt1_10 = Me.ActiveControl           'ActiveControl
+                _txt1_10.Focus()
             Case Else
         End Select
     End Sub
@@ -151,7 +150,7 @@ Partial Class frmGaiheki
     Private Sub _txt1_11_MouseDown(ByVal sender As System.Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles _txt1_11.MouseDown
         Select Case MsgBox("外壁データを追加しますか？", 324, "RENVETRO")
             Case MsgBoxResult.Yes
-                _txt1_11 = Me.ActiveControl           'ActiveControl
+                _txt1_11.Focus()
             Case Else
         End Select
     End Sub

@@ -98,10 +98,10 @@ Partial Friend Class frmKakuData
         If DataTable(1066, TargetRec1) = "1" Then lblOK(0).Visible = True Else lblOK(0).Visible = False
         If DataTable(1067, TargetRec1) = "1" Then lblOK(1).Visible = True Else lblOK(1).Visible = False
         If DataTable(1068, TargetRec1) = "1" Then lblOK(2).Visible = True Else lblOK(2).Visible = False
-        If DataTable(1069, TargetRec1) = "1" Then lblOK(3).Visible = True Else lblOK(3).Visible = False
+        If DataTable(1069, TargetRec1) = "1" Then lblOK(5).Visible = True Else lblOK(5).Visible = False
 
         ' Marks 6, 9 and 17 are not set here, so this method leaves their visibility unchanged.
-        If DataTable(1071, TargetRec1) = "1" Then lblOK(5).Visible = True Else lblOK(5).Visible = False
+        If DataTable(1071, TargetRec1) = "1" Then lblOK(3).Visible = True Else lblOK(3).Visible = False
         If DataTable(1073, TargetRec1) = "1" Then lblOK(7).Visible = True Else lblOK(7).Visible = False
 
         If DataTable(1074, TargetRec1) = "1" Then lblOK(8).Visible = True Else lblOK(8).Visible = False

@@ -17,12 +17,12 @@ Partial Friend Class frmKakuData
         frmUsuiGaiheki.txt2(0).Text = DataTable(227, TargetRec1)
         ' An empty entry is replaced by -1 in DataTable itself before it is used, so the combo
         ' shows no selection. Every combo field below follows the same rule.
-        If DataTable(228, TargetRec1) = Nothing Then DataTable(228, TargetRec1) = -1
+        If CStr(DataTable(228, TargetRec1)) = "" Then DataTable(228, TargetRec1) = -1
         ' Setting SelectedIndex raises SelectedIndexChanged when the index changes, so any handler
         ' on frmUsuiGaiheki runs while the rest of this row is not yet loaded. A stored index
         ' outside -1 to Items.Count - 1 throws here.
         frmUsuiGaiheki.cboHekitai(0).SelectedIndex = DataTable(228, TargetRec1)
-        If DataTable(229, TargetRec1) = Nothing Then DataTable(229, TargetRec1) = -1
+        If CStr(DataTable(229, TargetRec1)) = "" Then DataTable(229, TargetRec1) = -1
         frmUsuiGaiheki.cboKage(0).SelectedIndex = DataTable(229, TargetRec1)
         frmUsuiGaiheki.txt5(0).Text = DataTable(230, TargetRec1)
         frmUsuiGaiheki.txt6(0).Text = DataTable(231, TargetRec1)
@@ -51,9 +51,9 @@ Partial Friend Class frmKakuData
         ' every later row.
         frmUsuiGaiheki.txt1(1).Text = DataTable(235, TargetRec1)
         frmUsuiGaiheki.txt2(1).Text = DataTable(236, TargetRec1)
-        If DataTable(237, TargetRec1) = Nothing Then DataTable(237, TargetRec1) = -1
+        If CStr(DataTable(237, TargetRec1)) = "" Then DataTable(237, TargetRec1) = -1
         frmUsuiGaiheki.cboHekitai(1).SelectedIndex = DataTable(237, TargetRec1)
-        If DataTable(238, TargetRec1) = Nothing Then DataTable(238, TargetRec1) = -1
+        If CStr(DataTable(238, TargetRec1)) = "" Then DataTable(238, TargetRec1) = -1
         frmUsuiGaiheki.cboKage(1).SelectedIndex = DataTable(238, TargetRec1)
         frmUsuiGaiheki.txt5(1).Text = DataTable(239, TargetRec1)
         frmUsuiGaiheki.txt6(1).Text = DataTable(240, TargetRec1)
@@ -73,9 +73,9 @@ Partial Friend Class frmKakuData
 
         frmUsuiGaiheki.txt1(2).Text = DataTable(244, TargetRec1)
         frmUsuiGaiheki.txt2(2).Text = DataTable(245, TargetRec1)
-        If DataTable(246, TargetRec1) = Nothing Then DataTable(246, TargetRec1) = -1
+        If CStr(DataTable(246, TargetRec1)) = "" Then DataTable(246, TargetRec1) = -1
         frmUsuiGaiheki.cboHekitai(2).SelectedIndex = DataTable(246, TargetRec1)
-        If DataTable(247, TargetRec1) = Nothing Then DataTable(247, TargetRec1) = -1
+        If CStr(DataTable(247, TargetRec1)) = "" Then DataTable(247, TargetRec1) = -1
         frmUsuiGaiheki.cboKage(2).SelectedIndex = DataTable(247, TargetRec1)
         frmUsuiGaiheki.txt5(2).Text = DataTable(248, TargetRec1)
         frmUsuiGaiheki.txt6(2).Text = DataTable(249, TargetRec1)
@@ -95,9 +95,9 @@ Partial Friend Class frmKakuData
 
         frmUsuiGaiheki.txt1(3).Text = DataTable(253, TargetRec1)
         frmUsuiGaiheki.txt2(3).Text = DataTable(254, TargetRec1)
-        If DataTable(255, TargetRec1) = Nothing Then DataTable(255, TargetRec1) = -1
+        If CStr(DataTable(255, TargetRec1)) = "" Then DataTable(255, TargetRec1) = -1
         frmUsuiGaiheki.cboHekitai(3).SelectedIndex = DataTable(255, TargetRec1)
-        If DataTable(256, TargetRec1) = Nothing Then DataTable(256, TargetRec1) = -1
+        If CStr(DataTable(256, TargetRec1)) = "" Then DataTable(256, TargetRec1) = -1
         frmUsuiGaiheki.cboKage(3).SelectedIndex = DataTable(256, TargetRec1)
         frmUsuiGaiheki.txt5(3).Text = DataTable(257, TargetRec1)
         frmUsuiGaiheki.txt6(3).Text = DataTable(258, TargetRec1)
@@ -117,9 +117,9 @@ Partial Friend Class frmKakuData
 
         frmUsuiGaiheki.txt1(4).Text = DataTable(262, TargetRec1)
         frmUsuiGaiheki.txt2(4).Text = DataTable(263, TargetRec1)
-        If DataTable(264, TargetRec1) = Nothing Then DataTable(264, TargetRec1) = -1
+        If CStr(DataTable(264, TargetRec1)) = "" Then DataTable(264, TargetRec1) = -1
         frmUsuiGaiheki.cboHekitai(4).SelectedIndex = DataTable(264, TargetRec1)
-        If DataTable(265, TargetRec1) = Nothing Then DataTable(265, TargetRec1) = -1
+        If CStr(DataTable(265, TargetRec1)) = "" Then DataTable(265, TargetRec1) = -1
         frmUsuiGaiheki.cboKage(4).SelectedIndex = DataTable(265, TargetRec1)
         frmUsuiGaiheki.txt5(4).Text = DataTable(266, TargetRec1)
         frmUsuiGaiheki.txt6(4).Text = DataTable(267, TargetRec1)
@@ -139,9 +139,9 @@ Partial Friend Class frmKakuData
 
         frmUsuiGaiheki.txt1(5).Text = DataTable(271, TargetRec1)
         frmUsuiGaiheki.txt2(5).Text = DataTable(272, TargetRec1)
-        If DataTable(273, TargetRec1) = Nothing Then DataTable(273, TargetRec1) = -1
+        If CStr(DataTable(273, TargetRec1)) = "" Then DataTable(273, TargetRec1) = -1
         frmUsuiGaiheki.cboHekitai(5).SelectedIndex = DataTable(273, TargetRec1)
-        If DataTable(274, TargetRec1) = Nothing Then DataTable(274, TargetRec1) = -1
+        If CStr(DataTable(274, TargetRec1)) = "" Then DataTable(274, TargetRec1) = -1
         frmUsuiGaiheki.cboKage(5).SelectedIndex = DataTable(274, TargetRec1)
         frmUsuiGaiheki.txt5(5).Text = DataTable(275, TargetRec1)
         frmUsuiGaiheki.txt6(5).Text = DataTable(276, TargetRec1)
@@ -161,9 +161,9 @@ Partial Friend Class frmKakuData
 
         frmUsuiGaiheki.txt1(6).Text = DataTable(280, TargetRec1)
         frmUsuiGaiheki.txt2(6).Text = DataTable(281, TargetRec1)
-        If DataTable(282, TargetRec1) = Nothing Then DataTable(282, TargetRec1) = -1
+        If CStr(DataTable(282, TargetRec1)) = "" Then DataTable(282, TargetRec1) = -1
         frmUsuiGaiheki.cboHekitai(6).SelectedIndex = DataTable(282, TargetRec1)
-        If DataTable(283, TargetRec1) = Nothing Then DataTable(283, TargetRec1) = -1
+        If CStr(DataTable(283, TargetRec1)) = "" Then DataTable(283, TargetRec1) = -1
         frmUsuiGaiheki.cboKage(6).SelectedIndex = DataTable(283, TargetRec1)
         frmUsuiGaiheki.txt5(6).Text = DataTable(284, TargetRec1)
         frmUsuiGaiheki.txt6(6).Text = DataTable(285, TargetRec1)
@@ -183,9 +183,9 @@ Partial Friend Class frmKakuData
 
         frmUsuiGaiheki.txt1(7).Text = DataTable(289, TargetRec1)
         frmUsuiGaiheki.txt2(7).Text = DataTable(290, TargetRec1)
-        If DataTable(291, TargetRec1) = Nothing Then DataTable(291, TargetRec1) = -1
+        If CStr(DataTable(291, TargetRec1)) = "" Then DataTable(291, TargetRec1) = -1
         frmUsuiGaiheki.cboHekitai(7).SelectedIndex = DataTable(291, TargetRec1)
-        If DataTable(292, TargetRec1) = Nothing Then DataTable(292, TargetRec1) = -1
+        If CStr(DataTable(292, TargetRec1)) = "" Then DataTable(292, TargetRec1) = -1
         frmUsuiGaiheki.cboKage(7).SelectedIndex = DataTable(292, TargetRec1)
         frmUsuiGaiheki.txt5(7).Text = DataTable(293, TargetRec1)
         frmUsuiGaiheki.txt6(7).Text = DataTable(294, TargetRec1)
@@ -205,9 +205,9 @@ Partial Friend Class frmKakuData
 
         frmUsuiGaiheki.txt1(8).Text = DataTable(298, TargetRec1)
         frmUsuiGaiheki.txt2(8).Text = DataTable(299, TargetRec1)
-        If DataTable(300, TargetRec1) = Nothing Then DataTable(300, TargetRec1) = -1
+        If CStr(DataTable(300, TargetRec1)) = "" Then DataTable(300, TargetRec1) = -1
         frmUsuiGaiheki.cboHekitai(8).SelectedIndex = DataTable(300, TargetRec1)
-        If DataTable(301, TargetRec1) = Nothing Then DataTable(301, TargetRec1) = -1
+        If CStr(DataTable(301, TargetRec1)) = "" Then DataTable(301, TargetRec1) = -1
         frmUsuiGaiheki.cboKage(8).SelectedIndex = DataTable(301, TargetRec1)
         frmUsuiGaiheki.txt5(8).Text = DataTable(302, TargetRec1)
         frmUsuiGaiheki.txt6(8).Text = DataTable(303, TargetRec1)
@@ -227,9 +227,9 @@ Partial Friend Class frmKakuData
 
         frmUsuiGaiheki.txt1(9).Text = DataTable(307, TargetRec1)
         frmUsuiGaiheki.txt2(9).Text = DataTable(308, TargetRec1)
-        If DataTable(309, TargetRec1) = Nothing Then DataTable(309, TargetRec1) = -1
+        If CStr(DataTable(309, TargetRec1)) = "" Then DataTable(309, TargetRec1) = -1
         frmUsuiGaiheki.cboHekitai(9).SelectedIndex = DataTable(309, TargetRec1)
-        If DataTable(310, TargetRec1) = Nothing Then DataTable(310, TargetRec1) = -1
+        If CStr(DataTable(310, TargetRec1)) = "" Then DataTable(310, TargetRec1) = -1
         frmUsuiGaiheki.cboKage(9).SelectedIndex = DataTable(310, TargetRec1)
         frmUsuiGaiheki.txt5(9).Text = DataTable(311, TargetRec1)
         frmUsuiGaiheki.txt6(9).Text = DataTable(312, TargetRec1)
@@ -253,9 +253,9 @@ Partial Friend Class frmKakuData
         ' The upper-structure rows use a separate block with the same nine-field order. Row 10
         ' uses 1160 to 1168 and row 11 uses 1169 to 1177.
         frmUsuiGaiheki.txt2(10).Text = DataTable(1161, TargetRec1)
-        If DataTable(1162, TargetRec1) = Nothing Then DataTable(1162, TargetRec1) = -1
+        If CStr(DataTable(1162, TargetRec1)) = "" Then DataTable(1162, TargetRec1) = -1
         frmUsuiGaiheki.cboHekitai(10).SelectedIndex = DataTable(1162, TargetRec1)
-        If DataTable(1163, TargetRec1) = Nothing Then DataTable(1163, TargetRec1) = -1
+        If CStr(DataTable(1163, TargetRec1)) = "" Then DataTable(1163, TargetRec1) = -1
         frmUsuiGaiheki.cboKage(10).SelectedIndex = DataTable(1163, TargetRec1)
         frmUsuiGaiheki.txt5(10).Text = DataTable(1164, TargetRec1)
         frmUsuiGaiheki.txt6(10).Text = DataTable(1165, TargetRec1)
@@ -275,9 +275,9 @@ Partial Friend Class frmKakuData
 
         frmUsuiGaiheki.txt1(11).Text = DataTable(1169, TargetRec1)
         frmUsuiGaiheki.txt2(11).Text = DataTable(1170, TargetRec1)
-        If DataTable(1171, TargetRec1) = Nothing Then DataTable(1171, TargetRec1) = -1
+        If CStr(DataTable(1171, TargetRec1)) = "" Then DataTable(1171, TargetRec1) = -1
         frmUsuiGaiheki.cboHekitai(11).SelectedIndex = DataTable(1171, TargetRec1)
-        If DataTable(1172, TargetRec1) = Nothing Then DataTable(1172, TargetRec1) = -1
+        If CStr(DataTable(1172, TargetRec1)) = "" Then DataTable(1172, TargetRec1) = -1
         frmUsuiGaiheki.cboKage(11).SelectedIndex = DataTable(1172, TargetRec1)
         frmUsuiGaiheki.txt5(11).Text = DataTable(1173, TargetRec1)
         frmUsuiGaiheki.txt6(11).Text = DataTable(1174, TargetRec1)

@@ -5,7 +5,7 @@ Partial Friend Class frmMajikiri2
         ' Style 276 is YesNo (4) + Critical (16) + DefaultButton2 (256), so Enter picks No.
         ' Declining leaves the form as it was.
         If MsgBox("間仕切りデータを追加しますか？", 276, "RENVETRO") = MsgBoxResult.Yes Then
-			_txt1_10 = ActiveControl
+			_txt1_10.Focus()
 		Else
 
 		End If
@@ -20,7 +20,7 @@ Partial Friend Class frmMajikiri2
 		' Same prompt and style 276 as the row 11 field: Enter picks No, and declining changes
 		' nothing.
 		If MsgBox("間仕切りデータを追加しますか？", 276, "RENVETRO") = MsgBoxResult.Yes Then
-			_txt1_11 = ActiveControl
+			_txt1_11.Focus()
 		Else
 
 		End If

@@ -70,7 +70,7 @@ Partial Friend Class frmTenjyo2
 			Me.Close()
 			frmKakuData.Show()
 			frmKakuData.lblOK(3).Visible = False
-			DataTable(1069, TargetRec1) = "0"
+			DataTable(1071, TargetRec1) = "0"
 		Else
 			Me.Close()
 			frmKakuData.Show()

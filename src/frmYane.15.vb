@@ -597,7 +597,7 @@ Partial Friend Class frmYane
 		' This runs on every mouse press in the index-1 txt1 box, so the prompt repeats each time.
 		' Only a Yes result goes on; any other answer returns with nothing changed.
 		If MsgBox([Rem], Z, TitleBox) = MsgBoxResult.Yes Then
-			_txt1_2 = Me.ActiveControl
+			_txt1_1.Focus()
 		Else
 			Exit Sub
 		End If

@@ -62,6 +62,9 @@ Public Class PartTests
             Assert.Equal("12", CStr(Module1.DataTable(column + If(editor = "frmDomaYuka" Or editor = "frmMajikiri3", 3, 4), 1)))
             Assert.True(K.lblOK(ok).Visible, ui.Text)
             Assert.True(K.Visible)
+            ' OK fills defaults only for parts not marked done, so the row's wall type stays.
+            K.Command1.PerformClick()
+            If editor <> "frmMajikiri3" Then Assert.Equal(0, CInt(Module1.DataTable(column + 2, 1)))
         End Using
     End Sub
 
@@ -82,6 +85,7 @@ Public Class PartTests
             Dim f = Open(cmd, editor)
             Assert.Equal("部位A", CStr(f.txt1(0).Text))
             Assert.Equal("12", CStr(f.txt5(0).Text))
+            If editor <> "frmMajikiri3" Then Assert.Equal(0, CInt(f.cboHekitai(0).SelectedIndex))
             Assert.Equal("1", CStr(f.Text1.Text))
             Assert.True(CBool(f.txt1(0).Visible))
             Assert.Contains("追加、修正、削除しますか", ui.Text)
