@@ -425,43 +425,43 @@ Partial Friend Class Form2
 	End Sub
 
 	Private Sub CheckBox9_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CheckBox9.CheckedChanged
-		If CheckBox9.Checked = True Then Chk12A = 1
+		If CheckBox9.Checked = True Then Chk10A = 1
 	End Sub
 
 	Private Sub CheckBox10_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CheckBox10.CheckedChanged
-		If CheckBox10.Checked = True Then Chk14A = 1
+		If CheckBox10.Checked = True Then Chk11A = 1
 	End Sub
 
 	Private Sub CheckBox11_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CheckBox11.CheckedChanged
-		If CheckBox11.Checked = True Then Chk13A = 1
+		If CheckBox11.Checked = True Then Chk12A = 1
 	End Sub
 
 	Private Sub CheckBox12_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CheckBox12.CheckedChanged
-		If CheckBox12.Checked = True Then Chk15A = 1
+		If CheckBox12.Checked = True Then Chk13A = 1
 	End Sub
 
 	Private Sub CheckBox13_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CheckBox13.CheckedChanged
-		If CheckBox13.Checked = True Then Chk16A = 1
+		If CheckBox13.Checked = True Then Chk14A = 1
 	End Sub
 
 	Private Sub CheckBox14_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CheckBox14.CheckedChanged
-		If CheckBox14.Checked = True Then Chk17A = 1
+		If CheckBox14.Checked = True Then Chk15A = 1
 	End Sub
 
 	Private Sub CheckBox15_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CheckBox15.CheckedChanged
-		If CheckBox15.Checked = True Then Chk18A = 1
+		If CheckBox15.Checked = True Then Chk16A = 1
 	End Sub
 
 	Private Sub CheckBox16_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CheckBox16.CheckedChanged
-		If CheckBox16.Checked = True Then Chk19A = 1
+		If CheckBox16.Checked = True Then Chk17A = 1
 	End Sub
 
 	Private Sub CheckBox17_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CheckBox17.CheckedChanged
-		If CheckBox17.Checked = True Then Chk9A = 1
+		If CheckBox17.Checked = True Then Chk18A = 1
 	End Sub
 
 	Private Sub CheckBox18_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CheckBox18.CheckedChanged
-		If CheckBox18.Checked = True Then Chk20A = 1
+		If CheckBox18.Checked = True Then Chk19A = 1
 	End Sub
 
 	Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click

@@ -54,7 +54,7 @@ Partial Friend Class frmSassiList
 	Private Sub Put(ByVal p As System.Windows.Forms.Control, ByVal c As System.Windows.Forms.Control, ByVal name As String, ByVal x As Integer, ByVal y As Integer, ByVal w As Integer, ByVal text As String)
 		c.Name = name
 		c.Location = New System.Drawing.Point(x, y)
-		c.Size = New System.Drawing.Size(w, 22)
+		c.Size = New System.Drawing.Size(w, If(TypeOf c Is System.Windows.Forms.Button, 28, 22))
 		c.Text = text
 		If TypeOf c Is System.Windows.Forms.TextBox And p Is Me.Frame2 Then CType(c, System.Windows.Forms.TextBox).ReadOnly = True
 		p.Controls.Add(c)

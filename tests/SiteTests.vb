@@ -74,4 +74,15 @@ Public Class SiteTests
         Assert.Equal(1, CInt(Pic2A))
         Assert.True(App.Forms.frmMenu.Visible)
     End Sub
+
+    <Fact>
+    Public Sub CalculationItemsShowAsSaved()
+        Chk2A = 0 : Chk3A = 0 : Chk4A = 0 : Chk5A = 0 : Chk6A = 0 : Chk7A = 0 : Chk8A = 0 : Chk9A = 0 : Chk10A = 0
+        Chk11A = 1 : Chk12A = 0 : Chk13A = 0 : Chk14A = 0 : Chk15A = 0 : Chk16A = 0 : Chk17A = 0 : Chk18A = 0 : Chk19A = 0
+        Dim f = App.Forms.Form2
+        f.Show()
+        Assert.Equal({"部位別期間冷暖房負荷"}, Ui.All(f).OfType(Of CheckBox)().Where(Function(c) c.Checked).Select(Function(c) c.Text).ToArray())
+        f.Close()
+        Assert.Equal(0, CInt(Chk14A))
+    End Sub
 End Class
