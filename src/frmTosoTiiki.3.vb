@@ -10,6 +10,8 @@ Partial Friend Class frmTosoTiiki
     Private Sub frmTosoTiiki_Load(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles MyBase.Load
 
         TiikiData()
+        ' Focus starts on OK: a site button taking the first focus would check itself.
+        ActiveControl = Command1
     End Sub
 
     ''' <summary>

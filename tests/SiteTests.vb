@@ -35,11 +35,10 @@ Public Class SiteTests
     <Fact>
     Public Sub MapOkWithoutSiteAsksForOne()
         App.Forms.MDIForm1.Show()
+        Timei = ""
         Dim map = App.Forms.frmTosoTiiki
         map.Show()
-        For Each o In Ui.All(map).OfType(Of RadioButton)()
-            o.Checked = False
-        Next
+        Application.DoEvents()
         Using ui As New Ui()
             map.Command1.PerformClick()
             Assert.Contains("地域を選択してください", ui.Text)
