@@ -1926,6 +1926,10 @@ Partial Friend Class MDIForm1
                 HozonIso11() '<<B18>>
                 HozonIso12() ' 2013/3 空調付加 落とされていた
                 HozonIso13()
+                HozonIso14()
+                HozonIso15()
+                HozonIso16()
+                HozonIso17()
                 ' Reached only when every step above has succeeded. FileClose releases file number
                 ' 1 and completes the file.
                 FileClose(1)

@@ -1760,7 +1760,7 @@ Partial Module Module4
 
 
         ' This branch reads everything the LESCOMDATA002 branch reads, in the same order. It then
-        ' also calls HirakuZENVAVIOIso1 to 3 and HirakuIso7 to 13.
+        ' also calls HirakuZENVAVIOIso1 to 3 and HirakuIso7 to 17.
         If Lescom = "LESCOMDATA07" Then
 
             ' In VB.NET both p and q are declared as Integer.
@@ -1791,7 +1791,7 @@ Partial Module Module4
             Input(1, ElseSyuruiA)
 
             ' Only files with the LESCOMDATA07 header reach these calls and the HirakuIso7 to
-            ' HirakuIso13 calls below.
+            ' HirakuIso17 calls below.
             HirakuZENVAVIOIso1()
             HirakuZENVAVIOIso2()
             HirakuZENVAVIOIso3()
@@ -1803,12 +1803,16 @@ Partial Module Module4
             HirakuIso11()
             HirakuIso12()
             HirakuIso13()
+            HirakuIso14()
+            HirakuIso15()
+            HirakuIso16()
+            HirakuIso17()
 
         ElseIf Lescom = "LESCOMDATA002" Then
 
             ' This branch runs the same sequence as the start of the LESCOMDATA07 branch: six
             ' calls, then the same three fields. Nothing is read after that. Whatever
-            ' HirakuZENVAVIOIso1 to 3 and HirakuIso7 to 13 would load stays as the reset above
+            ' HirakuZENVAVIOIso1 to 3 and HirakuIso7 to 17 would load stays as the reset above
             ' left it.
             HirakuIso()
             HirakuIso2()

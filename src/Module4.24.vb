@@ -86,7 +86,10 @@ Partial Module Module4
             OFF6Sat, ON7Sat, OFF7Sat, ON8Sat, OFF8Sat, ON9Sat, OFF9Sat, ON10Sat, OFF10Sat, ON11Sat, OFF11Sat,
             ON12Sat, OFF12Sat, ON1Sun, OFF1Sun, ON2Sun, OFF2Sun, ON3Sun, OFF3Sun, ON4Sun, OFF4Sun, ON5Sun,
             OFF5Sun, ON6Sun, OFF6Sun, ON7Sun, OFF7Sun, ON8Sun, OFF8Sun, ON9Sun, OFF9Sun, ON10Sun, OFF10Sun,
-            ON11Sun, OFF11Sun, ON12Sun, OFF12Sun, SpaceCHK1, SpaceCHK2}
+            ON11Sun, OFF11Sun, ON12Sun, OFF12Sun, SpaceCHK1, SpaceCHK2, GDSTIndex2, GDETIndex2, GESTIndex2,
+            GEETIndex2, GSatSTIndex2, GSatETIndex2, GSatESTIndex2, GSatEETIndex2, GSunSTIndex2, GSunETIndex2,
+            GSunESTIndex2, GSunEETIndex2, GDSTIndex3, GDETIndex3, GESTIndex3, GEETIndex3, GSatSTIndex3,
+            GSatETIndex3, GSatESTIndex3, GSatEETIndex3, GSunSTIndex3, GSunETIndex3, GSunESTIndex3, GSunEETIndex3}
     End Function
 
     Private Function IsoBuzaiArrays() As Array()

@@ -40,6 +40,10 @@ Partial Module Module4
 		HozonIso11()
 		HozonIso12()
 		HozonIso13()
+		HozonIso14()
+		HozonIso15()
+		HozonIso16()
+		HozonIso17()
 		
 		FileClose(1)
 		UpdateMenu()

@@ -222,6 +222,10 @@ Partial Friend Class frmCheckYN
                 HozonIso11()
                 HozonIso12()
                 HozonIso13()
+                HozonIso14()
+                HozonIso15()
+                HozonIso16()
+                HozonIso17()
 
                 FileClose(1)
                 Me.Text = "建物データ作成終了"

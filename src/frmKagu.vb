@@ -82,7 +82,7 @@ Partial Friend Class frmKagu
 		SKEST2Index4(TargetRec1) = _cboSKEndStartTime_3.SelectedIndex
 		SKEET2Index4(TargetRec1) = _cboSKEndEndTime_3.SelectedIndex
 		SKSatST2Index4(TargetRec1) = _cboSKSatDayStartTime_3.SelectedIndex
-		SKSatETIndex4(TargetRec1) = _cboSKSatDayEndTime_3.SelectedIndex
+		SKSatET2Index4(TargetRec1) = _cboSKSatDayEndTime_3.SelectedIndex
 		SKSatEST2Index4(TargetRec1) = _cboSKSatEndStartTime_3.SelectedIndex
 		SKSatEET2Index4(TargetRec1) = _cboSKSatEndEndTime_3.SelectedIndex
 		SKSunST2Index4(TargetRec1) = _cboSKSunDayStartTime_3.SelectedIndex
@@ -127,7 +127,7 @@ Partial Friend Class frmKagu
 		DataTable(4269, TargetRec1) = _txt6_6.Text
 		SKDST2Index7(TargetRec1) = _cboSKDayStartTime_6.SelectedIndex
 		SKDET2Index7(TargetRec1) = _cboSKDayEndTime_6.SelectedIndex
-		SKESTIndex7(TargetRec1) = _cboSKEndStartTime_6.SelectedIndex
+		SKEST2Index7(TargetRec1) = _cboSKEndStartTime_6.SelectedIndex
 		SKEET2Index7(TargetRec1) = _cboSKEndEndTime_6.SelectedIndex
 		SKSatST2Index7(TargetRec1) = _cboSKSatDayStartTime_6.SelectedIndex
 		SKSatET2Index7(TargetRec1) = _cboSKSatDayEndTime_6.SelectedIndex

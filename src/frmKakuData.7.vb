@@ -648,7 +648,7 @@ Partial Friend Class frmKakuData
         frmKagu._cboSKEndEndTime_3.SelectedIndex = SKEET2Index4(TargetRec1) 'End End Time
 
         frmKagu._cboSKSatDayStartTime_3.SelectedIndex = SKSatST2Index4(TargetRec1) 'Day Start Time
-        frmKagu._cboSKSatDayEndTime_3.SelectedIndex = SKSatETIndex4(TargetRec1) 'Day End Time
+        frmKagu._cboSKSatDayEndTime_3.SelectedIndex = SKSatET2Index4(TargetRec1) 'Day End Time
         frmKagu._cboSKSatEndStartTime_3.SelectedIndex = SKSatEST2Index4(TargetRec1) 'End Start Time
         frmKagu._cboSKSatEndEndTime_3.SelectedIndex = SKSatEET2Index4(TargetRec1) 'End End Time
 
@@ -713,7 +713,7 @@ Partial Friend Class frmKakuData
         'Start
         frmKagu._cboSKDayStartTime_6.SelectedIndex = SKDST2Index7(TargetRec1) 'Day Start Time
         frmKagu._cboSKDayEndTime_6.SelectedIndex = SKDET2Index7(TargetRec1) 'Day End Time
-        frmKagu._cboSKEndStartTime_6.SelectedIndex = SKESTIndex7(TargetRec1) 'End Start Time
+        frmKagu._cboSKEndStartTime_6.SelectedIndex = SKEST2Index7(TargetRec1) 'End Start Time
         frmKagu._cboSKEndEndTime_6.SelectedIndex = SKEET2Index7(TargetRec1) 'End End Time
 
         frmKagu._cboSKSatDayStartTime_6.SelectedIndex = SKSatST2Index7(TargetRec1) 'Day Start Time

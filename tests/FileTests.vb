@@ -21,6 +21,17 @@ Public Class FileTests
         Module1.DataTable(1, 1) = 1 : Module1.DataTable(3, 1) = "事務室" : Module1.DataTable(5, 1) = "26"
         Module1.DataTable(1, 2) = 2 : Module1.DataTable(3, 2) = "会議室" : Module1.DataTable(5, 2) = "27" : ON1(2) = 8
         maxrec = 1 : PSD(1, 1) = "3" : Names1(1) = "コンクリート" : HTypeIndex(1) = 2
+        ' Editor rows of space 1: weekend hours, 外気 row 2, and 部屋相互換気 hours in frmKagu's own arrays.
+        TargetRec1 = 1
+        Dim g = App.Forms.frmGaiki : g.Show()
+        g.cboGSatDayStartTime.SelectedIndex = 6 : g.cboGDayStartTime2.SelectedIndex = 5
+        g.Command1.PerformClick()
+        Dim s = App.Forms.frmSukima2 : s.Show()
+        s.cboSKSatDayEndTime(3).SelectedIndex = 3
+        s.Command1.PerformClick()
+        Dim kg = App.Forms.frmKagu : kg.Show()
+        kg._cboSKDayStartTime_0.SelectedIndex = 7 : kg._cboSKSatDayEndTime_3.SelectedIndex = 8
+        kg.Command1.PerformClick()
         Dim path = NewPath()
         Using ui As New Ui()
             Filename = path : CloseFile(path)                          ' 名前を付けて保存 sets Filename, then CloseFile
@@ -35,6 +46,8 @@ Public Class FileTests
             main.mnuFileItem_Click(main.mnuFileItem(0), EventArgs.Empty)
             Application.DoEvents()
             Assert.Null(Module1.DataTable(5, 2))
+            ' What the file does not hold must not come back from memory either.
+            GSatSTIndex(1) = -1 : GDSTIndex2(1) = -1 : SKSatETIndex4(1) = -1 : SKDST2Index1(1) = -1 : SKSatET2Index4(1) = -1
             main.mnuFileArray_Click(Recent(main, path), EventArgs.Empty)
             Application.DoEvents()
             Assert.DoesNotContain("エラー", ui.Text)
@@ -48,6 +61,13 @@ Public Class FileTests
         Assert.Equal("コンクリート", Names1(1)) : Assert.Equal(2S, HTypeIndex(1))
         Assert.Equal(path, Filename)
         Recent(main, path)
+        Dim kaku = App.Forms.frmKakuData
+        g = App.Forms.frmGaiki : g.Show() : kaku.GetGaikiData()
+        Assert.Equal(6, g.cboGSatDayStartTime.SelectedIndex) : Assert.Equal(5, g.cboGDayStartTime2.SelectedIndex)
+        s = App.Forms.frmSukima2 : s.Show() : kaku.GetSukima2Data()
+        Assert.Equal(3, s.cboSKSatDayEndTime(3).SelectedIndex)
+        kg = App.Forms.frmKagu : kg.Show() : kaku.GetKaguData()
+        Assert.Equal(7, kg._cboSKDayStartTime_0.SelectedIndex) : Assert.Equal(8, kg._cboSKSatDayEndTime_3.SelectedIndex)
     End Sub
 
     <Fact>
