@@ -160,6 +160,7 @@ Partial Friend Class frmCheckYN
                         HozonFilm()
                         HozonFilm2()
                         HozonFilm3()
+                        HozonYKKAP()
                         TypeYKKAP()
                         TypeYKKAP2()
 

@@ -121,6 +121,7 @@ ErrHandler:
 	Private Sub frmHekitaiName_Load(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles MyBase.Load
 		Dim i As Short
 		'選択候補を表示する
+		List1.Items.Clear()
 		For i = 1 To maxrec
 			' List position k holds record k + 1, which is why the selected index is offset by one
 			' when loading.

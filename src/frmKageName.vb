@@ -50,6 +50,7 @@ Friend Class frmKageName
 
         ' Items are added in record order 1..Max, so list index + 1 is the record number. With Max
         ' below 1 the list stays empty.
+        List1.Items.Clear()
         For I = 1 To Max
             List1.Items.Add(Kage(1, I))
         Next I

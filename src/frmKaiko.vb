@@ -123,6 +123,7 @@ Partial Friend Class frmKaiko
 	'開口部データ入力終了
 	Private Sub Command1_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles Command1.Click
 		Call SetKaikoData()
+		DataTable(3700, TargetRec1) = CStr(Enumerable.Range(0, 6).Count(Function(i) cmbKaiko(i).SelectedIndex >= 0))
 		Me.Close()
 		frmKakuData.Show()
 		frmKakuData.lblOK(4).Visible = True

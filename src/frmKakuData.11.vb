@@ -119,8 +119,8 @@ Partial Friend Class frmKakuData
         If DataTable(1085, TargetRec1) = "1" Then lblOK(19).Visible = True Else lblOK(19).Visible = False
 
 
-        ' Mark 4 reads field 3700, outside the 1066-based run.
-        If DataTable(3700, TargetRec1) = "1" Then lblOK(4).Visible = True Else lblOK(4).Visible = False
+        ' Mark 4 reads field 3700 (the room's number of windows), outside the 1066-based run.
+        If Val(DataTable(3700, TargetRec1) & "") >= 1 Then lblOK(4).Visible = True Else lblOK(4).Visible = False
         ' Marks 20 to 28 read field 2181 + index, so mark 20 reads 2201.
         If DataTable(2201, TargetRec1) = "1" Then lblOK(20).Visible = True Else lblOK(20).Visible = False
         If DataTable(2202, TargetRec1) = "1" Then lblOK(21).Visible = True Else lblOK(21).Visible = False

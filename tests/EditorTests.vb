@@ -39,16 +39,21 @@ Public Class EditorTests
     End Sub
 
     <Fact>
-    Public Sub OpeningMarkSurvivesTheHubClosing()
+    Public Sub OpeningCountIsStoredAndMarkedAfterTheHubCloses()
         App.Forms.MDIForm1.Show()
         TargetRec1 = 1
         Module1.DataTable(3700, 1) = ""
+        Kaikobu.Kmaxrec = 1 : Kaikobu.KPSD(1, 1) = "南窓"
+        App.Forms.frmKaiko = Nothing
         Dim f = App.Forms.frmKaiko
         f.Show()
+        f.cmbKaiko(0).SelectedIndex = 0
+        f.cmbKaiko(2).SelectedIndex = 0
         f.Command1.PerformClick()
         Application.DoEvents()
         App.Forms.frmKakuData.Close()
         Application.DoEvents()
+        Assert.Equal("2", Module1.DataTable(3700, 1))
         App.Forms.frmKakuData.Show()
         Assert.True(App.Forms.frmKakuData.lblOK(4).Visible)
     End Sub

@@ -34,6 +34,24 @@ Public Class LibraryTests
         Return Convert.ToBase64String(Security.Cryptography.SHA1.Create().ComputeHash(px))
     End Function
 
+    ''' <summary>Opens a name dialog twice through its menu item, the second time picking list row Row; returns the list lengths.</summary>
+    Private Shared Function PickByNameTwice(ByVal open As Action, ByVal row As Integer) As Integer()
+        Dim counts As New List(Of Integer)
+        For Each pick In {-1, row}
+            Using ui As New Ui()
+                ui.Answer(Function(d)
+                              Dim l = DirectCast(d.Controls.Find("List1", True)(0), ListBox)
+                              counts.Add(l.Items.Count)
+                              If pick >= 0 Then l.SelectedIndex = pick
+                              If d.Visible Then d.Close()
+                              Return True
+                          End Function)
+                open()
+            End Using
+        Next
+        Return counts.ToArray()
+    End Function
+
     Private Shared Sub FreshShadows()
         App.Forms.frmKage1 = Nothing
         Filename = ""
@@ -74,6 +92,17 @@ Public Class LibraryTests
         Assert.Equal("A", f4.cboType.Text)
         ui.Dispose()
         Assert.Empty(ui.Seen)
+
+        App.Forms.MDIForm1.mnuBuzai4Item_Click(Nothing, Nothing)
+        f4.txtHekitai.Text = "外壁2"
+        PickLayer(f4, 0, "Option1", 0, "3")
+        f4.txtSosu.Text = "1"
+        f4.cboType.SelectedIndex = 0
+        f4.cmdAdd.PerformClick()
+        App.Forms.MDIForm1.mnuBuzaiItem_Click(Nothing, Nothing)
+        Assert.Equal({2, 2}, PickByNameTwice(Sub() App.Forms.MDIForm1.mnuBuzai3Item_Click(Nothing, Nothing), 1))
+        Assert.Equal("2/2", f4.lblRec.Text)
+        Assert.Equal("外壁2", f4.txtHekitai.Text)
     End Sub
 
     <Fact>
@@ -141,6 +170,9 @@ Public Class LibraryTests
         Assert.Equal("90", f.txtHougaku.Text)
         ui.Dispose()
         Assert.Equal(1, ui.Seen.Count)
+        Assert.Equal({2, 2}, PickByNameTwice(Sub() App.Forms.MDIForm1.mnuKage3Item_Click(Nothing, Nothing), 0))
+        Assert.Equal("1/2", f.lblRec.Text)
+        Assert.Equal("窓1", f.txtKageName.Text)
     End Sub
 
     <Fact>

@@ -65,6 +65,11 @@ Public Class OpeningTests
         Assert.Equal(2, CInt(Kaikobu.Kmaxrec))
         Assert.Equal(1, Pic4A)
         Assert.True(App.Forms.frmMenu.Visible)
+
+        k = App.Forms.frmKaikoubu ' opened again before the building has a file name
+        k.Show()
+        Assert.Equal("南窓", k.txtKaikoubu.Text)
+        Assert.Equal("透明フロートガラス　3mm", k.txtSouname(0).Text)
     End Sub
 
     <Fact>

@@ -71,6 +71,7 @@ Public Class OutputTests
         Assert.Equal("     ROOF1 1 1 1        50        0        0      0.7", Part("ROOF1"))
         Assert.Equal("     WALL1 2 1 0        12       90        0      0.8", Part("WALL1"))
         Assert.Equal("    GLASS1 4 1 1       4.5       90        0        1        2        3        4", Part("GLASS1"))
+        Assert.DoesNotContain(lines, Function(l) l.StartsWith("MADO") Or l.StartsWith("DOYO") Or l.StartsWith("NITI"))
         Dim weather = File.ReadAllLines(System.IO.Path.Combine(Dir, "weather.txt"))
         Assert.StartsWith("SYNTHETIC TEST DATA", weather(0))
         Assert.Equal(1 + 365 * 7, weather.Length) ' 1997: 1 January to 31 December, 7 items a day
@@ -93,5 +94,37 @@ Public Class OutputTests
         Assert.Equal({2.0, 0, 0, 12, 90, 0, 0.8}, back(147, 7))
         Assert.Equal({4.0, 0, 1, 4.5, 90, 0, 1, 2, 3, 4}, back(317, 10))
         Assert.Equal({1.0, 1, 1, 1, 1, 1}, {1066, 1086, 1067, 1087, 1069, 1089}.Select(Function(r) Val(Module1.DataTable(r, 1) & "")))
+    End Sub
+
+    <Fact>
+    Public Sub WindowsEnteredInTheRoomGetTheirRows()
+        Dim type = System.IO.Path.Combine(Dir, "type(建物データ）", "WIN2type.txt")
+        File.Delete(type)
+        App.Forms.MDIForm1.Show()
+        App.Forms.MDIForm1.mnuFileItem_Click(App.Forms.MDIForm1.mnuFileItem(0), EventArgs.Empty)
+        OneRoom()
+        Kaikobu.Kmaxrec = 1 : Kaikobu.KPSD(1, 1) = "南窓"
+        TargetRec1 = 1
+        App.Forms.frmKaiko = Nothing
+        Dim k = App.Forms.frmKaiko
+        k.Show()
+        For Each w In {New With {.i = 0, .n = "1", .a = "3.24", .d = "180", .h = 9}, New With {.i = 1, .n = "2", .a = "1.62", .d = "90", .h = 4}}
+            k.cmbKaiko(w.i).SelectedIndex = 0
+            k.txt2(w.i).Text = w.n : k.txt6(w.i).Text = w.a : k.txt7(w.i).Text = w.d
+            k.cboSatOpenTime(w.i).SelectedIndex = w.h : k.cboSunOpenTime(w.i).SelectedIndex = w.h + 1
+        Next
+        k.Command1.PerformClick()
+        Application.DoEvents()
+        Dim f = App.Forms.frmCheckYN
+        f.Show()
+        f.TextBox1.Text = "WIN2"
+        Using ui As New Ui()
+            ui.Click("いいえ", "No")
+            f.Command1.PerformClick()
+        End Using
+        Dim rows = File.ReadAllLines(type).Where(Function(l) l.StartsWith("MADO") Or l.StartsWith("DOYO") Or l.StartsWith("NITI")).ToArray()
+        Assert.Equal({"MADO1", "MADO2", "DOYO1", "DOYO2", "NITI1", "NITI2"}, rows.Select(Function(l) Left(l, 5)))
+        Assert.Equal({" 1     3.24      180", " 2     1.62       90"}, rows.Take(2).Select(Function(l) Mid(l, 11, 2) & Mid(l, 27, 18)))
+        Assert.Equal({" 1        9", " 2        4", " 1       10", " 2        5"}, rows.Skip(2).Select(Function(l) Mid(l, 11, 2) & Mid(l, 27, 9)))
     End Sub
 End Class

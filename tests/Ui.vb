@@ -12,10 +12,10 @@ Public Class Ui
     Private ReadOnly known As New HashSet(Of Form)
     Private WithEvents timer As New Timer With {.Interval = 150}
 
-    ''' <summary>Forms open when the watcher starts are the program's own and are left alone.</summary>
+    ''' <summary>Forms shown when the watcher starts are the program's own and are left alone.</summary>
     Public Sub New()
         For Each f As Form In Application.OpenForms
-            known.Add(f)
+            If f.Visible Then known.Add(f)
         Next
         timer.Start()
     End Sub
