@@ -152,8 +152,9 @@ Partial Friend Class frmKage1
         Kage(11, Target) = txtL9.Text
         HG(R) = txtHougaku.Text
 
-        ' A K(R) of exactly 0 is stored as 1, so this method never writes 0 into slot 13.
+        ' A K(R) of 0 (or never set, as after opening a file) becomes 1, so slot 13 and K(R) agree.
         If K(R) = 0 Then
+            K(R) = 1
             Kage(13, Target) = 1
         Else
             Kage(13, Target) = K(R)

@@ -176,6 +176,21 @@ Public Class LibraryTests
     End Sub
 
     <Fact>
+    Public Sub ShadowRegisteredInAnOpenedFileCountsAsUnchanged()
+        FreshShadows()
+        App.Forms.frmKage1.Close()
+        App.Forms.frmKage1 = Nothing
+        Filename = "x.Les" : Max = 0 : Array.Clear(K, 0, K.Length)
+        App.Forms.frmKage1.Show()
+        Using ui As New Ui()
+            Shadow("窓1", {"0.5", "1.8", "2.7", "0.3", "1.5", "3.6", "0.9", "0.4", "0.4"}, "180").cmdTouroku.PerformClick()
+            App.Forms.MDIForm1.mnuKage4Item_Click(Nothing, Nothing)
+            Assert.DoesNotContain("変更されています", ui.Text)
+        End Using
+        Assert.Equal("2/新規", App.Forms.frmKage1.lblRec.Text)
+    End Sub
+
+    <Fact>
     Public Sub DrawingFollowsTheDimensions()
         FreshShadows()
         Dim f = Shadow("窓1", {"0.5", "1.8", "2.7", "0.3", "1.5", "3.6", "0.9", "0.4", "0.4"}, "180")
