@@ -53,6 +53,13 @@ Friend Module EditorLayout
 	End Sub
 
 	''' <summary>
+	''' The hour a TimeItems index stands for, as the type-file rows hold it (index - 1); "" for（なし）or none.
+	''' </summary>
+	Friend Function HourOf(ByVal index As Object) As String
+		Return If(Val(index & "") >= 1, CStr(Val(index & "") - 1), "")
+	End Function
+
+	''' <summary>
 	''' Wall lists as frmYane fills them: item k - 1 is wall k of PSD.
 	''' </summary>
 	Friend Sub WallItems(ByVal ParamArray boxes() As Object)

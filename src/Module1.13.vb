@@ -51,10 +51,11 @@ Partial Module Module1
     Friend Sub JintaiRow(ByVal e As Integer)
         Dim b As Integer = 795 + 7 * (e - 1)
         ' The schedule pairs run in steps of 4 from 3778 (3777 from the third entry on, as the
-        ' other occupant writers read them) and from 3825.
+        ' other occupant writers read them, the second entry's second pair being 3784 and 3873)
+        ' and from 3825.
         Dim p As Integer = IIf(e <= 2, 3778, 3777) + 4 * (e - 1)
         Dim q As Integer = 3825 + 4 * (e - 1)
-        TxtRow(1, TxtD(b, 10), 11, TxtFld(17, 2), 18, TxtD(b + 2, 9), 27, TxtD(b + 3, 9), 36, TxtD(b + 4, 9), 82, TxtHM(b + 5), 91, TxtHM(879 + 2 * (e - 1)), 100, TxtHM(p), 109, TxtHM(q), 118, TxtHM(p + 2), 127, TxtHM(q + 2))
+        TxtRow(1, TxtD(b, 10), 11, TxtFld(17, 2), 18, TxtD(b + 2, 9), 27, TxtD(b + 3, 9), 36, TxtD(b + 4, 9), 82, TxtHM(b + 5), 91, TxtHM(879 + 2 * (e - 1)), 100, TxtHM(p), 109, TxtHM(q), 118, IIf(e = 2, TxtFld(TxtD(3784, 2) & ":" & TxtD(3873, 2), 9), TxtHM(p + 2)), 127, TxtHM(q + 2))
     End Sub
 
     Friend Sub JintaiRows(ByVal Lo As Integer, ByVal Hi As Integer)
@@ -120,7 +121,7 @@ Partial Module Module1
     End Sub
 
     ' Windows 1-6 (count in 3700): HozonYKKAP writes the weekday row of each window; these add
-    ' its Saturday (DOYO) and Sunday (NITI) open/close time indexes in the same columns.
+    ' its Saturday (DOYO) and Sunday (NITI) open/close hours in the same columns.
     Public Sub TypeYKKAP()
         YKKAPRows("DOYO", New Object() {KSatDOTIndex1, KSatDOTIndex2, KSatDOTIndex3, KSatDOTIndex4, KSatDOTIndex5, KSatDOTIndex6}, New Object() {KSatCTIndex1, KSatCTIndex2, KSatCTIndex3, KSatCTIndex4, KSatCTIndex5, KSatCTIndex6}, New Object() {KSatEOTIndex1, KSatEOTIndex2, KSatEOTIndex3, KSatEOTIndex4, KSatEOTIndex5, KSatEOTIndex6}, New Object() {KSatECTIndex1, KSatECTIndex2, KSatECTIndex3, KSatECTIndex4, KSatECTIndex5, KSatECTIndex6})
     End Sub
@@ -130,7 +131,7 @@ Partial Module Module1
     Private Sub YKKAPRows(ByVal Label As String, ByVal DOT() As Object, ByVal DCT() As Object, ByVal EOT() As Object, ByVal ECT() As Object)
         Dim n As Integer = TxtKazu(0, 3700)
         For e As Integer = 1 To Math.Min(n, 6)
-            TxtRow(1, Label & e, 11, TxtD(3647 + 9 * (e - 1), 2), 27, TxtFld(DOT(e - 1)(BCHG), 9), 36, TxtFld(DCT(e - 1)(BCHG), 9), 45, TxtFld(EOT(e - 1)(BCHG), 9), 54, TxtFld(ECT(e - 1)(BCHG), 9))
+            TxtRow(1, Label & e, 11, TxtD(3647 + 9 * (e - 1), 2), 27, TxtFld(HourOf(DOT(e - 1)(BCHG)), 9), 36, TxtFld(HourOf(DCT(e - 1)(BCHG)), 9), 45, TxtFld(HourOf(EOT(e - 1)(BCHG)), 9), 54, TxtFld(HourOf(ECT(e - 1)(BCHG)), 9))
         Next
     End Sub
 End Module

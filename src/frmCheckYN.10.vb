@@ -124,9 +124,9 @@ Partial Friend Class frmCheckYN
 				
 				DataTableCHG(3784, BCHG) = "01"
 				DataTableCHG(3784, BCHG) = RSet(DataTable(3784, BCHG), Len(DataTableCHG(3784, BCHG)))
-				DataTableCHG(3783, BCHG) = "01"
-				DataTableCHG(3783, BCHG) = RSet(DataTable(3783, BCHG), Len(DataTableCHG(3783, BCHG)))
-				wk = DataTableCHG(3783, BCHG) & ":" & DataTableCHG(3874, BCHG)
+				DataTableCHG(3873, BCHG) = "01"
+				DataTableCHG(3873, BCHG) = RSet(DataTable(3873, BCHG), Len(DataTableCHG(3873, BCHG)))
+				wk = DataTableCHG(3784, BCHG) & ":" & DataTableCHG(3873, BCHG)
 				DataTableCHG(3784, BCHG) = "012345678"
 				DataTableCHG(3784, BCHG) = RSet(wk, Len(DataTableCHG(3784, BCHG)))
 				
@@ -398,9 +398,9 @@ Partial Friend Class frmCheckYN
 				
 				DataTableCHG(3784, BCHG) = "01"
 				DataTableCHG(3784, BCHG) = RSet(DataTable(3784, BCHG), Len(DataTableCHG(3784, BCHG)))
-				DataTableCHG(3783, BCHG) = "01"
-				DataTableCHG(3783, BCHG) = RSet(DataTable(3783, BCHG), Len(DataTableCHG(3783, BCHG)))
-				wk = DataTableCHG(3783, BCHG) & ":" & DataTableCHG(3874, BCHG)
+				DataTableCHG(3873, BCHG) = "01"
+				DataTableCHG(3873, BCHG) = RSet(DataTable(3873, BCHG), Len(DataTableCHG(3873, BCHG)))
+				wk = DataTableCHG(3784, BCHG) & ":" & DataTableCHG(3873, BCHG)
 				DataTableCHG(3784, BCHG) = "012345678"
 				DataTableCHG(3784, BCHG) = RSet(wk, Len(DataTableCHG(3784, BCHG)))
 				
@@ -697,9 +697,9 @@ Partial Friend Class frmCheckYN
 				
 				DataTableCHG(3784, BCHG) = "01"
 				DataTableCHG(3784, BCHG) = RSet(DataTable(3784, BCHG), Len(DataTableCHG(3784, BCHG)))
-				DataTableCHG(3783, BCHG) = "01"
-				DataTableCHG(3783, BCHG) = RSet(DataTable(3783, BCHG), Len(DataTableCHG(3783, BCHG)))
-				wk = DataTableCHG(3783, BCHG) & ":" & DataTableCHG(3874, BCHG)
+				DataTableCHG(3873, BCHG) = "01"
+				DataTableCHG(3873, BCHG) = RSet(DataTable(3873, BCHG), Len(DataTableCHG(3873, BCHG)))
+				wk = DataTableCHG(3784, BCHG) & ":" & DataTableCHG(3873, BCHG)
 				DataTableCHG(3784, BCHG) = "012345678"
 				DataTableCHG(3784, BCHG) = RSet(wk, Len(DataTableCHG(3784, BCHG)))
 				

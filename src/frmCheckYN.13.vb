@@ -4,7 +4,7 @@ Partial Friend Class frmCheckYN
 	Inherits System.Windows.Forms.Form
 	''' <summary>
 	''' Formats one record's fields from DataTable into DataTableCHG at column BCHG, right-aligning
-	''' each field to a fixed width. For types 2 and 3 it also writes the rows to file number 1.
+	''' each field to a fixed width. It also writes the rows to file number 1.
 	''' DataTable is only read here, while the DataTableCHG slots used are overwritten on every
 	''' call.
 	''' </summary>
@@ -17,13 +17,12 @@ Partial Friend Class frmCheckYN
 		
 		'メモリファイルにセット
 		Dim PDN As Object
-		' The type code is read at TargetRec1, while every field below is read and written at
-		' BCHG. PDN is an Object, so the comparisons below are late-bound under Option Strict Off.
-		PDN = DataTable(4371, TargetRec1)
+		' The type code is read at BCHG, like every field below. PDN is an Object, so the
+		' comparisons below are late-bound under Option Strict Off.
+		PDN = DataTable(4371, BCHG)
 		
 		' Only "1", "2" and "3" match. Any other code, including an empty one, sets nothing and
-		' prints nothing, so DataTableCHG keeps what an earlier call left there. Type 1 only fills
-		' the first row in DataTableCHG and writes nothing to the file here.
+		' prints nothing, so DataTableCHG keeps what an earlier call left there.
 		If PDN = "1" Then
 			' The literal only fixes the width through Len, 10 characters here. Its digits never
 			' reach the output because the next step replaces them.
@@ -89,6 +88,7 @@ Partial Friend Class frmCheckYN
 			PSEL_Renamed = DataTableCHG(4040, BCHG) & ":" & DataTableCHG(4041, BCHG)
 			DataTableCHG(4040, BCHG) = "012345678"
 			DataTableCHG(4040, BCHG) = RSet(PSEL_Renamed, Len(DataTableCHG(4040, BCHG)))
+			PrintLine(1, DataTableCHG(1059, BCHG), Tab(11), DataTableCHG(1060, BCHG), Tab(18), DataTableCHG(1061, BCHG), Tab(82), DataTableCHG(1062, BCHG), Tab(91), DataTableCHG(1064, BCHG), Tab(100), DataTableCHG(4034, BCHG), Tab(109), DataTableCHG(4036, BCHG), Tab(118), DataTableCHG(4038, BCHG), Tab(127), DataTableCHG(4040, BCHG))
 		ElseIf PDN = "2" Then 
 			' Type 2 formats the first row exactly as type 1 does. It then builds a second row
 			' from slots 4341 to 4355 in the same layout.

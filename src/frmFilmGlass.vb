@@ -32,6 +32,10 @@ Partial Friend Class frmFilmGlass
 		FDCTIndex1(TargetRec1) = CStr(cboHeijituClose(0).SelectedIndex)
 		FEOTIndex1(TargetRec1) = CStr(cboSyumatuOpen(0).SelectedIndex)
 		FECTIndex1(TargetRec1) = CStr(cboSyumatuClose(0).SelectedIndex)
+		DataTable(3454, TargetRec1) = HourOf(cboHeijituOpen(0).SelectedIndex)
+		DataTable(3455, TargetRec1) = HourOf(cboHeijituClose(0).SelectedIndex)
+		DataTable(3456, TargetRec1) = HourOf(cboSyumatuOpen(0).SelectedIndex)
+		DataTable(3457, TargetRec1) = HourOf(cboSyumatuClose(0).SelectedIndex)
 		DataTable(3458, TargetRec1) = txt1(1).Text
 		DataTable(3459, TargetRec1) = txt2(1).Text
 		DataTable(3460, TargetRec1) = cboGlass(1).SelectedIndex
@@ -49,6 +53,10 @@ Partial Friend Class frmFilmGlass
 		FDCTIndex2(TargetRec1) = CStr(cboHeijituClose(1).SelectedIndex)
 		FEOTIndex2(TargetRec1) = CStr(cboSyumatuOpen(1).SelectedIndex)
 		FECTIndex2(TargetRec1) = CStr(cboSyumatuClose(1).SelectedIndex)
+		DataTable(3471, TargetRec1) = HourOf(cboHeijituOpen(1).SelectedIndex)
+		DataTable(3472, TargetRec1) = HourOf(cboHeijituClose(1).SelectedIndex)
+		DataTable(3473, TargetRec1) = HourOf(cboSyumatuOpen(1).SelectedIndex)
+		DataTable(3474, TargetRec1) = HourOf(cboSyumatuClose(1).SelectedIndex)
 		DataTable(3475, TargetRec1) = txt1(2).Text
 		DataTable(3476, TargetRec1) = txt2(2).Text
 		DataTable(3477, TargetRec1) = cboGlass(2).SelectedIndex
@@ -66,6 +74,10 @@ Partial Friend Class frmFilmGlass
 		FDCTIndex3(TargetRec1) = CStr(cboHeijituClose(2).SelectedIndex)
 		FEOTIndex3(TargetRec1) = CStr(cboSyumatuOpen(2).SelectedIndex)
 		FECTIndex3(TargetRec1) = CStr(cboSyumatuClose(2).SelectedIndex)
+		DataTable(3488, TargetRec1) = HourOf(cboHeijituOpen(2).SelectedIndex)
+		DataTable(3489, TargetRec1) = HourOf(cboHeijituClose(2).SelectedIndex)
+		DataTable(3490, TargetRec1) = HourOf(cboSyumatuOpen(2).SelectedIndex)
+		DataTable(3491, TargetRec1) = HourOf(cboSyumatuClose(2).SelectedIndex)
 		DataTable(3492, TargetRec1) = txt1(3).Text
 		DataTable(3493, TargetRec1) = txt2(3).Text
 		DataTable(3494, TargetRec1) = cboGlass(3).SelectedIndex
@@ -83,6 +95,10 @@ Partial Friend Class frmFilmGlass
 		FDCTIndex4(TargetRec1) = CStr(cboHeijituClose(3).SelectedIndex)
 		FEOTIndex4(TargetRec1) = CStr(cboSyumatuOpen(3).SelectedIndex)
 		FECTIndex4(TargetRec1) = CStr(cboSyumatuClose(3).SelectedIndex)
+		DataTable(3505, TargetRec1) = HourOf(cboHeijituOpen(3).SelectedIndex)
+		DataTable(3506, TargetRec1) = HourOf(cboHeijituClose(3).SelectedIndex)
+		DataTable(3507, TargetRec1) = HourOf(cboSyumatuOpen(3).SelectedIndex)
+		DataTable(3508, TargetRec1) = HourOf(cboSyumatuClose(3).SelectedIndex)
 		DataTable(3509, TargetRec1) = txt1(4).Text
 		DataTable(3510, TargetRec1) = txt2(4).Text
 		DataTable(3511, TargetRec1) = cboGlass(4).SelectedIndex
@@ -100,6 +116,10 @@ Partial Friend Class frmFilmGlass
 		FDCTIndex5(TargetRec1) = CStr(cboHeijituClose(4).SelectedIndex)
 		FEOTIndex5(TargetRec1) = CStr(cboSyumatuOpen(4).SelectedIndex)
 		FECTIndex5(TargetRec1) = CStr(cboSyumatuClose(4).SelectedIndex)
+		DataTable(3522, TargetRec1) = HourOf(cboHeijituOpen(4).SelectedIndex)
+		DataTable(3523, TargetRec1) = HourOf(cboHeijituClose(4).SelectedIndex)
+		DataTable(3524, TargetRec1) = HourOf(cboSyumatuOpen(4).SelectedIndex)
+		DataTable(3525, TargetRec1) = HourOf(cboSyumatuClose(4).SelectedIndex)
 		DataTable(3526, TargetRec1) = txt1(5).Text
 		DataTable(3527, TargetRec1) = txt2(5).Text
 		DataTable(3528, TargetRec1) = cboGlass(5).SelectedIndex
@@ -117,6 +137,10 @@ Partial Friend Class frmFilmGlass
 		FDCTIndex6(TargetRec1) = CStr(cboHeijituClose(5).SelectedIndex)
 		FEOTIndex6(TargetRec1) = CStr(cboSyumatuOpen(5).SelectedIndex)
 		FECTIndex6(TargetRec1) = CStr(cboSyumatuClose(5).SelectedIndex)
+		DataTable(3539, TargetRec1) = HourOf(cboHeijituOpen(5).SelectedIndex)
+		DataTable(3540, TargetRec1) = HourOf(cboHeijituClose(5).SelectedIndex)
+		DataTable(3541, TargetRec1) = HourOf(cboSyumatuOpen(5).SelectedIndex)
+		DataTable(3542, TargetRec1) = HourOf(cboSyumatuClose(5).SelectedIndex)
 		DataTable(3543, TargetRec1) = txt1(6).Text
 		DataTable(3544, TargetRec1) = txt2(6).Text
 		DataTable(3545, TargetRec1) = cboGlass(6).SelectedIndex
@@ -134,6 +158,10 @@ Partial Friend Class frmFilmGlass
 		FDCTIndex7(TargetRec1) = CStr(cboHeijituClose(6).SelectedIndex)
 		FEOTIndex7(TargetRec1) = CStr(cboSyumatuOpen(6).SelectedIndex)
 		FECTIndex7(TargetRec1) = CStr(cboSyumatuClose(6).SelectedIndex)
+		DataTable(3556, TargetRec1) = HourOf(cboHeijituOpen(6).SelectedIndex)
+		DataTable(3557, TargetRec1) = HourOf(cboHeijituClose(6).SelectedIndex)
+		DataTable(3558, TargetRec1) = HourOf(cboSyumatuOpen(6).SelectedIndex)
+		DataTable(3559, TargetRec1) = HourOf(cboSyumatuClose(6).SelectedIndex)
 		DataTable(3560, TargetRec1) = txt1(7).Text
 		DataTable(3561, TargetRec1) = txt2(7).Text
 		DataTable(3562, TargetRec1) = cboGlass(7).SelectedIndex
@@ -151,6 +179,10 @@ Partial Friend Class frmFilmGlass
 		FDCTIndex8(TargetRec1) = CStr(cboHeijituClose(7).SelectedIndex)
 		FEOTIndex8(TargetRec1) = CStr(cboSyumatuOpen(7).SelectedIndex)
 		FECTIndex8(TargetRec1) = CStr(cboSyumatuClose(7).SelectedIndex)
+		DataTable(3573, TargetRec1) = HourOf(cboHeijituOpen(7).SelectedIndex)
+		DataTable(3574, TargetRec1) = HourOf(cboHeijituClose(7).SelectedIndex)
+		DataTable(3575, TargetRec1) = HourOf(cboSyumatuOpen(7).SelectedIndex)
+		DataTable(3576, TargetRec1) = HourOf(cboSyumatuClose(7).SelectedIndex)
 		DataTable(3577, TargetRec1) = txt1(8).Text
 		DataTable(3578, TargetRec1) = txt2(8).Text
 		DataTable(3579, TargetRec1) = cboGlass(8).SelectedIndex
@@ -168,6 +200,10 @@ Partial Friend Class frmFilmGlass
 		FDCTIndex9(TargetRec1) = CStr(cboHeijituClose(8).SelectedIndex)
 		FEOTIndex9(TargetRec1) = CStr(cboSyumatuOpen(8).SelectedIndex)
 		FECTIndex9(TargetRec1) = CStr(cboSyumatuClose(8).SelectedIndex)
+		DataTable(3590, TargetRec1) = HourOf(cboHeijituOpen(8).SelectedIndex)
+		DataTable(3591, TargetRec1) = HourOf(cboHeijituClose(8).SelectedIndex)
+		DataTable(3592, TargetRec1) = HourOf(cboSyumatuOpen(8).SelectedIndex)
+		DataTable(3593, TargetRec1) = HourOf(cboSyumatuClose(8).SelectedIndex)
 		DataTable(3594, TargetRec1) = txt1(9).Text
 		DataTable(3595, TargetRec1) = txt2(9).Text
 		DataTable(3596, TargetRec1) = cboGlass(9).SelectedIndex
@@ -185,6 +221,10 @@ Partial Friend Class frmFilmGlass
 		FDCTIndex10(TargetRec1) = CStr(cboHeijituClose(9).SelectedIndex)
 		FEOTIndex10(TargetRec1) = CStr(cboSyumatuOpen(9).SelectedIndex)
 		FECTIndex10(TargetRec1) = CStr(cboSyumatuClose(9).SelectedIndex)
+		DataTable(3607, TargetRec1) = HourOf(cboHeijituOpen(9).SelectedIndex)
+		DataTable(3608, TargetRec1) = HourOf(cboHeijituClose(9).SelectedIndex)
+		DataTable(3609, TargetRec1) = HourOf(cboSyumatuOpen(9).SelectedIndex)
+		DataTable(3610, TargetRec1) = HourOf(cboSyumatuClose(9).SelectedIndex)
 		DataTable(3611, TargetRec1) = txt1(10).Text
 		DataTable(3612, TargetRec1) = txt2(10).Text
 		DataTable(3613, TargetRec1) = cboGlass(10).SelectedIndex
@@ -202,6 +242,10 @@ Partial Friend Class frmFilmGlass
 		FDCTIndex11(TargetRec1) = CStr(cboHeijituClose(10).SelectedIndex)
 		FEOTIndex11(TargetRec1) = CStr(cboSyumatuOpen(10).SelectedIndex)
 		FECTIndex11(TargetRec1) = CStr(cboSyumatuClose(10).SelectedIndex)
+		DataTable(3624, TargetRec1) = HourOf(cboHeijituOpen(10).SelectedIndex)
+		DataTable(3625, TargetRec1) = HourOf(cboHeijituClose(10).SelectedIndex)
+		DataTable(3626, TargetRec1) = HourOf(cboSyumatuOpen(10).SelectedIndex)
+		DataTable(3627, TargetRec1) = HourOf(cboSyumatuClose(10).SelectedIndex)
 		DataTable(3628, TargetRec1) = txt1(11).Text
 		DataTable(3629, TargetRec1) = txt2(11).Text
 		DataTable(3630, TargetRec1) = cboGlass(11).SelectedIndex
@@ -219,6 +263,10 @@ Partial Friend Class frmFilmGlass
 		FDCTIndex12(TargetRec1) = CStr(cboHeijituClose(11).SelectedIndex)
 		FEOTIndex12(TargetRec1) = CStr(cboSyumatuOpen(11).SelectedIndex)
 		FECTIndex12(TargetRec1) = CStr(cboSyumatuClose(11).SelectedIndex)
+		DataTable(3641, TargetRec1) = HourOf(cboHeijituOpen(11).SelectedIndex)
+		DataTable(3642, TargetRec1) = HourOf(cboHeijituClose(11).SelectedIndex)
+		DataTable(3643, TargetRec1) = HourOf(cboSyumatuOpen(11).SelectedIndex)
+		DataTable(3644, TargetRec1) = HourOf(cboSyumatuClose(11).SelectedIndex)
 		DataTable(3645, TargetRec1) = txtKazu.Text
 	End Sub
 

@@ -71,7 +71,7 @@
 		CType(Me.cboSunEndOpenTime, System.ComponentModel.ISupportInitialize).BeginInit()
 		CType(Me.cboSunEndCloseTime, System.ComponentModel.ISupportInitialize).BeginInit()
 		Me.SuspendLayout()
-		Place(Me, New System.Windows.Forms.Label, "lblText1", 12, 15, 70, "備考")
+		Place(Me, New System.Windows.Forms.Label, "lblText1", 12, 15, 70, "データの数")
 		Me.Text1 = Place(Me, New System.Windows.Forms.TextBox, "Text1", 84, 12, 60)
 		Place(Me, New System.Windows.Forms.Label, "lblcmbKaiko", 36, 44, 110, "開口部")
 		Place(Me, New System.Windows.Forms.Label, "lbltxt2", 148, 44, 56, "番号")

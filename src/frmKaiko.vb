@@ -15,12 +15,18 @@ Partial Friend Class frmKaiko
 	''' Writes every field back to the rows and index arrays GetKaikoData reads.
 	''' </summary>
 	Sub SetKaikoData()
-		DataTable(316, TargetRec1) = Text1.Text
+		DataTable(3700, TargetRec1) = Text1.Text
 		DataTable(3646, TargetRec1) = cmbKaiko(0).SelectedIndex
 		DataTable(3647, TargetRec1) = txt2(0).Text
 		DataTable(3648, TargetRec1) = cboKage(0).SelectedIndex
 		DataTable(3649, TargetRec1) = txt6(0).Text
 		DataTable(3650, TargetRec1) = txt7(0).Text
+		DataTable(3651, TargetRec1) = HourOf(cboDayOpenTime(0).SelectedIndex)
+		DataTable(3652, TargetRec1) = HourOf(cboDayCloseTime(0).SelectedIndex)
+		DataTable(3653, TargetRec1) = HourOf(cboEndOpenTime(0).SelectedIndex)
+		DataTable(3654, TargetRec1) = HourOf(cboEndCloseTime(0).SelectedIndex)
+		kaikoubu.Kaiko1(TargetRec1) = If(cmbKaiko(0).SelectedIndex >= 0, CStr(cmbKaiko(0).SelectedIndex + 1), "")
+		kaikoubu.Kaikokage1(TargetRec1) = CStr(cboKage(0).SelectedIndex)
 		kaikoubu.KDOTIndex1(TargetRec1) = cboDayOpenTime(0).SelectedIndex
 		kaikoubu.KDCTIndex1(TargetRec1) = cboDayCloseTime(0).SelectedIndex
 		kaikoubu.KEOTIndex1(TargetRec1) = cboEndOpenTime(0).SelectedIndex
@@ -38,6 +44,12 @@ Partial Friend Class frmKaiko
 		DataTable(3657, TargetRec1) = cboKage(1).SelectedIndex
 		DataTable(3658, TargetRec1) = txt6(1).Text
 		DataTable(3659, TargetRec1) = txt7(1).Text
+		DataTable(3660, TargetRec1) = HourOf(cboDayOpenTime(1).SelectedIndex)
+		DataTable(3661, TargetRec1) = HourOf(cboDayCloseTime(1).SelectedIndex)
+		DataTable(3662, TargetRec1) = HourOf(cboEndOpenTime(1).SelectedIndex)
+		DataTable(3663, TargetRec1) = HourOf(cboEndCloseTime(1).SelectedIndex)
+		kaikoubu.Kaiko2(TargetRec1) = If(cmbKaiko(1).SelectedIndex >= 0, CStr(cmbKaiko(1).SelectedIndex + 1), "")
+		kaikoubu.Kaikokage2(TargetRec1) = CStr(cboKage(1).SelectedIndex)
 		kaikoubu.KDOTIndex2(TargetRec1) = cboDayOpenTime(1).SelectedIndex
 		kaikoubu.KDCTIndex2(TargetRec1) = cboDayCloseTime(1).SelectedIndex
 		kaikoubu.KEOTIndex2(TargetRec1) = cboEndOpenTime(1).SelectedIndex
@@ -55,6 +67,12 @@ Partial Friend Class frmKaiko
 		DataTable(3666, TargetRec1) = cboKage(2).SelectedIndex
 		DataTable(3667, TargetRec1) = txt6(2).Text
 		DataTable(3668, TargetRec1) = txt7(2).Text
+		DataTable(3669, TargetRec1) = HourOf(cboDayOpenTime(2).SelectedIndex)
+		DataTable(3670, TargetRec1) = HourOf(cboDayCloseTime(2).SelectedIndex)
+		DataTable(3671, TargetRec1) = HourOf(cboEndOpenTime(2).SelectedIndex)
+		DataTable(3672, TargetRec1) = HourOf(cboEndCloseTime(2).SelectedIndex)
+		kaikoubu.Kaiko3(TargetRec1) = If(cmbKaiko(2).SelectedIndex >= 0, CStr(cmbKaiko(2).SelectedIndex + 1), "")
+		kaikoubu.Kaikokage3(TargetRec1) = CStr(cboKage(2).SelectedIndex)
 		kaikoubu.KDOTIndex3(TargetRec1) = cboDayOpenTime(2).SelectedIndex
 		kaikoubu.KDCTIndex3(TargetRec1) = cboDayCloseTime(2).SelectedIndex
 		kaikoubu.KEOTIndex3(TargetRec1) = cboEndOpenTime(2).SelectedIndex
@@ -72,6 +90,12 @@ Partial Friend Class frmKaiko
 		DataTable(3675, TargetRec1) = cboKage(3).SelectedIndex
 		DataTable(3676, TargetRec1) = txt6(3).Text
 		DataTable(3677, TargetRec1) = txt7(3).Text
+		DataTable(3678, TargetRec1) = HourOf(cboDayOpenTime(3).SelectedIndex)
+		DataTable(3679, TargetRec1) = HourOf(cboDayCloseTime(3).SelectedIndex)
+		DataTable(3680, TargetRec1) = HourOf(cboEndOpenTime(3).SelectedIndex)
+		DataTable(3681, TargetRec1) = HourOf(cboEndCloseTime(3).SelectedIndex)
+		kaikoubu.Kaiko4(TargetRec1) = If(cmbKaiko(3).SelectedIndex >= 0, CStr(cmbKaiko(3).SelectedIndex + 1), "")
+		kaikoubu.Kaikokage4(TargetRec1) = CStr(cboKage(3).SelectedIndex)
 		kaikoubu.KDOTIndex4(TargetRec1) = cboDayOpenTime(3).SelectedIndex
 		kaikoubu.KDCTIndex4(TargetRec1) = cboDayCloseTime(3).SelectedIndex
 		kaikoubu.KEOTIndex4(TargetRec1) = cboEndOpenTime(3).SelectedIndex
@@ -89,6 +113,12 @@ Partial Friend Class frmKaiko
 		DataTable(3684, TargetRec1) = cboKage(4).SelectedIndex
 		DataTable(3685, TargetRec1) = txt6(4).Text
 		DataTable(3686, TargetRec1) = txt7(4).Text
+		DataTable(3687, TargetRec1) = HourOf(cboDayOpenTime(4).SelectedIndex)
+		DataTable(3688, TargetRec1) = HourOf(cboDayCloseTime(4).SelectedIndex)
+		DataTable(3689, TargetRec1) = HourOf(cboEndOpenTime(4).SelectedIndex)
+		DataTable(3690, TargetRec1) = HourOf(cboEndCloseTime(4).SelectedIndex)
+		kaikoubu.Kaiko5(TargetRec1) = If(cmbKaiko(4).SelectedIndex >= 0, CStr(cmbKaiko(4).SelectedIndex + 1), "")
+		kaikoubu.Kaikokage5(TargetRec1) = CStr(cboKage(4).SelectedIndex)
 		kaikoubu.KDOTIndex5(TargetRec1) = cboDayOpenTime(4).SelectedIndex
 		kaikoubu.KDCTIndex5(TargetRec1) = cboDayCloseTime(4).SelectedIndex
 		kaikoubu.KEOTIndex5(TargetRec1) = cboEndOpenTime(4).SelectedIndex
@@ -106,6 +136,12 @@ Partial Friend Class frmKaiko
 		DataTable(3693, TargetRec1) = cboKage(5).SelectedIndex
 		DataTable(3694, TargetRec1) = txt6(5).Text
 		DataTable(3695, TargetRec1) = txt7(5).Text
+		DataTable(3696, TargetRec1) = HourOf(cboDayOpenTime(5).SelectedIndex)
+		DataTable(3697, TargetRec1) = HourOf(cboDayCloseTime(5).SelectedIndex)
+		DataTable(3698, TargetRec1) = HourOf(cboEndOpenTime(5).SelectedIndex)
+		DataTable(3699, TargetRec1) = HourOf(cboEndCloseTime(5).SelectedIndex)
+		kaikoubu.Kaiko6(TargetRec1) = If(cmbKaiko(5).SelectedIndex >= 0, CStr(cmbKaiko(5).SelectedIndex + 1), "")
+		kaikoubu.Kaikokage6(TargetRec1) = CStr(cboKage(5).SelectedIndex)
 		kaikoubu.KDOTIndex6(TargetRec1) = cboDayOpenTime(5).SelectedIndex
 		kaikoubu.KDCTIndex6(TargetRec1) = cboDayCloseTime(5).SelectedIndex
 		kaikoubu.KEOTIndex6(TargetRec1) = cboEndOpenTime(5).SelectedIndex
@@ -123,7 +159,6 @@ Partial Friend Class frmKaiko
 	'開口部データ入力終了
 	Private Sub Command1_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles Command1.Click
 		Call SetKaikoData()
-		DataTable(3700, TargetRec1) = CStr(Enumerable.Range(0, 6).Count(Function(i) cmbKaiko(i).SelectedIndex >= 0))
 		Me.Close()
 		frmKakuData.Show()
 		frmKakuData.lblOK(4).Visible = True

@@ -2,7 +2,7 @@ Partial Friend Class frmKakuData
     Inherits System.Windows.Forms.Form
 
     ''' <summary>
-    ''' Copies record TargetRec1 into the frmKaiko controls: a note, then six entries, each filled
+    ''' Copies record TargetRec1 into the frmKaiko controls: the count, then six entries, each filled
     ''' from five DataTable columns plus twelve time selections held in the kaikoubu index lists.
     ''' TargetRec1 is the record index for every source read here. The method reads DataTable and
     ''' writes only to frmKaiko controls and the kaikoubu lists. If a read or an assignment throws
@@ -11,8 +11,8 @@ Partial Friend Class frmKakuData
     Public Sub GetKaikoData()
         ' Text1 is assigned here and again as the last step. The final assignment decides what
         ' Text1 shows, so any change made to it while the selections below are being set is
-        ' replaced by the stored note.
-        frmKaiko.Text1.Text = DataTable(316, TargetRec1)
+        ' replaced by the stored count.
+        frmKaiko.Text1.Text = DataTable(3700, TargetRec1)
         '///////////////////////////////////////////////////
         frmKaiko.cmbKaiko(0).SelectedIndex = DataTable(3646, TargetRec1)
         ' Entry 0 takes columns 3646 to 3650 in the order type, details, category, txt6 and txt7.
@@ -457,8 +457,8 @@ Partial Friend Class frmKakuData
         frmKaiko.cboSunEndCloseTime(5).SelectedIndex = kaikoubu.KSunECTIndex6(TargetRec1)
 
 
-        ' The note is written again after all selections are set, so its final text is always
-        ' DataTable column 316 for this record, whatever ran in between.
-        frmKaiko.Text1.Text = DataTable(316, TargetRec1)
+        ' The count is written again after all selections are set, so its final text is always
+        ' DataTable column 3700 for this record, whatever ran in between.
+        frmKaiko.Text1.Text = DataTable(3700, TargetRec1)
     End Sub
 End Class

@@ -30,6 +30,10 @@ Partial Friend Class frmShomei
 		SHSunOffTIndex1(TargetRec1) = cboSHSunDayOffTime(0).SelectedIndex
 		SHSunEOnTIndex1(TargetRec1) = cboSHSunEndOnTime(0).SelectedIndex
 		SHSunEOffTIndex1(TargetRec1) = cboSHSunEndOffTime(0).SelectedIndex
+		DataTable(735, TargetRec1) = HourOf(cboSHDayOnTime(0).SelectedIndex)
+		DataTable(736, TargetRec1) = HourOf(cboSHDayOffTime(0).SelectedIndex)
+		DataTable(737, TargetRec1) = HourOf(cboSHEndOnTime(0).SelectedIndex)
+		DataTable(738, TargetRec1) = HourOf(cboSHEndOffTime(0).SelectedIndex)
 		DataTable(739, TargetRec1) = txt1(1).Text
 		DataTable(740, TargetRec1) = txt2(1).Text
 		DataTable(741, TargetRec1) = cboShomei(1).SelectedIndex
@@ -46,6 +50,10 @@ Partial Friend Class frmShomei
 		SHSunOffTIndex2(TargetRec1) = cboSHSunDayOffTime(1).SelectedIndex
 		SHSunEOnTIndex2(TargetRec1) = cboSHSunEndOnTime(1).SelectedIndex
 		SHSunEOffTIndex2(TargetRec1) = cboSHSunEndOffTime(1).SelectedIndex
+		DataTable(743, TargetRec1) = HourOf(cboSHDayOnTime(1).SelectedIndex)
+		DataTable(744, TargetRec1) = HourOf(cboSHDayOffTime(1).SelectedIndex)
+		DataTable(745, TargetRec1) = HourOf(cboSHEndOnTime(1).SelectedIndex)
+		DataTable(746, TargetRec1) = HourOf(cboSHEndOffTime(1).SelectedIndex)
 		DataTable(747, TargetRec1) = txt1(2).Text
 		DataTable(748, TargetRec1) = txt2(2).Text
 		DataTable(749, TargetRec1) = cboShomei(2).SelectedIndex
@@ -62,6 +70,10 @@ Partial Friend Class frmShomei
 		SHSunOffTIndex3(TargetRec1) = cboSHSunDayOffTime(2).SelectedIndex
 		SHSunEOnTIndex3(TargetRec1) = cboSHSunEndOnTime(2).SelectedIndex
 		SHSunEOffTIndex3(TargetRec1) = cboSHSunEndOffTime(2).SelectedIndex
+		DataTable(751, TargetRec1) = HourOf(cboSHDayOnTime(2).SelectedIndex)
+		DataTable(752, TargetRec1) = HourOf(cboSHDayOffTime(2).SelectedIndex)
+		DataTable(753, TargetRec1) = HourOf(cboSHEndOnTime(2).SelectedIndex)
+		DataTable(754, TargetRec1) = HourOf(cboSHEndOffTime(2).SelectedIndex)
 		DataTable(755, TargetRec1) = txt1(3).Text
 		DataTable(756, TargetRec1) = txt2(3).Text
 		DataTable(757, TargetRec1) = cboShomei(3).SelectedIndex
@@ -78,6 +90,10 @@ Partial Friend Class frmShomei
 		SHSunOffTIndex4(TargetRec1) = cboSHSunDayOffTime(3).SelectedIndex
 		SHSunEOnTIndex4(TargetRec1) = cboSHSunEndOnTime(3).SelectedIndex
 		SHSunEOffTIndex4(TargetRec1) = cboSHSunEndOffTime(3).SelectedIndex
+		DataTable(759, TargetRec1) = HourOf(cboSHDayOnTime(3).SelectedIndex)
+		DataTable(760, TargetRec1) = HourOf(cboSHDayOffTime(3).SelectedIndex)
+		DataTable(761, TargetRec1) = HourOf(cboSHEndOnTime(3).SelectedIndex)
+		DataTable(762, TargetRec1) = HourOf(cboSHEndOffTime(3).SelectedIndex)
 		DataTable(763, TargetRec1) = txt1(4).Text
 		DataTable(764, TargetRec1) = txt2(4).Text
 		DataTable(765, TargetRec1) = cboShomei(4).SelectedIndex
@@ -94,6 +110,10 @@ Partial Friend Class frmShomei
 		SHSunOffTIndex5(TargetRec1) = cboSHSunDayOffTime(4).SelectedIndex
 		SHSunEOnTIndex5(TargetRec1) = cboSHSunEndOnTime(4).SelectedIndex
 		SHSunEOffTIndex5(TargetRec1) = cboSHSunEndOffTime(4).SelectedIndex
+		DataTable(767, TargetRec1) = HourOf(cboSHDayOnTime(4).SelectedIndex)
+		DataTable(768, TargetRec1) = HourOf(cboSHDayOffTime(4).SelectedIndex)
+		DataTable(769, TargetRec1) = HourOf(cboSHEndOnTime(4).SelectedIndex)
+		DataTable(770, TargetRec1) = HourOf(cboSHEndOffTime(4).SelectedIndex)
 		DataTable(771, TargetRec1) = txt1(5).Text
 		DataTable(772, TargetRec1) = txt2(5).Text
 		DataTable(773, TargetRec1) = cboShomei(5).SelectedIndex
@@ -110,6 +130,10 @@ Partial Friend Class frmShomei
 		SHSunOffTIndex6(TargetRec1) = cboSHSunDayOffTime(5).SelectedIndex
 		SHSunEOnTIndex6(TargetRec1) = cboSHSunEndOnTime(5).SelectedIndex
 		SHSunEOffTIndex6(TargetRec1) = cboSHSunEndOffTime(5).SelectedIndex
+		DataTable(775, TargetRec1) = HourOf(cboSHDayOnTime(5).SelectedIndex)
+		DataTable(776, TargetRec1) = HourOf(cboSHDayOffTime(5).SelectedIndex)
+		DataTable(777, TargetRec1) = HourOf(cboSHEndOnTime(5).SelectedIndex)
+		DataTable(778, TargetRec1) = HourOf(cboSHEndOffTime(5).SelectedIndex)
 		DataTable(779, TargetRec1) = txt1(6).Text
 		DataTable(780, TargetRec1) = txt2(6).Text
 		DataTable(781, TargetRec1) = cboShomei(6).SelectedIndex
@@ -126,6 +150,10 @@ Partial Friend Class frmShomei
 		SHSunOffTIndex7(TargetRec1) = cboSHSunDayOffTime(6).SelectedIndex
 		SHSunEOnTIndex7(TargetRec1) = cboSHSunEndOnTime(6).SelectedIndex
 		SHSunEOffTIndex7(TargetRec1) = cboSHSunEndOffTime(6).SelectedIndex
+		DataTable(783, TargetRec1) = HourOf(cboSHDayOnTime(6).SelectedIndex)
+		DataTable(784, TargetRec1) = HourOf(cboSHDayOffTime(6).SelectedIndex)
+		DataTable(785, TargetRec1) = HourOf(cboSHEndOnTime(6).SelectedIndex)
+		DataTable(786, TargetRec1) = HourOf(cboSHEndOffTime(6).SelectedIndex)
 		DataTable(787, TargetRec1) = txt1(7).Text
 		DataTable(788, TargetRec1) = txt2(7).Text
 		DataTable(789, TargetRec1) = cboShomei(7).SelectedIndex
@@ -142,6 +170,10 @@ Partial Friend Class frmShomei
 		SHSunOffTIndex8(TargetRec1) = cboSHSunDayOffTime(7).SelectedIndex
 		SHSunEOnTIndex8(TargetRec1) = cboSHSunEndOnTime(7).SelectedIndex
 		SHSunEOffTIndex8(TargetRec1) = cboSHSunEndOffTime(7).SelectedIndex
+		DataTable(791, TargetRec1) = HourOf(cboSHDayOnTime(7).SelectedIndex)
+		DataTable(792, TargetRec1) = HourOf(cboSHDayOffTime(7).SelectedIndex)
+		DataTable(793, TargetRec1) = HourOf(cboSHEndOnTime(7).SelectedIndex)
+		DataTable(794, TargetRec1) = HourOf(cboSHEndOffTime(7).SelectedIndex)
 		DataTable(1100, TargetRec1) = Text1.Text
 	End Sub
 

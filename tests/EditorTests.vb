@@ -47,8 +47,7 @@ Public Class EditorTests
         App.Forms.frmKaiko = Nothing
         Dim f = App.Forms.frmKaiko
         f.Show()
-        f.cmbKaiko(0).SelectedIndex = 0
-        f.cmbKaiko(2).SelectedIndex = 0
+        f.Text1.Text = "2"
         f.Command1.PerformClick()
         Application.DoEvents()
         App.Forms.frmKakuData.Close()

@@ -108,11 +108,13 @@ Public Class OutputTests
         App.Forms.frmKaiko = Nothing
         Dim k = App.Forms.frmKaiko
         k.Show()
+        k.Text1.Text = "2"
         For Each w In {New With {.i = 0, .n = "1", .a = "3.24", .d = "180", .h = 9}, New With {.i = 1, .n = "2", .a = "1.62", .d = "90", .h = 4}}
             k.cmbKaiko(w.i).SelectedIndex = 0
             k.txt2(w.i).Text = w.n : k.txt6(w.i).Text = w.a : k.txt7(w.i).Text = w.d
             k.cboSatOpenTime(w.i).SelectedIndex = w.h : k.cboSunOpenTime(w.i).SelectedIndex = w.h + 1
         Next
+        k.cboKage(0).SelectedIndex = 0 : k.cboDayOpenTime(0).SelectedIndex = 9 : k.cboEndCloseTime(0).SelectedIndex = 19
         k.Command1.PerformClick()
         Application.DoEvents()
         Dim f = App.Forms.frmCheckYN
@@ -124,7 +126,169 @@ Public Class OutputTests
         End Using
         Dim rows = File.ReadAllLines(type).Where(Function(l) l.StartsWith("MADO") Or l.StartsWith("DOYO") Or l.StartsWith("NITI")).ToArray()
         Assert.Equal({"MADO1", "MADO2", "DOYO1", "DOYO2", "NITI1", "NITI2"}, rows.Select(Function(l) Left(l, 5)))
-        Assert.Equal({" 1     3.24      180", " 2     1.62       90"}, rows.Take(2).Select(Function(l) Mid(l, 11, 2) & Mid(l, 27, 18)))
-        Assert.Equal({" 1        9", " 2        4", " 1       10", " 2        5"}, rows.Skip(2).Select(Function(l) Mid(l, 11, 2) & Mid(l, 27, 9)))
+        Assert.Equal({" 1 1 0     3.24      180        8                         18", " 2 1-1     1.62       90                                    "}, rows.Take(2).Select(Function(l) Mid(l, 11, 6) & Mid(l, 27, 54)))
+        Assert.Equal({" 1        8", " 2        3", " 1        9", " 2        4"}, rows.Skip(2).Select(Function(l) Mid(l, 11, 2) & Mid(l, 27, 9)))
+    End Sub
+
+    <Fact>
+    Public Sub GlassAndFilmGlassHoursGetTheirColumns()
+        Dim type = System.IO.Path.Combine(Dir, "type(建物データ）", "GLH2type.txt")
+        File.Delete(type)
+        App.Forms.MDIForm1.Show()
+        App.Forms.MDIForm1.mnuFileItem_Click(App.Forms.MDIForm1.mnuFileItem(0), EventArgs.Empty)
+        OneRoom()
+        TargetRec1 = 1
+        App.Forms.frmGlass = Nothing
+        Dim g = App.Forms.frmGlass
+        g.Show()
+        g.Text1.Text = "2" : g.txt1(0).Text = "GLA1" : g.txt1(1).Text = "GLA2"
+        g.cboDayOpenTime(0).SelectedIndex = 9 : g.cboDayCloseTime(0).SelectedIndex = 19 : g.cboEndOpenTime(0).SelectedIndex = 10 : g.cboEndCloseTime(0).SelectedIndex = 13
+        g.Command1.PerformClick()
+        App.Forms.frmFilmGlass = Nothing
+        Dim m = App.Forms.frmFilmGlass
+        m.Show()
+        m.txtKazu.Text = "2" : m.txt1(0).Text = "FILM1" : m.txt1(1).Text = "FILM2"
+        m.cboHeijituOpen(1).SelectedIndex = 8 : m.cboHeijituClose(1).SelectedIndex = 18 : m.cboSyumatuOpen(1).SelectedIndex = 11 : m.cboSyumatuClose(1).SelectedIndex = 15
+        m.Command1.PerformClick()
+        Application.DoEvents()
+        Dim f = App.Forms.frmCheckYN
+        f.Show()
+        f.TextBox1.Text = "GLH2"
+        Using ui As New Ui()
+            ui.Click("いいえ", "No")
+            f.Command1.PerformClick()
+        End Using
+        Dim lines = File.ReadAllLines(type)
+        Dim Hours = Function(name As String) Mid(lines.Single(Function(l) l.StartsWith(name.PadLeft(10))).PadRight(80), 45, 36)
+        Assert.Equal({"        8       18        9       12", Space(36), Space(36), "        7       17       10       14"}, {"GLA1", "GLA2", "FILM1", "FILM2"}.Select(Hours))
+    End Sub
+
+    <Fact>
+    Public Sub DraughtHoursPickedInTheEditorsReachTheirColumns()
+        Dim type = System.IO.Path.Combine(Dir, "type(建物データ）", "SKH2type.txt")
+        File.Delete(type)
+        App.Forms.MDIForm1.Show()
+        App.Forms.MDIForm1.mnuFileItem_Click(App.Forms.MDIForm1.mnuFileItem(0), EventArgs.Empty)
+        OneRoom()
+        TargetRec1 = 1
+        Dim lists = {"Day", "End", "SatDay", "SatEnd", "SunDay", "SunEnd"}.SelectMany(Function(d) {d & "Start", d & "End"}).ToArray()
+        ' Entry 1 gets hours first + 0 .. first + 11 in the order of the lists, entry 2 none.
+        For Each ed In {New With {.f = CType(App.Forms.frmSukima2, Form), .first = 1}, New With {.f = CType(App.Forms.frmKagu, Form), .first = 12}}
+            ed.f.Show()
+            Dim boxes = Ui.All(ed.f).OfType(Of ComboBox)()
+            For k As Integer = 0 To 11
+                boxes.Single(Function(c) c.Name = "_cboSK" & lists(k) & "Time_0").SelectedIndex = ed.first + k + 1
+            Next
+            Ui.All(ed.f).Single(Function(c) c.Name = "Text1").Text = "2"
+            CType(Ui.All(ed.f).Single(Function(c) c.Name = "Command1"), Button).PerformClick()
+            Application.DoEvents()
+        Next
+        Dim f = App.Forms.frmCheckYN
+        f.Show()
+        f.TextBox1.Text = "SKH2"
+        Using ui As New Ui()
+            ui.Click("いいえ", "No")
+            f.Command1.PerformClick()
+        End Using
+        Dim rows = File.ReadAllLines(type).Where(Function(l) Mid(l, 88, 1) = ":").Select(Function(l) Mid(l, 82)).ToArray()
+        Dim hours = Function(first As Integer) String.Concat(Enumerable.Range(0, 6).Select(Function(j) RSet(CStr(first + 2 * j).PadLeft(2) & ":" & CStr(first + 2 * j + 1).PadLeft(2), 9)))
+        Dim none = String.Concat(Enumerable.Repeat(RSet("  :  ", 9), 6))
+        Assert.Equal({hours(1), none, hours(12), none}, rows)
+    End Sub
+
+    <Fact>
+    Public Sub EquipmentAndOutdoorAirHoursReachTheirRowsInTheirRoom()
+        Dim type = System.IO.Path.Combine(Dir, "type(建物データ）", "KGH2type.txt")
+        File.Delete(type)
+        App.Forms.MDIForm1.Show()
+        App.Forms.MDIForm1.mnuFileItem_Click(App.Forms.MDIForm1.mnuFileItem(0), EventArgs.Empty)
+        OneRoom()
+        For r As Integer = 1 To 11 : Module1.DataTable(r, 2) = Module1.DataTable(r, 1) : Next
+        Module1.DataTable(1, 2) = 2 : Module1.DataTable(3, 2) = "ROOM B" : MaxRec1 = 2
+        Dim hours = {9, 18, 10, 17, 11, 16, 12, 15, 13, 14, 2, 25} ' 8:17 9:16 10:15 11:14 12:13 1:24
+        TargetRec1 = 1
+        App.Forms.frmKigu = Nothing
+        Dim k = App.Forms.frmKigu
+        k.Show()
+        k.Text1.Text = "2"
+        k.txt1(0).Text = "KIGU1" : k.txt2(0).Text = "18" : k.txt1(1).Text = "KIGU2" : k.txt2(1).Text = "18"
+        Dim kc = {k.cboKDayStartTime, k.cboKDayEndTime, k.cboKEndStartTime, k.cboKEndEndTime, k.cboKSatDayStartTime, k.cboKSatDayEndTime, k.cboKSatEndStartTime, k.cboKSatEndEndTime, k.cboKSunDayStartTime, k.cboKSunDayEndTime, k.cboKSunEndStartTime, k.cboKSunEndEndTime}
+        For i As Integer = 0 To 11 : kc(i)(0).SelectedIndex = hours(i) : Next
+        k.Command1.PerformClick()
+        App.Forms.frmGaiki = Nothing
+        Dim g = App.Forms.frmGaiki
+        g.Show()
+        g.Text1.Text = "1" : g.txt1(0).Text = "GAIKI1" : g.txt2(0).Text = "19"
+        Dim gc = {g.cboGDayStartTime, g.cboGDayEndTime, g.cboGEndStartTime, g.cboGEndEndTime, g.cboGSatDayStartTime, g.cboGSatDayEndTime, g.cboGSatEndStartTime, g.cboGSatEndEndTime, g.cboGSunDayStartTime, g.cboGSunDayEndTime, g.cboGSunEndStartTime, g.cboGSunEndEndTime}
+        For i As Integer = 0 To 11 : gc(i).SelectedIndex = hours(i) : Next
+        g.Command1.PerformClick()
+        TargetRec1 = 2 ' second room: two outdoor-air entries, hours in the second only
+        App.Forms.frmGaiki = Nothing
+        g = App.Forms.frmGaiki
+        g.Show()
+        g.Text1.Text = "2" : g.txt1(0).Text = "GAIKI2A" : g.txt2(0).Text = "19" : g._txt1_1.Text = "GAIKI2B" : g._txt2_1.Text = "19"
+        gc = {g.cboGDayStartTime2, g.cboGDayEndTime2, g.cboGEndStartTime2, g.cboGEndEndTime2, g.cboGSatDayStartTime2, g.cboGSatDayEndTime2, g.cboGSatEndStartTime2, g.cboGSatEndEndTime2, g.cboGSunDayStartTime2, g.cboGSunDayEndTime2, g.cboGSunEndStartTime2, g.cboGSunEndEndTime2}
+        For i As Integer = 0 To 11 : gc(i).SelectedIndex = hours(i) : Next
+        g.Command1.PerformClick()
+        Application.DoEvents()
+        Dim f = App.Forms.frmCheckYN
+        f.Show()
+        f.TextBox1.Text = "KGH2"
+        Using ui As New Ui()
+            ui.Click("いいえ", "No")
+            f.Command1.PerformClick()
+        End Using
+        Dim lines = File.ReadAllLines(type)
+        Dim rows = lines.Where(Function(l) Mid(l, 88, 1) = ":").ToArray() ' every row with hour columns
+        Assert.Equal({"KIGU118", "KIGU218", "GAIKI119", "GAIKI2A19", "GAIKI2B19"}, rows.Select(Function(l) Left(l, 12).Trim()))
+        Dim set1 = "     8:17     9:16    10:15    11:14    12:13     1:24"
+        Dim none = String.Concat(Enumerable.Repeat("      :  ", 6))
+        Assert.Equal({set1, none, set1, none, set1}, rows.Select(Function(l) Mid(l, 82, 54)))
+        Assert.True(Array.IndexOf(lines, rows(2)) < Array.FindIndex(lines, Function(l) l.Contains("ROOM B")))
+        Assert.True(Array.FindIndex(lines, Function(l) l.Contains("ROOM B")) < Array.IndexOf(lines, rows(3)))
+    End Sub
+
+    <Fact>
+    Public Sub LightingAndOccupantHoursGetTheirColumns()
+        Dim type = System.IO.Path.Combine(Dir, "type(建物データ）", "JTH2type.txt")
+        File.Delete(type)
+        App.Forms.MDIForm1.Show()
+        App.Forms.MDIForm1.mnuFileItem_Click(App.Forms.MDIForm1.mnuFileItem(0), EventArgs.Empty)
+        OneRoom()
+        TargetRec1 = 1
+        Dim s = App.Forms.frmShomei
+        s.Show()
+        s.Text1.Text = "2"
+        For i As Integer = 0 To 1
+            s.txt1(i).Text = "LIGHT" & i + 1 : s.txt2(i).Text = "1" : s.cboShomei(i).SelectedIndex = 0 : s.txt5(i).Text = "20"
+        Next
+        s.cboSHDayOnTime(1).SelectedIndex = 9 : s.cboSHDayOffTime(1).SelectedIndex = 23 : s.cboSHEndOnTime(1).SelectedIndex = 10 : s.cboSHEndOffTime(1).SelectedIndex = 22 ' hours 8, 22, 9, 21
+        s.Command1.PerformClick()
+        Dim j = App.Forms.frmJintai1
+        j.Show()
+        j.Text1.Text = "2"
+        For i As Integer = 0 To 1
+            j.txt1(i).Text = "PEOPLE" & i + 1 : j.txt2(i).Text = "1" : j.txt5(i).Text = "0.2" : j.txt6(i).Text = "60" : j.txt7(i).Text = "50"
+        Next
+        Dim h = 1
+        For Each c In {j.cboJDayInTime, j.cboJDayOutTime, j.cboJEndInTime, j.cboJEndOutTime, j.cboJSatInTime, j.cboJSatOutTime, j.cboJSunInTime, j.cboJSunOutTime, j.cboJSatEndInTime, j.cboJSatEndOutTime, j.cboJSunEndInTime, j.cboJSunEndOutTime}
+            c(1).SelectedIndex = h + 1 : h = h + 2 ' hours 1, 3, 5 ... 23
+        Next
+        j.Command1.PerformClick()
+        Application.DoEvents()
+        Module1.DataTable(1081, 1) = "1" : Module1.DataTable(1082, 1) = "1" ' the hub's OK marks both parts entered
+        Dim f = App.Forms.frmCheckYN
+        f.Show()
+        f.TextBox1.Text = "JTH2"
+        Using ui As New Ui()
+            ui.Click("いいえ", "No")
+            f.Command1.PerformClick()
+        End Using
+        Dim lines = File.ReadAllLines(type)
+        Dim Part = Function(name As String) lines.Single(Function(l) l.StartsWith(name.PadLeft(10)))
+        Assert.Equal(Space(36), Mid(Part("LIGHT1"), 45, 36))
+        Assert.Equal("        8       22        9       21", Mid(Part("LIGHT2"), 45, 36))
+        Assert.Equal(String.Concat(Enumerable.Repeat("      :  ", 6)), Mid(Part("PEOPLE1"), 82, 54))
+        Assert.Equal("     1: 3     5: 7     9:11    13:15    17:19    21:23", Mid(Part("PEOPLE2"), 82, 54))
     End Sub
 End Class
