@@ -125,6 +125,7 @@ Public Class OutputTests
             f.Command1.PerformClick()
         End Using
         Dim rows = File.ReadAllLines(type).Where(Function(l) l.StartsWith("MADO") Or l.StartsWith("DOYO") Or l.StartsWith("NITI")).ToArray()
+        Assert.Contains(File.ReadAllLines(type), Function(l) l.StartsWith("    GLASS1 4")) ' the count is not kept in glass 1's name
         Assert.Equal({"MADO1", "MADO2", "DOYO1", "DOYO2", "NITI1", "NITI2"}, rows.Select(Function(l) Left(l, 5)))
         Assert.Equal({" 1 1 0     3.24      180        8                         18", " 2 1-1     1.62       90                                    "}, rows.Take(2).Select(Function(l) Mid(l, 11, 6) & Mid(l, 27, 54)))
         Assert.Equal({" 1        8", " 2        3", " 1        9", " 2        4"}, rows.Skip(2).Select(Function(l) Mid(l, 11, 2) & Mid(l, 27, 9)))
