@@ -522,7 +522,7 @@ Partial Module Module1
         ElseIf DataTable(4330, BCHG) = "7" Then
             '７月
             DataTableCHG(4170, BCHG) = "0123456789"
-            DataTableCHG(4170, BCHG) = RSet(DataTable(680, BCHG), Len(DataTableCHG(4170, BCHG)))
+            DataTableCHG(4170, BCHG) = RSet(DataTable(4170, BCHG), Len(DataTableCHG(4170, BCHG)))
             DataTableCHG(4171, BCHG) = "01"
             DataTableCHG(4171, BCHG) = RSet(DataTable(4171, BCHG), Len(DataTableCHG(4171, BCHG)))
 

@@ -125,9 +125,8 @@ Partial Module Module1
         ElseIf DataTable(4330, BCHG) = "2" Then
             'Ｂタイプ
             DataTableCHG(4170, BCHG) = "0123456789"
-            ' From type B on, the first column of row 1 is taken from DataTable(680, BCHG), not
-            ' from DataTable(4170, BCHG) as in type A. It is still 10 wide.
-            DataTableCHG(4170, BCHG) = RSet(DataTable(680, BCHG), Len(DataTableCHG(4170, BCHG)))
+            ' Row 1's first column is taken from DataTable(4170, BCHG) as in type A, 10 wide.
+            DataTableCHG(4170, BCHG) = RSet(DataTable(4170, BCHG), Len(DataTableCHG(4170, BCHG)))
             DataTableCHG(4171, BCHG) = "01"
             DataTableCHG(4171, BCHG) = RSet(DataTable(4171, BCHG), Len(DataTableCHG(4171, BCHG)))
             DataTableCHG(4172, BCHG) = "012345678"
@@ -194,7 +193,7 @@ Partial Module Module1
 
             ' Row 2 uses the same layout as row 1, with every cell 16 higher: 4186 is 10 wide,
             ' 4187 is 2 wide, 4188 and 4189 are 9 wide, and 4190 to 4201 hold six hour/minute
-            ' pairs. Its first column comes from its own cell, not from 680.
+            ' pairs. Its first column comes from its own cell.
             DataTableCHG(4186, BCHG) = "0123456789"
             DataTableCHG(4186, BCHG) = RSet(DataTable(4186, BCHG), Len(DataTableCHG(4186, BCHG)))
             DataTableCHG(4187, BCHG) = "01"
@@ -252,7 +251,7 @@ Partial Module Module1
             DataTableCHG(4332, BCHG) = "01"
             DataTableCHG(4332, BCHG) = RSet(DataTable(4332, BCHG), Len(DataTableCHG(4332, BCHG)))
             ' Rows are written in row order, one PrintLine each. Row 1 here is laid out exactly as
-            ' in type A, except that its first column was filled from 680.
+            ' in type A.
             PrintLine(1, _
                     DataTableCHG(4170, BCHG), TAB(11), _
                     DataTableCHG(4171, BCHG), TAB(16), _
@@ -284,9 +283,8 @@ Partial Module Module1
         ElseIf DataTable(4330, BCHG) = "3" Then
             'Ｃタイプ
             DataTableCHG(4170, BCHG) = "0123456789"
-            ' Type C fills row 1 exactly as type B does, with the first column also from
-            ' DataTable(680, BCHG).
-            DataTableCHG(4170, BCHG) = RSet(DataTable(680, BCHG), Len(DataTableCHG(4170, BCHG)))
+            ' Type C fills row 1 exactly as type B does.
+            DataTableCHG(4170, BCHG) = RSet(DataTable(4170, BCHG), Len(DataTableCHG(4170, BCHG)))
             DataTableCHG(4171, BCHG) = "01"
             DataTableCHG(4171, BCHG) = RSet(DataTable(4171, BCHG), Len(DataTableCHG(4171, BCHG)))
             DataTableCHG(4172, BCHG) = "012345678"
@@ -504,9 +502,8 @@ Partial Module Module1
         ElseIf DataTable(4330, BCHG) = "4" Then
             'Ｄタイプ
             DataTableCHG(4170, BCHG) = "0123456789"
-            ' Type D repeats type C's rows 1 to 3, with the row 1 first column from 680, and adds
-            ' a fourth row.
-            DataTableCHG(4170, BCHG) = RSet(DataTable(680, BCHG), Len(DataTableCHG(4170, BCHG)))
+            ' Type D repeats type C's rows 1 to 3 and adds a fourth row.
+            DataTableCHG(4170, BCHG) = RSet(DataTable(4170, BCHG), Len(DataTableCHG(4170, BCHG)))
             DataTableCHG(4171, BCHG) = "01"
             DataTableCHG(4171, BCHG) = RSet(DataTable(4171, BCHG), Len(DataTableCHG(4171, BCHG)))
             DataTableCHG(4172, BCHG) = "012345678"
@@ -794,9 +791,8 @@ Partial Module Module1
             'Ｅタイプ
 
             DataTableCHG(4170, BCHG) = "0123456789"
-            ' Type E repeats type D's four rows and adds a fifth. Row 1's first column again comes
-            ' from DataTable(680, BCHG).
-            DataTableCHG(4170, BCHG) = RSet(DataTable(680, BCHG), Len(DataTableCHG(4170, BCHG)))
+            ' Type E repeats type D's four rows and adds a fifth.
+            DataTableCHG(4170, BCHG) = RSet(DataTable(4170, BCHG), Len(DataTableCHG(4170, BCHG)))
             DataTableCHG(4171, BCHG) = "01"
             DataTableCHG(4171, BCHG) = RSet(DataTable(4171, BCHG), Len(DataTableCHG(4171, BCHG)))
             DataTableCHG(4172, BCHG) = "012345678"

@@ -17,7 +17,7 @@ Partial Module Module1
 		Dim wrk As String
         ' Only when this flag equals "8" is anything formatted or written. Any other value leaves
         ' DataTableCHG untouched and adds no lines to the file.
-        If DataTable(1099, BCHG) = "8" Then
+        If DataTable(4330, BCHG) = "8" Then
             ' This pattern is used throughout. A literal is stored only so that Len can read its
             ' width, and the padded value replaces it at once. "0123456789" means 10 wide,
             ' "012345678" means 9 wide and "01" means 2 wide. Changing a literal changes that
@@ -25,9 +25,8 @@ Partial Module Module1
             DataTableCHG(4170, BCHG) = "0123456789"
             ' RSet right-aligns with leading spaces, so "42" becomes "        42" at width 10. A
             ' longer value is cut to its leftmost characters, so a 12-character value loses its
-            ' last 2. This first field of row one is read from DataTable index 680. In the later
-            ' rows, the first field comes from the same index as its target.
-            DataTableCHG(4170, BCHG) = RSet(DataTable(680, BCHG), Len(DataTableCHG(4170, BCHG)))
+            ' last 2. Each row's first field comes from the same index as its target.
+            DataTableCHG(4170, BCHG) = RSet(DataTable(4170, BCHG), Len(DataTableCHG(4170, BCHG)))
             DataTableCHG(4171, BCHG) = "01"
             DataTableCHG(4171, BCHG) = RSet(DataTable(4171, BCHG), Len(DataTableCHG(4171, BCHG)))
             DataTableCHG(4172, BCHG) = "012345678"

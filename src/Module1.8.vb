@@ -8,22 +8,19 @@ Partial Module Module1
     ''' at the same index. Nothing is read back from DataTable after formatting.
     ''' </summary>
     Public Sub TypeSukima3Hozon15D()
-        ' Holds the most recent joined pair. After the sixth pair of each row it is also copied
-        ' into that row's slot in the 4331 to 4340 range, so each pair must be built in order
-        ' before that copy.
+        ' Holds the most recent joined pair. Each pair rebuilds it before it is read.
         Dim Str6 As String
         ' The string comparison is exact, so "010" or " 10" does not match. Any other type code
         ' leaves DataTableCHG unchanged and writes nothing to the file.
-        If DataTable(1099, BCHG) = "10" Then
+        If DataTable(4330, BCHG) = "10" Then
             ' This literal is never printed. It only sets the width for the Len call on the next
             ' line: 10 characters here, 2 for "01" and 9 for "012345678". Changing a literal
             ' changes the column width.
             DataTableCHG(4170, BCHG) = "0123456789"
             ' RSet pads on the left to the template width and keeps only the leftmost characters
             ' of a longer value. For example, "1234" becomes six spaces then "1234", and a
-            ' 12-character value loses its last two characters. The first row's identifier is read
-            ' from index 680, while every other field reads the same index it writes.
-            DataTableCHG(4170, BCHG) = RSet(DataTable(680, BCHG), Len(DataTableCHG(4170, BCHG)))
+            ' 12-character value loses its last two characters. Every field reads the same index it writes.
+            DataTableCHG(4170, BCHG) = RSet(DataTable(4170, BCHG), Len(DataTableCHG(4170, BCHG)))
 
             ' Each row uses a block of 16 indices starting at a base: base 4170 here, then 4186,
             ' 4202 and so on up to 4314. Base holds the 10-character identifier, base+1 a
@@ -121,17 +118,14 @@ Partial Module Module1
             DataTableCHG(4185, BCHG) = "01"
             DataTableCHG(4185, BCHG) = RSet(DataTable(4185, BCHG), Len(DataTableCHG(4185, BCHG)))
 
-            ' This is the sixth and last pair of the row, so the Str6 built here is also the value
-            ' copied into 4331 below.
+            ' This is the sixth and last pair of the row.
             Str6 = DataTableCHG(4184, BCHG) & ":" & DataTableCHG(4185, BCHG)
             DataTableCHG(4184, BCHG) = "012345678"
             DataTableCHG(4184, BCHG) = RSet(Str6, Len(DataTableCHG(4184, BCHG)))
 
-            ' Str6 still holds the sixth pair (4184 and 4185), so 4331 receives the same
-            ' 9-character text as 4184. Moving or reordering the pair blocks above changes what
-            ' lands here.
-            DataTableCHG(4331, BCHG) = "012345678"
-            DataTableCHG(4331, BCHG) = RSet(Str6, Len(DataTableCHG(4331, BCHG)))
+            ' 4331 is the first row's partner room (frmKagu's txt3), 2 wide as in the other counts.
+            DataTableCHG(4331, BCHG) = "01"
+            DataTableCHG(4331, BCHG) = RSet(DataTable(4331, BCHG), Len(DataTableCHG(4331, BCHG)))
 
             ' Second row, base 4186. It has the same layout as the first row but reads its
             ' identifier from its own index, and its pairs sit at 4190 to 4201.
@@ -207,12 +201,11 @@ Partial Module Module1
             DataTableCHG(4200, BCHG) = "012345678"
             DataTableCHG(4200, BCHG) = RSet(Str6, Len(DataTableCHG(4200, BCHG)))
 
-            ' Copies the second row's sixth pair (4200 and 4201) into 4332. This must follow that
-            ' pair's join and come before the third row resets Str6.
-            DataTableCHG(4332, BCHG) = "012345678"
-            DataTableCHG(4332, BCHG) = RSet(Str6, Len(DataTableCHG(4332, BCHG)))
+            ' The second row's partner room, 4332.
+            DataTableCHG(4332, BCHG) = "01"
+            DataTableCHG(4332, BCHG) = RSet(DataTable(4332, BCHG), Len(DataTableCHG(4332, BCHG)))
 
-            ' Third row, base 4202. Its pairs are 4206 to 4217, and its sixth pair feeds 4333.
+            ' Third row, base 4202. Its pairs are 4206 to 4217.
             DataTableCHG(4202, BCHG) = "0123456789"
             DataTableCHG(4202, BCHG) = RSet(DataTable(4202, BCHG), Len(DataTableCHG(4202, BCHG)))
 
@@ -285,11 +278,11 @@ Partial Module Module1
             DataTableCHG(4216, BCHG) = "012345678"
             DataTableCHG(4216, BCHG) = RSet(Str6, Len(DataTableCHG(4216, BCHG)))
 
-            ' Copies the third row's sixth pair (4216 and 4217) into 4333.
-            DataTableCHG(4333, BCHG) = "012345678"
-            DataTableCHG(4333, BCHG) = RSet(Str6, Len(DataTableCHG(4333, BCHG)))
+            ' The third row's partner room, 4333.
+            DataTableCHG(4333, BCHG) = "01"
+            DataTableCHG(4333, BCHG) = RSet(DataTable(4333, BCHG), Len(DataTableCHG(4333, BCHG)))
 
-            ' Fourth row, base 4218. Its pairs are 4222 to 4233, and its sixth pair feeds 4334.
+            ' Fourth row, base 4218. Its pairs are 4222 to 4233.
             DataTableCHG(4218, BCHG) = "0123456789"
             DataTableCHG(4218, BCHG) = RSet(DataTable(4218, BCHG), Len(DataTableCHG(4218, BCHG)))
 
@@ -362,11 +355,11 @@ Partial Module Module1
             DataTableCHG(4232, BCHG) = "012345678"
             DataTableCHG(4232, BCHG) = RSet(Str6, Len(DataTableCHG(4232, BCHG)))
 
-            ' Copies the fourth row's sixth pair (4232 and 4233) into 4334.
-            DataTableCHG(4334, BCHG) = "012345678"
-            DataTableCHG(4334, BCHG) = RSet(Str6, Len(DataTableCHG(4334, BCHG)))
+            ' The fourth row's partner room, 4334.
+            DataTableCHG(4334, BCHG) = "01"
+            DataTableCHG(4334, BCHG) = RSet(DataTable(4334, BCHG), Len(DataTableCHG(4334, BCHG)))
 
-            ' Fifth row, base 4234. Its pairs are 4238 to 4249, and its sixth pair feeds 4335.
+            ' Fifth row, base 4234. Its pairs are 4238 to 4249.
             DataTableCHG(4234, BCHG) = "0123456789"
             DataTableCHG(4234, BCHG) = RSet(DataTable(4234, BCHG), Len(DataTableCHG(4234, BCHG)))
 
@@ -439,11 +432,11 @@ Partial Module Module1
             DataTableCHG(4248, BCHG) = "012345678"
             DataTableCHG(4248, BCHG) = RSet(Str6, Len(DataTableCHG(4248, BCHG)))
 
-            ' Copies the fifth row's sixth pair (4248 and 4249) into 4335.
-            DataTableCHG(4335, BCHG) = "012345678"
-            DataTableCHG(4335, BCHG) = RSet(Str6, Len(DataTableCHG(4335, BCHG)))
+            ' The fifth row's partner room, 4335.
+            DataTableCHG(4335, BCHG) = "01"
+            DataTableCHG(4335, BCHG) = RSet(DataTable(4335, BCHG), Len(DataTableCHG(4335, BCHG)))
 
-            ' Sixth row, base 4250. Its pairs are 4254 to 4265, and its sixth pair feeds 4336.
+            ' Sixth row, base 4250. Its pairs are 4254 to 4265.
             DataTableCHG(4250, BCHG) = "0123456789"
             DataTableCHG(4250, BCHG) = RSet(DataTable(4250, BCHG), Len(DataTableCHG(4250, BCHG)))
 
@@ -516,11 +509,11 @@ Partial Module Module1
             DataTableCHG(4264, BCHG) = "012345678"
             DataTableCHG(4264, BCHG) = RSet(Str6, Len(DataTableCHG(4264, BCHG)))
 
-            ' Copies the sixth row's sixth pair (4264 and 4265) into 4336.
-            DataTableCHG(4336, BCHG) = "012345678"
-            DataTableCHG(4336, BCHG) = RSet(Str6, Len(DataTableCHG(4336, BCHG)))
+            ' The sixth row's partner room, 4336.
+            DataTableCHG(4336, BCHG) = "01"
+            DataTableCHG(4336, BCHG) = RSet(DataTable(4336, BCHG), Len(DataTableCHG(4336, BCHG)))
 
-            ' Seventh row, base 4266. Its pairs are 4270 to 4281, and its sixth pair feeds 4337.
+            ' Seventh row, base 4266. Its pairs are 4270 to 4281.
             DataTableCHG(4266, BCHG) = "0123456789"
             DataTableCHG(4266, BCHG) = RSet(DataTable(4266, BCHG), Len(DataTableCHG(4266, BCHG)))
 
@@ -593,11 +586,11 @@ Partial Module Module1
             DataTableCHG(4280, BCHG) = "012345678"
             DataTableCHG(4280, BCHG) = RSet(Str6, Len(DataTableCHG(4280, BCHG)))
 
-            ' Copies the seventh row's sixth pair (4280 and 4281) into 4337.
-            DataTableCHG(4337, BCHG) = "012345678"
-            DataTableCHG(4337, BCHG) = RSet(Str6, Len(DataTableCHG(4337, BCHG)))
+            ' The seventh row's partner room, 4337.
+            DataTableCHG(4337, BCHG) = "01"
+            DataTableCHG(4337, BCHG) = RSet(DataTable(4337, BCHG), Len(DataTableCHG(4337, BCHG)))
 
-            ' Eighth row, base 4282. Its pairs are 4286 to 4297, and its sixth pair feeds 4338.
+            ' Eighth row, base 4282. Its pairs are 4286 to 4297.
             DataTableCHG(4282, BCHG) = "0123456789"
             DataTableCHG(4282, BCHG) = RSet(DataTable(4282, BCHG), Len(DataTableCHG(4282, BCHG)))
 
@@ -670,11 +663,11 @@ Partial Module Module1
             DataTableCHG(4296, BCHG) = "012345678"
             DataTableCHG(4296, BCHG) = RSet(Str6, Len(DataTableCHG(4296, BCHG)))
 
-            ' Copies the eighth row's sixth pair (4296 and 4297) into 4338.
-            DataTableCHG(4338, BCHG) = "012345678"
-            DataTableCHG(4338, BCHG) = RSet(Str6, Len(DataTableCHG(4338, BCHG)))
+            ' The eighth row's partner room, 4338.
+            DataTableCHG(4338, BCHG) = "01"
+            DataTableCHG(4338, BCHG) = RSet(DataTable(4338, BCHG), Len(DataTableCHG(4338, BCHG)))
 
-            ' Ninth row, base 4298. Its pairs are 4302 to 4313, and its sixth pair feeds 4339.
+            ' Ninth row, base 4298. Its pairs are 4302 to 4313.
             DataTableCHG(4298, BCHG) = "0123456789"
             DataTableCHG(4298, BCHG) = RSet(DataTable(4298, BCHG), Len(DataTableCHG(4298, BCHG)))
 
@@ -747,12 +740,11 @@ Partial Module Module1
             DataTableCHG(4312, BCHG) = "012345678"
             DataTableCHG(4312, BCHG) = RSet(Str6, Len(DataTableCHG(4312, BCHG)))
 
-            ' Copies the ninth row's sixth pair (4312 and 4313) into 4339.
-            DataTableCHG(4339, BCHG) = "012345678"
-            DataTableCHG(4339, BCHG) = RSet(Str6, Len(DataTableCHG(4339, BCHG)))
+            ' The ninth row's partner room, 4339.
+            DataTableCHG(4339, BCHG) = "01"
+            DataTableCHG(4339, BCHG) = RSet(DataTable(4339, BCHG), Len(DataTableCHG(4339, BCHG)))
 
-            ' Tenth and last row, base 4314. Its pairs are 4318 to 4329, and its sixth pair feeds
-            ' 4340. Index 4330 is not used by this routine.
+            ' Tenth and last row, base 4314. Its pairs are 4318 to 4329.
             DataTableCHG(4314, BCHG) = "0123456789"
             DataTableCHG(4314, BCHG) = RSet(DataTable(4314, BCHG), Len(DataTableCHG(4314, BCHG)))
 
@@ -825,10 +817,10 @@ Partial Module Module1
             DataTableCHG(4328, BCHG) = "012345678"
             DataTableCHG(4328, BCHG) = RSet(Str6, Len(DataTableCHG(4328, BCHG)))
 
-            ' Copies the tenth row's sixth pair (4328 and 4329) into 4340. This is the last
-            ' formatting step before any output is written.
-            DataTableCHG(4340, BCHG) = "012345678"
-            DataTableCHG(4340, BCHG) = RSet(Str6, Len(DataTableCHG(4340, BCHG)))
+            ' The tenth row's partner room, 4340. This is the last formatting step before any
+            ' output is written.
+            DataTableCHG(4340, BCHG) = "01"
+            DataTableCHG(4340, BCHG) = RSet(DataTable(4340, BCHG), Len(DataTableCHG(4340, BCHG)))
 
             ' File number 1 must already be open for output, or PrintLine raises a runtime error.
             ' All ten rows are formatted before the first line is written, so a failure in

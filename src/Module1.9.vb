@@ -8,7 +8,7 @@ Partial Module Module1
 
         ' Only the value "9" produces output. For any other value nothing is formatted and no line
         ' reaches the file for this record.
-        If DataTable(1099, BCHG) = "9" Then
+        If DataTable(4330, BCHG) = "9" Then
             ' Every field uses the same two steps. A literal is stored first only so that Len of
             ' it fixes the width, 10 here. RSet then replaces it entirely, so the literal's digits
             ' never appear in the output. Keep the literal and the RSet together, or the width
@@ -17,7 +17,7 @@ Partial Module Module1
             ' RSet always returns exactly the target width. It adds leading spaces to short values
             ' and keeps only the leftmost characters of long ones. So "AB" becomes 8 spaces plus
             ' "AB", and a 12-character value loses its last 2 characters.
-            DataTableCHG(4170, BCHG) = RSet(CStr(DataTable(680, BCHG)), Len(DataTableCHG(4170, BCHG))) 'NO1永久 パスNO
+            DataTableCHG(4170, BCHG) = RSet(CStr(DataTable(4170, BCHG)), Len(DataTableCHG(4170, BCHG))) 'NO1永久 パスNO
             ' Width 2, so a 3-character value is cut to its first 2 characters.
             DataTableCHG(4171, BCHG) = "01"
             DataTableCHG(4171, BCHG) = RSet(CStr(DataTable(4171, BCHG)), Len(DataTableCHG(4171, BCHG))) 'NO2永久 機械名称

@@ -127,7 +127,6 @@ Partial Friend Class frmCheckYN
                         TypeSukima3Hozon15B()
                         TypeSukima3Hozon15C()
                         TypeSukima3Hozon15D()
-                        Hozon15A()
                         Hozon16()
                         If DataTable(1082, BCHG) = "0" Then
                         Else

@@ -198,6 +198,42 @@ Public Class OutputTests
     End Sub
 
     <Fact>
+    Public Sub RoomToRoomAirAndDraughtsAreWrittenOnceUnderTheirNamesInTheirRoom()
+        Dim type = System.IO.Path.Combine(Dir, "type(建物データ）", "RAIRtype.txt")
+        File.Delete(type)
+        App.Forms.MDIForm1.Show()
+        App.Forms.MDIForm1.mnuFileItem_Click(App.Forms.MDIForm1.mnuFileItem(0), EventArgs.Empty)
+        OneRoom()
+        For r As Integer = 1 To 11 : Module1.DataTable(r, 2) = Module1.DataTable(r, 1) : Module1.DataTable(r, 3) = Module1.DataTable(r, 1) : Next
+        Module1.DataTable(1, 2) = 2 : Module1.DataTable(3, 2) = "ROOM B" : Module1.DataTable(1, 3) = 3 : Module1.DataTable(3, 3) = "ROOM C" : MaxRec1 = 3
+        ' Room 1: draughts SA1-SA8 beside room-to-room air RA1, RA2; room 2: SB1 beside RB1-RB8; room 3: SC1-SC9 beside RC1-RC10.
+        Dim expected As New List(Of String)
+        For Each room In {New With {.rec = 1, .ends = "A", .gaps = 8, .air = 2}, New With {.rec = 2, .ends = "B", .gaps = 1, .air = 8}, New With {.rec = 3, .ends = "C", .gaps = 9, .air = 10}}
+            TargetRec1 = room.rec
+            For Each ed In {New With {.f = CType(App.Forms.frmSukima2, Form), .name = "S", .n = room.gaps}, New With {.f = CType(App.Forms.frmKagu, Form), .name = "R", .n = room.air}}
+                ed.f.Show()
+                For k As Integer = 1 To ed.n
+                    Ui.All(ed.f).Single(Function(c) c.Name = "_txt1_" & (k - 1)).Text = ed.name & room.ends & k
+                    expected.Add(ed.name & room.ends & k)
+                Next
+                Ui.All(ed.f).Single(Function(c) c.Name = "Text1").Text = CStr(ed.n)
+                CType(Ui.All(ed.f).Single(Function(c) c.Name = "Command1"), Button).PerformClick()
+                Application.DoEvents()
+            Next
+        Next
+        Dim f = App.Forms.frmCheckYN
+        f.Show()
+        f.TextBox1.Text = "RAIR"
+        Using ui As New Ui()
+            ui.Click("いいえ", "No")
+            f.Command1.PerformClick()
+        End Using
+        Dim rows = File.ReadAllLines(type).Where(Function(l) Trim(Left(l, 10)) Like "[SR][ABC]#*").ToList()
+        Assert.Equal(expected, rows.Select(Function(l) Trim(Left(l, 10))).ToList())
+        Assert.All(rows, Sub(l) Assert.Equal(":", Mid(l, 88, 1))) ' each row keeps its hours on its own line
+    End Sub
+
+    <Fact>
     Public Sub EquipmentAndOutdoorAirHoursReachTheirRowsInTheirRoom()
         Dim type = System.IO.Path.Combine(Dir, "type(建物データ）", "KGH2type.txt")
         File.Delete(type)
