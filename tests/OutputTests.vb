@@ -49,13 +49,48 @@ Public Class OutputTests
         For k As Integer = 0 To 10 : Module1.DataTable(316 + k, 1) = v(k) : Next
     End Sub
 
+    ''' <summary>A new building (ファイル 新規作成) of OneRoom and, for rooms 2 on, copies of it named ROOM B, ROOM C ….</summary>
+    Private Shared Sub NewBuilding(rooms As Integer)
+        App.Forms.MDIForm1.Show()
+        App.Forms.MDIForm1.mnuFileItem_Click(App.Forms.MDIForm1.mnuFileItem(0), EventArgs.Empty) ' 新規作成: no data of an earlier test is left
+        OneRoom()
+        For n As Integer = 2 To rooms
+            For r As Integer = 1 To 11 : Module1.DataTable(r, n) = Module1.DataTable(r, 1) : Next
+            Module1.DataTable(1, n) = n : Module1.DataTable(3, n) = "ROOM " & Chr(64 + n)
+        Next
+        MaxRec1 = rooms
+    End Sub
+
+    ''' <summary>チェック・保存 under a new name, answering いいえ to the question that follows; the lines of its type.txt.</summary>
+    Private Shared Function Save(name As String) As String()
+        Dim type = System.IO.Path.Combine(Dir, "type(建物データ）", name & "type.txt")
+        File.Delete(type)
+        Dim f = App.Forms.frmCheckYN
+        f.Show()
+        f.TextBox1.Text = name
+        Using ui As New Ui()
+            ui.Click("いいえ", "No")
+            f.Command1.PerformClick()
+        End Using
+        Return File.ReadAllLines(type)
+    End Function
+
+    ''' <summary>A part editor's data count typed in Text1, then its 入力終了 (Command1).</summary>
+    Private Shared Sub Entered(f As Form, count As Integer)
+        Box(f, "Text1").Text = CStr(count)
+        CType(Box(f, "Command1"), Button).PerformClick()
+        Application.DoEvents()
+    End Sub
+
+    Private Shared Function Box(f As Form, name As String) As Control
+        Return Ui.All(f).Single(Function(c) c.Name = name)
+    End Function
+
     <Fact>
     Public Sub OneRoomIsWrittenReadBackAndGetsTokyoWeather()
         Dim type = System.IO.Path.Combine(Dir, "type(建物データ）", "H10Ttype.txt")
         File.Delete(type)
-        App.Forms.MDIForm1.Show()
-        App.Forms.MDIForm1.mnuFileItem_Click(App.Forms.MDIForm1.mnuFileItem(0), EventArgs.Empty) ' 新規作成: no data of an earlier test is left
-        OneRoom()
+        NewBuilding(1)
         Dim f = App.Forms.frmCheckYN
         f.Show()
         f.TextBox1.Text = "H10T"
@@ -98,11 +133,7 @@ Public Class OutputTests
 
     <Fact>
     Public Sub WindowsEnteredInTheRoomGetTheirRows()
-        Dim type = System.IO.Path.Combine(Dir, "type(建物データ）", "WIN2type.txt")
-        File.Delete(type)
-        App.Forms.MDIForm1.Show()
-        App.Forms.MDIForm1.mnuFileItem_Click(App.Forms.MDIForm1.mnuFileItem(0), EventArgs.Empty)
-        OneRoom()
+        NewBuilding(1)
         Kaikobu.Kmaxrec = 1 : Kaikobu.KPSD(1, 1) = "南窓"
         TargetRec1 = 1
         App.Forms.frmKaiko = Nothing
@@ -117,15 +148,9 @@ Public Class OutputTests
         k.cboKage(0).SelectedIndex = 0 : k.cboDayOpenTime(0).SelectedIndex = 9 : k.cboEndCloseTime(0).SelectedIndex = 19
         k.Command1.PerformClick()
         Application.DoEvents()
-        Dim f = App.Forms.frmCheckYN
-        f.Show()
-        f.TextBox1.Text = "WIN2"
-        Using ui As New Ui()
-            ui.Click("いいえ", "No")
-            f.Command1.PerformClick()
-        End Using
-        Dim rows = File.ReadAllLines(type).Where(Function(l) l.StartsWith("MADO") Or l.StartsWith("DOYO") Or l.StartsWith("NITI")).ToArray()
-        Assert.Contains(File.ReadAllLines(type), Function(l) l.StartsWith("    GLASS1 4")) ' the count is not kept in glass 1's name
+        Dim lines = Save("WIN2")
+        Dim rows = lines.Where(Function(l) l.StartsWith("MADO") Or l.StartsWith("DOYO") Or l.StartsWith("NITI")).ToArray()
+        Assert.Contains(lines, Function(l) l.StartsWith("    GLASS1 4")) ' the count is not kept in glass 1's name
         Assert.Equal({"MADO1", "MADO2", "DOYO1", "DOYO2", "NITI1", "NITI2"}, rows.Select(Function(l) Left(l, 5)))
         Assert.Equal({" 1 1 0     3.24      180        8                         18", " 2 1-1     1.62       90                                    "}, rows.Take(2).Select(Function(l) Mid(l, 11, 6) & Mid(l, 27, 54)))
         Assert.Equal({" 1        8", " 2        3", " 1        9", " 2        4"}, rows.Skip(2).Select(Function(l) Mid(l, 11, 2) & Mid(l, 27, 9)))
@@ -133,11 +158,7 @@ Public Class OutputTests
 
     <Fact>
     Public Sub GlassAndFilmGlassHoursGetTheirColumns()
-        Dim type = System.IO.Path.Combine(Dir, "type(建物データ）", "GLH2type.txt")
-        File.Delete(type)
-        App.Forms.MDIForm1.Show()
-        App.Forms.MDIForm1.mnuFileItem_Click(App.Forms.MDIForm1.mnuFileItem(0), EventArgs.Empty)
-        OneRoom()
+        NewBuilding(1)
         TargetRec1 = 1
         App.Forms.frmGlass = Nothing
         Dim g = App.Forms.frmGlass
@@ -152,46 +173,26 @@ Public Class OutputTests
         m.cboHeijituOpen(1).SelectedIndex = 8 : m.cboHeijituClose(1).SelectedIndex = 18 : m.cboSyumatuOpen(1).SelectedIndex = 11 : m.cboSyumatuClose(1).SelectedIndex = 15
         m.Command1.PerformClick()
         Application.DoEvents()
-        Dim f = App.Forms.frmCheckYN
-        f.Show()
-        f.TextBox1.Text = "GLH2"
-        Using ui As New Ui()
-            ui.Click("いいえ", "No")
-            f.Command1.PerformClick()
-        End Using
-        Dim lines = File.ReadAllLines(type)
+        Dim lines = Save("GLH2")
         Dim Hours = Function(name As String) Mid(lines.Single(Function(l) l.StartsWith(name.PadLeft(10))).PadRight(80), 45, 36)
         Assert.Equal({"        8       18        9       12", Space(36), Space(36), "        7       17       10       14"}, {"GLA1", "GLA2", "FILM1", "FILM2"}.Select(Hours))
     End Sub
 
     <Fact>
     Public Sub DraughtHoursPickedInTheEditorsReachTheirColumns()
-        Dim type = System.IO.Path.Combine(Dir, "type(建物データ）", "SKH2type.txt")
-        File.Delete(type)
-        App.Forms.MDIForm1.Show()
-        App.Forms.MDIForm1.mnuFileItem_Click(App.Forms.MDIForm1.mnuFileItem(0), EventArgs.Empty)
-        OneRoom()
+        NewBuilding(1)
         TargetRec1 = 1
         Dim lists = {"Day", "End", "SatDay", "SatEnd", "SunDay", "SunEnd"}.SelectMany(Function(d) {d & "Start", d & "End"}).ToArray()
         ' Entry 1 gets hours first + 0 .. first + 11 in the order of the lists, entry 2 none.
         For Each ed In {New With {.f = CType(App.Forms.frmSukima2, Form), .first = 1}, New With {.f = CType(App.Forms.frmKagu, Form), .first = 12}}
             ed.f.Show()
-            Dim boxes = Ui.All(ed.f).OfType(Of ComboBox)()
             For k As Integer = 0 To 11
-                boxes.Single(Function(c) c.Name = "_cboSK" & lists(k) & "Time_0").SelectedIndex = ed.first + k + 1
+                CType(Box(ed.f, "_cboSK" & lists(k) & "Time_0"), ComboBox).SelectedIndex = ed.first + k + 1
             Next
-            Ui.All(ed.f).Single(Function(c) c.Name = "Text1").Text = "2"
-            CType(Ui.All(ed.f).Single(Function(c) c.Name = "Command1"), Button).PerformClick()
-            Application.DoEvents()
+            Entered(ed.f, 2)
         Next
-        Dim f = App.Forms.frmCheckYN
-        f.Show()
-        f.TextBox1.Text = "SKH2"
-        Using ui As New Ui()
-            ui.Click("いいえ", "No")
-            f.Command1.PerformClick()
-        End Using
-        Dim rows = File.ReadAllLines(type).Where(Function(l) Mid(l, 88, 1) = ":").Select(Function(l) Mid(l, 82)).ToArray()
+        Dim lines = Save("SKH2")
+        Dim rows = lines.Where(Function(l) Mid(l, 88, 1) = ":").Select(Function(l) Mid(l, 82)).ToArray()
         Dim hours = Function(first As Integer) String.Concat(Enumerable.Range(0, 6).Select(Function(j) RSet(CStr(first + 2 * j).PadLeft(2) & ":" & CStr(first + 2 * j + 1).PadLeft(2), 9)))
         Dim none = String.Concat(Enumerable.Repeat(RSet("  :  ", 9), 6))
         Assert.Equal({hours(1), none, hours(12), none}, rows)
@@ -199,13 +200,7 @@ Public Class OutputTests
 
     <Fact>
     Public Sub RoomToRoomAirAndDraughtsAreWrittenOnceUnderTheirNamesInTheirRoom()
-        Dim type = System.IO.Path.Combine(Dir, "type(建物データ）", "RAIRtype.txt")
-        File.Delete(type)
-        App.Forms.MDIForm1.Show()
-        App.Forms.MDIForm1.mnuFileItem_Click(App.Forms.MDIForm1.mnuFileItem(0), EventArgs.Empty)
-        OneRoom()
-        For r As Integer = 1 To 11 : Module1.DataTable(r, 2) = Module1.DataTable(r, 1) : Module1.DataTable(r, 3) = Module1.DataTable(r, 1) : Next
-        Module1.DataTable(1, 2) = 2 : Module1.DataTable(3, 2) = "ROOM B" : Module1.DataTable(1, 3) = 3 : Module1.DataTable(3, 3) = "ROOM C" : MaxRec1 = 3
+        NewBuilding(3)
         ' Room 1: draughts SA1-SA8 beside room-to-room air RA1, RA2; room 2: SB1 beside RB1-RB8; room 3: SC1-SC9 beside RC1-RC10.
         Dim expected As New List(Of String)
         For Each room In {New With {.rec = 1, .ends = "A", .gaps = 8, .air = 2}, New With {.rec = 2, .ends = "B", .gaps = 1, .air = 8}, New With {.rec = 3, .ends = "C", .gaps = 9, .air = 10}}
@@ -213,35 +208,21 @@ Public Class OutputTests
             For Each ed In {New With {.f = CType(App.Forms.frmSukima2, Form), .name = "S", .n = room.gaps}, New With {.f = CType(App.Forms.frmKagu, Form), .name = "R", .n = room.air}}
                 ed.f.Show()
                 For k As Integer = 1 To ed.n
-                    Ui.All(ed.f).Single(Function(c) c.Name = "_txt1_" & (k - 1)).Text = ed.name & room.ends & k
+                    Box(ed.f, "_txt1_" & (k - 1)).Text = ed.name & room.ends & k
                     expected.Add(ed.name & room.ends & k)
                 Next
-                Ui.All(ed.f).Single(Function(c) c.Name = "Text1").Text = CStr(ed.n)
-                CType(Ui.All(ed.f).Single(Function(c) c.Name = "Command1"), Button).PerformClick()
-                Application.DoEvents()
+                Entered(ed.f, ed.n)
             Next
         Next
-        Dim f = App.Forms.frmCheckYN
-        f.Show()
-        f.TextBox1.Text = "RAIR"
-        Using ui As New Ui()
-            ui.Click("いいえ", "No")
-            f.Command1.PerformClick()
-        End Using
-        Dim rows = File.ReadAllLines(type).Where(Function(l) Trim(Left(l, 10)) Like "[SR][ABC]#*").ToList()
+        Dim lines = Save("RAIR")
+        Dim rows = lines.Where(Function(l) Trim(Left(l, 10)) Like "[SR][ABC]#*").ToList()
         Assert.Equal(expected, rows.Select(Function(l) Trim(Left(l, 10))).ToList())
         Assert.All(rows, Sub(l) Assert.Equal(":", Mid(l, 88, 1))) ' each row keeps its hours on its own line
     End Sub
 
     <Fact>
     Public Sub EquipmentAndOutdoorAirHoursReachTheirRowsInTheirRoom()
-        Dim type = System.IO.Path.Combine(Dir, "type(建物データ）", "KGH2type.txt")
-        File.Delete(type)
-        App.Forms.MDIForm1.Show()
-        App.Forms.MDIForm1.mnuFileItem_Click(App.Forms.MDIForm1.mnuFileItem(0), EventArgs.Empty)
-        OneRoom()
-        For r As Integer = 1 To 11 : Module1.DataTable(r, 2) = Module1.DataTable(r, 1) : Next
-        Module1.DataTable(1, 2) = 2 : Module1.DataTable(3, 2) = "ROOM B" : MaxRec1 = 2
+        NewBuilding(2)
         Dim hours = {9, 18, 10, 17, 11, 16, 12, 15, 13, 14, 2, 25} ' 8:17 9:16 10:15 11:14 12:13 1:24
         TargetRec1 = 1
         App.Forms.frmKigu = Nothing
@@ -268,14 +249,7 @@ Public Class OutputTests
         For i As Integer = 0 To 11 : gc(i).SelectedIndex = hours(i) : Next
         g.Command1.PerformClick()
         Application.DoEvents()
-        Dim f = App.Forms.frmCheckYN
-        f.Show()
-        f.TextBox1.Text = "KGH2"
-        Using ui As New Ui()
-            ui.Click("いいえ", "No")
-            f.Command1.PerformClick()
-        End Using
-        Dim lines = File.ReadAllLines(type)
+        Dim lines = Save("KGH2")
         Dim rows = lines.Where(Function(l) Mid(l, 88, 1) = ":").ToArray() ' every row with hour columns
         Assert.Equal({"KIGU118", "KIGU218", "GAIKI119", "GAIKI2A19", "GAIKI2B19"}, rows.Select(Function(l) Left(l, 12).Trim()))
         Dim set1 = "     8:17     9:16    10:15    11:14    12:13     1:24"
@@ -287,11 +261,7 @@ Public Class OutputTests
 
     <Fact>
     Public Sub LightingAndOccupantHoursGetTheirColumns()
-        Dim type = System.IO.Path.Combine(Dir, "type(建物データ）", "JTH2type.txt")
-        File.Delete(type)
-        App.Forms.MDIForm1.Show()
-        App.Forms.MDIForm1.mnuFileItem_Click(App.Forms.MDIForm1.mnuFileItem(0), EventArgs.Empty)
-        OneRoom()
+        NewBuilding(1)
         TargetRec1 = 1
         Dim s = App.Forms.frmShomei
         s.Show()
@@ -314,14 +284,7 @@ Public Class OutputTests
         j.Command1.PerformClick()
         Application.DoEvents()
         Module1.DataTable(1081, 1) = "1" : Module1.DataTable(1082, 1) = "1" ' the hub's OK marks both parts entered
-        Dim f = App.Forms.frmCheckYN
-        f.Show()
-        f.TextBox1.Text = "JTH2"
-        Using ui As New Ui()
-            ui.Click("いいえ", "No")
-            f.Command1.PerformClick()
-        End Using
-        Dim lines = File.ReadAllLines(type)
+        Dim lines = Save("JTH2")
         Dim Part = Function(name As String) lines.Single(Function(l) l.StartsWith(name.PadLeft(10)))
         Assert.Equal(Space(36), Mid(Part("LIGHT1"), 45, 36))
         Assert.Equal("        8       22        9       21", Mid(Part("LIGHT2"), 45, 36))
