@@ -384,7 +384,7 @@ Partial Friend Class frmKaikoubu
             ' filled keeps the color it had before.
             If KPSD(107, KTargetRec) = "" Then
 
-                txtGaiki.Text = 0.053
+                txtGaiki.Text = 0.052
                 txtGaiki.ForeColor = System.Drawing.ColorTranslator.FromOle(&HFF)
             Else
                 txtGaiki.Text = KPSD(107, KTargetRec)
