@@ -34,8 +34,8 @@ Partial Friend Class Form4
 		
 		'内側熱伝達率が入力されてない場合には処理を中断して注意メッセージを表示する
 		If txtNetudentatu.Text = "" Then
-			' A count of 0, 9 or more, or non-numeric text matches no case below, so no
-			' per-layer completeness check runs and the record is stored anyway.
+			' A count of 0, 9 or more, or non-numeric text matches no numbered case below
+			' and is rejected by the Case Else branch.
 			MsgBox("内側熱伝達率を入力してください。", MsgBoxStyle.Critical + MsgBoxStyle.OKOnly, "LESCOM")
 			Exit Sub
 		End If
@@ -251,6 +251,10 @@ Partial Friend Class Form4
 					txtSosu.Text = ""
 					Exit Sub
 				End If
+			Case Else
+				MsgBox("層数が間違っているかもしくは入力漏れがあります。", MsgBoxStyle.Critical + MsgBoxStyle.OKOnly, "LESCOM")
+				txtSosu.Text = ""
+				Exit Sub
 		End Select
 		'壁体構成データを追加
 		Remake()
