@@ -73,8 +73,8 @@ Partial Friend Class Form4
 					' rounding. A value beyond the Short range raises an overflow exception at
 					' this assignment.
 					S = Val(txtSosu.Text)
-					' Counts outside 1 to 8, including 0 and negatives, match no case. For those
-					' counts no layer check runs before the store below.
+					' Counts outside 1 to 8, including 0 and negatives, fall to Case Else and are
+					' rejected before the store below.
 					Select Case S
 						'ここから層数判断
 						Case 1
@@ -139,6 +139,10 @@ Partial Friend Class Form4
 								txtSosu.Text = ""
 								Exit Sub
 							End If
+						Case Else
+							MsgBox("層数が間違っているかもしくは入力漏れがあります。", MsgBoxStyle.Critical, "LESCOM")
+							txtSosu.Text = ""
+							Exit Sub
 					End Select
 					' Remake runs before SetData, and Remake2 runs after the record count is
 					' settled. Keep this order the same as in the other storing branches.
@@ -246,6 +250,10 @@ Partial Friend Class Form4
 								txtSosu.Text = ""
 								Exit Sub
 							End If
+						Case Else
+							MsgBox("層数が間違っているかもしくは入力漏れがあります。", MsgBoxStyle.Critical, "LESCOM")
+							txtSosu.Text = ""
+							Exit Sub
 					End Select
 					' Same store sequence as in the edited-record branch.
 					Remake()
@@ -302,7 +310,7 @@ Partial Friend Class Form4
 							End If
 						End If
 					Next S
-					' S becomes the layer count here. Counts outside 1 to 8 skip the layer check.
+					' S becomes the layer count here. Counts outside 1 to 8 are rejected.
 					S = Val(txtSosu.Text)
 					Select Case S
 						'ここから層数判断
@@ -363,6 +371,10 @@ Partial Friend Class Form4
 								txtSosu.Text = ""
 								Exit Sub
 							End If
+						Case Else
+							MsgBox("層数が間違っているかもしくは入力漏れがあります。", MsgBoxStyle.Critical, "LESCOM")
+							txtSosu.Text = ""
+							Exit Sub
 					End Select
 					' Same store sequence as the other validating branches.
 					Remake()
@@ -433,8 +445,8 @@ Partial Friend Class Form4
 						End If
 					End If
 				Next S
-				' S becomes the layer count here. Counts outside 1 to 8 match no case and skip the
-				' layer check.
+				' S becomes the layer count here. Counts outside 1 to 8 fall to Case Else and are
+				' rejected.
 				S = Val(txtSosu.Text)
 				Select Case S
 					'ここから層数判断
@@ -496,6 +508,10 @@ Partial Friend Class Form4
 							txtSosu.Text = ""
 							Exit Sub
 						End If
+					Case Else
+						MsgBox("層数が間違っているかもしくは入力漏れがあります。", MsgBoxStyle.Critical, "LESCOM")
+						txtSosu.Text = ""
+						Exit Sub
 				End Select
 				' Same store sequence as the other validating branches.
 				Remake()
