@@ -549,6 +549,11 @@ Partial Friend Class Form4
                         txtSosu.Text = ""
                         Exit Sub
                     End If
+                Case Else
+                    MsgBox("層数が間違っているかもしくは入力漏れがあります。", MsgBoxStyle.Critical, "LESCOM")
+                    SU2 = Val("")
+                    txtSosu.Text = ""
+                    Exit Sub
             End Select
             ' Remake and SetData run only after every check above has passed; each failed check
             ' exits before this point.
