@@ -13,9 +13,9 @@ Partial Friend Class Form4
 			MsgBox("入力エラー！！　 数値として認められられない文字が入力されました。", MsgBoxStyle.Exclamation, "RENVETRO")
 			txtAtusa(Index).Text = ""
 		End If
-		' Val("") is 0, so a box cleared above passes this check. Only values strictly over 10000
-		' are rejected, so 10000 itself is accepted.
-		If Val(txtAtusa(Index).Text) > 10000 Then
+		' Val("") is 0, so a box cleared above passes this check. Values of 10000 or more are
+		' rejected, so only values below 10000 are accepted.
+		If Val(txtAtusa(Index).Text) >= 10000 Then
 			MsgBox("厚さは、１０ｍ（１００００ｍｍ）未満の値を入力してください。", MsgBoxStyle.Exclamation, "RENVETRO")
 			txtAtusa(Index).Text = ""
 		End If
