@@ -134,7 +134,7 @@ Partial Module HikakuModule
 
         ' A record count different from the saved count is taken to mean rooms were added.
         If MaxRec1 <> MaxRec1H Then PrintLine(1, "スペースデータを追加しました。")
-        If SpaceNumber = 0 Then PrintLine(1, "なし")
+        If spacecnt = 0 Then PrintLine(1, "なし")
         FileClose(1)
 
     End Sub
