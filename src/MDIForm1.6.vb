@@ -13,8 +13,8 @@ Partial Friend Class MDIForm1
         ' the Select Case below, so reordering the menu items changes which action each item runs.
         Dim index As Short = mnuFileItem.GetIndex(eventSender)
         Dim str As String
-        ' Every error after this point, in any case, jumps to hell and leaves the sub with no
-        ' message. Steps that ran before the error stay done. GetIndex above runs before this
+        ' Every error after this point, in any case, jumps to hell, which shows an error message
+        ' and leaves the sub. Steps that ran before the error stay done. GetIndex above runs before this
         ' handler is set, so an error there goes back to the caller instead.
         On Error GoTo hell
         Select Case index
@@ -1822,12 +1822,9 @@ Partial Friend Class MDIForm1
                 Array.Clear(Kaikokage5CHG, 0, Kaikokage5CHG.Length)
                 Array.Clear(Kaikokage6CHG, 0, Kaikokage6CHG.Length)
 
-                ' ActiveMdiChild is Nothing when no child window is active. Calling Close on it
-                ' then raises an error and On Error sends control to hell. frmTani, the title and
-                ' HikakuNumber below then stay as they were, even though all data above has
-                ' already been reset. Only the active child is closed; any other child windows
-                ' stay open.
-                ActiveMdiChild.Close()
+                ' ActiveMdiChild is Nothing when no child window is active; Close is then skipped.
+                ' Only the active child is closed; any other child windows stay open.
+                If ActiveMdiChild IsNot Nothing Then ActiveMdiChild.Close()
 
                 ' Show is modeless. The title and HikakuNumber lines run right away, not after
                 ' frmTani closes.
@@ -1857,7 +1854,7 @@ Partial Friend Class MDIForm1
                 ' files, the filter shown first.
                 CommonDialog1Open.FilterIndex = 2
                 CommonDialog1Save.FilterIndex = 2
-                CommonDialog1Open.ShowDialog()
+                If CommonDialog1Open.ShowDialog() <> System.Windows.Forms.DialogResult.OK Then Exit Sub
                 ''<</B2825>>
 
                 CommonDialog1Save.FileName = CommonDialog1Open.FileName
@@ -1885,8 +1882,8 @@ Partial Friend Class MDIForm1
                 ' OpenMode.Output creates the file, or empties an existing one, as soon as it
                 ' opens. The previous contents of Filename are gone before the first line is
                 ' written. If FileOpen itself fails, control goes to hell and nothing is written.
-                ' If a later step fails, control also goes to hell and skips FileClose: file
-                ' number 1 stays open and the file keeps only what was written up to that point.
+                ' If a later step fails, control also goes to hell, which closes file number 1;
+                ' the file keeps only what was written up to that point.
                 ' File number 1 must not already be open when this runs, or FileOpen raises an
                 ' error.
                 FileOpen(1, Filename, OpenMode.Output)
@@ -1945,7 +1942,7 @@ Partial Friend Class MDIForm1
                 CommonDialog1Save.FilterIndex = 2
                 ' Only the Save dialog is shown here. The chosen name is then copied into the Open
                 ' dialog's FileName, so the next Open starts at the file just saved.
-                CommonDialog1Save.ShowDialog()
+                If CommonDialog1Save.ShowDialog() <> System.Windows.Forms.DialogResult.OK Then Exit Sub
                 ''<</B3526>>
                 CommonDialog1Open.FileName = CommonDialog1Save.FileName
 
@@ -1972,6 +1969,12 @@ Partial Friend Class MDIForm1
 ' Reached through On Error. It is also reached when the index matches no case, that is, any value
 ' outside 0 to 5.
 hell:
+        If index = 2 Then
+            FileClose(1)
+            MsgBox("ファイルを閉じるときにエラーが発生しました。もう一度実行してください。", CType(MsgBoxStyle.OkOnly + MsgBoxStyle.Critical, MsgBoxStyle), "LESCOM")
+        ElseIf Err.Number <> 0 Then
+            MsgBox(Err.Description)
+        End If
         Exit Sub
     End Sub
 
