@@ -174,14 +174,14 @@ Dim tmp, c, t
 	End Sub
 	
 	Private Sub mnuOldLescomItem_Click()
-		' Errors from the dialog or from OpenFile2 are dropped and the handler just exits.
+		' Errors from the dialog or from OpenFile2 are shown in a message box and the handler exits.
 		On Error GoTo PROC_ERR
 		
 		CommonDialog2Open.Filter = "すべてのファイル(*.*)|*.*|旧LESCOM ファイル(*.dat)|*.dat"
 		' FilterIndex counts from 1, so 2 preselects the *.dat filter.
 		CommonDialog2Open.FilterIndex = 2
 		
-		CommonDialog2Open.ShowDialog()
+		If CommonDialog2Open.ShowDialog() <> System.Windows.Forms.DialogResult.OK Then Exit Sub
 		
 		Filename2 = CommonDialog2Open.FileName
 		
@@ -192,6 +192,7 @@ PROC_EXIT:
 		
 PROC_ERR: 
 		
+		MsgBox("ファイルを開くときにエラーが発生しました。もう一度実行してください。", MsgBoxStyle.Critical, "LESCOM")
 		GoTo PROC_EXIT
 		
 	End Sub
