@@ -488,10 +488,10 @@ Partial Module Module1
             DataTableCHG(835, BCHG) = "01"
             DataTableCHG(835, BCHG) = RSet(DataTable(835, BCHG), Len(DataTableCHG(835, BCHG)))
             DataTableCHG(836, BCHG) = "01"
-            ' Here the second half of the pair is the constant 17, not DataTable(836). The pair
-            ' printed at TAB(82) of the sixth row therefore always ends in ":17". For example,
-            ' DataTable(835) = "7" gives " 7:17", printed after four spaces.
-            DataTableCHG(836, BCHG) = RSet(17, Len(DataTableCHG(836, BCHG)))
+            ' The pair printed at TAB(82) of the sixth row joins DataTable(835) and
+            ' DataTable(836). For example, DataTable(835) = "7" and DataTable(836) = "17" give
+            ' " 7:17", printed after four spaces.
+            DataTableCHG(836, BCHG) = RSet(DataTable(836, BCHG), Len(DataTableCHG(836, BCHG)))
 
             htaisaku = DataTableCHG(835, BCHG) & ":" & DataTableCHG(836, BCHG)
             DataTableCHG(835, BCHG) = "012345678"
