@@ -1834,7 +1834,7 @@ Partial Module Module4
         TargetRec1 = 1
         Rec = 1
         UpdateMenu()
-        MDIForm1.Text = "LESASIST" & Filename
+        MDIForm1.Text = "LESASSIST" & Filename
         ' An MDI child must be active here. With none, ActiveMdiChild is Nothing and the call
         ' raises an error. err0 then shows the open-failed message even though the data has
         ' already been loaded.
