@@ -52,6 +52,7 @@ Partial Module Module4
 		
 		Exit Sub
 ErrTrap: 
+		FileClose(1)
 		MsgBox("ファイルを閉じるときにエラーが発生しました。もう一度実行してください。", CType(MsgBoxStyle.OkOnly + MsgBoxStyle.Critical, MsgBoxStyle), "LESCOM")
 	End Sub
 End Module
