@@ -10,7 +10,7 @@ Friend Class frmBlindTuika
 	''' <summary>
 	''' The checks run in screen order and stop at the first empty field, which gets the message and
 	''' the focus. Nothing is written until all fourteen boxes are filled. Numeric form is enforced
-	''' while typing, not here, so a lone "-" in a coefficient box passes these checks.
+	''' while typing, and a lone "-" left in a coefficient box is treated here as empty.
 	''' </summary>
 	Private Sub Command1_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles Command1.Click
 		
@@ -28,84 +28,84 @@ Friend Class frmBlindTuika
 			Exit Sub
 		End If
 		
-		If txtToka1.Text = "" Then
+		If txtToka1.Text = "" Or txtToka1.Text = "-" Then
 			MsgBox("日射透過率　係数１を入力してください。", MsgBoxStyle.Exclamation, "LESCOM")
 			txtToka1.Focus()
 			
 			Exit Sub
 		End If
 		
-		If txtToka2.Text = "" Then
+		If txtToka2.Text = "" Or txtToka2.Text = "-" Then
 			MsgBox("日射透過率　係数２を入力してください。", MsgBoxStyle.Exclamation, "LESCOM")
 			txtToka2.Focus()
 			
 			Exit Sub
 		End If
 		
-		If txtToka3.Text = "" Then
+		If txtToka3.Text = "" Or txtToka3.Text = "-" Then
 			MsgBox("日射透過率　係数３を入力してください。", MsgBoxStyle.Exclamation, "LESCOM")
 			txtToka3.Focus()
 			
 			Exit Sub
 		End If
 		
-		If txtToka4.Text = "" Then
+		If txtToka4.Text = "" Or txtToka4.Text = "-" Then
 			MsgBox("日射透過率　係数４を入力してください。", MsgBoxStyle.Exclamation, "LESCOM")
 			txtToka4.Focus()
 			
 			Exit Sub
 		End If
 		
-		If txtToka5.Text = "" Then
+		If txtToka5.Text = "" Or txtToka5.Text = "-" Then
 			MsgBox("日射透過率　係数５を入力してください。", MsgBoxStyle.Exclamation, "LESCOM")
 			txtToka5.Focus()
 			
 			Exit Sub
 		End If
 		
-		If txtToka6.Text = "" Then
+		If txtToka6.Text = "" Or txtToka6.Text = "-" Then
 			MsgBox("日射透過率　実数を入力してください。", MsgBoxStyle.Exclamation, "LESCOM")
 			txtToka6.Focus()
 			
 			Exit Sub
 		End If
 		
-		If txtHansya1.Text = "" Then
+		If txtHansya1.Text = "" Or txtHansya1.Text = "-" Then
 			MsgBox("日射反射率　係数１を入力してください。", MsgBoxStyle.Exclamation, "LESCOM")
 			txtHansya1.Focus()
 			
 			Exit Sub
 		End If
 		
-		If txtHansya2.Text = "" Then
+		If txtHansya2.Text = "" Or txtHansya2.Text = "-" Then
 			MsgBox("日射反射率　係数２を入力してください。", MsgBoxStyle.Exclamation, "LESCOM")
 			txtHansya2.Focus()
 			
 			Exit Sub
 		End If
 		
-		If txtHansya3.Text = "" Then
+		If txtHansya3.Text = "" Or txtHansya3.Text = "-" Then
 			MsgBox("日射反射率　係数３を入力してください。", MsgBoxStyle.Exclamation, "LESCOM")
 			txtHansya3.Focus()
 			
 			Exit Sub
 		End If
 		
-		If txtHansya4.Text = "" Then
+		If txtHansya4.Text = "" Or txtHansya4.Text = "-" Then
 			MsgBox("日射反射率　係数４を入力してください。", MsgBoxStyle.Exclamation, "LESCOM")
 			txtHansya4.Focus()
 			
 			Exit Sub
 		End If
 		
-		If txtHansya5.Text = "" Then
+		If txtHansya5.Text = "" Or txtHansya5.Text = "-" Then
 			MsgBox("日射反射率　係数５を入力してください。", MsgBoxStyle.Exclamation, "LESCOM")
 			txtHansya5.Focus()
 			
 			Exit Sub
 		End If
 		
-		If txtHansya6.Text = "" Then
+		If txtHansya6.Text = "" Or txtHansya6.Text = "-" Then
 			MsgBox("日射反射率　係数６を入力してください。", MsgBoxStyle.Exclamation, "LESCOM")
 			txtHansya6.Focus()
 			
