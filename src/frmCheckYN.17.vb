@@ -313,7 +313,6 @@ Partial Friend Class frmCheckYN
 					' A second row in the same column layout, built from fields 77, 140, 75, 76
 					' and 83. Columns 21 to 30 are left blank.
 					PrintLine(1, TAB(14), Kaikobu.KPSDCHG(77, ziaoro), TAB(17), Kaikobu.KPSDCHG(140, ziaoro), TAB(31), Kaikobu.KPSDCHG(75, ziaoro), TAB(41), Kaikobu.KPSDCHG(76, ziaoro), TAB(51), Kaikobu.KPSDCHG(83, ziaoro))
-					PrintLine(1, "")
 					PrintLine(1, Kaikobu.KPSDCHG(108, ziaoro), TAB(11), Kaikobu.KPSDCHG(137, ziaoro), TAB(21), Kaikobu.KPSDCHG(132, ziaoro))
 					
 					
