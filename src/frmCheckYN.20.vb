@@ -538,7 +538,7 @@ Partial Friend Class frmCheckYN
 
                             FileOpen(1, My.Application.Info.DirectoryPath + "\weatherdata\福岡\FUKUOKAstandrd2000.txt", OpenMode.Input)
                         ElseIf ElseSyuruiA = 2 Then
-                            FileOpen(1, My.Application.Info.DirectoryPath + "\福岡\FUKUOKAstandrd1990.txt", OpenMode.Input)
+                            FileOpen(1, My.Application.Info.DirectoryPath + "\weatherdata\福岡\FUKUOKAstandrd1990.txt", OpenMode.Input)
 
 
                         End If
@@ -828,7 +828,7 @@ Partial Friend Class frmCheckYN
                         If ElseSyuruiA = 0 Then
                             FileOpen(1, My.Application.Info.DirectoryPath + "\weatherdata\OITAHYOJYUN2000", OpenMode.Input)
                         ElseIf ElseSyuruiA = 1 Then
-                            FileOpen(1, My.Application.Info.DirectoryPath + "\OITAHYOJYUN", OpenMode.Input)
+                            FileOpen(1, My.Application.Info.DirectoryPath + "\weatherdata\OITAHYOJYUN", OpenMode.Input)
 
                         Else
                         End If
@@ -1144,6 +1144,7 @@ Partial Friend Class frmCheckYN
 ' never resumes the failed step. The building files are already written by then, so the new name
 ' already exists and the next save has to use another name.
 errorhandler3:
+            FileClose(1)
             [Module] = "建物データをまだ修正しますか？"
             ' Same style arithmetic as the success path: 20 + Msg gives 20, a Yes/No box with the
             ' critical icon.
