@@ -35,7 +35,7 @@ Partial Friend Class frmCheckYN
 				DataTableCHG(605, BCHG) = "0123456789" : DataTableCHG(605, BCHG) = RSet(DataTable(605, BCHG), Len(DataTableCHG(605, BCHG)))
 				DataTableCHG(606, BCHG) = "01" : DataTableCHG(606, BCHG) = RSet(DataTable(606, BCHG), Len(DataTableCHG(606, BCHG)))
 				Maji2Heki2CHG(BCHG) = "01" : Maji2Heki2CHG(BCHG) = RSet(Maji2Heki2(BCHG), Len(Maji2Heki2CHG(BCHG)))
-				DataTableCHG(608, BCHG) = DataTable(608, BCHG)
+				DataTableCHG(608, BCHG) = "01" : DataTableCHG(608, BCHG) = RSet(DataTable(608, BCHG), Len(DataTableCHG(608, BCHG)))
 				DataTableCHG(609, BCHG) = "012345678" : DataTableCHG(609, BCHG) = RSet(DataTable(609, BCHG), Len(DataTableCHG(609, BCHG)))
 				DataTableCHG(610, BCHG) = "0123456789" : DataTableCHG(610, BCHG) = RSet(DataTable(610, BCHG), Len(DataTableCHG(610, BCHG)))
 				DataTableCHG(611, BCHG) = "01" : DataTableCHG(611, BCHG) = RSet(DataTable(611, BCHG), Len(DataTableCHG(611, BCHG)))
