@@ -451,8 +451,8 @@ JUMP1:
             Exit Sub
         End If
         ' Val reads the number and CShort rounds half to even: "2.5" gives 2 and "3.5" gives 4. A
-        ' value outside -32768..32767 throws an OverflowException here.
-        Iti = CShort(Val(strDomaNO))
+        ' value outside the Short range is not converted, so Iti stays 0.
+        If Math.Abs(Val(strDomaNO)) < Short.MaxValue Then Iti = CShort(Val(strDomaNO))
         ' Counts other than 1–4, including 0 and negatives, match no case. Nothing is checked or
         ' saved, and this form stays open.
         Select Case Iti
@@ -547,9 +547,8 @@ JUMP1:
             Exit Sub
         Else
             strDomaNO = Text1.Text
-            ' A numeric entry outside the Short range, such as "40000", throws here as soon as the
-            ' box holds it.
-            Iti = CShort(Val(strDomaNO))
+            ' A numeric entry outside the Short range, such as "40000", is not converted.
+            If Math.Abs(Val(strDomaNO)) < Short.MaxValue Then Iti = CShort(Val(strDomaNO))
         End If
     End Sub
 
