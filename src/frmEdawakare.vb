@@ -27,9 +27,11 @@ Friend Class frmEdawakare
 		Dim R2 As String
 		Dim R1 As String
 
-		' Cancel returns an empty string, which reaches SaveAs unchanged.
+		' Cancel returns an empty string, and then nothing is exported.
 		fName = InputBox("ファイル名", "filename")
+		If fName = "" Then Exit Sub
 		WB = CreateObject("Excel.sheet")
+		Try
 		' Excel stays visible while the heading is written. Quit below closes it after the save.
 		WB.Application.Visible = True
 
@@ -44,7 +46,9 @@ Friend Class frmEdawakare
 		R2 = Tatemono & " (SENSIBLE HEAT)" & " " & "HEATINGLOAD(Kcal)"
 		WB.Worksheets.Application.range(R1) = R2
 		WB.SaveAs(fName)
+		Finally
 		WB.Application.Quit()
+		End Try
 		WB = Nothing
 
     End Sub
@@ -113,7 +117,7 @@ Friend Class frmEdawakare
     Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
         Dim GetA As Object
 
-        MsgBox("これまで作成した建物データ(type.txt）を読み込み使用しますか？", MsgBoxStyle.YesNoCancel)
+        If MsgBox("これまで作成した建物データ(type.txt）を読み込み使用しますか？", MsgBoxStyle.YesNoCancel) <> MsgBoxResult.Yes Then Exit Sub
         ChDrive(My.Application.Info.DirectoryPath)
         ChDir(My.Application.Info.DirectoryPath)
         ' Both paths are quoted because Program Files and the data folder path may contain spaces.
@@ -128,6 +132,7 @@ Friend Class frmEdawakare
         ChDir(My.Application.Info.DirectoryPath)
         Me.Text = "計算結果"
         FileOpen(1, My.Application.Info.DirectoryPath + "\\旧type\type.txt", OpenMode.Input)
+        Try
         GetA = LineInput(1)
         GetA = LineInput(1)
         ' MaxRec1 is columns 1–2, Ido 3–12 and Keido 13–22. Columns 23–30 and 43–50 are not read.
@@ -358,7 +363,9 @@ Friend Class frmEdawakare
             GetA = LineInput(1)
             n = n + 1
         Loop Until n > 100
+        Finally
         FileClose(1)
+        End Try
     End Sub
 
 End Class
