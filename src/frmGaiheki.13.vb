@@ -17,10 +17,10 @@ Partial Friend Class frmGaiheki
 		If Text1.Text = "" Then
 			MsgBox("データの数を入力してください。",MsgBoxStyle.Exclamation+MsgBoxStyle.OkOnly,"LESCOM")
 		Else
-			' Val reads the leading number ("3abc" gives 3), and CShort rounds to even (2.5 gives
+			' Val reads the leading number ("3abc" gives 3), and Math.Round rounds to even (2.5 gives
 			' 2, 2.6 gives 3). A value of 0 or above 12 calls no Tyui routine, but the markers
-			' below are still updated. A value above 32767 makes CShort throw OverflowException.
-			Select Case CShort(Val(Text1.Text))
+			' below are still updated.
+			Select Case Math.Round(Val(Text1.Text))
 				Case 1
 					Tyui1()
 				Case 2
