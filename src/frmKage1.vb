@@ -585,8 +585,8 @@ Partial Friend Class frmKage1
             txtHougaku.Text = ""
 
         End If
-        ' Only values above 360 are refused. For example, "400" is cleared and "360" is kept.
-        If Val(txtHougaku.Text) > 360 Then
+        ' Values above 360 or below 0 are refused. For example, "400" is cleared and "360" is kept.
+        If Val(txtHougaku.Text) > 360 Or Val(txtHougaku.Text) < 0 Then
             MsgBox("方角は0から360までの値を入力してください。", MsgBoxStyle.Exclamation, "LESCOM")
             txtHougaku.Text = ""
 
