@@ -144,7 +144,7 @@ Friend Class frmKageName
         frmKage1.txtL8.Text <> Kage(10, Target) Or
         frmKage1.txtL9.Text <> Kage(11, Target) Or
         frmKage1.txtHougaku.Text <> HG(R) Or
-        K(R) <> Kage(13, Target) Then
+        K(R) <> IIf(CStr(Kage(13, Target)) = "", 1, Kage(13, Target)) Then
 
             MsgBox(Target & "番目に登録された影データが変更されています。" & vbCrLf & _
             "登録ボタンを押してください。", MsgBoxStyle.Critical, "LESCOM")
