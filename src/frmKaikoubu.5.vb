@@ -250,9 +250,61 @@ Partial Friend Class frmKaikoubu
 
                 Remake2()
 
-            ' This is the unsaved new record. It is saved without the name and layer checks, and
+            ' This is the unsaved new record. It is saved after the name and layer checks, and
             ' Kmaxrec grows to match it. For example, record 6 of 5 becomes 6/6.
             Case Is > Kaikobu.Kmaxrec
+                If txtKaikoubu.Text = "" Then
+                    MsgBox("開口部構造名称を入力してください", MsgBoxStyle.Critical, "LESCOM")
+                    txtSosu.Text = ""
+                    Exit Sub
+                End If
+                If txtSassiName.Text = "" Then
+                    MsgBox("サッシフレーム部形状を選択してください。", MsgBoxStyle.Critical, "LESCOM")
+                    Exit Sub
+                End If
+
+                '追加
+                KKeisiki = Val(txtSosu.Text)
+                Select Case KKeisiki
+                    Case 0
+                        MsgBox("層数を入力して下さい。", MsgBoxStyle.Exclamation, "LESCOM")
+
+                        Exit Sub
+                    Case 1
+                        If txtTyuku(0).Text <> "" Or txtTyuku(1).Text <> "" Or txtTyuku(2).Text <> "" Or txtSouname(0).Text = "" Or txtSouname(1).Text <> "" Or txtSouname(2).Text <> "" Or txtSouname(3).Text <> "" Then
+                            MsgBox("層数が間違っているかもしくは入力漏れがあります。", MsgBoxStyle.Critical, "LESCOM")
+                            KKeisiki = Val("")
+                            txtSosu.Text = ""
+                            Exit Sub
+                        End If
+
+                    Case 2
+                        If txtTyuku(0).Text = "" Or txtTyuku(1).Text <> "" Or txtTyuku(2).Text <> "" Or txtSouname(0).Text = "" Or txtSouname(1).Text = "" Or txtSouname(2).Text <> "" Or txtSouname(3).Text <> "" Then
+                            MsgBox("層数が間違っているかもしくは入力漏れがあります。", MsgBoxStyle.Critical, "LESCOM")
+                            KKeisiki = Val("")
+                            txtSosu.Text = ""
+                            Exit Sub
+                        End If
+
+                    Case 3
+                        If txtTyuku(0).Text = "" Or txtTyuku(1).Text = "" Or txtTyuku(2).Text <> "" Or txtSouname(0).Text = "" Or txtSouname(1).Text = "" Or txtSouname(2).Text = "" Or txtSouname(3).Text <> "" Then
+                            MsgBox("層数が間違っているかもしくは入力漏れがあります。", MsgBoxStyle.Critical, "LESCOM")
+                            KKeisiki = Val("")
+                            txtSosu.Text = ""
+                            Exit Sub
+                        End If
+
+                    Case 4
+                        If txtTyuku(0).Text = "" Or txtTyuku(1).Text = "" Or txtTyuku(2).Text = "" Or txtSouname(0).Text = "" Or txtSouname(1).Text = "" Or txtSouname(2).Text = "" Or txtSouname(3).Text = "" Then
+                            MsgBox("層数が間違っているかもしくは入力漏れがあります。", MsgBoxStyle.Critical, "LESCOM")
+                            KKeisiki = Val("")
+                            txtSosu.Text = ""
+                            Exit Sub
+                        End If
+
+                End Select
+                '追加ここまで
+
                 Remake()
                 SetData()
                 If Kaikobu.KTargetRec > Kaikobu.Kmaxrec Then
