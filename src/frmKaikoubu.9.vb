@@ -131,9 +131,9 @@ Partial Friend Class frmKaikoubu
 	End Sub
 	
 	Private Sub txtSosu_TextChanged(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles txtSosu.TextChanged
-		Dim g As Short
+		Dim g As Double
 		Me.WindowState = System.Windows.Forms.FormWindowState.Maximized
-		g = CShort(Val(txtSosu.Text))
+		g = Val(txtSosu.Text)
 		
 		' Empty text skips validation, which also ends the re-entry caused by the clear below.
 		If txtSosu.Text = "" Then
