@@ -298,14 +298,14 @@ Partial Friend Class frmKakuData
 			.cboSyumatuOpen(9).SelectedIndex = SGWEOTIndex10(TargetRec1)
 			If SGWECTIndex10(TargetRec1) = "" Then SGWECTIndex10(TargetRec1) = -1
 			.cboSyumatuClose(9).SelectedIndex = SGWECTIndex10(TargetRec1)
-			If SGWDOTIndex10(TargetRec1) = "" Then SGWDOTIndex10(TargetRec1) = -1
-			.cboHeijituSansuiStart(9).SelectedIndex = SGWDOTIndex10(TargetRec1)
+			If SSWDOTIndex10(TargetRec1) = "" Then SSWDOTIndex10(TargetRec1) = -1
+			.cboHeijituSansuiStart(9).SelectedIndex = SSWDOTIndex10(TargetRec1)
 			If SSWDCTIndex10(TargetRec1) = "" Then SSWDCTIndex10(TargetRec1) = -1
-			.cboHeijituSansuiEnd(9).SelectedIndex = SGWDCTIndex10(TargetRec1)
-			If SGWEOTIndex10(TargetRec1) = "" Then SGWEOTIndex10(TargetRec1) = -1
-			.cboSyumatuSansuiStart(9).SelectedIndex = SGWEOTIndex10(TargetRec1)
-			If SGWECTIndex10(TargetRec1) = "" Then SGWECTIndex10(TargetRec1) = -1
-			.cboSyumatuSansuiEnd(9).SelectedIndex = SGWECTIndex10(TargetRec1)
+			.cboHeijituSansuiEnd(9).SelectedIndex = SSWDCTIndex10(TargetRec1)
+			If SSWEOTIndex10(TargetRec1) = "" Then SSWEOTIndex10(TargetRec1) = -1
+			.cboSyumatuSansuiStart(9).SelectedIndex = SSWEOTIndex10(TargetRec1)
+			If SSWECTIndex10(TargetRec1) = "" Then SSWECTIndex10(TargetRec1) = -1
+			.cboSyumatuSansuiEnd(9).SelectedIndex = SSWECTIndex10(TargetRec1)
 
 			'11
 			.txt1(10).Text = CStr(DataTable(3406, TargetRec1))
@@ -326,14 +326,14 @@ Partial Friend Class frmKakuData
 			.cboSyumatuOpen(10).SelectedIndex = SGWEOTIndex11(TargetRec1)
 			If SGWECTIndex11(TargetRec1) = "" Then SGWECTIndex11(TargetRec1) = -1
 			.cboSyumatuClose(10).SelectedIndex = SGWECTIndex11(TargetRec1)
-			If SGWDOTIndex11(TargetRec1) = "" Then SGWDOTIndex11(TargetRec1) = -1
-			.cboHeijituSansuiStart(10).SelectedIndex = SGWDOTIndex11(TargetRec1)
-			If SGWDCTIndex11(TargetRec1) = "" Then SGWDCTIndex11(TargetRec1) = -1
-			.cboHeijituSansuiEnd(10).SelectedIndex = SGWDCTIndex11(TargetRec1)
-			If SGWEOTIndex11(TargetRec1) = "" Then SGWEOTIndex11(TargetRec1) = -1
-			.cboSyumatuSansuiStart(10).SelectedIndex = SGWEOTIndex11(TargetRec1)
-			If SGWECTIndex11(TargetRec1) = "" Then SGWECTIndex11(TargetRec1) = -1
-			.cboSyumatuSansuiEnd(10).SelectedIndex = SGWECTIndex11(TargetRec1)
+			If SSWDOTIndex11(TargetRec1) = "" Then SSWDOTIndex11(TargetRec1) = -1
+			.cboHeijituSansuiStart(10).SelectedIndex = SSWDOTIndex11(TargetRec1)
+			If SSWDCTIndex11(TargetRec1) = "" Then SSWDCTIndex11(TargetRec1) = -1
+			.cboHeijituSansuiEnd(10).SelectedIndex = SSWDCTIndex11(TargetRec1)
+			If SSWEOTIndex11(TargetRec1) = "" Then SSWEOTIndex11(TargetRec1) = -1
+			.cboSyumatuSansuiStart(10).SelectedIndex = SSWEOTIndex11(TargetRec1)
+			If SSWECTIndex11(TargetRec1) = "" Then SSWECTIndex11(TargetRec1) = -1
+			.cboSyumatuSansuiEnd(10).SelectedIndex = SSWECTIndex11(TargetRec1)
 			
 			'12
 			.txt1(11).Text = CStr(DataTable(3423, TargetRec1))
@@ -355,14 +355,14 @@ Partial Friend Class frmKakuData
 			.cboSyumatuOpen(11).SelectedIndex = SGWEOTIndex12(TargetRec1)
 			If SGWECTIndex12(TargetRec1) = "" Then SGWECTIndex12(TargetRec1) = -1
 			.cboSyumatuClose(11).SelectedIndex = SGWECTIndex12(TargetRec1)
-			If SGWDOTIndex12(TargetRec1) = "" Then SGWDOTIndex12(TargetRec1) = -1
-			.cboHeijituSansuiStart(11).SelectedIndex = SGWDOTIndex12(TargetRec1)
-			If SGWDCTIndex12(TargetRec1) = "" Then SGWDCTIndex12(TargetRec1) = -1
-			.cboHeijituSansuiEnd(11).SelectedIndex = SGWDCTIndex12(TargetRec1)
-			If SGWEOTIndex12(TargetRec1) = "" Then SGWEOTIndex12(TargetRec1) = -1
-			.cboSyumatuSansuiStart(11).SelectedIndex = SGWEOTIndex12(TargetRec1)
-			If SGWECTIndex12(TargetRec1) = "" Then SGWECTIndex12(TargetRec1) = -1
-			.cboSyumatuSansuiEnd(11).SelectedIndex = SGWECTIndex12(TargetRec1)
+			If SSWDOTIndex12(TargetRec1) = "" Then SSWDOTIndex12(TargetRec1) = -1
+			.cboHeijituSansuiStart(11).SelectedIndex = SSWDOTIndex12(TargetRec1)
+			If SSWDCTIndex12(TargetRec1) = "" Then SSWDCTIndex12(TargetRec1) = -1
+			.cboHeijituSansuiEnd(11).SelectedIndex = SSWDCTIndex12(TargetRec1)
+			If SSWEOTIndex12(TargetRec1) = "" Then SSWEOTIndex12(TargetRec1) = -1
+			.cboSyumatuSansuiStart(11).SelectedIndex = SSWEOTIndex12(TargetRec1)
+			If SSWECTIndex12(TargetRec1) = "" Then SSWECTIndex12(TargetRec1) = -1
+			.cboSyumatuSansuiEnd(11).SelectedIndex = SSWECTIndex12(TargetRec1)
 
 			' The row count comes from slot 3440, the first slot after the twelfth block (3236 +
 			' 12 * 17). It is set after all twelve rows have been filled. This method does not
