@@ -312,6 +312,7 @@ Partial Class frmKakuData
 			If DataTable(1155, TargetRec1) = -1 Then
 				DataTable(1155, TargetRec1) = -1
 			End If
+			.cboKage(11).SelectedIndex = DataTable(1155, TargetRec1)
 			' Row 11 keeps the same column order, so txt5 reads column 1156, which is 1152 + 4.
 			.txt5(11).Text = DataTable(1156, TargetRec1)
 			.txt6(11).Text = DataTable(1157, TargetRec1)
