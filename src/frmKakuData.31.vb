@@ -172,9 +172,9 @@ Partial Friend Class frmKakuData
             PBoxMajikiri.Visible = False
             PBoxUsuimajikiri.Visible = False
             PBoxSukima1.Visible = False
-            ' No step box is left visible in this branch, so no next step is highlighted after
-            ' ventilation-rate drafts.
+            ' Room-to-room drafts are highlighted next, the step after ventilation-rate drafts.
             PBoxSukima2.Visible = False
+            PBoxSukima3.Visible = True
             PBoxShomei.Visible = False
             PBoxJintai.Visible = False
             PBoxKiki.Visible = False
@@ -282,9 +282,9 @@ Partial Friend Class frmKakuData
             PBoxYane.Visible = False
             PBoxUsuigaiheki.Visible = False
             PBoxKaikobu.Visible = False
-            ' The ceiling box itself stays highlighted in this branch.
-            PBoxTenjyo.Visible = True
-            PBoxYuka.Visible = False
+            ' Floors are highlighted next in this branch.
+            PBoxTenjyo.Visible = False
+            PBoxYuka.Visible = True
             PBoxDoma.Visible = False
             PBoxMajikiri.Visible = False
             PBoxUsuimajikiri.Visible = False
