@@ -117,10 +117,10 @@ Partial Friend Class frmKakuData
             If GSunSTIndex3(TargetRec1) = 448 Then GSunSTIndex3(TargetRec1) = -1
             .cboGSunDayStartTime3.SelectedIndex = GSunSTIndex3(TargetRec1)
             If GSunETIndex3(TargetRec1) = Nothing Then GSunETIndex3(TargetRec1) = 0
-            If GSunETIndex3(TargetRec1) = 448 Then GSunETIndex3(TargetRec1) = 0
+            If GSunETIndex3(TargetRec1) = 448 Then GSunETIndex3(TargetRec1) = -1
             .cboGSunDayEndTime3.SelectedIndex = GSunETIndex3(TargetRec1)
             If GSunESTIndex3(TargetRec1) = Nothing Then GSunESTIndex3(TargetRec1) = 0
-            If GSunESTIndex3(TargetRec1) = 448 Then GSunESTIndex3(TargetRec1) = 0
+            If GSunESTIndex3(TargetRec1) = 448 Then GSunESTIndex3(TargetRec1) = -1
             .cboGSunEndStartTime3.SelectedIndex = GSunESTIndex3(TargetRec1)
             If GSunEETIndex3(TargetRec1) = Nothing Then GSunEETIndex3(TargetRec1) = 0
             If GSunEETIndex3(TargetRec1) = 448 Then GSunEETIndex3(TargetRec1) = -1
