@@ -7,9 +7,15 @@ Friend Class frmOldFileCheck
 		Dim cfn As String
 		cfn = My.Application.Info.DirectoryPath & "\tmpcheck2"
 
-		' Replaces the box contents as plain text; nothing here catches the exception thrown when
+		' Replaces the box contents as plain text; shows a message instead when
 		' tmpcheck2 is missing or unreadable.
-		RichTextBox1.LoadFile(cfn, System.Windows.Forms.RichTextBoxStreamType.PlainText)
+		Try
+			RichTextBox1.LoadFile(cfn, System.Windows.Forms.RichTextBoxStreamType.PlainText)
+		Catch ex As System.IO.IOException
+			MsgBox("ファイルを開くときにエラーが発生しました。", MsgBoxStyle.Critical, "LESCOM")
+		Catch ex As System.UnauthorizedAccessException
+			MsgBox("ファイルを開くときにエラーが発生しました。", MsgBoxStyle.Critical, "LESCOM")
+		End Try
 
 	End Sub
 	
