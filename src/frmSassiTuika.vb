@@ -216,9 +216,10 @@ Friend Class frmSassiTuika
             FileOpen(1, MojiData, OpenMode.Append)
             ' WriteLine puts the fourteen values on one comma-separated line, with the name in
             ' double quotes and the numbers unquoted, so a comma in the name stays inside one
-            ' field when Input reads it back. Val always takes '.' as the decimal point, so "0.85"
+            ' field when Input reads it back; a double quote in the name is written as ' so it
+            ' cannot end that field. Val always takes '.' as the decimal point, so "0.85"
             ' is stored as 0.85. Fields e to g are never written for this type.
-            WriteLine(1, Text1.Text, Val(txtA.Text), Val(txtB.Text), Val(txtC.Text), Val(txtD.Text), Val(txtGA.Text), Val(txtGB.Text), Val(txtGC.Text), Val(txtGD.Text), Val(txtUA.Text), Val(txtUB.Text), Val(txtUC.Text), Val(txtUD.Text), Val(txtFrameNisya.Text))
+            WriteLine(1, Replace(Text1.Text, """", "'"), Val(txtA.Text), Val(txtB.Text), Val(txtC.Text), Val(txtD.Text), Val(txtGA.Text), Val(txtGB.Text), Val(txtGC.Text), Val(txtGD.Text), Val(txtUA.Text), Val(txtUB.Text), Val(txtUC.Text), Val(txtUD.Text), Val(txtFrameNisya.Text))
             FileClose(1)
 
             ' The read loop must take fields in exactly the order WriteLine wrote them, fourteen
@@ -398,7 +399,7 @@ Friend Class frmSassiTuika
             FileOpen(1, MojiData, OpenMode.Append)
             ' Same fourteen-field layout as the type 1 record. Both reload loops below depend on
             ' it.
-            WriteLine(1, Text1.Text, Val(txtA.Text), Val(txtB.Text), Val(txtC.Text), Val(txtD.Text), Val(txtGA.Text), Val(txtGB.Text), Val(txtGC.Text), Val(txtGD.Text), Val(txtUA.Text), Val(txtUB.Text), Val(txtUC.Text), Val(txtUD.Text), Val(txtFrameNisya.Text))
+            WriteLine(1, Replace(Text1.Text, """", "'"), Val(txtA.Text), Val(txtB.Text), Val(txtC.Text), Val(txtD.Text), Val(txtGA.Text), Val(txtGB.Text), Val(txtGC.Text), Val(txtGD.Text), Val(txtUA.Text), Val(txtUB.Text), Val(txtUC.Text), Val(txtUD.Text), Val(txtFrameNisya.Text))
             FileClose(1)
 
             frmSassiList.List1.Items.Clear()
@@ -568,7 +569,7 @@ Friend Class frmSassiTuika
 
             FileOpen(1, MojiData, OpenMode.Append)
             ' Same fourteen-field layout. The reload loops below read it in this order.
-            WriteLine(1, Text1.Text, Val(txtA.Text), Val(txtB.Text), Val(txtC.Text), Val(txtD.Text), Val(txtGA.Text), Val(txtGB.Text), Val(txtGC.Text), Val(txtGD.Text), Val(txtUA.Text), Val(txtUB.Text), Val(txtUC.Text), Val(txtUD.Text), Val(txtFrameNisya.Text))
+            WriteLine(1, Replace(Text1.Text, """", "'"), Val(txtA.Text), Val(txtB.Text), Val(txtC.Text), Val(txtD.Text), Val(txtGA.Text), Val(txtGB.Text), Val(txtGC.Text), Val(txtGD.Text), Val(txtUA.Text), Val(txtUB.Text), Val(txtUC.Text), Val(txtUD.Text), Val(txtFrameNisya.Text))
             FileClose(1)
 
             frmSassiList.List1.Items.Clear()
