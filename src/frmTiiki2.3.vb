@@ -13,28 +13,28 @@ Partial Friend Class frmTiiki2
 		DataTable(1060, SpaceDataKazu) = BuiNumber '部位
 		DataTable(1061, SpaceDataKazu) = Mid(Bui, 18, 9) '正面長さ
 		DataTable(1062, SpaceDataKazu) = Mid(Bui, 45, 9) '左端長さ
-		' Only exactly nine spaces counts as blank. A line ending before column 45 gives a shorter
-		' string, so Val returns 0 and the index becomes 1.
-		If DataTable(1062, SpaceDataKazu) = "         " Then
+		' A field of spaces only, or one cut short or missing because the line ends early,
+		' counts as blank.
+		If Trim(DataTable(1062, SpaceDataKazu)) = "" Then
 			GDSTIndex(SpaceDataKazu) = -1
 		Else
 			' Val skips spaces, so "        2" gives index 3.
 			GDSTIndex(SpaceDataKazu) = Val(DataTable(1062, SpaceDataKazu)) + 1
 		End If
 		DataTable(1063, SpaceDataKazu) = Mid(Bui, 54, 9) '右端長さ
-		If DataTable(1063, SpaceDataKazu) = "         " Then
+		If Trim(DataTable(1063, SpaceDataKazu)) = "" Then
 			GDETIndex(SpaceDataKazu) = -1
 		Else
 			GDETIndex(SpaceDataKazu) = Val(DataTable(1063, SpaceDataKazu)) + 1
 		End If
 		DataTable(1064, SpaceDataKazu) = Mid(Bui, 63, 9) '背面長さ
-		If DataTable(1064, SpaceDataKazu) = "         " Then
+		If Trim(DataTable(1064, SpaceDataKazu)) = "" Then
 			GESTIndex(SpaceDataKazu) = -1
 		Else
 			GESTIndex(SpaceDataKazu) = Val(DataTable(1064, SpaceDataKazu)) + 1
 		End If
 		DataTable(1065, SpaceDataKazu) = Mid(Bui, 72, 9) '左端長さ
-		If DataTable(1065, SpaceDataKazu) = "         " Then
+		If Trim(DataTable(1065, SpaceDataKazu)) = "" Then
 			GEETIndex(SpaceDataKazu) = -1
 		Else
 			GEETIndex(SpaceDataKazu) = Val(DataTable(1065, SpaceDataKazu)) + 1
