@@ -777,9 +777,9 @@ Partial Friend Class frmTosoTiiki
         ElseIf OptTakamatu.Checked Then
             Timei = "takamatu"
             Form1.txtIdo.Text = 34.317
-            ' 134.005 is 134° plus 0.005 × 60 = 0.3′. It is shown as "134.005" and is not rounded
+            ' 134.05 is 134° plus 0.05 × 60 = 3′. It is shown as "134.05" and is not rounded
             ' to 134.
-            Form1.txtKeido.Text = 134.005
+            Form1.txtKeido.Text = 134.05
             Form1.txtTimeiKanji.Text = "高松"
             optNemuro.ForeColor = System.Drawing.ColorTranslator.FromOle(&HC00000)
             OptAsahikawa.ForeColor = System.Drawing.ColorTranslator.FromOle(&HC00000)
