@@ -414,7 +414,7 @@ Partial Friend Class frmZairyo
 		
 		' When the text was cleared above, Val("") is 0, so this check passes and Atusa is set to
 		' "". Values are read as millimetres: 12000 is rejected, 350 passes.
-		If Val(Text2.Text) > 10000 Then
+		If Val(Text2.Text) >= 10000 Then
 			MsgBox("厚さは、１０ｍ（１００００ｍｍ）未満の値を入力してください。",MsgBoxStyle.Exclamation, "LESCOM")
 			Text2.Text = ""
 		End If
