@@ -70,7 +70,7 @@ Module glassList
 	
 	Public Const GlassYoso3F As Single = -5.14579
 	Public Const GlassYoso4F As Single = 13.61717
-	Public Const GlassYoso5F As Single = -11.85106
+	Public Const GlassYoso5F As Single = -11.38765
 	Public Const GlassYoso6F As Single = 1.36447
 	Public Const GlassYoso7F As Single = 2.5518
 	Public Const GlassYoso8F As Single = 0
