@@ -1174,14 +1174,18 @@ Module newModule
         Array.Clear(Maji2Heki10, 0, Maji2Heki10.Length)
         Array.Clear(Maji2Heki11, 0, Maji2Heki11.Length)
         Array.Clear(Maji2Heki12, 0, Maji2Heki12.Length)
-        ' In this routine SKDSTIndex is cleared from 1 to 6, while the next three SK families run
-        ' from 1 to 10.
+        ' In this routine SKDSTIndex and the next three SK families run from 1 to 10, as in
+        ' Syokika.
         Array.Clear(SKDSTIndex1, 0, SKDSTIndex1.Length)
         Array.Clear(SKDSTIndex2, 0, SKDSTIndex2.Length)
         Array.Clear(SKDSTIndex3, 0, SKDSTIndex3.Length)
         Array.Clear(SKDSTIndex4, 0, SKDSTIndex4.Length)
         Array.Clear(SKDSTIndex5, 0, SKDSTIndex5.Length)
         Array.Clear(SKDSTIndex6, 0, SKDSTIndex6.Length)
+        Array.Clear(SKDSTIndex7, 0, SKDSTIndex7.Length)
+        Array.Clear(SKDSTIndex8, 0, SKDSTIndex8.Length)
+        Array.Clear(SKDSTIndex9, 0, SKDSTIndex9.Length)
+        Array.Clear(SKDSTIndex10, 0, SKDSTIndex10.Length)
         Array.Clear(SKDETIndex1, 0, SKDETIndex1.Length)
         Array.Clear(SKDETIndex2, 0, SKDETIndex2.Length)
         Array.Clear(SKDETIndex3, 0, SKDETIndex3.Length)
