@@ -61,19 +61,21 @@ Module oldfilechange
         ' directory set above.
         EXF = Dir("check.exe")
         Dim SHdata2 As String
-        SHdata2 = "command.com /C " & EXF & ">" & TMP 'データチェック実行
+        SHdata2 = "command.com /C " & EXF & ">""" & TMP & """" 'データチェック実行
+        System.IO.File.Delete(TMP)
 
-        ' With Wait set to False, Shell returns at once, so the loop below is what holds this sub
-        ' until the check writes its output.
-        Shell(SHdata2, 2, False) 'DOSプロンプトモードによるCHECK.EXE実行
-        Dim Rec6 As Short
-        ' Ends only once tmpcheck2 exists and has a length above zero.
-        While Rec6 = 0 'tmpcheck2がファイルに書き込まれるまで待つ
+        ' With Wait set to True, Shell returns only once the check has ended, so its output is
+        ' complete when the loop below reads it.
+        Shell(SHdata2, 2, True) 'DOSプロンプトモードによるCHECK.EXE実行
+        Dim Rec6 As Long
+        ' Reads the length of tmpcheck2 once, after the check has ended.
+        While Rec6 = 0
             Dim tmpfile2 As String
             tmpfile2 = Dir("tmpcheck2")
             If tmpfile2 <> "" Then
                 Rec6 = FileLen(My.Application.Info.DirectoryPath & "\tmpcheck2")
             End If
+            Exit While
         End While
 
         MDIForm1.Text = "LESCOM SIMULATER" & Filename2
