@@ -202,11 +202,10 @@ Partial Module weather
         WeatherData(2, 28, 5) = LineInput(1)
         WeatherData(2, 28, 6) = LineInput(1)
         WeatherData(2, 28, 7) = LineInput(1)
-        ' The parentheses are required because And binds tighter than Or in Visual Basic. Without
-        ' them, Syurui = 2 would apply only to 1972, and every other listed year would read day 29
-        ' for any Syurui. Only the ten years from 1972 to 2008 shown here count. For any other
-        ' year, or any other Syurui, no day-29 lines are read.
-        If Syurui = 2 And (Nen2 = 1972 Or Nen2 = 1976 Or Nen2 = 1980 Or Nen2 = 1984 Or Nen2 = 1988 Or Nen2 = 1992 Or Nen2 = 1996 Or Nen2 = 2000 Or Nen2 = 2004 Or Nen2 = 2008) Then
+        ' The inner parentheses are required because And binds tighter than Or in Visual Basic.
+        ' Without them, years divisible by 400 would read day 29 for any Syurui. Only Gregorian
+        ' leap years count. For any other year, or any other Syurui, no day-29 lines are read.
+        If Syurui = 2 And (Nen2 Mod 4 = 0 And (Nen2 Mod 100 <> 0 Or Nen2 Mod 400 = 0)) Then
             ' When this branch is skipped, WeatherData(2, 29, 1 to 7) keeps whatever it held
             ' before, because this sub never clears it.
             WeatherData(2, 29, 1) = LineInput(1)
