@@ -168,8 +168,9 @@ Partial Module weather
         L = 1
         M = 1
         N = 1
-        ' Only these ten years take the 366-day branch. Any other Nen2 writes 365 days.
-        If Nen2 = 2008 Or Nen2 = 2004 Or Nen2 = 2000 Or Nen2 = 1996 Or Nen2 = 1992 Or Nen2 = 1988 Or Nen2 = 1984 Or Nen2 = 1980 Or Nen2 = 1976 Or Nen2 = 1972 Then
+        ' Leap years of Syurui 2, whose 29 February Weather2 reads, take the 366-day branch. Any
+        ' other Nen2 or Syurui writes 365 days.
+        If Syurui = 2 And (Nen2 Mod 4 = 0 And (Nen2 Mod 100 <> 0 Or Nen2 Mod 400 = 0)) Then
 
             Do Until L = 12 And M = 31
 
