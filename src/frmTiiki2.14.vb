@@ -110,7 +110,7 @@ Partial Friend Class frmTiiki2
 		ElseIf Option25.Checked = True Then
 			Timei = "takamatu"
 			Ido = 34.317
-			Keido = 134.005
+			Keido = 134.05
 		ElseIf Option26.Checked = True Then
 			Timei = "kochi"
 			Ido = 33.55
