@@ -89,9 +89,9 @@ Partial Friend Class frmTiiki2
             ' Unlike Sukima1, this skips columns 36 to 44 and reads on to column 80, so each
             ' record keeps four id fields.
             DataTable(684, SpaceDataKazu) = Mid(Bui, 45, 9) 'ﾗｲﾝﾘｽﾄID
-            ' The blank test matches exactly nine spaces. A field cut short because Bui is too
-            ' short does not match, so Val reads it as 0 and the index becomes 1 rather than -1.
-            If DataTable(684, SpaceDataKazu) = "         " Then
+            ' A field of spaces only, or one cut short or missing because Bui ends early, counts
+            ' as blank.
+            If Trim(DataTable(684, SpaceDataKazu)) = "" Then
                 SKDSTIndex1(SpaceDataKazu) = -1
             Else
                 ' Ids are stored one higher, so id 0 becomes index 1 and -1 is left free to mark a
@@ -100,21 +100,21 @@ Partial Friend Class frmTiiki2
                 SKDSTIndex1(SpaceDataKazu) = Val(DataTable(684, SpaceDataKazu)) + 1
             End If
             DataTable(685, SpaceDataKazu) = Mid(Bui, 54, 9)
-            If DataTable(685, SpaceDataKazu) = "         " Then
+            If Trim(DataTable(685, SpaceDataKazu)) = "" Then
                 SKDETIndex1(SpaceDataKazu) = -1
             Else
                 SKDETIndex1(SpaceDataKazu) = Val(DataTable(685, SpaceDataKazu)) + 1
             End If
             DataTable(686, SpaceDataKazu) = Mid(Bui, 63, 9) 'ﾗｲﾝﾘｽﾄID2
-            If DataTable(686, SpaceDataKazu) = "         " Then
+            If Trim(DataTable(686, SpaceDataKazu)) = "" Then
                 SKESTIndex1(SpaceDataKazu) = -1
             Else
                 SKESTIndex1(SpaceDataKazu) = Val(DataTable(686, SpaceDataKazu)) + 1
             End If
             ' Columns 72 to 80 are the last field read; on a line shorter than 80 characters this
-            ' field comes back short and is read as index 1.
+            ' field comes back short, and if nothing but spaces is left it is read as blank.
             DataTable(687, SpaceDataKazu) = Mid(Bui, 72, 9) 'ﾗｲﾝﾘｽﾄID2
-            If DataTable(687, SpaceDataKazu) = "         " Then
+            If Trim(DataTable(687, SpaceDataKazu)) = "" Then
                 SKEETIndex1(SpaceDataKazu) = -1
             Else
                 SKEETIndex1(SpaceDataKazu) = Val(DataTable(687, SpaceDataKazu)) + 1
@@ -125,25 +125,25 @@ Partial Friend Class frmTiiki2
             DataTable(690, SpaceDataKazu) = Mid(Bui, 18, 9)
             DataTable(691, SpaceDataKazu) = Mid(Bui, 27, 9)
             DataTable(692, SpaceDataKazu) = Mid(Bui, 45, 9)
-            If DataTable(692, SpaceDataKazu) = "         " Then
+            If Trim(DataTable(692, SpaceDataKazu)) = "" Then
                 SKDSTIndex2(SpaceDataKazu) = -1
             Else
                 SKDSTIndex2(SpaceDataKazu) = Val(DataTable(692, SpaceDataKazu)) + 1
             End If
             DataTable(693, SpaceDataKazu) = Mid(Bui, 54, 9)
-            If DataTable(693, SpaceDataKazu) = "         " Then
+            If Trim(DataTable(693, SpaceDataKazu)) = "" Then
                 SKDETIndex2(SpaceDataKazu) = -1
             Else
                 SKDETIndex2(SpaceDataKazu) = Val(DataTable(693, SpaceDataKazu)) + 1
             End If
             DataTable(694, SpaceDataKazu) = Mid(Bui, 63, 9) 'ﾗｲﾝﾘｽﾄID2
-            If DataTable(694, SpaceDataKazu) = "         " Then
+            If Trim(DataTable(694, SpaceDataKazu)) = "" Then
                 SKESTIndex2(SpaceDataKazu) = -1
             Else
                 SKESTIndex2(SpaceDataKazu) = Val(DataTable(694, SpaceDataKazu)) + 1
             End If
             DataTable(695, SpaceDataKazu) = Mid(Bui, 72, 9) 'ﾗｲﾝﾘｽﾄID2
-            If DataTable(695, SpaceDataKazu) = "         " Then
+            If Trim(DataTable(695, SpaceDataKazu)) = "" Then
                 SKEETIndex2(SpaceDataKazu) = -1
             Else
                 SKEETIndex2(SpaceDataKazu) = Val(DataTable(695, SpaceDataKazu)) + 1
@@ -154,25 +154,25 @@ Partial Friend Class frmTiiki2
             DataTable(698, SpaceDataKazu) = Mid(Bui, 18, 9)
             DataTable(699, SpaceDataKazu) = Mid(Bui, 27, 9)
             DataTable(700, SpaceDataKazu) = Mid(Bui, 45, 9)
-            If DataTable(700, SpaceDataKazu) = "         " Then
+            If Trim(DataTable(700, SpaceDataKazu)) = "" Then
                 SKDSTIndex3(SpaceDataKazu) = -1
             Else
                 SKDSTIndex3(SpaceDataKazu) = Val(DataTable(700, SpaceDataKazu)) + 1
             End If
             DataTable(701, SpaceDataKazu) = Mid(Bui, 54, 9)
-            If DataTable(701, SpaceDataKazu) = "         " Then
+            If Trim(DataTable(701, SpaceDataKazu)) = "" Then
                 SKDETIndex3(SpaceDataKazu) = -1
             Else
                 SKDETIndex3(SpaceDataKazu) = Val(DataTable(701, SpaceDataKazu)) + 1
             End If
             DataTable(702, SpaceDataKazu) = Mid(Bui, 63, 9) 'ﾗｲﾝﾘｽﾄID2
-            If DataTable(702, SpaceDataKazu) = "         " Then
+            If Trim(DataTable(702, SpaceDataKazu)) = "" Then
                 SKESTIndex3(SpaceDataKazu) = -1
             Else
                 SKESTIndex3(SpaceDataKazu) = Val(DataTable(702, SpaceDataKazu)) + 1
             End If
             DataTable(703, SpaceDataKazu) = Mid(Bui, 72, 9) 'ﾗｲﾝﾘｽﾄID2
-            If DataTable(703, SpaceDataKazu) = "         " Then
+            If Trim(DataTable(703, SpaceDataKazu)) = "" Then
                 SKEETIndex3(SpaceDataKazu) = -1
             Else
                 SKEETIndex3(SpaceDataKazu) = Val(DataTable(703, SpaceDataKazu)) + 1
@@ -183,25 +183,25 @@ Partial Friend Class frmTiiki2
             DataTable(706, SpaceDataKazu) = Mid(Bui, 18, 9)
             DataTable(707, SpaceDataKazu) = Mid(Bui, 27, 9)
             DataTable(708, SpaceDataKazu) = Mid(Bui, 45, 9)
-            If DataTable(708, SpaceDataKazu) = "         " Then
+            If Trim(DataTable(708, SpaceDataKazu)) = "" Then
                 SKDSTIndex4(SpaceDataKazu) = -1
             Else
                 SKDSTIndex4(SpaceDataKazu) = Val(DataTable(708, SpaceDataKazu)) + 1
             End If
             DataTable(709, SpaceDataKazu) = Mid(Bui, 54, 9)
-            If DataTable(709, SpaceDataKazu) = "         " Then
+            If Trim(DataTable(709, SpaceDataKazu)) = "" Then
                 SKDETIndex4(SpaceDataKazu) = -1
             Else
                 SKDETIndex4(SpaceDataKazu) = Val(DataTable(709, SpaceDataKazu)) + 1
             End If
             DataTable(710, SpaceDataKazu) = Mid(Bui, 63, 9) 'ﾗｲﾝﾘｽﾄID2
-            If DataTable(710, SpaceDataKazu) = "         " Then
+            If Trim(DataTable(710, SpaceDataKazu)) = "" Then
                 SKESTIndex4(SpaceDataKazu) = -1
             Else
                 SKESTIndex4(SpaceDataKazu) = Val(DataTable(710, SpaceDataKazu)) + 1
             End If
             DataTable(711, SpaceDataKazu) = Mid(Bui, 72, 9) 'ﾗｲﾝﾘｽﾄID2
-            If DataTable(711, SpaceDataKazu) = "         " Then
+            If Trim(DataTable(711, SpaceDataKazu)) = "" Then
                 SKEETIndex4(SpaceDataKazu) = -1
             Else
                 SKEETIndex4(SpaceDataKazu) = Val(DataTable(711, SpaceDataKazu)) + 1
@@ -212,25 +212,25 @@ Partial Friend Class frmTiiki2
             DataTable(714, SpaceDataKazu) = Mid(Bui, 18, 9)
             DataTable(715, SpaceDataKazu) = Mid(Bui, 27, 9)
             DataTable(716, SpaceDataKazu) = Mid(Bui, 45, 9)
-            If DataTable(716, SpaceDataKazu) = "         " Then
+            If Trim(DataTable(716, SpaceDataKazu)) = "" Then
                 SKDSTIndex5(SpaceDataKazu) = -1
             Else
                 SKDSTIndex5(SpaceDataKazu) = Val(DataTable(716, SpaceDataKazu)) + 1
             End If
             DataTable(717, SpaceDataKazu) = Mid(Bui, 54, 9)
-            If DataTable(717, SpaceDataKazu) = "         " Then
+            If Trim(DataTable(717, SpaceDataKazu)) = "" Then
                 SKDETIndex5(SpaceDataKazu) = -1
             Else
                 SKDETIndex5(SpaceDataKazu) = Val(DataTable(717, SpaceDataKazu)) + 1
             End If
             DataTable(718, SpaceDataKazu) = Mid(Bui, 63, 9) 'ﾗｲﾝﾘｽﾄID2
-            If DataTable(718, SpaceDataKazu) = "         " Then
+            If Trim(DataTable(718, SpaceDataKazu)) = "" Then
                 SKESTIndex5(SpaceDataKazu) = -1
             Else
                 SKESTIndex5(SpaceDataKazu) = Val(DataTable(718, SpaceDataKazu)) + 1
             End If
             DataTable(719, SpaceDataKazu) = Mid(Bui, 72, 9) 'ﾗｲﾝﾘｽﾄID2
-            If DataTable(719, SpaceDataKazu) = "         " Then
+            If Trim(DataTable(719, SpaceDataKazu)) = "" Then
                 SKEETIndex5(SpaceDataKazu) = -1
             Else
                 SKEETIndex5(SpaceDataKazu) = Val(DataTable(719, SpaceDataKazu)) + 1
@@ -241,25 +241,25 @@ Partial Friend Class frmTiiki2
             DataTable(722, SpaceDataKazu) = Mid(Bui, 18, 9)
             DataTable(723, SpaceDataKazu) = Mid(Bui, 27, 9)
             DataTable(724, SpaceDataKazu) = Mid(Bui, 45, 9)
-            If DataTable(724, SpaceDataKazu) = "         " Then
+            If Trim(DataTable(724, SpaceDataKazu)) = "" Then
                 SKDSTIndex6(SpaceDataKazu) = -1
             Else
                 SKDSTIndex6(SpaceDataKazu) = Val(DataTable(724, SpaceDataKazu)) + 1
             End If
             DataTable(725, SpaceDataKazu) = Mid(Bui, 54, 9)
-            If DataTable(725, SpaceDataKazu) = "         " Then
+            If Trim(DataTable(725, SpaceDataKazu)) = "" Then
                 SKDETIndex6(SpaceDataKazu) = -1
             Else
                 SKDETIndex6(SpaceDataKazu) = Val(DataTable(725, SpaceDataKazu)) + 1
             End If
             DataTable(726, SpaceDataKazu) = Mid(Bui, 63, 9) 'ﾗｲﾝﾘｽﾄID2
-            If DataTable(726, SpaceDataKazu) = "         " Then
+            If Trim(DataTable(726, SpaceDataKazu)) = "" Then
                 SKESTIndex6(SpaceDataKazu) = -1
             Else
                 SKESTIndex6(SpaceDataKazu) = Val(DataTable(726, SpaceDataKazu)) + 1
             End If
             DataTable(727, SpaceDataKazu) = Mid(Bui, 72, 9) 'ﾗｲﾝﾘｽﾄID2
-            If DataTable(727, SpaceDataKazu) = "         " Then
+            If Trim(DataTable(727, SpaceDataKazu)) = "" Then
                 SKEETIndex6(SpaceDataKazu) = -1
             Else
                 SKEETIndex6(SpaceDataKazu) = Val(DataTable(727, SpaceDataKazu)) + 1

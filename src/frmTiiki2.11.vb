@@ -30,10 +30,9 @@ Partial Friend Class frmTiiki2
 			DataTable(230, SpaceDataKazu) = Mid(Bui, 18, 9)
 			DataTable(231, SpaceDataKazu) = Mid(Bui, 27, 9)
 			DataTable(232, SpaceDataKazu) = Mid(Bui, 36, 9)
-			' Only exactly nine spaces gets the 0.8 default. If Bui is shorter than 45 characters,
-			' Mid returns an empty string, and if it ends before 53 it returns fewer characters,
-			' so either is stored as is instead of 0.8.
-			If Mid(Bui, 45, 9) = "         " Then
+			' A field of spaces only gets the 0.8 default, also when Bui ends before column 53 and
+			' Mid returns fewer characters or an empty string.
+			If Trim(Mid(Bui, 45, 9)) = "" Then
 				DataTable(233, SpaceDataKazu) = 0.8
 			Else
 				' This stores the raw nine-character text, so this column holds a string here but
@@ -50,7 +49,7 @@ Partial Friend Class frmTiiki2
 			DataTable(239, SpaceDataKazu) = Mid(Bui, 18, 9)
 			DataTable(240, SpaceDataKazu) = Mid(Bui, 27, 9)
 			DataTable(241, SpaceDataKazu) = Mid(Bui, 36, 9)
-			If Mid(Bui, 45, 9) = "         " Then
+			If Trim(Mid(Bui, 45, 9)) = "" Then
 				DataTable(242, SpaceDataKazu) = 0.8
 			Else
 				DataTable(242, SpaceDataKazu) = Mid(Bui, 45, 9)
@@ -65,7 +64,7 @@ Partial Friend Class frmTiiki2
 			DataTable(248, SpaceDataKazu) = Mid(Bui, 18, 9)
 			DataTable(249, SpaceDataKazu) = Mid(Bui, 27, 9)
 			DataTable(250, SpaceDataKazu) = Mid(Bui, 36, 9)
-			If Mid(Bui, 45, 9) = "         " Then
+			If Trim(Mid(Bui, 45, 9)) = "" Then
 				DataTable(251, SpaceDataKazu) = 0.8
 			Else
 				DataTable(251, SpaceDataKazu) = Mid(Bui, 45, 9)
@@ -80,7 +79,7 @@ Partial Friend Class frmTiiki2
 			DataTable(257, SpaceDataKazu) = Mid(Bui, 18, 9)
 			DataTable(258, SpaceDataKazu) = Mid(Bui, 27, 9)
 			DataTable(259, SpaceDataKazu) = Mid(Bui, 36, 9)
-			If Mid(Bui, 45, 9) = "         " Then
+			If Trim(Mid(Bui, 45, 9)) = "" Then
 				DataTable(260, SpaceDataKazu) = 0.8
 			Else
 				DataTable(260, SpaceDataKazu) = Mid(Bui, 45, 9)
@@ -95,7 +94,7 @@ Partial Friend Class frmTiiki2
 			DataTable(266, SpaceDataKazu) = Mid(Bui, 18, 9)
 			DataTable(267, SpaceDataKazu) = Mid(Bui, 27, 9)
 			DataTable(268, SpaceDataKazu) = Mid(Bui, 36, 9)
-			If Mid(Bui, 45, 9) = "         " Then
+			If Trim(Mid(Bui, 45, 9)) = "" Then
 				DataTable(269, SpaceDataKazu) = 0.8
 			Else
 				DataTable(269, SpaceDataKazu) = Mid(Bui, 45, 9)
@@ -110,7 +109,7 @@ Partial Friend Class frmTiiki2
 			DataTable(275, SpaceDataKazu) = Mid(Bui, 18, 9)
 			DataTable(276, SpaceDataKazu) = Mid(Bui, 27, 9)
 			DataTable(277, SpaceDataKazu) = Mid(Bui, 36, 9)
-			If Mid(Bui, 45, 9) = "         " Then
+			If Trim(Mid(Bui, 45, 9)) = "" Then
 				DataTable(278, SpaceDataKazu) = 0.8
 			Else
 				DataTable(278, SpaceDataKazu) = Mid(Bui, 45, 9)
@@ -125,7 +124,7 @@ Partial Friend Class frmTiiki2
 			DataTable(284, SpaceDataKazu) = Mid(Bui, 18, 9)
 			DataTable(285, SpaceDataKazu) = Mid(Bui, 27, 9)
 			DataTable(286, SpaceDataKazu) = Mid(Bui, 36, 9)
-			If Mid(Bui, 45, 9) = "         " Then
+			If Trim(Mid(Bui, 45, 9)) = "" Then
 				DataTable(287, SpaceDataKazu) = 0.8
 			Else
 				DataTable(287, SpaceDataKazu) = Mid(Bui, 45, 9)
@@ -140,7 +139,7 @@ Partial Friend Class frmTiiki2
 			DataTable(293, SpaceDataKazu) = Mid(Bui, 18, 9)
 			DataTable(294, SpaceDataKazu) = Mid(Bui, 27, 9)
 			DataTable(295, SpaceDataKazu) = Mid(Bui, 36, 9)
-			If Mid(Bui, 45, 9) = "         " Then
+			If Trim(Mid(Bui, 45, 9)) = "" Then
 				DataTable(296, SpaceDataKazu) = 0.8
 			Else
 				DataTable(296, SpaceDataKazu) = Mid(Bui, 45, 9)
@@ -155,7 +154,7 @@ Partial Friend Class frmTiiki2
 			DataTable(302, SpaceDataKazu) = Mid(Bui, 18, 9)
 			DataTable(303, SpaceDataKazu) = Mid(Bui, 27, 9)
 			DataTable(304, SpaceDataKazu) = Mid(Bui, 36, 9)
-			If Mid(Bui, 45, 9) = "         " Then
+			If Trim(Mid(Bui, 45, 9)) = "" Then
 				DataTable(305, SpaceDataKazu) = 0.8
 			Else
 				DataTable(305, SpaceDataKazu) = Mid(Bui, 45, 9)
@@ -170,7 +169,7 @@ Partial Friend Class frmTiiki2
 			DataTable(311, SpaceDataKazu) = Mid(Bui, 18, 9)
 			DataTable(312, SpaceDataKazu) = Mid(Bui, 27, 9)
 			DataTable(313, SpaceDataKazu) = Mid(Bui, 36, 9)
-			If Mid(Bui, 45, 9) = "         " Then
+			If Trim(Mid(Bui, 45, 9)) = "" Then
 				DataTable(314, SpaceDataKazu) = 0.8
 			Else
 				DataTable(314, SpaceDataKazu) = Mid(Bui, 45, 9)
@@ -187,7 +186,7 @@ Partial Friend Class frmTiiki2
 			DataTable(1164, SpaceDataKazu) = Mid(Bui, 18, 9)
 			DataTable(1165, SpaceDataKazu) = Mid(Bui, 27, 9)
 			DataTable(1166, SpaceDataKazu) = Mid(Bui, 36, 9)
-			If Mid(Bui, 45, 9) = "         " Then
+			If Trim(Mid(Bui, 45, 9)) = "" Then
 				DataTable(1167, SpaceDataKazu) = 0.8
 			Else
 				DataTable(1167, SpaceDataKazu) = Mid(Bui, 45, 9)
@@ -202,7 +201,7 @@ Partial Friend Class frmTiiki2
 			DataTable(1173, SpaceDataKazu) = Mid(Bui, 18, 9)
 			DataTable(1174, SpaceDataKazu) = Mid(Bui, 27, 9)
 			DataTable(1175, SpaceDataKazu) = Mid(Bui, 36, 9)
-			If Mid(Bui, 45, 9) = "         " Then
+			If Trim(Mid(Bui, 45, 9)) = "" Then
 				DataTable(1176, SpaceDataKazu) = 0.8
 			Else
 				DataTable(1176, SpaceDataKazu) = Mid(Bui, 45, 9)

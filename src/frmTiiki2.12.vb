@@ -43,10 +43,9 @@ Partial Friend Class frmTiiki2
             DataTable(54, SpaceDataKazu) = Mid(Bui, 18, 9)
             DataTable(55, SpaceDataKazu) = Mid(Bui, 27, 9)
             DataTable(56, SpaceDataKazu) = Mid(Bui, 36, 9)
-            ' The 0.8 default applies only when characters 45 to 53 are exactly nine spaces. A
-            ' line that ends before column 53 gives a shorter string, which fails this test and is
-            ' stored as it stands.
-            If Mid(Bui, 45, 9) = "         " Then '不利入力の時
+            ' The 0.8 default applies when characters 45 to 53 are spaces only, also when the line
+            ' ends before column 53 and gives a shorter or empty string.
+            If Trim(Mid(Bui, 45, 9)) = "" Then '不利入力の時
                 DataTable(57, SpaceDataKazu) = 0.8
             Else
                 DataTable(57, SpaceDataKazu) = Mid(Bui, 45, 9)
@@ -61,7 +60,7 @@ Partial Friend Class frmTiiki2
             DataTable(62, SpaceDataKazu) = Mid(Bui, 18, 9)
             DataTable(63, SpaceDataKazu) = Mid(Bui, 27, 9)
             DataTable(64, SpaceDataKazu) = Mid(Bui, 36, 9)
-            If Mid(Bui, 45, 9) = "         " Then '不利入力の時
+            If Trim(Mid(Bui, 45, 9)) = "" Then '不利入力の時
                 DataTable(65, SpaceDataKazu) = 0.8
             Else
                 DataTable(65, SpaceDataKazu) = Mid(Bui, 45, 9)
@@ -76,7 +75,7 @@ Partial Friend Class frmTiiki2
             DataTable(70, SpaceDataKazu) = Mid(Bui, 18, 9)
             DataTable(71, SpaceDataKazu) = Mid(Bui, 27, 9)
             DataTable(72, SpaceDataKazu) = Mid(Bui, 36, 9)
-            If Mid(Bui, 45, 9) = "         " Then '不利入力の時
+            If Trim(Mid(Bui, 45, 9)) = "" Then '不利入力の時
                 DataTable(73, SpaceDataKazu) = 0.8
             Else
                 DataTable(73, SpaceDataKazu) = Mid(Bui, 45, 9)
@@ -91,7 +90,7 @@ Partial Friend Class frmTiiki2
             DataTable(78, SpaceDataKazu) = Mid(Bui, 18, 9)
             DataTable(79, SpaceDataKazu) = Mid(Bui, 27, 9)
             DataTable(80, SpaceDataKazu) = Mid(Bui, 36, 9)
-            If Mid(Bui, 45, 9) = "         " Then '不利入力の時
+            If Trim(Mid(Bui, 45, 9)) = "" Then '不利入力の時
                 DataTable(81, SpaceDataKazu) = 0.8
             Else
                 DataTable(81, SpaceDataKazu) = Mid(Bui, 45, 9)
@@ -106,7 +105,7 @@ Partial Friend Class frmTiiki2
             DataTable(86, SpaceDataKazu) = Mid(Bui, 18, 9)
             DataTable(87, SpaceDataKazu) = Mid(Bui, 27, 9)
             DataTable(88, SpaceDataKazu) = Mid(Bui, 36, 9)
-            If Mid(Bui, 45, 9) = "         " Then '不利入力の時
+            If Trim(Mid(Bui, 45, 9)) = "" Then '不利入力の時
                 DataTable(89, SpaceDataKazu) = 0.8
             Else
                 DataTable(89, SpaceDataKazu) = Mid(Bui, 45, 9)
@@ -121,7 +120,7 @@ Partial Friend Class frmTiiki2
             DataTable(94, SpaceDataKazu) = Mid(Bui, 18, 9)
             DataTable(95, SpaceDataKazu) = Mid(Bui, 27, 9)
             DataTable(96, SpaceDataKazu) = Mid(Bui, 36, 9)
-            If Mid(Bui, 45, 9) = "         " Then '不利入力の時
+            If Trim(Mid(Bui, 45, 9)) = "" Then '不利入力の時
                 DataTable(97, SpaceDataKazu) = 0.8
             Else
                 DataTable(97, SpaceDataKazu) = Mid(Bui, 45, 9)
@@ -136,7 +135,7 @@ Partial Friend Class frmTiiki2
             DataTable(102, SpaceDataKazu) = Mid(Bui, 18, 9)
             DataTable(103, SpaceDataKazu) = Mid(Bui, 27, 9)
             DataTable(104, SpaceDataKazu) = Mid(Bui, 36, 9)
-            If Mid(Bui, 45, 9) = "         " Then '不利入力の時
+            If Trim(Mid(Bui, 45, 9)) = "" Then '不利入力の時
                 DataTable(105, SpaceDataKazu) = 0.8
             Else
                 DataTable(105, SpaceDataKazu) = Mid(Bui, 45, 9)
@@ -151,7 +150,7 @@ Partial Friend Class frmTiiki2
             DataTable(110, SpaceDataKazu) = Mid(Bui, 18, 9)
             DataTable(111, SpaceDataKazu) = Mid(Bui, 27, 9)
             DataTable(112, SpaceDataKazu) = Mid(Bui, 36, 9)
-            If Mid(Bui, 45, 9) = "         " Then '不利入力の時
+            If Trim(Mid(Bui, 45, 9)) = "" Then '不利入力の時
                 DataTable(113, SpaceDataKazu) = 0.8
             Else
                 DataTable(113, SpaceDataKazu) = Mid(Bui, 45, 9)
@@ -166,7 +165,7 @@ Partial Friend Class frmTiiki2
             DataTable(118, SpaceDataKazu) = Mid(Bui, 18, 9)
             DataTable(119, SpaceDataKazu) = Mid(Bui, 27, 9)
             DataTable(120, SpaceDataKazu) = Mid(Bui, 36, 9)
-            If Mid(Bui, 45, 9) = "         " Then '不利入力の時
+            If Trim(Mid(Bui, 45, 9)) = "" Then '不利入力の時
                 DataTable(121, SpaceDataKazu) = 0.8
             Else
                 DataTable(121, SpaceDataKazu) = Mid(Bui, 45, 9)
@@ -181,7 +180,7 @@ Partial Friend Class frmTiiki2
             DataTable(126, SpaceDataKazu) = Mid(Bui, 18, 9)
             DataTable(127, SpaceDataKazu) = Mid(Bui, 27, 9)
             DataTable(128, SpaceDataKazu) = Mid(Bui, 36, 9)
-            If Mid(Bui, 45, 9) = "         " Then '不利入力の時
+            If Trim(Mid(Bui, 45, 9)) = "" Then '不利入力の時
                 DataTable(129, SpaceDataKazu) = 0.8
             Else
                 DataTable(129, SpaceDataKazu) = Mid(Bui, 45, 9)
@@ -196,7 +195,7 @@ Partial Friend Class frmTiiki2
             DataTable(134, SpaceDataKazu) = Mid(Bui, 18, 9)
             DataTable(135, SpaceDataKazu) = Mid(Bui, 27, 9)
             DataTable(136, SpaceDataKazu) = Mid(Bui, 36, 9)
-            If Mid(Bui, 45, 9) = "         " Then '不利入力の時
+            If Trim(Mid(Bui, 45, 9)) = "" Then '不利入力の時
                 DataTable(137, SpaceDataKazu) = 0.8
             Else
                 DataTable(137, SpaceDataKazu) = Mid(Bui, 45, 9)
@@ -212,7 +211,7 @@ Partial Friend Class frmTiiki2
             DataTable(142, SpaceDataKazu) = Mid(Bui, 18, 9)
             DataTable(143, SpaceDataKazu) = Mid(Bui, 27, 9)
             DataTable(144, SpaceDataKazu) = Mid(Bui, 36, 9)
-            If Mid(Bui, 45, 9) = "         " Then '不利入力の時
+            If Trim(Mid(Bui, 45, 9)) = "" Then '不利入力の時
                 DataTable(145, SpaceDataKazu) = 0.8
             Else
                 DataTable(145, SpaceDataKazu) = Mid(Bui, 45, 9)

@@ -42,11 +42,10 @@ Partial Friend Class frmTiiki2
             DataTable(321, SpaceDataKazu) = Mid(Bui, 27, 9)
             DataTable(322, SpaceDataKazu) = Mid(Bui, 36, 9)
             DataTable(323, SpaceDataKazu) = Mid(Bui, 45, 9)
-            ' Only a field of exactly nine spaces counts as absent and gives -1. If the record
-            ' ends before column 45, Mid returns a shorter or empty string. That does not match
-            ' the nine-space test, and Val of "" is 0, so the index becomes 1 instead of -1. The
-            ' same applies to the fields at columns 54, 63 and 72.
-            If DataTable(323, SpaceDataKazu) = "         " Then
+            ' A field of spaces only counts as absent and gives -1, also when the record ends
+            ' before column 53 and Mid returns a shorter or empty string. The same applies to the
+            ' fields at columns 54, 63 and 72.
+            If Trim(DataTable(323, SpaceDataKazu)) = "" Then
                 DOTIndex1(SpaceDataKazu) = -1
             Else
                 ' A present field is stored as its value plus one, so a field reading "        0"
@@ -56,19 +55,19 @@ Partial Friend Class frmTiiki2
                 DOTIndex1(SpaceDataKazu) = Val(DataTable(323, SpaceDataKazu)) + 1
             End If
             DataTable(324, SpaceDataKazu) = Mid(Bui, 54, 9)
-            If DataTable(324, SpaceDataKazu) = "         " Then
+            If Trim(DataTable(324, SpaceDataKazu)) = "" Then
                 DCTIndex1(SpaceDataKazu) = -1
             Else
                 DCTIndex1(SpaceDataKazu) = Val(DataTable(324, SpaceDataKazu)) + 1
             End If
             DataTable(325, SpaceDataKazu) = Mid(Bui, 63, 9)
-            If DataTable(325, SpaceDataKazu) = "         " Then
+            If Trim(DataTable(325, SpaceDataKazu)) = "" Then
                 EOTIndex1(SpaceDataKazu) = -1
             Else
                 EOTIndex1(SpaceDataKazu) = Val(DataTable(325, SpaceDataKazu)) + 1
             End If
             DataTable(326, SpaceDataKazu) = Mid(Bui, 72, 9)
-            If DataTable(326, SpaceDataKazu) = "         " Then
+            If Trim(DataTable(326, SpaceDataKazu)) = "" Then
                 ECTIndex1(SpaceDataKazu) = -1
             Else
                 ECTIndex1(SpaceDataKazu) = Val(DataTable(326, SpaceDataKazu)) + 1
@@ -89,25 +88,25 @@ Partial Friend Class frmTiiki2
             DataTable(334, SpaceDataKazu) = Mid(Bui, 45, 9)
             ' The slot 2 index rows are 334–337, so the blank checks test those rows and not the
             ' slot 1 rows.
-            If DataTable(334, SpaceDataKazu) = "         " Then
+            If Trim(DataTable(334, SpaceDataKazu)) = "" Then
                 DOTIndex2(SpaceDataKazu) = -1
             Else
                 DOTIndex2(SpaceDataKazu) = Val(DataTable(334, SpaceDataKazu)) + 1
             End If
             DataTable(335, SpaceDataKazu) = Mid(Bui, 54, 9)
-            If DataTable(335, SpaceDataKazu) = "         " Then
+            If Trim(DataTable(335, SpaceDataKazu)) = "" Then
                 DCTIndex2(SpaceDataKazu) = -1
             Else
                 DCTIndex2(SpaceDataKazu) = Val(DataTable(335, SpaceDataKazu)) + 1
             End If
             DataTable(336, SpaceDataKazu) = Mid(Bui, 63, 9)
-            If DataTable(336, SpaceDataKazu) = "         " Then
+            If Trim(DataTable(336, SpaceDataKazu)) = "" Then
                 EOTIndex2(SpaceDataKazu) = -1
             Else
                 EOTIndex2(SpaceDataKazu) = Val(DataTable(336, SpaceDataKazu)) + 1
             End If
             DataTable(337, SpaceDataKazu) = Mid(Bui, 72, 9)
-            If DataTable(337, SpaceDataKazu) = "         " Then
+            If Trim(DataTable(337, SpaceDataKazu)) = "" Then
                 ECTIndex2(SpaceDataKazu) = -1
             Else
                 ECTIndex2(SpaceDataKazu) = Val(DataTable(337, SpaceDataKazu)) + 1
@@ -123,25 +122,25 @@ Partial Friend Class frmTiiki2
             DataTable(343, SpaceDataKazu) = Mid(Bui, 27, 9)
             DataTable(344, SpaceDataKazu) = Mid(Bui, 36, 9)
             DataTable(345, SpaceDataKazu) = Mid(Bui, 45, 9)
-            If DataTable(345, SpaceDataKazu) = "         " Then
+            If Trim(DataTable(345, SpaceDataKazu)) = "" Then
                 DOTIndex3(SpaceDataKazu) = -1
             Else
                 DOTIndex3(SpaceDataKazu) = Val(DataTable(345, SpaceDataKazu)) + 1
             End If
             DataTable(346, SpaceDataKazu) = Mid(Bui, 54, 9)
-            If DataTable(346, SpaceDataKazu) = "         " Then
+            If Trim(DataTable(346, SpaceDataKazu)) = "" Then
                 DCTIndex3(SpaceDataKazu) = -1
             Else
                 DCTIndex3(SpaceDataKazu) = Val(DataTable(346, SpaceDataKazu)) + 1
             End If
             DataTable(347, SpaceDataKazu) = Mid(Bui, 63, 9)
-            If DataTable(347, SpaceDataKazu) = "         " Then
+            If Trim(DataTable(347, SpaceDataKazu)) = "" Then
                 EOTIndex3(SpaceDataKazu) = -1
             Else
                 EOTIndex3(SpaceDataKazu) = Val(DataTable(347, SpaceDataKazu)) + 1
             End If
             DataTable(348, SpaceDataKazu) = Mid(Bui, 72, 9)
-            If DataTable(348, SpaceDataKazu) = "         " Then
+            If Trim(DataTable(348, SpaceDataKazu)) = "" Then
                 ECTIndex3(SpaceDataKazu) = -1
             Else
                 ECTIndex3(SpaceDataKazu) = Val(DataTable(348, SpaceDataKazu)) + 1
@@ -157,25 +156,25 @@ Partial Friend Class frmTiiki2
             DataTable(354, SpaceDataKazu) = Mid(Bui, 27, 9)
             DataTable(355, SpaceDataKazu) = Mid(Bui, 36, 9)
             DataTable(356, SpaceDataKazu) = Mid(Bui, 45, 9)
-            If DataTable(356, SpaceDataKazu) = "         " Then
+            If Trim(DataTable(356, SpaceDataKazu)) = "" Then
                 DOTIndex4(SpaceDataKazu) = -1
             Else
                 DOTIndex4(SpaceDataKazu) = Val(DataTable(356, SpaceDataKazu)) + 1
             End If
             DataTable(357, SpaceDataKazu) = Mid(Bui, 54, 9)
-            If DataTable(357, SpaceDataKazu) = "         " Then
+            If Trim(DataTable(357, SpaceDataKazu)) = "" Then
                 DCTIndex4(SpaceDataKazu) = -1
             Else
                 DCTIndex4(SpaceDataKazu) = Val(DataTable(357, SpaceDataKazu)) + 1
             End If
             DataTable(358, SpaceDataKazu) = Mid(Bui, 63, 9)
-            If DataTable(358, SpaceDataKazu) = "         " Then
+            If Trim(DataTable(358, SpaceDataKazu)) = "" Then
                 EOTIndex4(SpaceDataKazu) = -1
             Else
                 EOTIndex4(SpaceDataKazu) = Val(DataTable(358, SpaceDataKazu)) + 1
             End If
             DataTable(359, SpaceDataKazu) = Mid(Bui, 72, 9)
-            If DataTable(359, SpaceDataKazu) = "         " Then
+            If Trim(DataTable(359, SpaceDataKazu)) = "" Then
                 ECTIndex4(SpaceDataKazu) = -1
             Else
                 ECTIndex4(SpaceDataKazu) = Val(DataTable(359, SpaceDataKazu)) + 1
@@ -191,25 +190,25 @@ Partial Friend Class frmTiiki2
             DataTable(365, SpaceDataKazu) = Mid(Bui, 27, 9)
             DataTable(366, SpaceDataKazu) = Mid(Bui, 36, 9)
             DataTable(367, SpaceDataKazu) = Mid(Bui, 45, 9)
-            If DataTable(367, SpaceDataKazu) = "         " Then
+            If Trim(DataTable(367, SpaceDataKazu)) = "" Then
                 DOTIndex5(SpaceDataKazu) = -1
             Else
                 DOTIndex5(SpaceDataKazu) = Val(DataTable(367, SpaceDataKazu)) + 1
             End If
             DataTable(368, SpaceDataKazu) = Mid(Bui, 54, 9)
-            If DataTable(368, SpaceDataKazu) = "         " Then
+            If Trim(DataTable(368, SpaceDataKazu)) = "" Then
                 DCTIndex5(SpaceDataKazu) = -1
             Else
                 DCTIndex5(SpaceDataKazu) = Val(DataTable(368, SpaceDataKazu)) + 1
             End If
             DataTable(369, SpaceDataKazu) = Mid(Bui, 63, 9)
-            If DataTable(369, SpaceDataKazu) = "         " Then
+            If Trim(DataTable(369, SpaceDataKazu)) = "" Then
                 EOTIndex5(SpaceDataKazu) = -1
             Else
                 EOTIndex5(SpaceDataKazu) = Val(DataTable(369, SpaceDataKazu)) + 1
             End If
             DataTable(370, SpaceDataKazu) = Mid(Bui, 72, 9)
-            If DataTable(370, SpaceDataKazu) = "         " Then
+            If Trim(DataTable(370, SpaceDataKazu)) = "" Then
                 ECTIndex5(SpaceDataKazu) = -1
             Else
                 ECTIndex5(SpaceDataKazu) = Val(DataTable(370, SpaceDataKazu)) + 1
@@ -225,25 +224,25 @@ Partial Friend Class frmTiiki2
             DataTable(376, SpaceDataKazu) = Mid(Bui, 27, 9)
             DataTable(377, SpaceDataKazu) = Mid(Bui, 36, 9)
             DataTable(378, SpaceDataKazu) = Mid(Bui, 45, 9)
-            If DataTable(378, SpaceDataKazu) = "         " Then
+            If Trim(DataTable(378, SpaceDataKazu)) = "" Then
                 DOTIndex6(SpaceDataKazu) = -1
             Else
                 DOTIndex6(SpaceDataKazu) = Val(DataTable(378, SpaceDataKazu)) + 1
             End If
             DataTable(379, SpaceDataKazu) = Mid(Bui, 54, 9)
-            If DataTable(379, SpaceDataKazu) = "         " Then
+            If Trim(DataTable(379, SpaceDataKazu)) = "" Then
                 DCTIndex6(SpaceDataKazu) = -1
             Else
                 DCTIndex6(SpaceDataKazu) = Val(DataTable(379, SpaceDataKazu)) + 1
             End If
             DataTable(380, SpaceDataKazu) = Mid(Bui, 63, 9)
-            If DataTable(380, SpaceDataKazu) = "         " Then
+            If Trim(DataTable(380, SpaceDataKazu)) = "" Then
                 EOTIndex6(SpaceDataKazu) = -1
             Else
                 EOTIndex6(SpaceDataKazu) = Val(DataTable(380, SpaceDataKazu)) + 1
             End If
             DataTable(381, SpaceDataKazu) = Mid(Bui, 72, 9)
-            If DataTable(381, SpaceDataKazu) = "         " Then
+            If Trim(DataTable(381, SpaceDataKazu)) = "" Then
                 ECTIndex6(SpaceDataKazu) = -1
             Else
                 ECTIndex6(SpaceDataKazu) = Val(DataTable(381, SpaceDataKazu)) + 1
@@ -259,25 +258,25 @@ Partial Friend Class frmTiiki2
             DataTable(387, SpaceDataKazu) = Mid(Bui, 27, 9)
             DataTable(388, SpaceDataKazu) = Mid(Bui, 36, 9)
             DataTable(389, SpaceDataKazu) = Mid(Bui, 45, 9)
-            If DataTable(389, SpaceDataKazu) = "         " Then
+            If Trim(DataTable(389, SpaceDataKazu)) = "" Then
                 DOTIndex7(SpaceDataKazu) = -1
             Else
                 DOTIndex7(SpaceDataKazu) = Val(DataTable(389, SpaceDataKazu)) + 1
             End If
             DataTable(390, SpaceDataKazu) = Mid(Bui, 54, 9)
-            If DataTable(390, SpaceDataKazu) = "         " Then
+            If Trim(DataTable(390, SpaceDataKazu)) = "" Then
                 DCTIndex7(SpaceDataKazu) = -1
             Else
                 DCTIndex7(SpaceDataKazu) = Val(DataTable(390, SpaceDataKazu)) + 1
             End If
             DataTable(391, SpaceDataKazu) = Mid(Bui, 63, 9)
-            If DataTable(391, SpaceDataKazu) = "         " Then
+            If Trim(DataTable(391, SpaceDataKazu)) = "" Then
                 EOTIndex7(SpaceDataKazu) = -1
             Else
                 EOTIndex7(SpaceDataKazu) = Val(DataTable(391, SpaceDataKazu)) + 1
             End If
             DataTable(392, SpaceDataKazu) = Mid(Bui, 72, 9)
-            If DataTable(392, SpaceDataKazu) = "         " Then
+            If Trim(DataTable(392, SpaceDataKazu)) = "" Then
                 ECTIndex7(SpaceDataKazu) = -1
             Else
                 ECTIndex7(SpaceDataKazu) = Val(DataTable(392, SpaceDataKazu)) + 1
@@ -293,25 +292,25 @@ Partial Friend Class frmTiiki2
             DataTable(398, SpaceDataKazu) = Mid(Bui, 27, 9)
             DataTable(399, SpaceDataKazu) = Mid(Bui, 36, 9)
             DataTable(400, SpaceDataKazu) = Mid(Bui, 45, 9)
-            If DataTable(400, SpaceDataKazu) = "         " Then
+            If Trim(DataTable(400, SpaceDataKazu)) = "" Then
                 DOTIndex8(SpaceDataKazu) = -1
             Else
                 DOTIndex8(SpaceDataKazu) = Val(DataTable(400, SpaceDataKazu)) + 1
             End If
             DataTable(401, SpaceDataKazu) = Mid(Bui, 54, 9)
-            If DataTable(401, SpaceDataKazu) = "         " Then
+            If Trim(DataTable(401, SpaceDataKazu)) = "" Then
                 DCTIndex8(SpaceDataKazu) = -1
             Else
                 DCTIndex8(SpaceDataKazu) = Val(DataTable(401, SpaceDataKazu)) + 1
             End If
             DataTable(402, SpaceDataKazu) = Mid(Bui, 63, 9)
-            If DataTable(402, SpaceDataKazu) = "         " Then
+            If Trim(DataTable(402, SpaceDataKazu)) = "" Then
                 EOTIndex8(SpaceDataKazu) = -1
             Else
                 EOTIndex8(SpaceDataKazu) = Val(DataTable(402, SpaceDataKazu)) + 1
             End If
             DataTable(403, SpaceDataKazu) = Mid(Bui, 72, 9)
-            If DataTable(403, SpaceDataKazu) = "         " Then
+            If Trim(DataTable(403, SpaceDataKazu)) = "" Then
                 ECTIndex8(SpaceDataKazu) = -1
             Else
                 ECTIndex8(SpaceDataKazu) = Val(DataTable(403, SpaceDataKazu)) + 1
@@ -331,25 +330,25 @@ Partial Friend Class frmTiiki2
             DataTable(1183, SpaceDataKazu) = Mid(Bui, 27, 9)
             DataTable(1184, SpaceDataKazu) = Mid(Bui, 36, 9)
             DataTable(1185, SpaceDataKazu) = Mid(Bui, 45, 9)
-            If DataTable(1185, SpaceDataKazu) = "         " Then
+            If Trim(DataTable(1185, SpaceDataKazu)) = "" Then
                 DOTIndex9(SpaceDataKazu) = -1
             Else
                 DOTIndex9(SpaceDataKazu) = Val(DataTable(1185, SpaceDataKazu)) + 1
             End If
             DataTable(1186, SpaceDataKazu) = Mid(Bui, 54, 9)
-            If DataTable(1186, SpaceDataKazu) = "         " Then
+            If Trim(DataTable(1186, SpaceDataKazu)) = "" Then
                 DCTIndex9(SpaceDataKazu) = -1
             Else
                 DCTIndex9(SpaceDataKazu) = Val(DataTable(1186, SpaceDataKazu)) + 1
             End If
             DataTable(1187, SpaceDataKazu) = Mid(Bui, 63, 9)
-            If DataTable(1187, SpaceDataKazu) = "         " Then
+            If Trim(DataTable(1187, SpaceDataKazu)) = "" Then
                 EOTIndex9(SpaceDataKazu) = -1
             Else
                 EOTIndex9(SpaceDataKazu) = Val(DataTable(1187, SpaceDataKazu)) + 1
             End If
             DataTable(1188, SpaceDataKazu) = Mid(Bui, 72, 9)
-            If DataTable(1188, SpaceDataKazu) = "         " Then
+            If Trim(DataTable(1188, SpaceDataKazu)) = "" Then
                 ECTIndex9(SpaceDataKazu) = -1
             Else
                 ECTIndex9(SpaceDataKazu) = Val(DataTable(1188, SpaceDataKazu)) + 1
@@ -365,25 +364,25 @@ Partial Friend Class frmTiiki2
             DataTable(1194, SpaceDataKazu) = Mid(Bui, 27, 9)
             DataTable(1195, SpaceDataKazu) = Mid(Bui, 36, 9)
             DataTable(1196, SpaceDataKazu) = Mid(Bui, 45, 9)
-            If DataTable(1196, SpaceDataKazu) = "         " Then
+            If Trim(DataTable(1196, SpaceDataKazu)) = "" Then
                 DOTIndex10(SpaceDataKazu) = -1
             Else
                 DOTIndex10(SpaceDataKazu) = Val(DataTable(1196, SpaceDataKazu)) + 1
             End If
             DataTable(1197, SpaceDataKazu) = Mid(Bui, 54, 9)
-            If DataTable(1197, SpaceDataKazu) = "         " Then
+            If Trim(DataTable(1197, SpaceDataKazu)) = "" Then
                 DCTIndex10(SpaceDataKazu) = -1
             Else
                 DCTIndex10(SpaceDataKazu) = Val(DataTable(1197, SpaceDataKazu)) + 1
             End If
             DataTable(1198, SpaceDataKazu) = Mid(Bui, 63, 9)
-            If DataTable(1198, SpaceDataKazu) = "         " Then
+            If Trim(DataTable(1198, SpaceDataKazu)) = "" Then
                 EOTIndex10(SpaceDataKazu) = -1
             Else
                 EOTIndex10(SpaceDataKazu) = Val(DataTable(1198, SpaceDataKazu)) + 1
             End If
             DataTable(1199, SpaceDataKazu) = Mid(Bui, 72, 9)
-            If DataTable(1199, SpaceDataKazu) = "         " Then
+            If Trim(DataTable(1199, SpaceDataKazu)) = "" Then
                 ECTIndex10(SpaceDataKazu) = -1
             Else
                 ECTIndex10(SpaceDataKazu) = Val(DataTable(1199, SpaceDataKazu)) + 1
@@ -399,25 +398,25 @@ Partial Friend Class frmTiiki2
             DataTable(1205, SpaceDataKazu) = Mid(Bui, 27, 9)
             DataTable(1206, SpaceDataKazu) = Mid(Bui, 36, 9)
             DataTable(1207, SpaceDataKazu) = Mid(Bui, 45, 9)
-            If DataTable(1207, SpaceDataKazu) = "         " Then
+            If Trim(DataTable(1207, SpaceDataKazu)) = "" Then
                 DOTIndex11(SpaceDataKazu) = -1
             Else
                 DOTIndex11(SpaceDataKazu) = Val(DataTable(1207, SpaceDataKazu)) + 1
             End If
             DataTable(1208, SpaceDataKazu) = Mid(Bui, 54, 9)
-            If DataTable(1208, SpaceDataKazu) = "         " Then
+            If Trim(DataTable(1208, SpaceDataKazu)) = "" Then
                 DCTIndex11(SpaceDataKazu) = -1
             Else
                 DCTIndex11(SpaceDataKazu) = Val(DataTable(1208, SpaceDataKazu)) + 1
             End If
             DataTable(1209, SpaceDataKazu) = Mid(Bui, 63, 9)
-            If DataTable(1209, SpaceDataKazu) = "         " Then
+            If Trim(DataTable(1209, SpaceDataKazu)) = "" Then
                 EOTIndex11(SpaceDataKazu) = -1
             Else
                 EOTIndex11(SpaceDataKazu) = Val(DataTable(1209, SpaceDataKazu)) + 1
             End If
             DataTable(1210, SpaceDataKazu) = Mid(Bui, 72, 9)
-            If DataTable(1210, SpaceDataKazu) = "         " Then
+            If Trim(DataTable(1210, SpaceDataKazu)) = "" Then
                 ECTIndex11(SpaceDataKazu) = -1
             Else
                 ECTIndex11(SpaceDataKazu) = Val(DataTable(1210, SpaceDataKazu)) + 1
@@ -435,25 +434,25 @@ Partial Friend Class frmTiiki2
             DataTable(1216, SpaceDataKazu) = Mid(Bui, 27, 9)
             DataTable(1217, SpaceDataKazu) = Mid(Bui, 36, 9)
             DataTable(1218, SpaceDataKazu) = Mid(Bui, 45, 9)
-            If DataTable(1218, SpaceDataKazu) = "         " Then
+            If Trim(DataTable(1218, SpaceDataKazu)) = "" Then
                 DOTIndex12(SpaceDataKazu) = -1
             Else
                 DOTIndex12(SpaceDataKazu) = Val(DataTable(1218, SpaceDataKazu)) + 1
             End If
             DataTable(1219, SpaceDataKazu) = Mid(Bui, 54, 9)
-            If DataTable(1219, SpaceDataKazu) = "         " Then
+            If Trim(DataTable(1219, SpaceDataKazu)) = "" Then
                 DCTIndex12(SpaceDataKazu) = -1
             Else
                 DCTIndex12(SpaceDataKazu) = Val(DataTable(1219, SpaceDataKazu)) + 1
             End If
             DataTable(1220, SpaceDataKazu) = Mid(Bui, 63, 9)
-            If DataTable(1220, SpaceDataKazu) = "         " Then
+            If Trim(DataTable(1220, SpaceDataKazu)) = "" Then
                 EOTIndex12(SpaceDataKazu) = -1
             Else
                 EOTIndex12(SpaceDataKazu) = Val(DataTable(1220, SpaceDataKazu)) + 1
             End If
             DataTable(1221, SpaceDataKazu) = Mid(Bui, 72, 9)
-            If DataTable(1221, SpaceDataKazu) = "         " Then
+            If Trim(DataTable(1221, SpaceDataKazu)) = "" Then
                 ECTIndex12(SpaceDataKazu) = -1
             Else
                 ECTIndex12(SpaceDataKazu) = Val(DataTable(1221, SpaceDataKazu)) + 1

@@ -39,9 +39,9 @@ Partial Friend Class frmTiiki2
             DataTable(150, SpaceDataKazu) = Mid(Bui, 18, 9)
             DataTable(151, SpaceDataKazu) = Mid(Bui, 27, 9)
             DataTable(152, SpaceDataKazu) = Mid(Bui, 36, 9)
-            ' Only exactly nine spaces count as blank. If Bui ends before position 45, Mid returns
-            ' a shorter string, the test fails, and that short text is stored instead of 0.8.
-            If Mid(Bui, 45, 9) = "         " Then 'ÉeÉXÉg
+            ' A field of spaces only counts as blank and gets 0.8, also when Bui ends before
+            ' position 53 and Mid returns a shorter or empty string.
+            If Trim(Mid(Bui, 45, 9)) = "" Then 'ÉeÉXÉg
                 ' The default is stored as a number, while a given coefficient is stored as text.
                 DataTable(153, SpaceDataKazu) = 0.8
             Else
@@ -57,7 +57,7 @@ Partial Friend Class frmTiiki2
             DataTable(158, SpaceDataKazu) = Mid(Bui, 18, 9)
             DataTable(159, SpaceDataKazu) = Mid(Bui, 27, 9)
             DataTable(160, SpaceDataKazu) = Mid(Bui, 36, 9)
-            If Mid(Bui, 45, 9) = "         " Then 'ÉeÉXÉg
+            If Trim(Mid(Bui, 45, 9)) = "" Then 'ÉeÉXÉg
                 DataTable(161, SpaceDataKazu) = 0.8
             Else
                 DataTable(161, SpaceDataKazu) = Mid(Bui, 45, 9)
@@ -73,7 +73,7 @@ Partial Friend Class frmTiiki2
             DataTable(166, SpaceDataKazu) = Mid(Bui, 18, 9)
             DataTable(167, SpaceDataKazu) = Mid(Bui, 27, 9)
             DataTable(168, SpaceDataKazu) = Mid(Bui, 36, 9)
-            If Mid(Bui, 45, 9) = "         " Then 'ÉeÉXÉg
+            If Trim(Mid(Bui, 45, 9)) = "" Then 'ÉeÉXÉg
                 DataTable(169, SpaceDataKazu) = 0.8
             Else
                 DataTable(169, SpaceDataKazu) = Mid(Bui, 45, 9)
@@ -89,7 +89,7 @@ Partial Friend Class frmTiiki2
             DataTable(174, SpaceDataKazu) = Mid(Bui, 18, 9)
             DataTable(175, SpaceDataKazu) = Mid(Bui, 27, 9)
             DataTable(176, SpaceDataKazu) = Mid(Bui, 36, 9)
-            If Mid(Bui, 45, 9) = "         " Then 'ÉeÉXÉg
+            If Trim(Mid(Bui, 45, 9)) = "" Then 'ÉeÉXÉg
                 DataTable(177, SpaceDataKazu) = 0.8
             Else
                 DataTable(177, SpaceDataKazu) = Mid(Bui, 45, 9)
@@ -105,7 +105,7 @@ Partial Friend Class frmTiiki2
             DataTable(182, SpaceDataKazu) = Mid(Bui, 18, 9)
             DataTable(183, SpaceDataKazu) = Mid(Bui, 27, 9)
             DataTable(184, SpaceDataKazu) = Mid(Bui, 36, 9)
-            If Mid(Bui, 45, 9) = "         " Then 'ÉeÉXÉg
+            If Trim(Mid(Bui, 45, 9)) = "" Then 'ÉeÉXÉg
                 DataTable(185, SpaceDataKazu) = 0.8
             Else
                 DataTable(185, SpaceDataKazu) = Mid(Bui, 45, 9)
@@ -121,7 +121,7 @@ Partial Friend Class frmTiiki2
             DataTable(190, SpaceDataKazu) = Mid(Bui, 18, 9)
             DataTable(191, SpaceDataKazu) = Mid(Bui, 27, 9)
             DataTable(192, SpaceDataKazu) = Mid(Bui, 36, 9)
-            If Mid(Bui, 45, 9) = "         " Then 'ÉeÉXÉg
+            If Trim(Mid(Bui, 45, 9)) = "" Then 'ÉeÉXÉg
                 DataTable(193, SpaceDataKazu) = 0.8
             Else
                 DataTable(193, SpaceDataKazu) = Mid(Bui, 45, 9)
@@ -137,7 +137,7 @@ Partial Friend Class frmTiiki2
             DataTable(198, SpaceDataKazu) = Mid(Bui, 18, 9)
             DataTable(199, SpaceDataKazu) = Mid(Bui, 27, 9)
             DataTable(200, SpaceDataKazu) = Mid(Bui, 36, 9)
-            If Mid(Bui, 45, 9) = "         " Then 'ÉeÉXÉg
+            If Trim(Mid(Bui, 45, 9)) = "" Then 'ÉeÉXÉg
                 DataTable(201, SpaceDataKazu) = 0.8
             Else
                 DataTable(201, SpaceDataKazu) = Mid(Bui, 45, 9)
@@ -153,7 +153,7 @@ Partial Friend Class frmTiiki2
             DataTable(206, SpaceDataKazu) = Mid(Bui, 18, 9)
             DataTable(207, SpaceDataKazu) = Mid(Bui, 27, 9)
             DataTable(208, SpaceDataKazu) = Mid(Bui, 36, 9)
-            If Mid(Bui, 45, 9) = "         " Then 'ÉeÉXÉg
+            If Trim(Mid(Bui, 45, 9)) = "" Then 'ÉeÉXÉg
                 DataTable(209, SpaceDataKazu) = 0.8
             Else
                 DataTable(209, SpaceDataKazu) = Mid(Bui, 45, 9)
@@ -169,7 +169,7 @@ Partial Friend Class frmTiiki2
             DataTable(214, SpaceDataKazu) = Mid(Bui, 18, 9)
             DataTable(215, SpaceDataKazu) = Mid(Bui, 27, 9)
             DataTable(216, SpaceDataKazu) = Mid(Bui, 36, 9)
-            If Mid(Bui, 45, 9) = "         " Then 'ÉeÉXÉg
+            If Trim(Mid(Bui, 45, 9)) = "" Then 'ÉeÉXÉg
                 DataTable(217, SpaceDataKazu) = 0.8
             Else
                 DataTable(217, SpaceDataKazu) = Mid(Bui, 45, 9)
@@ -185,7 +185,7 @@ Partial Friend Class frmTiiki2
             DataTable(222, SpaceDataKazu) = Mid(Bui, 18, 9)
             DataTable(223, SpaceDataKazu) = Mid(Bui, 27, 9)
             DataTable(224, SpaceDataKazu) = Mid(Bui, 36, 9)
-            If Mid(Bui, 45, 9) = "         " Then 'ÉeÉXÉg
+            If Trim(Mid(Bui, 45, 9)) = "" Then 'ÉeÉXÉg
                 DataTable(225, SpaceDataKazu) = 0.8
             Else
                 DataTable(225, SpaceDataKazu) = Mid(Bui, 45, 9)
@@ -203,7 +203,7 @@ Partial Friend Class frmTiiki2
             DataTable(1148, SpaceDataKazu) = Mid(Bui, 18, 9)
             DataTable(1149, SpaceDataKazu) = Mid(Bui, 27, 9)
             DataTable(1150, SpaceDataKazu) = Mid(Bui, 36, 9)
-            If Mid(Bui, 45, 9) = "         " Then 'ÉeÉXÉg
+            If Trim(Mid(Bui, 45, 9)) = "" Then 'ÉeÉXÉg
                 DataTable(1151, SpaceDataKazu) = 0.8
             Else
                 DataTable(1151, SpaceDataKazu) = Mid(Bui, 45, 9)
@@ -219,7 +219,7 @@ Partial Friend Class frmTiiki2
             DataTable(1156, SpaceDataKazu) = Mid(Bui, 18, 9)
             DataTable(1157, SpaceDataKazu) = Mid(Bui, 27, 9)
             DataTable(1158, SpaceDataKazu) = Mid(Bui, 36, 9)
-            If Mid(Bui, 45, 9) = "         " Then 'ÉeÉXÉg
+            If Trim(Mid(Bui, 45, 9)) = "" Then 'ÉeÉXÉg
                 DataTable(1159, SpaceDataKazu) = 0.8
             Else
                 DataTable(1159, SpaceDataKazu) = Mid(Bui, 45, 9)

@@ -33,10 +33,9 @@ Partial Friend Class frmTiiki2
             DataTable(798, SpaceDataKazu) = Mid(Bui, 27, 9)
             DataTable(799, SpaceDataKazu) = Mid(Bui, 36, 9)
             DataTable(800, SpaceDataKazu) = Mid(Bui, 45, 9)
-            ' Only a field of exactly nine spaces counts as blank. If Bui is too short to reach
-            ' this column, Mid returns a shorter or empty string. That string does not match, so
-            ' the index becomes Val of it plus 1, which is 1 for an empty field.
-            If DataTable(800, SpaceDataKazu) = "         " Then
+            ' A field of spaces only counts as blank, also when Bui is too short to reach this
+            ' column and Mid returns a shorter or empty string.
+            If Trim(DataTable(800, SpaceDataKazu)) = "" Then
                 JDITIndex1(SpaceDataKazu) = -1
             Else
                 ' The index is the numeric code plus 1. For example, "        2" gives 3 and "0
@@ -47,7 +46,7 @@ Partial Friend Class frmTiiki2
             ' Same blank rule and +1 shift as the field above, written to the second index array
             ' of this entry.
             DataTable(801, SpaceDataKazu) = Mid(Bui, 54, 9)
-            If DataTable(801, SpaceDataKazu) = "         " Then
+            If Trim(DataTable(801, SpaceDataKazu)) = "" Then
                 JDOTIndex1(SpaceDataKazu) = -1
             Else
                 JDOTIndex1(SpaceDataKazu) = Val(DataTable(801, SpaceDataKazu)) + 1
@@ -55,13 +54,13 @@ Partial Friend Class frmTiiki2
             ' The last two fields of each entry live in the 879 to 902 range, not next to the
             ' first seven slots. A change to one range needs the matching change in the other.
             DataTable(879, SpaceDataKazu) = Mid(Bui, 63, 9)
-            If DataTable(879, SpaceDataKazu) = "         " Then
+            If Trim(DataTable(879, SpaceDataKazu)) = "" Then
                 JEITIndex1(SpaceDataKazu) = -1
             Else
                 JEITIndex1(SpaceDataKazu) = Val(DataTable(879, SpaceDataKazu)) + 1
             End If
             DataTable(880, SpaceDataKazu) = Mid(Bui, 72, 9)
-            If DataTable(880, SpaceDataKazu) = "         " Then
+            If Trim(DataTable(880, SpaceDataKazu)) = "" Then
                 JEOTIndex1(SpaceDataKazu) = -1
             Else
                 JEOTIndex1(SpaceDataKazu) = Val(DataTable(880, SpaceDataKazu)) + 1
@@ -78,25 +77,25 @@ Partial Friend Class frmTiiki2
             DataTable(807, SpaceDataKazu) = Mid(Bui, 45, 9)
             ' A blank field stores -1 and a filled one stores code plus 1, so 0 is never written
             ' here from this field.
-            If DataTable(807, SpaceDataKazu) = "         " Then
+            If Trim(DataTable(807, SpaceDataKazu)) = "" Then
                 JDITIndex2(SpaceDataKazu) = -1
             Else
                 JDITIndex2(SpaceDataKazu) = Val(DataTable(807, SpaceDataKazu)) + 1
             End If
             DataTable(808, SpaceDataKazu) = Mid(Bui, 54, 9)
-            If DataTable(808, SpaceDataKazu) = "         " Then
+            If Trim(DataTable(808, SpaceDataKazu)) = "" Then
                 JDOTIndex2(SpaceDataKazu) = -1
             Else
                 JDOTIndex2(SpaceDataKazu) = Val(DataTable(808, SpaceDataKazu)) + 1
             End If
             DataTable(881, SpaceDataKazu) = Mid(Bui, 63, 9)
-            If DataTable(881, SpaceDataKazu) = "         " Then
+            If Trim(DataTable(881, SpaceDataKazu)) = "" Then
                 JEITIndex2(SpaceDataKazu) = -1
             Else
                 JEITIndex2(SpaceDataKazu) = Val(DataTable(881, SpaceDataKazu)) + 1
             End If
             DataTable(882, SpaceDataKazu) = Mid(Bui, 72, 9)
-            If DataTable(882, SpaceDataKazu) = "         " Then
+            If Trim(DataTable(882, SpaceDataKazu)) = "" Then
                 JEOTIndex2(SpaceDataKazu) = -1
             Else
                 JEOTIndex2(SpaceDataKazu) = Val(DataTable(882, SpaceDataKazu)) + 1
@@ -110,25 +109,25 @@ Partial Friend Class frmTiiki2
             DataTable(812, SpaceDataKazu) = Mid(Bui, 27, 9)
             DataTable(813, SpaceDataKazu) = Mid(Bui, 36, 9)
             DataTable(814, SpaceDataKazu) = Mid(Bui, 45, 9)
-            If DataTable(814, SpaceDataKazu) = "         " Then
+            If Trim(DataTable(814, SpaceDataKazu)) = "" Then
                 JDITIndex3(SpaceDataKazu) = -1
             Else
                 JDITIndex3(SpaceDataKazu) = Val(DataTable(814, SpaceDataKazu)) + 1
             End If
             DataTable(815, SpaceDataKazu) = Mid(Bui, 54, 9)
-            If DataTable(815, SpaceDataKazu) = "         " Then
+            If Trim(DataTable(815, SpaceDataKazu)) = "" Then
                 JDOTIndex3(SpaceDataKazu) = -1
             Else
                 JDOTIndex3(SpaceDataKazu) = Val(DataTable(815, SpaceDataKazu)) + 1
             End If
             DataTable(883, SpaceDataKazu) = Mid(Bui, 63, 9)
-            If DataTable(883, SpaceDataKazu) = "         " Then
+            If Trim(DataTable(883, SpaceDataKazu)) = "" Then
                 JEITIndex3(SpaceDataKazu) = -1
             Else
                 JEITIndex3(SpaceDataKazu) = Val(DataTable(883, SpaceDataKazu)) + 1
             End If
             DataTable(884, SpaceDataKazu) = Mid(Bui, 72, 9)
-            If DataTable(884, SpaceDataKazu) = "         " Then
+            If Trim(DataTable(884, SpaceDataKazu)) = "" Then
                 JEOTIndex3(SpaceDataKazu) = -1
             Else
                 JEOTIndex3(SpaceDataKazu) = Val(DataTable(884, SpaceDataKazu)) + 1
@@ -142,25 +141,25 @@ Partial Friend Class frmTiiki2
             DataTable(819, SpaceDataKazu) = Mid(Bui, 27, 9)
             DataTable(820, SpaceDataKazu) = Mid(Bui, 36, 9)
             DataTable(821, SpaceDataKazu) = Mid(Bui, 45, 9)
-            If DataTable(821, SpaceDataKazu) = "         " Then
+            If Trim(DataTable(821, SpaceDataKazu)) = "" Then
                 JDITIndex4(SpaceDataKazu) = -1
             Else
                 JDITIndex4(SpaceDataKazu) = Val(DataTable(821, SpaceDataKazu)) + 1
             End If
             DataTable(822, SpaceDataKazu) = Mid(Bui, 54, 9)
-            If DataTable(822, SpaceDataKazu) = "         " Then
+            If Trim(DataTable(822, SpaceDataKazu)) = "" Then
                 JDOTIndex4(SpaceDataKazu) = -1
             Else
                 JDOTIndex4(SpaceDataKazu) = Val(DataTable(822, SpaceDataKazu)) + 1
             End If
             DataTable(885, SpaceDataKazu) = Mid(Bui, 63, 9)
-            If DataTable(885, SpaceDataKazu) = "         " Then
+            If Trim(DataTable(885, SpaceDataKazu)) = "" Then
                 JEITIndex4(SpaceDataKazu) = -1
             Else
                 JEITIndex4(SpaceDataKazu) = Val(DataTable(885, SpaceDataKazu)) + 1
             End If
             DataTable(886, SpaceDataKazu) = Mid(Bui, 72, 9)
-            If DataTable(886, SpaceDataKazu) = "         " Then
+            If Trim(DataTable(886, SpaceDataKazu)) = "" Then
                 JEOTIndex4(SpaceDataKazu) = -1
             Else
                 JEOTIndex4(SpaceDataKazu) = Val(DataTable(886, SpaceDataKazu)) + 1
@@ -174,25 +173,25 @@ Partial Friend Class frmTiiki2
             DataTable(826, SpaceDataKazu) = Mid(Bui, 27, 9)
             DataTable(827, SpaceDataKazu) = Mid(Bui, 36, 9)
             DataTable(828, SpaceDataKazu) = Mid(Bui, 45, 9)
-            If DataTable(828, SpaceDataKazu) = "         " Then
+            If Trim(DataTable(828, SpaceDataKazu)) = "" Then
                 JDITIndex5(SpaceDataKazu) = -1
             Else
                 JDITIndex5(SpaceDataKazu) = Val(DataTable(828, SpaceDataKazu)) + 1
             End If
             DataTable(829, SpaceDataKazu) = Mid(Bui, 54, 9)
-            If DataTable(829, SpaceDataKazu) = "         " Then
+            If Trim(DataTable(829, SpaceDataKazu)) = "" Then
                 JDOTIndex5(SpaceDataKazu) = -1
             Else
                 JDOTIndex5(SpaceDataKazu) = Val(DataTable(829, SpaceDataKazu)) + 1
             End If
             DataTable(887, SpaceDataKazu) = Mid(Bui, 63, 9)
-            If DataTable(887, SpaceDataKazu) = "         " Then
+            If Trim(DataTable(887, SpaceDataKazu)) = "" Then
                 JEITIndex5(SpaceDataKazu) = -1
             Else
                 JEITIndex5(SpaceDataKazu) = Val(DataTable(887, SpaceDataKazu)) + 1
             End If
             DataTable(888, SpaceDataKazu) = Mid(Bui, 72, 9)
-            If DataTable(888, SpaceDataKazu) = "         " Then
+            If Trim(DataTable(888, SpaceDataKazu)) = "" Then
                 JEOTIndex5(SpaceDataKazu) = -1
             Else
                 JEOTIndex5(SpaceDataKazu) = Val(DataTable(888, SpaceDataKazu)) + 1
@@ -206,25 +205,25 @@ Partial Friend Class frmTiiki2
             DataTable(833, SpaceDataKazu) = Mid(Bui, 27, 9)
             DataTable(834, SpaceDataKazu) = Mid(Bui, 36, 9)
             DataTable(835, SpaceDataKazu) = Mid(Bui, 45, 9)
-            If DataTable(835, SpaceDataKazu) = "         " Then
+            If Trim(DataTable(835, SpaceDataKazu)) = "" Then
                 JDITIndex6(SpaceDataKazu) = -1
             Else
                 JDITIndex6(SpaceDataKazu) = Val(DataTable(835, SpaceDataKazu)) + 1
             End If
             DataTable(836, SpaceDataKazu) = Mid(Bui, 54, 9)
-            If DataTable(836, SpaceDataKazu) = "         " Then
+            If Trim(DataTable(836, SpaceDataKazu)) = "" Then
                 JDOTIndex6(SpaceDataKazu) = -1
             Else
                 JDOTIndex6(SpaceDataKazu) = Val(DataTable(836, SpaceDataKazu)) + 1
             End If
             DataTable(889, SpaceDataKazu) = Mid(Bui, 63, 9)
-            If DataTable(889, SpaceDataKazu) = "         " Then
+            If Trim(DataTable(889, SpaceDataKazu)) = "" Then
                 JEITIndex6(SpaceDataKazu) = -1
             Else
                 JEITIndex6(SpaceDataKazu) = Val(DataTable(889, SpaceDataKazu)) + 1
             End If
             DataTable(890, SpaceDataKazu) = Mid(Bui, 72, 9)
-            If DataTable(890, SpaceDataKazu) = "         " Then
+            If Trim(DataTable(890, SpaceDataKazu)) = "" Then
                 JEOTIndex6(SpaceDataKazu) = -1
             Else
                 JEOTIndex6(SpaceDataKazu) = Val(DataTable(890, SpaceDataKazu)) + 1
@@ -238,25 +237,25 @@ Partial Friend Class frmTiiki2
             DataTable(840, SpaceDataKazu) = Mid(Bui, 27, 9)
             DataTable(841, SpaceDataKazu) = Mid(Bui, 36, 9)
             DataTable(842, SpaceDataKazu) = Mid(Bui, 45, 9)
-            If DataTable(842, SpaceDataKazu) = "         " Then
+            If Trim(DataTable(842, SpaceDataKazu)) = "" Then
                 JDITIndex7(SpaceDataKazu) = -1
             Else
                 JDITIndex7(SpaceDataKazu) = Val(DataTable(842, SpaceDataKazu)) + 1
             End If
             DataTable(843, SpaceDataKazu) = Mid(Bui, 54, 9)
-            If DataTable(843, SpaceDataKazu) = "         " Then
+            If Trim(DataTable(843, SpaceDataKazu)) = "" Then
                 JDOTIndex7(SpaceDataKazu) = -1
             Else
                 JDOTIndex7(SpaceDataKazu) = Val(DataTable(843, SpaceDataKazu)) + 1
             End If
             DataTable(891, SpaceDataKazu) = Mid(Bui, 63, 9)
-            If DataTable(891, SpaceDataKazu) = "         " Then
+            If Trim(DataTable(891, SpaceDataKazu)) = "" Then
                 JEITIndex7(SpaceDataKazu) = -1
             Else
                 JEITIndex7(SpaceDataKazu) = Val(DataTable(891, SpaceDataKazu)) + 1
             End If
             DataTable(892, SpaceDataKazu) = Mid(Bui, 72, 9)
-            If DataTable(892, SpaceDataKazu) = "         " Then
+            If Trim(DataTable(892, SpaceDataKazu)) = "" Then
                 JEOTIndex7(SpaceDataKazu) = -1
             Else
                 JEOTIndex7(SpaceDataKazu) = Val(DataTable(892, SpaceDataKazu)) + 1
@@ -270,25 +269,25 @@ Partial Friend Class frmTiiki2
             DataTable(847, SpaceDataKazu) = Mid(Bui, 27, 9)
             DataTable(848, SpaceDataKazu) = Mid(Bui, 36, 9)
             DataTable(849, SpaceDataKazu) = Mid(Bui, 45, 9)
-            If DataTable(849, SpaceDataKazu) = "         " Then
+            If Trim(DataTable(849, SpaceDataKazu)) = "" Then
                 JDITIndex8(SpaceDataKazu) = -1
             Else
                 JDITIndex8(SpaceDataKazu) = Val(DataTable(849, SpaceDataKazu)) + 1
             End If
             DataTable(850, SpaceDataKazu) = Mid(Bui, 54, 9)
-            If DataTable(850, SpaceDataKazu) = "         " Then
+            If Trim(DataTable(850, SpaceDataKazu)) = "" Then
                 JDOTIndex8(SpaceDataKazu) = -1
             Else
                 JDOTIndex8(SpaceDataKazu) = Val(DataTable(850, SpaceDataKazu)) + 1
             End If
             DataTable(893, SpaceDataKazu) = Mid(Bui, 63, 9)
-            If DataTable(893, SpaceDataKazu) = "         " Then
+            If Trim(DataTable(893, SpaceDataKazu)) = "" Then
                 JEITIndex8(SpaceDataKazu) = -1
             Else
                 JEITIndex8(SpaceDataKazu) = Val(DataTable(893, SpaceDataKazu)) + 1
             End If
             DataTable(894, SpaceDataKazu) = Mid(Bui, 72, 9)
-            If DataTable(894, SpaceDataKazu) = "         " Then
+            If Trim(DataTable(894, SpaceDataKazu)) = "" Then
                 JEOTIndex8(SpaceDataKazu) = -1
             Else
                 JEOTIndex8(SpaceDataKazu) = Val(DataTable(894, SpaceDataKazu)) + 1
@@ -302,25 +301,25 @@ Partial Friend Class frmTiiki2
             DataTable(854, SpaceDataKazu) = Mid(Bui, 27, 9)
             DataTable(855, SpaceDataKazu) = Mid(Bui, 36, 9)
             DataTable(856, SpaceDataKazu) = Mid(Bui, 45, 9)
-            If DataTable(856, SpaceDataKazu) = "         " Then
+            If Trim(DataTable(856, SpaceDataKazu)) = "" Then
                 JDITIndex9(SpaceDataKazu) = -1
             Else
                 JDITIndex9(SpaceDataKazu) = Val(DataTable(856, SpaceDataKazu)) + 1
             End If
             DataTable(857, SpaceDataKazu) = Mid(Bui, 54, 9)
-            If DataTable(857, SpaceDataKazu) = "         " Then
+            If Trim(DataTable(857, SpaceDataKazu)) = "" Then
                 JDOTIndex9(SpaceDataKazu) = -1
             Else
                 JDOTIndex9(SpaceDataKazu) = Val(DataTable(857, SpaceDataKazu)) + 1
             End If
             DataTable(895, SpaceDataKazu) = Mid(Bui, 63, 9)
-            If DataTable(895, SpaceDataKazu) = "         " Then
+            If Trim(DataTable(895, SpaceDataKazu)) = "" Then
                 JEITIndex9(SpaceDataKazu) = -1
             Else
                 JEITIndex9(SpaceDataKazu) = Val(DataTable(895, SpaceDataKazu)) + 1
             End If
             DataTable(896, SpaceDataKazu) = Mid(Bui, 72, 9)
-            If DataTable(896, SpaceDataKazu) = "         " Then
+            If Trim(DataTable(896, SpaceDataKazu)) = "" Then
                 JEOTIndex9(SpaceDataKazu) = -1
             Else
                 JEOTIndex9(SpaceDataKazu) = Val(DataTable(896, SpaceDataKazu)) + 1
@@ -334,25 +333,25 @@ Partial Friend Class frmTiiki2
             DataTable(861, SpaceDataKazu) = Mid(Bui, 27, 9)
             DataTable(862, SpaceDataKazu) = Mid(Bui, 36, 9)
             DataTable(863, SpaceDataKazu) = Mid(Bui, 45, 9)
-            If DataTable(863, SpaceDataKazu) = "         " Then
+            If Trim(DataTable(863, SpaceDataKazu)) = "" Then
                 JDITIndex10(SpaceDataKazu) = -1
             Else
                 JDITIndex10(SpaceDataKazu) = Val(DataTable(863, SpaceDataKazu)) + 1
             End If
             DataTable(864, SpaceDataKazu) = Mid(Bui, 54, 9)
-            If DataTable(864, SpaceDataKazu) = "         " Then
+            If Trim(DataTable(864, SpaceDataKazu)) = "" Then
                 JDOTIndex10(SpaceDataKazu) = -1
             Else
                 JDOTIndex10(SpaceDataKazu) = Val(DataTable(864, SpaceDataKazu)) + 1
             End If
             DataTable(897, SpaceDataKazu) = Mid(Bui, 63, 9)
-            If DataTable(897, SpaceDataKazu) = "         " Then
+            If Trim(DataTable(897, SpaceDataKazu)) = "" Then
                 JEITIndex10(SpaceDataKazu) = -1
             Else
                 JEITIndex10(SpaceDataKazu) = Val(DataTable(897, SpaceDataKazu)) + 1
             End If
             DataTable(898, SpaceDataKazu) = Mid(Bui, 72, 9)
-            If DataTable(898, SpaceDataKazu) = "         " Then
+            If Trim(DataTable(898, SpaceDataKazu)) = "" Then
                 JEOTIndex10(SpaceDataKazu) = -1
             Else
                 JEOTIndex10(SpaceDataKazu) = Val(DataTable(898, SpaceDataKazu)) + 1
@@ -366,25 +365,25 @@ Partial Friend Class frmTiiki2
             DataTable(868, SpaceDataKazu) = Mid(Bui, 27, 9)
             DataTable(869, SpaceDataKazu) = Mid(Bui, 36, 9)
             DataTable(870, SpaceDataKazu) = Mid(Bui, 45, 9)
-            If DataTable(870, SpaceDataKazu) = "         " Then
+            If Trim(DataTable(870, SpaceDataKazu)) = "" Then
                 JDITIndex11(SpaceDataKazu) = -1
             Else
                 JDITIndex11(SpaceDataKazu) = Val(DataTable(870, SpaceDataKazu)) + 1
             End If
             DataTable(871, SpaceDataKazu) = Mid(Bui, 54, 9)
-            If DataTable(871, SpaceDataKazu) = "         " Then
+            If Trim(DataTable(871, SpaceDataKazu)) = "" Then
                 JDOTIndex11(SpaceDataKazu) = -1
             Else
                 JDOTIndex11(SpaceDataKazu) = Val(DataTable(871, SpaceDataKazu)) + 1
             End If
             DataTable(899, SpaceDataKazu) = Mid(Bui, 63, 9)
-            If DataTable(899, SpaceDataKazu) = "         " Then
+            If Trim(DataTable(899, SpaceDataKazu)) = "" Then
                 JEITIndex11(SpaceDataKazu) = -1
             Else
                 JEITIndex11(SpaceDataKazu) = Val(DataTable(899, SpaceDataKazu)) + 1
             End If
             DataTable(900, SpaceDataKazu) = Mid(Bui, 72, 9)
-            If DataTable(900, SpaceDataKazu) = "         " Then
+            If Trim(DataTable(900, SpaceDataKazu)) = "" Then
                 JEOTIndex11(SpaceDataKazu) = -1
             Else
                 JEOTIndex11(SpaceDataKazu) = Val(DataTable(900, SpaceDataKazu)) + 1
@@ -399,25 +398,25 @@ Partial Friend Class frmTiiki2
             DataTable(875, SpaceDataKazu) = Mid(Bui, 27, 9)
             DataTable(876, SpaceDataKazu) = Mid(Bui, 36, 9)
             DataTable(877, SpaceDataKazu) = Mid(Bui, 45, 9)
-            If DataTable(877, SpaceDataKazu) = "         " Then
+            If Trim(DataTable(877, SpaceDataKazu)) = "" Then
                 JDITIndex12(SpaceDataKazu) = -1
             Else
                 JDITIndex12(SpaceDataKazu) = Val(DataTable(877, SpaceDataKazu)) + 1
             End If
             DataTable(878, SpaceDataKazu) = Mid(Bui, 54, 9)
-            If DataTable(878, SpaceDataKazu) = "         " Then
+            If Trim(DataTable(878, SpaceDataKazu)) = "" Then
                 JDOTIndex12(SpaceDataKazu) = -1
             Else
                 JDOTIndex12(SpaceDataKazu) = Val(DataTable(878, SpaceDataKazu)) + 1
             End If
             DataTable(901, SpaceDataKazu) = Mid(Bui, 63, 9)
-            If DataTable(901, SpaceDataKazu) = "         " Then
+            If Trim(DataTable(901, SpaceDataKazu)) = "" Then
                 JEITIndex12(SpaceDataKazu) = -1
             Else
                 JEITIndex12(SpaceDataKazu) = Val(DataTable(901, SpaceDataKazu)) + 1
             End If
             DataTable(902, SpaceDataKazu) = Mid(Bui, 72, 9)
-            If DataTable(902, SpaceDataKazu) = "         " Then
+            If Trim(DataTable(902, SpaceDataKazu)) = "" Then
                 JEOTIndex12(SpaceDataKazu) = -1
             Else
                 JEOTIndex12(SpaceDataKazu) = Val(DataTable(902, SpaceDataKazu)) + 1
