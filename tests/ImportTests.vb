@@ -79,4 +79,19 @@ Public Class ImportTests
         Assert.Equal(35.683, CDbl(Module2.Ido))
         Assert.Equal(139.767, CDbl(Module2.Keido))
     End Sub
+
+    <Fact>
+    Public Sub FieldsPastTheEndOfAShortLineCountAsBlank()
+        Dim lines = File.ReadAllLines(OldFile()).ToList()
+        lines.Insert(lines.FindIndex(Function(l) l.StartsWith("WALL1")) + 1, "OUTAIR    19     1.0")
+        Dim name = Path.Combine(Path.GetTempPath(), "outair.dat")
+        File.WriteAllLines(name, lines)
+        Using ui As New Ui()
+            Tiiki2(name, 17).Command1.PerformClick()
+            Assert.Empty(ui.Seen)
+        End Using
+        ' WALL1 ends at column 44, so its coefficient takes the default; OUTAIR ends at 20, so it has no hours.
+        Assert.Equal(0.8, Val(Module1.DataTable(153, 1) & ""))
+        Assert.Equal({-1, -1, -1, -1}, {Module15.GDSTIndex(1), Module15.GDETIndex(1), Module15.GESTIndex(1), Module15.GEETIndex(1)}.Select(Function(x) CInt(x)))
+    End Sub
 End Class

@@ -291,4 +291,24 @@ Public Class OutputTests
         Assert.Equal(String.Concat(Enumerable.Repeat("      :  ", 6)), Mid(Part("PEOPLE1"), 82, 54))
         Assert.Equal("     1: 3     5: 7     9:11    13:15    17:19    21:23", Mid(Part("PEOPLE2"), 82, 54))
     End Sub
+
+    <Fact>
+    Public Sub LeapYearWeatherGets29FebruaryOnlyFromItsOwnYearsFile()
+        ' 各年 (Syurui 2) with Nen2 2000 reads Tokyo's 2012 file (2000 + 12), which holds 366 days.
+        Dim year = System.IO.Path.Combine(Dir, "東京", "TOKYO2012.txt")
+        Directory.CreateDirectory(System.IO.Path.GetDirectoryName(year))
+        Dim days = Enumerable.Range(0, 366).Select(Function(d) New Date(2012, 1, 1).AddDays(d).ToString("MMdd"))
+        File.WriteAllLines(year, {"TOKYO 2012"}.Concat(days.SelectMany(Function(d) Enumerable.Range(1, 7).Select(Function(i) d & i))))
+        ' 標準年 (Syurui 1) files hold 365 days, whatever the year.
+        For Each run In {New With {.syurui = 2, .nen2 = 2000, .days = 366}, New With {.syurui = 1, .nen2 = 2008, .days = 365}}
+            NewBuilding(1)
+            Syurui = run.syurui : Nen2 = run.nen2
+            Save("LEAP")
+            Dim weather = File.ReadAllLines(System.IO.Path.Combine(Dir, "weather.txt"))
+            Assert.Equal(1 + run.days * 7, weather.Length)
+            Assert.DoesNotContain("", weather)
+            If run.syurui = 2 Then Assert.Equal({"02291", "12317"}, {weather(1 + 59 * 7), weather.Last()})
+        Next
+        File.Delete(year)
+    End Sub
 End Class
