@@ -311,4 +311,75 @@ Public Class OutputTests
         Next
         File.Delete(year)
     End Sub
+
+    <Fact>
+    Public Sub SixthOfTwelveOccupantsKeepsItsLeavingHour()
+        NewBuilding(1)
+        TargetRec1 = 1
+        Dim j = App.Forms.frmJintai1
+        j.Show()
+        j.Text1.Text = "12"
+        For i As Integer = 0 To 11 : j.txt1(i).Text = "PEOPLE" & i + 1 : j.txt2(i).Text = "1" : Next
+        j.cboJDayInTime(5).SelectedIndex = 9 : j.cboJDayOutTime(5).SelectedIndex = 19 ' hours 8 and 18
+        j.Command1.PerformClick()
+        Application.DoEvents()
+        Module1.DataTable(1082, 1) = "1"
+        Dim lines = Save("JT12")
+        Assert.Equal("     8:18", Mid(lines.Single(Function(l) l.StartsWith("PEOPLE6".PadLeft(10))), 82, 9))
+    End Sub
+
+    <Fact>
+    Public Sub OpeningOfTypeThreeTakesSixLinesLikeTheOthers()
+        NewBuilding(1)
+        Kaikobu.Kmaxrec = 2 : Kaikobu.KPSD(2, 1) = "3" : Kaikobu.KPSD(108, 1) = "END1" : Kaikobu.KPSD(2, 2) = "1"
+        Dim lines = Save("KAI3")
+        Dim first = Array.FindIndex(lines, Function(l) l.StartsWith("  KAIKOBU1"))
+        Assert.Equal("      END1", Left(lines(first + 5), 10))
+        Assert.Equal("  KAIKOBU2", Left(lines(first + 6), 10))
+    End Sub
+
+    ''' <summary>A weather file beside the program: a first line of its own, then the first days of Tokyo's file.</summary>
+    Private Shared Function WeatherFile(name As String, first As String, days As Integer) As String
+        Dim path = System.IO.Path.Combine(Dir, "weatherdata", name)
+        Directory.CreateDirectory(System.IO.Path.GetDirectoryName(path))
+        Dim tokyo = File.ReadAllLines(System.IO.Path.Combine(Dir, "weatherdata", "東京", "TOKYOstandard2010.txt"))
+        File.WriteAllLines(path, {first}.Concat(tokyo.Skip(1).Take(days * 7)))
+        Return path
+    End Function
+
+    <Fact>
+    Public Sub FukuokasNineteenNinetyYearIsReadFromTheWeatherFolder()
+        NewBuilding(1)
+        Timei = "fukuoka" : ElseSyuruiA = 2
+        Dim path = WeatherFile(System.IO.Path.Combine("福岡", "FUKUOKAstandrd1990.txt"), "FUKUOKA standard 1990", 365)
+        Try
+            Save("FUK2")
+        Finally
+            File.Delete(path)
+        End Try
+        Assert.Equal("FUKUOKA standard 1990", File.ReadAllLines(System.IO.Path.Combine(Dir, "weather.txt"))(0))
+    End Sub
+
+    <Fact>
+    Public Sub WeatherFileThatEndsEarlyLeavesTheNextSaveWorking()
+        NewBuilding(1)
+        Timei = "Oita" : ElseSyuruiA = 0
+        Dim path = WeatherFile("OITAHYOJYUN2000", "OITA standard 2000", 10)
+        File.Delete(System.IO.Path.Combine(Dir, "type(建物データ）", "OITAtype.txt"))
+        Dim f = App.Forms.frmCheckYN
+        f.Show()
+        f.TextBox1.Text = "OITA"
+        Try
+            Using ui As New Ui()
+                ui.Click("いいえ", "No") ' stay on this form
+                f.Command1.PerformClick()
+                Assert.Contains("まだ修正", ui.Text)
+            End Using
+        Finally
+            File.Delete(path)
+        End Try
+        Timei = "Tokyo"
+        Save("OITA2")
+        Assert.Equal(1 + 365 * 7, File.ReadAllLines(System.IO.Path.Combine(Dir, "weather.txt")).Length)
+    End Sub
 End Class
