@@ -56,7 +56,7 @@ Dim tmp, c, t
 			
 			' Any box that differs from its stored value stops the move until the user registers
 			' the record.
-			If frmKage1.txtKageName.Text <> Kage(1, Target) Or frmKage1.txtL1.Text <> Kage(3, Target) Or frmKage1.txtL2.Text <> Kage(4, Target) Or frmKage1.txtL3.Text <> Kage(5, Target) Or frmKage1.txtL4.Text <> Kage(6, Target) Or frmKage1.txtL5.Text <> Kage(7, Target) Or frmKage1.txtL6.Text <> Kage(8, Target) Or frmKage1.txtL7.Text <> Kage(9, Target) Or frmKage1.txtL8.Text <> Kage(10, Target) Or frmKage1.txtL9.Text <> Kage(11, Target) Or frmKage1.txtHougaku.Text <> HG(R) Or K(R) <> Kage(13, Target) Then
+			If frmKage1.txtKageName.Text <> Kage(1, Target) Or frmKage1.txtL1.Text <> Kage(3, Target) Or frmKage1.txtL2.Text <> Kage(4, Target) Or frmKage1.txtL3.Text <> Kage(5, Target) Or frmKage1.txtL4.Text <> Kage(6, Target) Or frmKage1.txtL5.Text <> Kage(7, Target) Or frmKage1.txtL6.Text <> Kage(8, Target) Or frmKage1.txtL7.Text <> Kage(9, Target) Or frmKage1.txtL8.Text <> Kage(10, Target) Or frmKage1.txtL9.Text <> Kage(11, Target) Or frmKage1.txtHougaku.Text <> HG(R) Or K(R) <> IIf(CStr(Kage(13, Target)) = "", 1, Kage(13, Target)) Then
 				
 				MsgBox(CStr(Target) & "番目に登録された影データが変更されています。" & vbCrLf & "登録ボタンを押してください。", MsgBoxStyle.Critical, "LESCOM")
 				
@@ -89,7 +89,7 @@ Dim tmp, c, t
 	Public Sub mnuKage4Item_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs)
 		
 		' A new record can start only when the current one matches what is stored.
-		If frmKage1.txtKageName.Text <> Kage(1, Target) Or frmKage1.txtL1.Text <> Kage(3, Target) Or frmKage1.txtL2.Text <> Kage(4, Target) Or frmKage1.txtL3.Text <> Kage(5, Target) Or frmKage1.txtL4.Text <> Kage(6, Target) Or frmKage1.txtL5.Text <> Kage(7, Target) Or frmKage1.txtL6.Text <> Kage(8, Target) Or frmKage1.txtL7.Text <> Kage(9, Target) Or frmKage1.txtL8.Text <> Kage(10, Target) Or frmKage1.txtL9.Text <> Kage(11, Target) Or frmKage1.txtHougaku.Text <> HG(R) Or K(R) <> Kage(13, Target) Then
+		If frmKage1.txtKageName.Text <> Kage(1, Target) Or frmKage1.txtL1.Text <> Kage(3, Target) Or frmKage1.txtL2.Text <> Kage(4, Target) Or frmKage1.txtL3.Text <> Kage(5, Target) Or frmKage1.txtL4.Text <> Kage(6, Target) Or frmKage1.txtL5.Text <> Kage(7, Target) Or frmKage1.txtL6.Text <> Kage(8, Target) Or frmKage1.txtL7.Text <> Kage(9, Target) Or frmKage1.txtL8.Text <> Kage(10, Target) Or frmKage1.txtL9.Text <> Kage(11, Target) Or frmKage1.txtHougaku.Text <> HG(R) Or K(R) <> IIf(CStr(Kage(13, Target)) = "", 1, Kage(13, Target)) Then
 			
 			MsgBox(CStr(Target) & "番目に登録された影データが変更されています。" & vbCrLf & "登録ボタンを押してください。", MsgBoxStyle.Critical, "LESCOM")
 			
@@ -152,7 +152,7 @@ Dim tmp, c, t
 			
 		Else
 			
-			If frmKage1.txtKageName.Text <> Kage(1, Target) Or frmKage1.txtL1.Text <> Kage(3, Target) Or frmKage1.txtL2.Text <> Kage(4, Target) Or frmKage1.txtL3.Text <> Kage(5, Target) Or frmKage1.txtL4.Text <> Kage(6, Target) Or frmKage1.txtL5.Text <> Kage(7, Target) Or frmKage1.txtL6.Text <> Kage(8, Target) Or frmKage1.txtL7.Text <> Kage(9, Target) Or frmKage1.txtL8.Text <> Kage(10, Target) Or frmKage1.txtL9.Text <> Kage(11, Target) Or frmKage1.txtHougaku.Text <> HG(R) Or K(R) <> Kage(13, Target) Then
+			If frmKage1.txtKageName.Text <> Kage(1, Target) Or frmKage1.txtL1.Text <> Kage(3, Target) Or frmKage1.txtL2.Text <> Kage(4, Target) Or frmKage1.txtL3.Text <> Kage(5, Target) Or frmKage1.txtL4.Text <> Kage(6, Target) Or frmKage1.txtL5.Text <> Kage(7, Target) Or frmKage1.txtL6.Text <> Kage(8, Target) Or frmKage1.txtL7.Text <> Kage(9, Target) Or frmKage1.txtL8.Text <> Kage(10, Target) Or frmKage1.txtL9.Text <> Kage(11, Target) Or frmKage1.txtHougaku.Text <> HG(R) Or K(R) <> IIf(CStr(Kage(13, Target)) = "", 1, Kage(13, Target)) Then
 				
 				MsgBox(CStr(Target) & "番目に登録された影データが変更されています。" & vbCrLf & "登録ボタンを押してください。", MsgBoxStyle.Critical, "LESCOM")
 				

@@ -250,7 +250,7 @@ Partial Friend Class frmKage1
             GetData()
             Grafic()
             lblRec.Text = Trim(Str(Target)) + "/" + Trim(Str(Max))
-        ElseIf txtKageName.Text <> Kage(1, Target) Or txtL1.Text <> Kage(3, Target) Or txtL2.Text <> Kage(4, Target) Or txtL3.Text <> Kage(5, Target) Or txtL4.Text <> Kage(6, Target) Or txtL5.Text <> Kage(7, Target) Or txtL6.Text <> Kage(8, Target) Or txtL7.Text <> Kage(9, Target) Or txtL8.Text <> Kage(10, Target) Or txtL9.Text <> Kage(11, Target) Or txtHougaku.Text <> HG(R) Or K(R) <> Kage(13, Target) Then
+        ElseIf txtKageName.Text <> Kage(1, Target) Or txtL1.Text <> Kage(3, Target) Or txtL2.Text <> Kage(4, Target) Or txtL3.Text <> Kage(5, Target) Or txtL4.Text <> Kage(6, Target) Or txtL5.Text <> Kage(7, Target) Or txtL6.Text <> Kage(8, Target) Or txtL7.Text <> Kage(9, Target) Or txtL8.Text <> Kage(10, Target) Or txtL9.Text <> Kage(11, Target) Or txtHougaku.Text <> HG(R) Or K(R) <> IIf(CStr(Kage(13, Target)) = "", 1, Kage(13, Target)) Then
             MsgBox(Target & "番目に登録された影データが変更されています。" & vbCrLf & "登録ボタンを押してください。", MsgBoxStyle.Critical, "LESCOM")
         Else
             Target = Target - 1
@@ -430,7 +430,7 @@ Partial Friend Class frmKage1
                 Exit Sub
             End If
         Else
-            If txtKageName.Text <> Kage(1, Target) Or txtL1.Text <> Kage(3, Target) Or txtL2.Text <> Kage(4, Target) Or txtL3.Text <> Kage(5, Target) Or txtL4.Text <> Kage(6, Target) Or txtL5.Text <> Kage(7, Target) Or txtL6.Text <> Kage(8, Target) Or txtL7.Text <> Kage(9, Target) Or txtL8.Text <> Kage(10, Target) Or txtL9.Text <> Kage(11, Target) Or txtHougaku.Text <> HG(R) Or K(R) <> Kage(13, Target) Then
+            If txtKageName.Text <> Kage(1, Target) Or txtL1.Text <> Kage(3, Target) Or txtL2.Text <> Kage(4, Target) Or txtL3.Text <> Kage(5, Target) Or txtL4.Text <> Kage(6, Target) Or txtL5.Text <> Kage(7, Target) Or txtL6.Text <> Kage(8, Target) Or txtL7.Text <> Kage(9, Target) Or txtL8.Text <> Kage(10, Target) Or txtL9.Text <> Kage(11, Target) Or txtHougaku.Text <> HG(R) Or K(R) <> IIf(CStr(Kage(13, Target)) = "", 1, Kage(13, Target)) Then
                 MsgBox(Target & "番目に登録された影データが変更されています。" & vbCrLf & "登録ボタンを押してください。", MsgBoxStyle.Critical, "LESCOM")
                 Exit Sub
             Else
