@@ -19,6 +19,12 @@ Partial Friend Class frmKaikoubu
         ' An empty layer count makes the button do nothing. Validation failures clear it, so
         ' nothing happens until it is entered again.
         If txtSosu.Text = "" Then Exit Sub
+        ' A count that would not round into 0–4 is refused before any branch converts it to Short.
+        If Val(txtSosu.Text) < -0.5 Or Val(txtSosu.Text) > 4.5 Then
+            MsgBox("層数が間違っているかもしくは入力漏れがあります。", MsgBoxStyle.Critical, "LESCOM")
+            txtSosu.Text = ""
+            Exit Sub
+        End If
 
         Select Case Kaikobu.KTargetRec
 
@@ -47,8 +53,7 @@ Partial Friend Class frmKaikoubu
                     ' N layers need exactly N layer names and N-1 gaps, with the rest empty. For 2
                     ' layers, txtSouname(0) and (1) and txtTyuku(0) must be filled, and everything
                     ' else empty. Non-numeric text gives Val 0. Fractions round to even, so "2.5"
-                    ' becomes 2 and "2.7" becomes 3. A count above 4 or below 0 matches no Case
-                    ' and is saved without this check.
+                    ' becomes 2 and "2.7" becomes 3. A count outside 0–4 was refused above.
                     Select Case KKeisiki
                         Case 0
                             MsgBox("層数を入力して下さい。", MsgBoxStyle.Exclamation, "LESCOM")

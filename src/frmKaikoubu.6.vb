@@ -130,6 +130,12 @@ Partial Friend Class frmKaikoubu
                 MsgBox("サッシフレーム部形状を選択してください。", MsgBoxStyle.Critical, "LESCOM")
                 Exit Sub
             End If
+            ' A count that would not round into 0–4 is refused before the conversion to Short.
+            If Val(txtSosu.Text) < -0.5 Or Val(txtSosu.Text) > 4.5 Then
+                MsgBox("層数が間違っているかもしくは入力漏れがあります。", MsgBoxStyle.Critical, "LESCOM")
+                txtSosu.Text = ""
+                Exit Sub
+            End If
             Dim sousu As Short
             ' Val gives 0 for blank or non-numeric text, which leads to the "enter layer count"
             ' message. Assigning to Short rounds to even, so "2.5" becomes 2.
