@@ -133,7 +133,7 @@ Friend Class frmBlindTuika
 			' The fourteen fields go in this order: name, R value, six transmittance coefficients,
 			' then six reflectance coefficients. The read loop below takes fields in the same
 			' order and count, so any change here must be made there too.
-			WriteLine(1, txtName.Text, txtNetu.Text, txtToka1.Text, txtToka2.Text, txtToka3.Text, txtToka4.Text, txtToka5.Text, txtToka6.Text, txtHansya1.Text, txtHansya2.Text, txtHansya3.Text, txtHansya4.Text, txtHansya5.Text, txtHansya6.Text)
+			WriteLine(1, Replace(txtName.Text, """", "'"), txtNetu.Text, txtToka1.Text, txtToka2.Text, txtToka3.Text, txtToka4.Text, txtToka5.Text, txtToka6.Text, txtHansya1.Text, txtHansya2.Text, txtHansya3.Text, txtHansya4.Text, txtHansya5.Text, txtHansya6.Text)
 			' The file is closed before being reopened so the reload below sees the appended line.
 			FileClose(1)
 			frmBlindList.List1.Items.Clear()

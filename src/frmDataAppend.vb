@@ -84,7 +84,7 @@ Friend Class frmDataAppend
             ' The reload loop below reads five fields per record, and List1 shows the first one.
             ' The field order written here must stay in step with those five Input calls, and the
             ' local name must stay first.
-            WriteLine(1, Text1.Text, "", Text3.Text, Text4.Text, Text2.Text) '最終行に行を１行追記
+            WriteLine(1, Replace(Text1.Text, """", "'"), "", Text3.Text, Text4.Text, Replace(Text2.Text, """", "'")) '最終行に行を１行追記
             FileClose(1)
 
              ' The material list is emptied before the reload because the whole file is added
@@ -135,7 +135,7 @@ Friend Class frmDataAppend
              FileClose(1)
 
             FileOpen(1, FilePath, OpenMode.Append) '計算条件ファイルを追記モードで開く
-            WriteLine(1, Text1.Text, "", Text3.Text, Text4.Text, Text2.Text) '最終行に行を１行追記
+            WriteLine(1, Replace(Text1.Text, """", "'"), "", Text3.Text, Text4.Text, Replace(Text2.Text, """", "'")) '最終行に行を１行追記
             FileClose(1)
 
             frmZairyo.List1.Items.Clear()
@@ -174,7 +174,7 @@ Friend Class frmDataAppend
              FileClose(1)
             FileOpen(1, FilePath, OpenMode.Append) '計算条件ファイルを追記モードで開く
             ' TAB without parentheses is the same call as TAB() in the other branches.
-            WriteLine(1, Text1.Text, "", Text3.Text, Text4.Text, Text2.Text) '最終行に行を１行追記
+            WriteLine(1, Replace(Text1.Text, """", "'"), "", Text3.Text, Text4.Text, Replace(Text2.Text, """", "'")) '最終行に行を１行追記
             FileClose(1)
 
             frmZairyo.List1.Items.Clear()
@@ -212,7 +212,7 @@ Friend Class frmDataAppend
             Loop
              FileClose(1)
             FileOpen(1, FilePath, OpenMode.Append) '計算条件ファイルを追記モードで開く
-            WriteLine(1, Text1.Text, "", Text3.Text, Text4.Text, Text2.Text) '最終行に行を１行追記
+            WriteLine(1, Replace(Text1.Text, """", "'"), "", Text3.Text, Text4.Text, Replace(Text2.Text, """", "'")) '最終行に行を１行追記
              FileClose(1)
 
             frmZairyo.List1.Items.Clear()
@@ -252,7 +252,7 @@ Friend Class frmDataAppend
             FileClose(1)
 
             FileOpen(1, FilePath, OpenMode.Append) '計算条件ファイルを追記モードで開く
-            WriteLine(1, Text1.Text, "", Text3.Text, Text4.Text, Text2.Text) '最終行に行を１行追記
+            WriteLine(1, Replace(Text1.Text, """", "'"), "", Text3.Text, Text4.Text, Replace(Text2.Text, """", "'")) '最終行に行を１行追記
             FileClose(1)
 
             frmZairyo.List1.Items.Clear()
@@ -289,7 +289,7 @@ Friend Class frmDataAppend
             FileClose(1)
 
             FileOpen(1, FilePath, OpenMode.Append) '計算条件ファイルを追記モードで開く
-            WriteLine(1, Text1.Text, "", Text3.Text, Text4.Text, Text2.Text) '最終行に行を１行追記
+            WriteLine(1, Replace(Text1.Text, """", "'"), "", Text3.Text, Text4.Text, Replace(Text2.Text, """", "'")) '最終行に行を１行追記
             FileClose(1)
 
             frmZairyo.List1.Items.Clear()
@@ -327,7 +327,7 @@ Friend Class frmDataAppend
             FileClose(1)
 
             FileOpen(1, FilePath, OpenMode.Append) '計算条件ファイルを追記モードで開く
-            WriteLine(1, Text1.Text, "", Text3.Text, Text4.Text, Text2.Text) '最終行に行を１行追記
+            WriteLine(1, Replace(Text1.Text, """", "'"), "", Text3.Text, Text4.Text, Replace(Text2.Text, """", "'")) '最終行に行を１行追記
              FileClose(1)
 
             frmZairyo.List1.Items.Clear()
@@ -365,7 +365,7 @@ Friend Class frmDataAppend
             FileClose(1)
 
             FileOpen(1, FilePath, OpenMode.Append) '計算条件ファイルを追記モードで開く
-            WriteLine(1, Text1.Text, "", Text3.Text, Text4.Text, Text2.Text) '最終行に行を１行追記
+            WriteLine(1, Replace(Text1.Text, """", "'"), "", Text3.Text, Text4.Text, Replace(Text2.Text, """", "'")) '最終行に行を１行追記
             FileClose(1)
 
             frmZairyo.List1.Items.Clear()
@@ -404,7 +404,7 @@ Friend Class frmDataAppend
             FileClose(1)
 
             FileOpen(1, FilePath, OpenMode.Append) '計算条件ファイルを追記モードで開く
-            WriteLine(1, Text1.Text, "", Text3.Text, Text4.Text, Text2.Text) '最終行に行を１行追記
+            WriteLine(1, Replace(Text1.Text, """", "'"), "", Text3.Text, Text4.Text, Replace(Text2.Text, """", "'")) '最終行に行を１行追記
             FileClose(1)
 
             frmZairyo.List1.Items.Clear()
@@ -443,7 +443,7 @@ Friend Class frmDataAppend
             FileClose(1)
 
             FileOpen(1, FilePath, OpenMode.Append) '計算条件ファイルを追記モードで開く
-            WriteLine(1, Text1.Text, "", Text3.Text, Text4.Text, Text2.Text) '最終行に行を１行追記
+            WriteLine(1, Replace(Text1.Text, """", "'"), "", Text3.Text, Text4.Text, Replace(Text2.Text, """", "'")) '最終行に行を１行追記
             FileClose(1)
 
             frmZairyo.List1.Items.Clear()
@@ -482,7 +482,7 @@ Friend Class frmDataAppend
             FileClose(1)
 
             FileOpen(1, FilePath, OpenMode.Append) '計算条件ファイルを追記モードで開く
-            WriteLine(1, Text1.Text, "", Text3.Text, Text4.Text, Text2.Text) '最終行に行を１行追記
+            WriteLine(1, Replace(Text1.Text, """", "'"), "", Text3.Text, Text4.Text, Replace(Text2.Text, """", "'")) '最終行に行を１行追記
             FileClose(1)
 
             frmZairyo.List1.Items.Clear()
@@ -520,7 +520,7 @@ Friend Class frmDataAppend
             FileClose(1)
 
             FileOpen(1, FilePath, OpenMode.Append) '計算条件ファイルを追記モードで開く
-            WriteLine(1, Text1.Text, "", Text3.Text, Text4.Text, Text2.Text) '最終行に行を１行追記
+            WriteLine(1, Replace(Text1.Text, """", "'"), "", Text3.Text, Text4.Text, Replace(Text2.Text, """", "'")) '最終行に行を１行追記
             FileClose(1)
 
             frmZairyo.List1.Items.Clear()

@@ -67,7 +67,7 @@ Friend Class frmGlassTuika
             FileOpen(1, f, OpenMode.Append)
             ' WriteLine writes one comma-separated line with the name in quotes. Val reads only
             ' the leading number of each text, with "." as the decimal mark.
-            WriteLine(1, Text1.Text, Val(txtNetu.Text), Val(txtToka.Text), Val(txtHansya.Text))
+            WriteLine(1, Replace(Text1.Text, """", "'"), Val(txtNetu.Text), Val(txtToka.Text), Val(txtHansya.Text))
             FileClose(1)
             ' The list is emptied first so that the reload below shows every entry in the file
             ' exactly once, including the new one.
@@ -100,7 +100,7 @@ Friend Class frmGlassTuika
             Loop
             FileClose(1)
             FileOpen(1, f, OpenMode.Append)
-            WriteLine(1, Text1.Text, Val(txtNetu.Text), Val(txtToka.Text), Val(txtHansya.Text))
+            WriteLine(1, Replace(Text1.Text, """", "'"), Val(txtNetu.Text), Val(txtToka.Text), Val(txtHansya.Text))
             FileClose(1)
             frmGlassList.List1.Items.Clear()
 
@@ -130,7 +130,7 @@ Friend Class frmGlassTuika
             Loop
             FileClose(1)
             FileOpen(1, f, OpenMode.Append)
-            WriteLine(1, Text1.Text, Val(txtNetu.Text), Val(txtToka.Text), Val(txtHansya.Text))
+            WriteLine(1, Replace(Text1.Text, """", "'"), Val(txtNetu.Text), Val(txtToka.Text), Val(txtHansya.Text))
             FileClose(1)
             frmGlassList.List1.Items.Clear()
 

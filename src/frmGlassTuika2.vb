@@ -97,7 +97,7 @@ Friend Class frmGlassTuika2
             '//追加書き込み指定でファイルをオープンする
             FileOpen(1, Dname, OpenMode.Append)
             '//書き込む
-            WriteLine(1, Text1.Text, Val(txtNetu.Text), Val(txtToka.Text), Val(txtHansya.Text), Val(txtHansya2.Text))
+            WriteLine(1, Replace(Text1.Text, """", "'"), Val(txtNetu.Text), Val(txtToka.Text), Val(txtHansya.Text), Val(txtHansya2.Text))
             '/ クローズ
             FileClose(1)
             frmGlassList.List1.Items.Clear()
@@ -135,7 +135,7 @@ Friend Class frmGlassTuika2
             '//追加書き込み指定でファイルをオープンする
             FileOpen(1, Dname, OpenMode.Append)
             '//書き込む
-            WriteLine(1, Text1.Text, Val(txtNetu.Text), Val(txtToka.Text), Val(txtHansya.Text), Val(txtHansya2.Text))
+            WriteLine(1, Replace(Text1.Text, """", "'"), Val(txtNetu.Text), Val(txtToka.Text), Val(txtHansya.Text), Val(txtHansya2.Text))
             '/ クローズ
             FileClose(1)
             frmGlassList.List1.Items.Clear()
@@ -171,7 +171,7 @@ Friend Class frmGlassTuika2
             '//追加書き込み指定でファイルをオープンする
             FileOpen(1, Dname, OpenMode.Append)
             '//書き込む
-            WriteLine(1, Text1.Text, Val(txtNetu.Text), Val(txtToka.Text), Val(txtHansya.Text), Val(txtHansya2.Text))
+            WriteLine(1, Replace(Text1.Text, """", "'"), Val(txtNetu.Text), Val(txtToka.Text), Val(txtHansya.Text), Val(txtHansya2.Text))
             '/ クローズ
             FileClose(1)
             frmGlassList.List1.Items.Clear()
