@@ -94,4 +94,64 @@ Public Class OpeningTests
             File.WriteAllBytes(f, keep)
         End Try
     End Sub
+
+    <Fact>
+    Public Sub OpeningWithAWrongLayerCountOrNoNameIsNotSaved()
+        Array.Clear(Kaikobu.KPSD, 0, Kaikobu.KPSD.Length)
+        Kaikobu.Kmaxrec = 0
+        Module4.Filename = ""
+        App.Forms.frmKaikoubu = Nothing
+        Dim k = App.Forms.frmKaikoubu
+        Using ui As New Ui()
+            k.Show()
+            k.txtKaikoubu.Text = "南窓"
+            PickGlass(k, 0)
+            PickSash(k, 0, "1.8")
+            k.txtSosu.Text = "40000"
+            k.cmdFF.PerformClick()
+            Assert.Equal(0, CInt(Kaikobu.Kmaxrec))
+            k.txtSosu.Text = "1"
+            k.cmdFF.PerformClick()
+            ui.Click("はい", "Yes")
+            k.cmdFF.PerformClick()
+            Assert.Equal("2/新規", k.lblRec.Text)
+            k.txtKaikoubu.Text = "北窓"
+            k.txtSosu.Text = "1"
+            PickGlass(k, 1)
+            PickSash(k, 1, "0.9")
+            k.txtKaikoubu.Text = ""
+            k.cmdFF.PerformClick()
+            k.txtKaikoubu.Text = "北窓"
+            k.txtSosu.Text = "5"
+            k.cmdFF.PerformClick()
+            Assert.Contains("層数が間違っている", ui.Text)
+        End Using
+        Assert.Equal("2/新規", k.lblRec.Text)
+        Assert.Equal(1, CInt(Kaikobu.Kmaxrec))
+    End Sub
+
+    <Fact>
+    Public Sub SashNameWithAQuoteIsListedAsOneRecord()
+        Dim f = Path.Combine(App.Application.Info.DirectoryPath, "sassiFixList")
+        Dim keep = File.ReadAllBytes(f)
+        Try
+            App.Forms.frmSassiList.Show()
+            App.Forms.frmSassiList.Option1.Checked = True
+            App.Forms.frmSassiList.Command2.PerformClick()
+            Dim t = App.Forms.frmSassiTuika
+            t.Text1.Text = "アルミ""A"""
+            For Each b In {t.txtA, t.txtB, t.txtC, t.txtD, t.txtGA, t.txtGB, t.txtGC, t.txtGD, t.txtUA, t.txtUB, t.txtUC, t.txtUD}
+                b.Text = "50"
+            Next
+            t.txtFrameNisya.Text = "0.4"
+            t.Command1.PerformClick()
+            Dim s = App.Forms.frmSassiList
+            Assert.Equal(4, s.List1.Items.Count)
+            s.List1.SelectedIndex = 3
+            Assert.Equal("0.4", s.txtFrameNisya.Text)
+        Finally
+            File.Delete(f)
+            File.WriteAllBytes(f, keep)
+        End Try
+    End Sub
 End Class
