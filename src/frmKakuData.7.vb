@@ -477,7 +477,7 @@ Partial Friend Class frmKakuData
         If SKEET2Index2(TargetRec1) = 448 Then SKEET2Index2(TargetRec1) = -1
         frmKagu._cboSKEndEndTime_1.SelectedIndex = SKEET2Index2(TargetRec1) 'End End Time
 
-        If SKSatST2Index2(TargetRec1) = 448 Then SKSatST2Index2(TargetRec1) = 1
+        If SKSatST2Index2(TargetRec1) = 448 Then SKSatST2Index2(TargetRec1) = -1
         frmKagu._cboSKSatDayStartTime_1.SelectedIndex = SKSatST2Index2(TargetRec1) 'Sat Day Start Time
         If SKSatET2Index2(TargetRec1) = 448 Then SKSatET2Index2(TargetRec1) = -1
         frmKagu._cboSKSatDayEndTime_1.SelectedIndex = SKSatET2Index2(TargetRec1) 'Sat Day End Time
@@ -503,7 +503,7 @@ Partial Friend Class frmKakuData
         If SKDET2Index3(TargetRec1) = 448 Then SKDET2Index3(TargetRec1) = -1
         If SKEST2Index3(TargetRec1) = 448 Then SKEST2Index3(TargetRec1) = -1
         If SKEET2Index3(TargetRec1) = 448 Then SKEET2Index3(TargetRec1) = -1
-        If SKSatST2Index3(TargetRec1) = 448 Then SKSatST2Index3(TargetRec1) = 1
+        If SKSatST2Index3(TargetRec1) = 448 Then SKSatST2Index3(TargetRec1) = -1
         If SKSatET2Index3(TargetRec1) = 448 Then SKSatET2Index3(TargetRec1) = -1
         If SKSatEST2Index3(TargetRec1) = 448 Then SKSatEST2Index3(TargetRec1) = -1
         If SKSatEET2Index3(TargetRec1) = 448 Then SKSatEET2Index3(TargetRec1) = -1
@@ -517,7 +517,7 @@ Partial Friend Class frmKakuData
         If SKDET2Index4(TargetRec1) = 448 Then SKDET2Index4(TargetRec1) = -1
         If SKEST2Index4(TargetRec1) = 448 Then SKEST2Index4(TargetRec1) = -1
         If SKEET2Index4(TargetRec1) = 448 Then SKEET2Index4(TargetRec1) = -1
-        If SKSatST2Index4(TargetRec1) = 448 Then SKSatST2Index4(TargetRec1) = 1
+        If SKSatST2Index4(TargetRec1) = 448 Then SKSatST2Index4(TargetRec1) = -1
         If SKSatET2Index4(TargetRec1) = 448 Then SKSatET2Index4(TargetRec1) = -1
         If SKSatEST2Index4(TargetRec1) = 448 Then SKSatEST2Index4(TargetRec1) = -1
         If SKSatEET2Index4(TargetRec1) = 448 Then SKSatEET2Index4(TargetRec1) = -1
@@ -531,7 +531,7 @@ Partial Friend Class frmKakuData
         If SKDET2Index5(TargetRec1) = 448 Then SKDET2Index5(TargetRec1) = -1
         If SKEST2Index5(TargetRec1) = 448 Then SKEST2Index5(TargetRec1) = -1
         If SKEET2Index5(TargetRec1) = 448 Then SKEET2Index5(TargetRec1) = -1
-        If SKSatST2Index5(TargetRec1) = 448 Then SKSatST2Index5(TargetRec1) = 1
+        If SKSatST2Index5(TargetRec1) = 448 Then SKSatST2Index5(TargetRec1) = -1
         If SKSatET2Index5(TargetRec1) = 448 Then SKSatET2Index5(TargetRec1) = -1
         If SKSatEST2Index5(TargetRec1) = 448 Then SKSatEST2Index5(TargetRec1) = -1
         If SKSatEET2Index5(TargetRec1) = 448 Then SKSatEET2Index5(TargetRec1) = -1
@@ -545,7 +545,7 @@ Partial Friend Class frmKakuData
         If SKDET2Index6(TargetRec1) = 448 Then SKDET2Index6(TargetRec1) = -1
         If SKEST2Index6(TargetRec1) = 448 Then SKEST2Index6(TargetRec1) = -1
         If SKEET2Index6(TargetRec1) = 448 Then SKEET2Index6(TargetRec1) = -1
-        If SKSatST2Index6(TargetRec1) = 448 Then SKSatST2Index6(TargetRec1) = 1
+        If SKSatST2Index6(TargetRec1) = 448 Then SKSatST2Index6(TargetRec1) = -1
         If SKSatET2Index6(TargetRec1) = 448 Then SKSatET2Index6(TargetRec1) = -1
         If SKSatEST2Index6(TargetRec1) = 448 Then SKSatEST2Index6(TargetRec1) = -1
         If SKSatEET2Index6(TargetRec1) = 448 Then SKSatEET2Index6(TargetRec1) = -1
@@ -559,7 +559,7 @@ Partial Friend Class frmKakuData
         If SKDET2Index7(TargetRec1) = 448 Then SKDET2Index7(TargetRec1) = -1
         If SKEST2Index7(TargetRec1) = 448 Then SKEST2Index7(TargetRec1) = -1
         If SKEET2Index7(TargetRec1) = 448 Then SKEET2Index7(TargetRec1) = -1
-        If SKSatST2Index7(TargetRec1) = 448 Then SKSatST2Index7(TargetRec1) = 1
+        If SKSatST2Index7(TargetRec1) = 448 Then SKSatST2Index7(TargetRec1) = -1
         If SKSatET2Index7(TargetRec1) = 448 Then SKSatET2Index7(TargetRec1) = -1
         If SKSatEST2Index7(TargetRec1) = 448 Then SKSatEST2Index7(TargetRec1) = -1
         If SKSatEET2Index7(TargetRec1) = 448 Then SKSatEET2Index7(TargetRec1) = -1
@@ -573,7 +573,7 @@ Partial Friend Class frmKakuData
         If SKDET2Index8(TargetRec1) = 448 Then SKDET2Index8(TargetRec1) = -1
         If SKEST2Index8(TargetRec1) = 448 Then SKEST2Index8(TargetRec1) = -1
         If SKEET2Index8(TargetRec1) = 448 Then SKEET2Index8(TargetRec1) = -1
-        If SKSatST2Index8(TargetRec1) = 448 Then SKSatST2Index8(TargetRec1) = 1
+        If SKSatST2Index8(TargetRec1) = 448 Then SKSatST2Index8(TargetRec1) = -1
         If SKSatET2Index8(TargetRec1) = 448 Then SKSatET2Index8(TargetRec1) = -1
         If SKSatEST2Index8(TargetRec1) = 448 Then SKSatEST2Index8(TargetRec1) = -1
         If SKSatEET2Index8(TargetRec1) = 448 Then SKSatEET2Index8(TargetRec1) = -1
@@ -587,7 +587,7 @@ Partial Friend Class frmKakuData
         If SKDET2Index9(TargetRec1) = 448 Then SKDET2Index9(TargetRec1) = -1
         If SKEST2Index9(TargetRec1) = 448 Then SKEST2Index9(TargetRec1) = -1
         If SKEET2Index9(TargetRec1) = 448 Then SKEET2Index9(TargetRec1) = -1
-        If SKSatST2Index9(TargetRec1) = 448 Then SKSatST2Index9(TargetRec1) = 1
+        If SKSatST2Index9(TargetRec1) = 448 Then SKSatST2Index9(TargetRec1) = -1
         If SKSatET2Index9(TargetRec1) = 448 Then SKSatET2Index9(TargetRec1) = -1
         If SKSatEST2Index9(TargetRec1) = 448 Then SKSatEST2Index9(TargetRec1) = -1
         If SKSatEET2Index9(TargetRec1) = 448 Then SKSatEET2Index9(TargetRec1) = -1
@@ -601,7 +601,7 @@ Partial Friend Class frmKakuData
         If SKDET2Index10(TargetRec1) = 448 Then SKDET2Index10(TargetRec1) = -1
         If SKEST2Index10(TargetRec1) = 448 Then SKEST2Index10(TargetRec1) = -1
         If SKEET2Index10(TargetRec1) = 448 Then SKEET2Index10(TargetRec1) = -1
-        If SKSatST2Index10(TargetRec1) = 448 Then SKSatST2Index10(TargetRec1) = 1
+        If SKSatST2Index10(TargetRec1) = 448 Then SKSatST2Index10(TargetRec1) = -1
         If SKSatET2Index10(TargetRec1) = 448 Then SKSatET2Index10(TargetRec1) = -1
         If SKSatEST2Index10(TargetRec1) = 448 Then SKSatEST2Index10(TargetRec1) = -1
         If SKSatEET2Index10(TargetRec1) = 448 Then SKSatEET2Index10(TargetRec1) = -1
