@@ -81,4 +81,28 @@ Public Class FileTests
         End Using
         Assert.Equal("大阪", Timei)
     End Sub
+
+    <Fact>
+    Public Sub OpeningTheOpenFileAgainKeepsItsEdits()
+        ' The recent list counted by Module4 belongs to an earlier test's main window: start it empty.
+        GetType(Module4).GetField("ArrayNum", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Static).SetValue(Nothing, 0S)
+        Dim main = App.Forms.MDIForm1
+        main.Show()
+        App.Forms.frmMenu.Show()
+        main.mnuFileItem_Click(main.mnuFileItem(0), EventArgs.Empty) ' 新規作成
+        Application.DoEvents()
+        Timei = "東京" : Tatemono = "事務所" : Ido = 35.68 : Keido = 139.77
+        MaxRec1 = 1 : Module1.DataTable(1, 1) = 1 : Module1.DataTable(3, 1) = "事務室"
+        Dim path = NewPath()
+        Using ui As New Ui()
+            Filename = path : CloseFile(path)
+            OpenFile(path)
+            Application.DoEvents()
+            Module1.DataTable(3, 1) = "会議室"                          ' not saved yet
+            OpenFile(path)                                              ' the menu is maximized, so the caption names the file
+            Application.DoEvents()
+            Assert.DoesNotContain("エラー", ui.Text)
+        End Using
+        Assert.Equal("会議室", Module1.DataTable(3, 1))
+    End Sub
 End Class

@@ -94,4 +94,14 @@ Public Class ImportTests
         Assert.Equal(0.8, Val(Module1.DataTable(153, 1) & ""))
         Assert.Equal({-1, -1, -1, -1}, {Module15.GDSTIndex(1), Module15.GDETIndex(1), Module15.GESTIndex(1), Module15.GEETIndex(1)}.Select(Function(x) CInt(x)))
     End Sub
+
+    <Fact>
+    Public Sub DraughtHoursOfTheCaseBeforeAreNotKept()
+        SKDSTIndex7(1) = 5 : SKEETIndex10(2) = 5
+        Using ui As New Ui()
+            Tiiki2(OldFile(), 8).Command1.PerformClick()
+        End Using
+        Assert.Null(SKDSTIndex7(1))
+        Assert.Null(SKEETIndex10(2))
+    End Sub
 End Class

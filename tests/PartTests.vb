@@ -109,4 +109,27 @@ Public Class PartTests
             Assert.Contains("数値として認められられない文字", ui.Text)
         End Using
     End Sub
+
+    ''' <summary>Values stored for the last wall row and unset hours (448, which Input reads back for a slot saved empty) load as stored.</summary>
+    <Fact>
+    Public Sub StoredLastRowShadowAndUnsetHoursLoadBack()
+        Room()
+        Max = 1 : Kage(1, 1) = "庇" : Module1.DataTable(1155, 1) = 1
+        App.Forms.frmGaiheki = Nothing
+        Dim g = App.Forms.frmGaiheki : g.Show()
+        K.GetGaihekiData()
+        Assert.Equal(1, g.cboKage(11).SelectedIndex)
+        GSunETIndex3(1) = 448 : GSunESTIndex3(1) = 448
+        App.Forms.frmGaiki = Nothing
+        Dim a = App.Forms.frmGaiki : a.Show()
+        K.GetGaikiData()
+        Assert.Equal(-1, a.cboGSunDayEndTime3.SelectedIndex)
+        Assert.Equal(-1, a.cboGSunEndStartTime3.SelectedIndex)
+        SKSatST2Index2(1) = 448
+        App.Forms.frmKagu = Nothing
+        Dim r = App.Forms.frmKagu : r.Show()
+        K.GetKaguData()
+        Assert.Equal(-1, r._cboSKSatDayStartTime_1.SelectedIndex)
+        Max = 0
+    End Sub
 End Class
