@@ -71,6 +71,30 @@ Public Class FileTests
     End Sub
 
     <Fact>
+    Public Sub CancelledDialogsKeepTheFileAndAFailedSaveIsReported()
+        Dim main = App.Forms.MDIForm1
+        main.Show()
+        App.Forms.frmMenu.Show()
+        Dim path = NewPath()
+        IO.File.WriteAllText(path, "saved")
+        Filename = path
+        Using ui As New Ui()
+            ui.Click("Cancel")
+            main.mnuFileItem_Click(main.mnuFileItem(1), EventArgs.Empty) ' 開く
+            ui.Click("Cancel")
+            main.mnuFileItem_Click(main.mnuFileItem(3), EventArgs.Empty) ' 名前を付けて保存
+            Assert.Equal(2, ui.Seen.Count)                               ' the two dialogs only
+        End Using
+        Assert.Equal(path, Filename)
+        Assert.Equal("saved", IO.File.ReadAllText(path))
+        main.mnuFileItem_Click(main.mnuFileItem(0), EventArgs.Empty) ' 新規作成: no file name yet
+        Using ui As New Ui()
+            main.mnuFileItem_Click(main.mnuFileItem(2), EventArgs.Empty) ' 上書き保存
+            Assert.Contains("ファイルを閉じるときにエラーが発生しました", ui.Text)
+        End Using
+    End Sub
+
+    <Fact>
     Public Sub FileWithOtherHeaderIsRefusedAndKeepsTheLoadedProject()
         Dim path = NewPath()
         IO.File.WriteAllText(path, """LESCOMDATA06""" & vbCrLf & """東京""" & vbCrLf)
