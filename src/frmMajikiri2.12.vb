@@ -20,7 +20,7 @@ Partial Friend Class frmMajikiri2
 			MsgBox("データの数を入力してください。", MsgBoxStyle.Exclamation, "LESCOM")
 			Exit Sub
 		End If
-		Select Case CShort(Val(Text1.Text))
+		Select Case Math.Round(Val(Text1.Text))
 			Case 1
 				Tyui1()
 			Case 2

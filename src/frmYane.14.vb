@@ -29,10 +29,10 @@ Partial Friend Class frmYane
 		End If
 		
 		' Val reads the leading number and stops at the first character it cannot parse, and
-		' CShort rounds halves to even. So "3a" runs Tyui3, "2.5" runs Tyui2 and "3.6" runs Tyui4.
+		' Math.Round rounds halves to even. So "3a" runs Tyui3, "2.5" runs Tyui2 and "3.6" runs Tyui4.
 		' Text with no leading number gives 0, and 0 or anything above 12 matches no case, so no
-		' check runs but the markers below still change. A number beyond the Short range throws.
-		Select Case CShort(Val(Text1.Text))
+		' check runs but the markers below still change.
+		Select Case Math.Round(Val(Text1.Text))
 			Case 1
 				Call Tyui1()
 			Case 2

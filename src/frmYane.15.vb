@@ -145,7 +145,7 @@ Partial Friend Class frmYane
         End If
 
         Dim i As Short
-        i = Val(Text1.Text)
+        If Math.Abs(Val(Text1.Text)) < Short.MaxValue Then i = Val(Text1.Text)
 
     End Sub
     Private Sub Text1_KeyPress(ByVal eventSender As System.Object, ByVal eventArgs As System.Windows.Forms.KeyPressEventArgs) Handles Text1.KeyPress
