@@ -124,6 +124,26 @@ Public Class LibraryTests
         Assert.True(f4.txtSouname(7).Visible And f4.cmdSentaku(1).Visible)
     End Sub
 
+    <Theory>
+    <InlineData("cmdAdd")>
+    <InlineData("cmdFF")>
+    Public Sub WallWithALayerCountAbove8IsRefused(ByVal button As String)
+        App.Forms.Form4 = Nothing
+        InputTani = 1 : Filename = "" : maxrec = 0
+        Array.Clear(PSD, 0, PSD.Length)
+        Dim f4 = App.Forms.Form4
+        f4.Show()
+        f4.txtHekitai.Text = "外壁1"
+        PickLayer(f4, 0, "Option1", 0, "2")
+        Using ui As New Ui()
+            f4.txtSosu.Text = "9"
+            f4.cboType.SelectedIndex = 0
+            CType(CallByName(f4, button, CallType.Get), Button).PerformClick()
+            Assert.Contains("層数が間違っているかもしくは入力漏れがあります", ui.Text)
+        End Using
+        Assert.Equal(0, CInt(maxrec))
+    End Sub
+
     <Fact>
     Public Sub NewMaterialIsAppendedToTheListAndCanBeDeleted()
         InputTani = 1

@@ -93,6 +93,24 @@ Public Class PartTests
     End Sub
 
     <Theory>
+    <InlineData("cmdGaiheki", "frmGaiheki", "Command1", 1)>
+    <InlineData("cmdTenjyo2", "frmTenjyo2", "Command15", 3)>
+    <InlineData("cmdYuka2", "frmYuka2", "Command15", 7)>
+    <InlineData("cmdDomayuka", "frmDomaYuka", "Command15", 8)>
+    <InlineData("cmdMajikiri2", "frmMajikiri2", "Command15", 10)>
+    <InlineData("cmdUsuiMajikiri", "frmMajikiri3", "Command15", 11)>
+    Public Sub CountBeyondTheShortRangeIsNotStored(cmd As String, editor As String, endButton As String, ok As Integer)
+        Room()
+        Using ui As New Ui()
+            Dim f = Open(cmd, editor)
+            f.Text1.Text = "40000"
+            CType(CallByName(f, endButton, CallType.Get), Button).PerformClick()
+            Application.DoEvents()
+            Assert.False(K.lblOK(ok).Visible, ui.Text)
+        End Using
+    End Sub
+
+    <Theory>
     <InlineData("cmdYane", "frmYane")>
     <InlineData("cmdGaiheki", "frmGaiheki")>
     <InlineData("cmdTenjyo2", "frmTenjyo2")>
