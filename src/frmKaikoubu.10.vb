@@ -17,7 +17,7 @@ Partial Friend Class frmKaikoubu
 
 		If Kara Then
 			If txtKaikoubu.Text <> "" Or txtSosu.Text <> "" Or txtSassiName.Text <> "" Or txtSouname(0).Text <> "" Or txtSouname(1).Text <> "" Or txtSouname(2).Text <> "" Or txtSouname(3).Text <> "" Then
-				If MsgBox("今入力中の新規開口部データが失われます。よろしいですか？", 20, "LESCOM") <> MsgBoxResult.Yes Then Exit Sub
+				If MsgBox("今入力中の新規開口部データが失われます。よろしいですか？", MsgBoxStyle.YesNo + MsgBoxStyle.Critical, "LESCOM") <> MsgBoxResult.Yes Then Exit Sub
 			End If
 		ElseIf txtKaikoubu.Text <> KPSD(1, KTargetRec) Or txtSosu.Text <> KPSD(2, KTargetRec) Or txtSouname(0).Text <> KPSD(3, KTargetRec) Or txtSouname(1).Text <> KPSD(30, KTargetRec) Or txtSouname(2).Text <> KPSD(57, KTargetRec) Or txtSouname(3).Text <> KPSD(84, KTargetRec) Or txtTyuku(0).Text <> KPSD(17, KTargetRec) Or txtTyuku(1).Text <> KPSD(44, KTargetRec) Or txtTyuku(2).Text <> KPSD(71, KTargetRec) Or txtGaiki.Text <> KPSD(107, KTargetRec) Or txtSitunai.Text <> KPSD(108, KTargetRec) Or txtSassiName.Text <> KPSD(109, KTargetRec) Or txtSassiSozai.Text <> KPSD(110, KTargetRec) Or txtW.Text <> KPSD(133, KTargetRec) Or txtH.Text <> KPSD(134, KTargetRec) Or txtFrameNisyaSyutoku.Text <> KPSD(132, KTargetRec) Then
 			MsgBox(KTargetRec & "番目に登録した開口部データが変更されています。" & vbCrLf & "登録ボタンを押してください。", MsgBoxStyle.Critical, "LESCOM")
