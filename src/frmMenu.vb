@@ -1,5 +1,5 @@
 Partial Friend Class frmMenu
-    ' Each button opens one screen that only this menu reaches.
+    ' Each button opens one screen.
 
     ' The screens come back here with frmMenu.Show(); the menu must then come to the front even when
     ' it is already open behind them (Mono brings up another child when one closes).
