@@ -60,15 +60,15 @@ Partial Friend Class frmGaiheki
 	End Sub
 
 	Private Sub _cboHekitai_0_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles _cboHekitai_0.SelectedIndexChanged
-		TextBox1.Text = Val(cboHekitai(0).SelectedIndex) + 1
+		TextBox1.Text = cboHekitai(0).SelectedIndex + 1
 	End Sub
 
 	Private Sub _cboHekitai_1_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles _cboHekitai_1.SelectedIndexChanged
-		TextBox2.Text = Val(cboHekitai(1).SelectedIndex) + 1
+		TextBox2.Text = cboHekitai(1).SelectedIndex + 1
 	End Sub
 
 	Private Sub _cboHekitai_2_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles _cboHekitai_2.SelectedIndexChanged
-		TextBox3.Text = Val(cboHekitai(2).SelectedIndex) + 1
+		TextBox3.Text = cboHekitai(2).SelectedIndex + 1
 	End Sub
 
 	'名称を入れると傾斜角（垂直壁90）と日射吸収率の既定値を赤で入れる
