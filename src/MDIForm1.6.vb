@@ -1971,7 +1971,7 @@ Partial Friend Class MDIForm1
 hell:
         If index = 2 Then
             FileClose(1)
-            MsgBox("ファイルを閉じるときにエラーが発生しました。もう一度実行してください。", CType(MsgBoxStyle.OkOnly + MsgBoxStyle.Critical, MsgBoxStyle), "LESCOM")
+            MsgBox("ファイルを閉じるときにエラーが発生しました。もう一度実行してください。", MsgBoxStyle.OkOnly + MsgBoxStyle.Critical, "LESCOM")
         ElseIf Err.Number <> 0 Then
             MsgBox(Err.Description)
         End If

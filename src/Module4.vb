@@ -9,7 +9,7 @@ Partial Module Module4
 
 		If Dir(Filename) <> Nothing Then
 			' No is the default button, so pressing Enter keeps the existing file.
-			If MsgBox("既存のファイルを上書きしますか？", CType(MsgBoxStyle.YesNo + MsgBoxStyle.Question + MsgBoxStyle.DefaultButton2, MsgBoxStyle), Lescom) = MsgBoxResult.No Then
+			If MsgBox("既存のファイルを上書きしますか？", MsgBoxStyle.YesNo + MsgBoxStyle.Question + MsgBoxStyle.DefaultButton2, Lescom) = MsgBoxResult.No Then
 				Exit Sub
 			End If
 		End If
@@ -53,6 +53,6 @@ Partial Module Module4
 		Exit Sub
 ErrTrap: 
 		FileClose(1)
-		MsgBox("ファイルを閉じるときにエラーが発生しました。もう一度実行してください。", CType(MsgBoxStyle.OkOnly + MsgBoxStyle.Critical, MsgBoxStyle), "LESCOM")
+		MsgBox("ファイルを閉じるときにエラーが発生しました。もう一度実行してください。", MsgBoxStyle.OkOnly + MsgBoxStyle.Critical, "LESCOM")
 	End Sub
 End Module
