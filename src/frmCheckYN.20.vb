@@ -238,8 +238,9 @@ Partial Friend Class frmCheckYN
                 ' The list shows the full path of the text file that was just written.
                 ListBox1.Items.Add(Dougu)
                 ' From here on a failure no longer leaves the sub. It jumps to errorhandler3,
-                ' which only asks whether to keep editing. Code added below this line gets the
-                ' same treatment, and any later step that was not reached is skipped.
+                ' which closes file number 1 and asks whether to keep editing. Code added below
+                ' this line gets the same treatment, and any later step that was not reached is
+                ' skipped.
                 On Error GoTo errorhandler3
                 ' Dir with a full path and no attribute argument returns the file's name if that
                 ' ordinary file exists, and "" otherwise. A folder with one of these names does

@@ -173,7 +173,6 @@ Friend Class frmDataAppend
             Loop
              FileClose(1)
             FileOpen(1, FilePath, OpenMode.Append) '計算条件ファイルを追記モードで開く
-            ' TAB without parentheses is the same call as TAB() in the other branches.
             WriteLine(1, Replace(Text1.Text, """", "'"), "", Text3.Text, Text4.Text, Replace(Text2.Text, """", "'")) '最終行に行を１行追記
             FileClose(1)
 
