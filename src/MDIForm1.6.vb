@@ -1842,8 +1842,6 @@ Partial Friend Class MDIForm1
 
             Case 1   ''開く
 
-                ''<<B2825>>
-                ''<< 2012/12/5 LESCOM BUG>>
                 CommonDialog1Open.Filter = "すべてのファイル(*.*)|*.*|LESCOM ファイル(*.les;*.les07)|*.les;*.Les;*.les07"
                 ' Both dialogs get the same Filter. It is made of description|pattern pairs, and
                 ' one pattern may list several extensions joined by ";". Here there are two pairs:
@@ -1855,11 +1853,9 @@ Partial Friend Class MDIForm1
                 CommonDialog1Open.FilterIndex = 2
                 CommonDialog1Save.FilterIndex = 2
                 If CommonDialog1Open.ShowDialog() <> System.Windows.Forms.DialogResult.OK Then Exit Sub
-                ''<</B2825>>
 
                 CommonDialog1Save.FileName = CommonDialog1Open.FileName
 
-                ''<<B3526>> 
                 Filename = CommonDialog1Open.FileName
                 ' The name chosen above was also copied into the Save dialog, so a later Save As
                 ' opens with it preselected. Filename is set before OpenFile runs. Overwrite Save
@@ -1873,7 +1869,7 @@ Partial Friend Class MDIForm1
 
                 'Open File
 
-                HikakuNumber = 0   '<<C19 LESCOM>>
+                HikakuNumber = 0
 
                 Exit Sub
 
@@ -1902,7 +1898,6 @@ Partial Friend Class MDIForm1
                 Call HozonIso5()
                 Call HozonIso6()
 
-                ''<</D114>> 
                 WriteLine(1, InputTani)
                 ' Together with the InputTani line above and the ElseSyuruiA line below, this
                 ' writes one value per line, between the HozonIso6 output and the
@@ -1911,16 +1906,15 @@ Partial Friend Class MDIForm1
                 WriteLine(1, OutputTani)
                 WriteLine(1, ElseSyuruiA)
 
-                ''<</SP-12052>>
                 HozonZENVAVIOIso1()
                 HozonZENVAVIOIso2()
                 HozonZENVAVIOIso3()
 
-                HozonIso7()  '2009/10/20  <<D52>>
+                HozonIso7()  '2009/10/20
                 HozonIso8()
                 HozonIso9()
                 HozonIso10()
-                HozonIso11() '<<B18>>
+                HozonIso11()
                 HozonIso12() ' 2013/3 空調付加 落とされていた
                 HozonIso13()
                 HozonIso14()
@@ -1933,7 +1927,6 @@ Partial Friend Class MDIForm1
 
                 Exit Sub
             Case 3      '名前を付けて保存
-                ''<<B3526>>
                 CommonDialog1Open.Filter = "すべてのファイル(*.*)|*.*|LESCOM07 ファイル(*.les07)|*.les07"
                 CommonDialog1Save.Filter = "すべてのファイル(*.*)|*.*|LESCOM07 ファイル(*.les07)|*.les07"
                 ' Save As offers a single extension. FilterIndex 2 makes the second pair, the
@@ -1943,7 +1936,6 @@ Partial Friend Class MDIForm1
                 ' Only the Save dialog is shown here. The chosen name is then copied into the Open
                 ' dialog's FileName, so the next Open starts at the file just saved.
                 If CommonDialog1Save.ShowDialog() <> System.Windows.Forms.DialogResult.OK Then Exit Sub
-                ''<</B3526>>
                 CommonDialog1Open.FileName = CommonDialog1Save.FileName
 
                 ' Filename now holds the Save As name, so later Overwrite Saves write to the new
