@@ -137,7 +137,7 @@ Partial Friend Class frmMajikiri2
 	End Sub
 
 	Private Sub _txt1_1_MouseDown(ByVal sender As System.Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles _txt1_1.MouseDown, _txt1_2.MouseDown, _txt1_3.MouseDown, _txt1_4.MouseDown, _txt1_5.MouseDown, _txt1_6.MouseDown, _txt1_7.MouseDown, _txt1_8.MouseDown, _txt1_9.MouseDown
-		If MsgBox("間仕切りデータを追加しますか？", 276, "RENVETRO") = MsgBoxResult.Yes Then CType(sender, System.Windows.Forms.TextBox).Focus()
+		If MsgBox("間仕切りデータを追加しますか？", MsgBoxStyle.YesNo + MsgBoxStyle.Critical + MsgBoxStyle.DefaultButton2, "RENVETRO") = MsgBoxResult.Yes Then CType(sender, System.Windows.Forms.TextBox).Focus()
 	End Sub
 
 End Class

@@ -131,7 +131,7 @@ Partial Friend Class frmMajikiri3
 	'ButtonN で N行目を見せ、次のボタンを出す
 	Private Sub Button2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button2.Click, Button3.Click, Button4.Click, Button5.Click, Button6.Click, Button7.Click, Button8.Click, Button9.Click, Button10.Click, Button11.Click, Button12.Click
 		Dim n As Short = CShort(Mid(CType(sender, Button).Name, 7))
-		If MsgBox(CStr(n) & "行目を追加します", 324, "RENVETRO") <> MsgBoxResult.Yes Then Exit Sub
+		If MsgBox(CStr(n) & "行目を追加します", MsgBoxStyle.YesNo + MsgBoxStyle.Information + MsgBoxStyle.DefaultButton2, "RENVETRO") <> MsgBoxResult.Yes Then Exit Sub
 		lblNumber(n - 1).Visible = True
 		txt1(n - 1).Visible = True
 		txt4(n - 1).Visible = True
@@ -141,7 +141,7 @@ Partial Friend Class frmMajikiri3
 	End Sub
 
 	Private Sub _txt1_1_MouseDown(ByVal sender As System.Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles _txt1_1.MouseDown, _txt1_2.MouseDown, _txt1_3.MouseDown, _txt1_4.MouseDown, _txt1_5.MouseDown, _txt1_6.MouseDown, _txt1_7.MouseDown, _txt1_8.MouseDown, _txt1_10.MouseDown, _txt1_11.MouseDown
-		If MsgBox("薄い間仕切りデータを追加しますか？", 324, "RENVETRO") = MsgBoxResult.Yes Then CType(sender, System.Windows.Forms.TextBox).Focus()
+		If MsgBox("薄い間仕切りデータを追加しますか？", MsgBoxStyle.YesNo + MsgBoxStyle.Information + MsgBoxStyle.DefaultButton2, "RENVETRO") = MsgBoxResult.Yes Then CType(sender, System.Windows.Forms.TextBox).Focus()
 	End Sub
 
 End Class

@@ -89,7 +89,7 @@ Partial Friend Class frmSpace
 	Private Sub cmdModoru_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles cmdModoru.Click
 		If Henkou() Then
 			If TargetRec1 > MaxRec1 Then
-				If MsgBox("今入力中の新規スペースデータが失われます。よろしいですか？", 20, "LESCOM") = MsgBoxResult.No Then Exit Sub
+				If MsgBox("今入力中の新規スペースデータが失われます。よろしいですか？", MsgBoxStyle.YesNo + MsgBoxStyle.Critical, "LESCOM") = MsgBoxResult.No Then Exit Sub
 			Else
 				MsgBox(TargetRec1 & "番目に登録されたスペースデータが変更されています。" & vbCrLf & "登録ボタンを押してください。", MsgBoxStyle.Critical, "LESCOM")
 				Exit Sub

@@ -25,7 +25,7 @@ Partial Friend Class frmSpaceName
         If List1.SelectedIndex < 0 Then Exit Sub
         If frmSpace.Henkou() Then
             If TargetRec1 > MaxRec1 Then
-                If MsgBox("今入力中の新規スペースデータが失われます。よろしいですか？", 20, "LESCOM") = MsgBoxResult.No Then
+                If MsgBox("今入力中の新規スペースデータが失われます。よろしいですか？", MsgBoxStyle.YesNo + MsgBoxStyle.Critical, "LESCOM") = MsgBoxResult.No Then
                     Me.Close()
                     Exit Sub
                 End If
