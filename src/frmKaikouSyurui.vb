@@ -13,10 +13,10 @@ Partial Friend Class frmKaikouSyurui
 	End Sub
 
 	Private Sub Command1_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles Command1.Click
-		Dim d As String = My.Application.Info.DirectoryPath
-		Dim k As String = d & "\基礎データ（熱物性値、形状等）\"
-		Dim a As String = "日射反射率(ガラス面）（－）"
-		Dim b As String = "日射反射率(膜面）（－）"
+		Dim AppDir As String = My.Application.Info.DirectoryPath
+		Dim KisoDir As String = AppDir & "\基礎データ（熱物性値、形状等）\"
+		Dim HansyaText As String = "日射反射率(ガラス面）（－）"
+		Dim Hansya2Text As String = "日射反射率(膜面）（－）"
 		Dim w As Short
 
 		GOP1 = Option1.Checked
@@ -29,17 +29,17 @@ Partial Friend Class frmKaikouSyurui
 		BlindList.BOP1 = Option8.Checked
 
 		If GOP1 Then
-			ReadGlass(k & "glasslistA", GlassYoso1A, GlassYoso2A, GlassYoso15A, GlassYoso16A, Nothing)
+			ReadGlass(KisoDir & "glasslistA", GlassYoso1A, GlassYoso2A, GlassYoso15A, GlassYoso16A, Nothing)
 		ElseIf GOP2 Then
-			ReadGlass(k & "glasslistB", GlassYoso1B, GlassYoso2B, GlassYoso15B, GlassYoso16B, Nothing)
+			ReadGlass(KisoDir & "glasslistB", GlassYoso1B, GlassYoso2B, GlassYoso15B, GlassYoso16B, Nothing)
 		ElseIf GOP4 Then
-			ReadGlass(k & "glasslistF", GlassYoso1F, GlassYoso2F, GlassYoso15F, GlassYoso16F, Nothing)
+			ReadGlass(KisoDir & "glasslistF", GlassYoso1F, GlassYoso2F, GlassYoso15F, GlassYoso16F, Nothing)
 		ElseIf GOP3 Then
-			ReadGlass(d & "\glasslistS", GlassYoso1S, GlassYoso2S, GlassYoso15S, GlassYoso16S, GlassYoso17S)
+			ReadGlass(AppDir & "\glasslistS", GlassYoso1S, GlassYoso2S, GlassYoso15S, GlassYoso16S, GlassYoso17S)
 		ElseIf GOP7 Then
-			ReadGlass(d & "\glasslistT", GlassYoso1T, GlassYoso2T, GlassYoso15T, GlassYoso16T, GlassYoso17T)
+			ReadGlass(AppDir & "\glasslistT", GlassYoso1T, GlassYoso2T, GlassYoso15T, GlassYoso16T, GlassYoso17T)
 		ElseIf GOP5 Then
-			ReadGlass(d & "\glasslistFL", GlassYoso1FL, GlassYoso2FL, GlassYoso15FL, GlassYoso16FL, GlassYoso17FL)
+			ReadGlass(AppDir & "\glasslistFL", GlassYoso1FL, GlassYoso2FL, GlassYoso15FL, GlassYoso16FL, GlassYoso17FL)
 		ElseIf GOP8 Then
 			' frm1Tiiki fills the list with the Low-E film kind the user picks there.
 			frmGlassList.List1.Items.Clear()
@@ -47,7 +47,7 @@ Partial Friend Class frmKaikouSyurui
 		ElseIf BlindList.BOP1 Then
 			frmBlindList.List1.Items.Clear()
 			w = 1
-			FileOpen(1, d & "\blindlistA", OpenMode.Input)
+			FileOpen(1, AppDir & "\blindlistA", OpenMode.Input)
 			Do Until EOF(1)
 				Input(1, BlindYoso1A(w))
 				Input(1, BlindYoso2A(w))
@@ -77,16 +77,16 @@ Partial Friend Class frmKaikouSyurui
 
 		' Single-face kinds have one reflectance; the Low-E double glazing names its two faces OUT and IN.
 		If GOP5 Then
-			a = "日射反射率(OUT）（－）"
-			b = "日射反射率(IN）（－）"
+			HansyaText = "日射反射率(OUT）（－）"
+			Hansya2Text = "日射反射率(IN）（－）"
 		ElseIf GOP1 Or GOP2 Or GOP4 Then
-			a = "日射反射率（－）"
-			b = ""
+			HansyaText = "日射反射率（－）"
+			Hansya2Text = ""
 		End If
-		frmGlassList.Label3.Text = a
-		frmGlassList.Label19.Text = a
-		frmGlassList.Label20.Text = b
-		frmGlassList.Label27.Text = b
+		frmGlassList.Label3.Text = HansyaText
+		frmGlassList.Label19.Text = HansyaText
+		frmGlassList.Label20.Text = Hansya2Text
+		frmGlassList.Label27.Text = Hansya2Text
 		frmGlassList.Command2.Enabled = Not GOP8
 		Me.Close()
 		frmGlassList.Show()
