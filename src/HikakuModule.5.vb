@@ -34,54 +34,31 @@ Partial Module HikakuModule
                 If j = 0 Then PrintLine(1, TAB(4), i & "番目")
                 Select Case l
                     Case Is = 1
-                        PrintLine(1, TAB(8), "層数：" & PSDH(l, i) & "→" & PSD(l, i))
+                        PrintLine(1, TAB(8), "影形状名称：" & KageH(l, i) & "→" & Kage(l, i))
                     Case Is = 2
-                        PrintLine(1, TAB(8), "壁体名称：" & PSDH(l, i) & "→" & PSD(l, i))
+                        PrintLine(1, TAB(8), "影ＮＯ．：" & KageH(l, i) & "→" & Kage(l, i))
                     Case Is = 3
-                        PrintLine(1, TAB(8), "層①名称：" & PSDH(l, i) & "→" & PSD(l, i))
+                        PrintLine(1, TAB(8), "L-1：" & KageH(l, i) & "→" & Kage(l, i))
                     Case Is = 4
-                        PrintLine(1, TAB(8), "層①厚さ：" & PSDH(l, i) & "→" & PSD(l, i))
+                        PrintLine(1, TAB(8), "L-2：" & KageH(l, i) & "→" & Kage(l, i))
                     Case Is = 5
-                        PrintLine(1, TAB(8), "層①熱容量：" & PSDH(l, i) & "→" & PSD(l, i))
+                        PrintLine(1, TAB(8), "L-3：" & KageH(l, i) & "→" & Kage(l, i))
                     Case Is = 6
-                        PrintLine(1, TAB(8), "層①熱伝導率：" & PSDH(l, i) & "→" & PSD(l, i))
+                        PrintLine(1, TAB(8), "L-4：" & KageH(l, i) & "→" & Kage(l, i))
                     Case Is = 7
-                        ' An empty current name means the layer was removed. The saved values of
-                        ' fields 8 to 10 go on one "を削除" line. Setting l to 10 makes Next move on
-                        ' to 11, so no separate thickness, heat capacity or conductivity lines are
-                        ' written for a removed layer.
-                        If PSD(l, i) = "" Then
-                            PrintLine(1, TAB(8), "層②名称：" & PSDH(l, i) & " " & "厚さ：" & PSDH(8, i) & " " & "熱容量：" & PSDH(9, i) & " " & "熱伝導率：" & PSDH(10, i) & "を削除")
-                            l = 10
-                        ElseIf PSDH(l, i) = "" Then
-                            PrintLine(1, TAB(8), "層②名称：" & PSD(l, i) & " " & "厚さ：" & PSD(8, i) & " " & "熱容量：" & PSD(9, i) & " " & "熱伝導率：" & PSD(10, i) & "を追加")
-                            l = 10
-                        Else
-                            PrintLine(1, TAB(8), "層②名称：" & PSDH(l, i) & "→" & PSD(l, i))
-                        End If
+                        PrintLine(1, TAB(8), "L-5：" & KageH(l, i) & "→" & Kage(l, i))
                     Case Is = 8
-                        PrintLine(1, TAB(8), "層②厚さ：" & PSDH(l, i) & "→" & PSD(l, i))
+                        PrintLine(1, TAB(8), "L-6：" & KageH(l, i) & "→" & Kage(l, i))
                     Case Is = 9
-                        PrintLine(1, TAB(8), "層②熱容量：" & PSDH(l, i) & "→" & PSD(l, i))
+                        PrintLine(1, TAB(8), "L-7：" & KageH(l, i) & "→" & Kage(l, i))
                     Case Is = 10
-                        PrintLine(1, TAB(8), "層②熱伝導率：" & PSDH(l, i) & "→" & PSD(l, i))
+                        PrintLine(1, TAB(8), "L-8：" & KageH(l, i) & "→" & Kage(l, i))
                     Case Is = 11
-                        ' Layers ③ to ⑧ follow the same four-field pattern. Each name sits at
-                        ' 4n-1, for example 11 for ③, and l jumps to the layer's last field, 4n+2,
-                        ' for example 14.
-                        If PSD(l, i) = "" Then
-                            PrintLine(1, TAB(8), "層③名称：" & PSDH(l, i) & " " & "厚さ：" & PSDH(12, i) & " " & "熱容量：" & PSDH(13, i) & " " & "熱伝導率：" & PSDH(14, i) & "を削除")
-                            l = 14
-                        ElseIf PSDH(l, i) = "" Then
-                            PrintLine(1, TAB(8), "層③名称：" & PSD(l, i) & " " & "厚さ：" & PSD(12, i) & " " & "熱容量：" & PSD(13, i) & " " & "熱伝導率：" & PSD(14, i) & "を追加")
-                            l = 14
-                        Else
-                            PrintLine(1, TAB(8), "層③名称：" & PSDH(l, i) & "→" & PSD(l, i))
-                        End If
+                        PrintLine(1, TAB(8), "L-9：" & KageH(l, i) & "→" & Kage(l, i))
                     Case Is = 12
-                        PrintLine(1, TAB(8), "層③厚さ：" & PSDH(l, i) & "→" & PSD(l, i))
+                        PrintLine(1, TAB(8), "方角：" & KageH(l, i) & "→" & Kage(l, i))
                     Case Is = 13
-                        PrintLine(1, TAB(8), "層③熱容量：" & PSDH(l, i) & "→" & PSD(l, i))
+                        PrintLine(1, TAB(8), "倍率：" & KageH(l, i) & "→" & Kage(l, i))
                     Case Is = 14
                         PrintLine(1, TAB(8), "層③熱伝導率：" & PSDH(l, i) & "→" & PSD(l, i))
                     Case Is = 15
@@ -165,8 +142,8 @@ Partial Module HikakuModule
                     Case Is = 34
                         PrintLine(1, TAB(8), "層⑧熱伝導率：" & PSDH(l, i) & "→" & PSD(l, i))
                 End Select
-                ' This is counted once per differing field, and a removed or added layer counts
-                ' once. It also keeps later fields of the same entry from repeating the heading.
+                ' This is counted once per differing field. It also keeps later fields of the
+                ' same entry from repeating the heading.
                 j = j + 1
                 End If
             Next l

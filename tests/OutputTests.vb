@@ -382,4 +382,18 @@ Public Class OutputTests
         Save("OITA2")
         Assert.Equal(1 + 365 * 7, File.ReadAllLines(System.IO.Path.Combine(Dir, "weather.txt")).Length)
     End Sub
+
+    <Fact>
+    Public Sub ShadeReportNamesTheShadeFieldThatDiffers()
+        Dim was = {MaxH, Max, KageH(3, 1), Kage(3, 1), HGH(1)}
+        MaxH = 1 : Max = 1 : KageH(3, 1) = "1" : Kage(3, 1) = "2" : HGH(1) = HG(1)
+        Try
+            KageHikaku()
+        Finally
+            MaxH = was(0) : Max = was(1) : KageH(3, 1) = was(2) : Kage(3, 1) = was(3) : HGH(1) = was(4)
+        End Try
+        Dim lines = File.ReadAllLines(System.IO.Path.Combine(Dir, "KageHikaku"))
+        Assert.Contains("L-1：1→2", lines.Select(Function(l) Trim(l)))
+        Assert.DoesNotContain(lines, Function(l) l.Contains("層"))
+    End Sub
 End Class
