@@ -154,4 +154,26 @@ Public Class OpeningTests
             File.WriteAllBytes(f, keep)
         End Try
     End Sub
+
+    <Fact>
+    Public Sub DeletingOpeningDataClearsTheWindowsOfEverySpace()
+        App.Forms.MDIForm1.Show()
+        MaxRec1 = 2 : Rec = 1 : TargetRec1 = 2
+        Kaikobu.Kmaxrec = 1 : Kaikobu.KPSD(1, 1) = "南窓"
+        App.Forms.frmKaiko = Nothing
+        Dim f = App.Forms.frmKaiko
+        f.Show()
+        f.Text1.Text = "1"
+        f.cmbKaiko(0).SelectedIndex = 0
+        f.cboDayOpenTime(0).SelectedIndex = 9
+        f.Command1.PerformClick()
+        Application.DoEvents()
+        Assert.Equal("1", kaikoubu.Kaiko1(2))
+        App.Forms.frmKaikoubu = Nothing
+        Dim k = App.Forms.frmKaikoubu
+        k.Show()
+        k.Command3.Visible = True ' 開口部データ削除 is hidden on the screen
+        k.Command3.PerformClick()
+        Assert.Equal({"", ""}, {kaikoubu.Kaiko1(2), kaikoubu.KDOTIndex1(2)})
+    End Sub
 End Class
