@@ -18,6 +18,7 @@ Partial Class frmYuka2
             _lblNumber_11.Visible = True
             _txt1_11.Visible = True
             cboHekitai(11).Visible = True
+            _txt4_11.Visible = True
             _txt5_11.Visible = True
         Else
         End If

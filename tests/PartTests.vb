@@ -128,6 +128,21 @@ Public Class PartTests
         End Using
     End Sub
 
+    ''' <summary>Adding the twelfth floor row with 1行追加 shows its neighbour-space box, which OK requires.</summary>
+    <Fact>
+    Public Sub AddedTwelfthFloorRowShowsItsNeighbourBox()
+        Room()
+        Using ui As New Ui()
+            Dim f = Open("cmdYuka2", "frmYuka2")
+            f.Text1.Text = "11"
+            ui.Click("はい", "Yes")
+            CType(f.Controls("Button12"), Button).PerformClick()
+            Application.DoEvents()
+            Assert.True(CBool(f.txt1(11).Visible), ui.Text)
+            Assert.True(CBool(f.txt4(11).Visible))
+        End Using
+    End Sub
+
     ''' <summary>Values stored for the last wall row and unset hours (448, which Input reads back for a slot saved empty) load as stored.</summary>
     <Fact>
     Public Sub StoredLastRowShadowAndUnsetHoursLoadBack()
